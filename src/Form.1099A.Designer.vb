@@ -1,0 +1,1463 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class Frm1099A
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Frm1099A))
+        Me.bt_close = New System.Windows.Forms.Button
+        Me.PictureBox1 = New System.Windows.Forms.PictureBox
+        Me.closeform = New System.Windows.Forms.Button
+        Me.Reset = New System.Windows.Forms.Button
+        Me.Save = New System.Windows.Forms.Button
+        Me.Frame1 = New System.Windows.Forms.GroupBox
+        Me.LabelCurrentYear = New System.Windows.Forms.Label
+        Me.WasBorrowerPersonallyLiableforRepaymentOfTheDebt1 = New System.Windows.Forms.TextBox
+        Me.WasBorrowerPersonallyLiableforRepaymentOfTheDebt = New System.Windows.Forms.TextBox
+        Me.YYYY = New System.Windows.Forms.TextBox
+        Me.MM = New System.Windows.Forms.TextBox
+        Me.DD = New System.Windows.Forms.TextBox
+        Me.IDRECIPIENT = New System.Windows.Forms.TextBox
+        Me.IDFILER = New System.Windows.Forms.TextBox
+        Me.EFILE = New System.Windows.Forms.TextBox
+        Me.IDFORM = New System.Windows.Forms.TextBox
+        Me.Corrected = New System.Windows.Forms.TextBox
+        Me.Void = New System.Windows.Forms.TextBox
+        Me.DescriptionOfProperty = New System.Windows.Forms.TextBox
+        Me.FairMarketValueOfProperty = New System.Windows.Forms.TextBox
+        Me.BalanceOfPrincipalOutstanding = New System.Windows.Forms.TextBox
+        Me.FilerIdentificationNumber = New System.Windows.Forms.TextBox
+        Me.RecipientSocialSecurityNumber = New System.Windows.Forms.TextBox
+        Me.RecipientStreetAddress = New System.Windows.Forms.TextBox
+        Me.RecipientName1 = New System.Windows.Forms.TextBox
+        Me.RecipientName = New System.Windows.Forms.TextBox
+        Me.AccountNumber = New System.Windows.Forms.TextBox
+        Me.RecipientCityStateZipcode = New System.Windows.Forms.TextBox
+        Me.FilerName = New System.Windows.Forms.TextBox
+        Me.FilerTelephone = New System.Windows.Forms.TextBox
+        Me.FilerCityStateZipcode = New System.Windows.Forms.TextBox
+        Me.FilerStreetAddress1 = New System.Windows.Forms.TextBox
+        Me.FilerStreetAddress = New System.Windows.Forms.TextBox
+        Me.Frame1_1 = New System.Windows.Forms.GroupBox
+        Me.Label1 = New System.Windows.Forms.Label
+        Me.WasBorrowerPersonallyLiableforRepaymentOfTheDebt1_1 = New System.Windows.Forms.TextBox
+        Me.WasBorrowerPersonallyLiableforRepaymentOfTheDebt_1 = New System.Windows.Forms.TextBox
+        Me.YYYY_1 = New System.Windows.Forms.TextBox
+        Me.MM_1 = New System.Windows.Forms.TextBox
+        Me.DD_1 = New System.Windows.Forms.TextBox
+        Me.IDRECIPIENT_1 = New System.Windows.Forms.TextBox
+        Me.IDFILER_1 = New System.Windows.Forms.TextBox
+        Me.EFILE_1 = New System.Windows.Forms.TextBox
+        Me.IDFORM_1 = New System.Windows.Forms.TextBox
+        Me.Corrected_1 = New System.Windows.Forms.TextBox
+        Me.Void_1 = New System.Windows.Forms.TextBox
+        Me.DescriptionOfProperty_1 = New System.Windows.Forms.TextBox
+        Me.FairMarketValueOfProperty_1 = New System.Windows.Forms.TextBox
+        Me.BalanceOfPrincipalOutstanding_1 = New System.Windows.Forms.TextBox
+        Me.FilerIdentificationNumber_1 = New System.Windows.Forms.TextBox
+        Me.RecipientSocialSecurityNumber_1 = New System.Windows.Forms.TextBox
+        Me.RecipientStreetAddress_1 = New System.Windows.Forms.TextBox
+        Me.RecipientName1_1 = New System.Windows.Forms.TextBox
+        Me.RecipientName_1 = New System.Windows.Forms.TextBox
+        Me.AccountNumber_1 = New System.Windows.Forms.TextBox
+        Me.RecipientCityStateZipcode_1 = New System.Windows.Forms.TextBox
+        Me.FilerName_1 = New System.Windows.Forms.TextBox
+        Me.FilerTelephone_1 = New System.Windows.Forms.TextBox
+        Me.FilerCityStateZipcode_1 = New System.Windows.Forms.TextBox
+        Me.FilerStreetAddress1_1 = New System.Windows.Forms.TextBox
+        Me.FilerStreetAddress_1 = New System.Windows.Forms.TextBox
+        Me.Frame1_2 = New System.Windows.Forms.GroupBox
+        Me.Label2 = New System.Windows.Forms.Label
+        Me.WasBorrowerPersonallyLiableforRepaymentOfTheDebt1_2 = New System.Windows.Forms.TextBox
+        Me.WasBorrowerPersonallyLiableforRepaymentOfTheDebt_2 = New System.Windows.Forms.TextBox
+        Me.YYYY_2 = New System.Windows.Forms.TextBox
+        Me.MM_2 = New System.Windows.Forms.TextBox
+        Me.DD_2 = New System.Windows.Forms.TextBox
+        Me.IDRECIPIENT_2 = New System.Windows.Forms.TextBox
+        Me.IDFILER_2 = New System.Windows.Forms.TextBox
+        Me.EFILE_2 = New System.Windows.Forms.TextBox
+        Me.IDFORM_2 = New System.Windows.Forms.TextBox
+        Me.Corrected_2 = New System.Windows.Forms.TextBox
+        Me.Void_2 = New System.Windows.Forms.TextBox
+        Me.DescriptionOfProperty_2 = New System.Windows.Forms.TextBox
+        Me.FairMarketValueOfProperty_2 = New System.Windows.Forms.TextBox
+        Me.BalanceOfPrincipalOutstanding_2 = New System.Windows.Forms.TextBox
+        Me.FilerIdentificationNumber_2 = New System.Windows.Forms.TextBox
+        Me.RecipientSocialSecurityNumber_2 = New System.Windows.Forms.TextBox
+        Me.RecipientStreetAddress_2 = New System.Windows.Forms.TextBox
+        Me.RecipientName1_2 = New System.Windows.Forms.TextBox
+        Me.RecipientName_2 = New System.Windows.Forms.TextBox
+        Me.AccountNumber_2 = New System.Windows.Forms.TextBox
+        Me.RecipientCityStateZipcode_2 = New System.Windows.Forms.TextBox
+        Me.FilerName_2 = New System.Windows.Forms.TextBox
+        Me.FilerTelephone_2 = New System.Windows.Forms.TextBox
+        Me.FilerCityStateZipcode_2 = New System.Windows.Forms.TextBox
+        Me.FilerStreetAddress1_2 = New System.Windows.Forms.TextBox
+        Me.FilerStreetAddress_2 = New System.Windows.Forms.TextBox
+        Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
+        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.Frame1.SuspendLayout()
+        Me.Frame1_1.SuspendLayout()
+        Me.Frame1_2.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'bt_close
+        '
+        Me.bt_close.BackColor = System.Drawing.Color.Transparent
+        Me.bt_close.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.bt_close.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.bt_close.ForeColor = System.Drawing.Color.Transparent
+        Me.bt_close.Image = CType(resources.GetObject("bt_close.Image"), System.Drawing.Image)
+        Me.bt_close.Location = New System.Drawing.Point(714, 0)
+        Me.bt_close.Name = "bt_close"
+        Me.bt_close.Size = New System.Drawing.Size(29, 28)
+        Me.bt_close.TabIndex = 3
+        Me.bt_close.UseVisualStyleBackColor = False
+        '
+        'PictureBox1
+        '
+        Me.PictureBox1.Image = CType(resources.GetObject("PictureBox1.Image"), System.Drawing.Image)
+        Me.PictureBox1.Location = New System.Drawing.Point(1, 0)
+        Me.PictureBox1.Name = "PictureBox1"
+        Me.PictureBox1.Size = New System.Drawing.Size(742, 28)
+        Me.PictureBox1.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox1.TabIndex = 64
+        Me.PictureBox1.TabStop = False
+        '
+        'closeform
+        '
+        Me.closeform.BackColor = System.Drawing.Color.White
+        Me.closeform.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.closeform.FlatAppearance.BorderColor = System.Drawing.Color.WhiteSmoke
+        Me.closeform.FlatAppearance.BorderSize = 0
+        Me.closeform.FlatAppearance.MouseDownBackColor = System.Drawing.Color.White
+        Me.closeform.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.closeform.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.closeform.ForeColor = System.Drawing.Color.Transparent
+        Me.closeform.Image = CType(resources.GetObject("closeform.Image"), System.Drawing.Image)
+        Me.closeform.Location = New System.Drawing.Point(465, 349)
+        Me.closeform.Name = "closeform"
+        Me.closeform.Size = New System.Drawing.Size(79, 32)
+        Me.closeform.TabIndex = 3
+        Me.closeform.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
+        Me.closeform.UseVisualStyleBackColor = False
+        '
+        'Reset
+        '
+        Me.Reset.BackColor = System.Drawing.Color.White
+        Me.Reset.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.Reset.FlatAppearance.BorderColor = System.Drawing.Color.WhiteSmoke
+        Me.Reset.FlatAppearance.BorderSize = 0
+        Me.Reset.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Reset.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Reset.ForeColor = System.Drawing.Color.Transparent
+        Me.Reset.Image = CType(resources.GetObject("Reset.Image"), System.Drawing.Image)
+        Me.Reset.Location = New System.Drawing.Point(320, 349)
+        Me.Reset.Name = "Reset"
+        Me.Reset.Size = New System.Drawing.Size(79, 32)
+        Me.Reset.TabIndex = 2
+        Me.Reset.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
+        Me.Reset.UseVisualStyleBackColor = False
+        '
+        'Save
+        '
+        Me.Save.BackColor = System.Drawing.Color.White
+        Me.Save.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.Save.FlatAppearance.BorderColor = System.Drawing.Color.WhiteSmoke
+        Me.Save.FlatAppearance.BorderSize = 0
+        Me.Save.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Save.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Save.ForeColor = System.Drawing.Color.Transparent
+        Me.Save.Image = CType(resources.GetObject("Save.Image"), System.Drawing.Image)
+        Me.Save.Location = New System.Drawing.Point(184, 349)
+        Me.Save.Name = "Save"
+        Me.Save.Size = New System.Drawing.Size(79, 32)
+        Me.Save.TabIndex = 1
+        Me.Save.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
+        Me.Save.UseVisualStyleBackColor = False
+        '
+        'Frame1
+        '
+        Me.Frame1.BackgroundImage = CType(resources.GetObject("Frame1.BackgroundImage"), System.Drawing.Image)
+        Me.Frame1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.Frame1.Controls.Add(Me.LabelCurrentYear)
+        Me.Frame1.Controls.Add(Me.WasBorrowerPersonallyLiableforRepaymentOfTheDebt1)
+        Me.Frame1.Controls.Add(Me.WasBorrowerPersonallyLiableforRepaymentOfTheDebt)
+        Me.Frame1.Controls.Add(Me.YYYY)
+        Me.Frame1.Controls.Add(Me.MM)
+        Me.Frame1.Controls.Add(Me.DD)
+        Me.Frame1.Controls.Add(Me.IDRECIPIENT)
+        Me.Frame1.Controls.Add(Me.IDFILER)
+        Me.Frame1.Controls.Add(Me.EFILE)
+        Me.Frame1.Controls.Add(Me.IDFORM)
+        Me.Frame1.Controls.Add(Me.Corrected)
+        Me.Frame1.Controls.Add(Me.Void)
+        Me.Frame1.Controls.Add(Me.DescriptionOfProperty)
+        Me.Frame1.Controls.Add(Me.FairMarketValueOfProperty)
+        Me.Frame1.Controls.Add(Me.BalanceOfPrincipalOutstanding)
+        Me.Frame1.Controls.Add(Me.FilerIdentificationNumber)
+        Me.Frame1.Controls.Add(Me.RecipientSocialSecurityNumber)
+        Me.Frame1.Controls.Add(Me.RecipientStreetAddress)
+        Me.Frame1.Controls.Add(Me.RecipientName1)
+        Me.Frame1.Controls.Add(Me.RecipientName)
+        Me.Frame1.Controls.Add(Me.AccountNumber)
+        Me.Frame1.Controls.Add(Me.RecipientCityStateZipcode)
+        Me.Frame1.Controls.Add(Me.FilerName)
+        Me.Frame1.Controls.Add(Me.FilerTelephone)
+        Me.Frame1.Controls.Add(Me.FilerCityStateZipcode)
+        Me.Frame1.Controls.Add(Me.FilerStreetAddress1)
+        Me.Frame1.Controls.Add(Me.FilerStreetAddress)
+        Me.Frame1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Frame1.Location = New System.Drawing.Point(1, 21)
+        Me.Frame1.Name = "Frame1"
+        Me.Frame1.Size = New System.Drawing.Size(742, 322)
+        Me.Frame1.TabIndex = 0
+        Me.Frame1.TabStop = False
+        '
+        'LabelCurrentYear
+        '
+        Me.LabelCurrentYear.AutoSize = True
+        Me.LabelCurrentYear.BackColor = System.Drawing.Color.Transparent
+        Me.LabelCurrentYear.Font = New System.Drawing.Font("Times New Roman", 25.0!, System.Drawing.FontStyle.Bold)
+        Me.LabelCurrentYear.ForeColor = System.Drawing.Color.Crimson
+        Me.LabelCurrentYear.Location = New System.Drawing.Point(490, 44)
+        Me.LabelCurrentYear.Name = "LabelCurrentYear"
+        Me.LabelCurrentYear.Size = New System.Drawing.Size(85, 38)
+        Me.LabelCurrentYear.TabIndex = 48
+        Me.LabelCurrentYear.Text = "2010"
+        '
+        'WasBorrowerPersonallyLiableforRepaymentOfTheDebt1
+        '
+        Me.WasBorrowerPersonallyLiableforRepaymentOfTheDebt1.BackColor = System.Drawing.SystemColors.ControlLightLight
+        Me.WasBorrowerPersonallyLiableforRepaymentOfTheDebt1.Font = New System.Drawing.Font("Courier New", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.WasBorrowerPersonallyLiableforRepaymentOfTheDebt1.ForeColor = System.Drawing.Color.Blue
+        Me.WasBorrowerPersonallyLiableforRepaymentOfTheDebt1.Location = New System.Drawing.Point(573, 216)
+        Me.WasBorrowerPersonallyLiableforRepaymentOfTheDebt1.MaxLength = 1
+        Me.WasBorrowerPersonallyLiableforRepaymentOfTheDebt1.Multiline = True
+        Me.WasBorrowerPersonallyLiableforRepaymentOfTheDebt1.Name = "WasBorrowerPersonallyLiableforRepaymentOfTheDebt1"
+        Me.WasBorrowerPersonallyLiableforRepaymentOfTheDebt1.Size = New System.Drawing.Size(20, 18)
+        Me.WasBorrowerPersonallyLiableforRepaymentOfTheDebt1.TabIndex = 8
+        Me.WasBorrowerPersonallyLiableforRepaymentOfTheDebt1.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'WasBorrowerPersonallyLiableforRepaymentOfTheDebt
+        '
+        Me.WasBorrowerPersonallyLiableforRepaymentOfTheDebt.BackColor = System.Drawing.SystemColors.ControlLightLight
+        Me.WasBorrowerPersonallyLiableforRepaymentOfTheDebt.Font = New System.Drawing.Font("Courier New", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.WasBorrowerPersonallyLiableforRepaymentOfTheDebt.ForeColor = System.Drawing.Color.Blue
+        Me.WasBorrowerPersonallyLiableforRepaymentOfTheDebt.Location = New System.Drawing.Point(533, 216)
+        Me.WasBorrowerPersonallyLiableforRepaymentOfTheDebt.MaxLength = 1
+        Me.WasBorrowerPersonallyLiableforRepaymentOfTheDebt.Multiline = True
+        Me.WasBorrowerPersonallyLiableforRepaymentOfTheDebt.Name = "WasBorrowerPersonallyLiableforRepaymentOfTheDebt"
+        Me.WasBorrowerPersonallyLiableforRepaymentOfTheDebt.Size = New System.Drawing.Size(20, 18)
+        Me.WasBorrowerPersonallyLiableforRepaymentOfTheDebt.TabIndex = 7
+        Me.WasBorrowerPersonallyLiableforRepaymentOfTheDebt.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'YYYY
+        '
+        Me.YYYY.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.YYYY.BackColor = System.Drawing.Color.Gainsboro
+        Me.YYYY.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.YYYY.Font = New System.Drawing.Font("Courier New", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.YYYY.ForeColor = System.Drawing.Color.Blue
+        Me.YYYY.Location = New System.Drawing.Point(429, 136)
+        Me.YYYY.MaxLength = 4
+        Me.YYYY.Name = "YYYY"
+        Me.YYYY.Size = New System.Drawing.Size(46, 17)
+        Me.YYYY.TabIndex = 4
+        Me.ToolTip1.SetToolTip(Me.YYYY, "Year: 0000")
+        '
+        'MM
+        '
+        Me.MM.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.MM.BackColor = System.Drawing.Color.Gainsboro
+        Me.MM.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.MM.Font = New System.Drawing.Font("Courier New", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.MM.ForeColor = System.Drawing.Color.Blue
+        Me.MM.Location = New System.Drawing.Point(354, 136)
+        Me.MM.MaxLength = 2
+        Me.MM.Name = "MM"
+        Me.MM.Size = New System.Drawing.Size(33, 17)
+        Me.MM.TabIndex = 2
+        Me.ToolTip1.SetToolTip(Me.MM, "Month: 00")
+        '
+        'DD
+        '
+        Me.DD.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.DD.BackColor = System.Drawing.Color.Gainsboro
+        Me.DD.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.DD.Font = New System.Drawing.Font("Courier New", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DD.ForeColor = System.Drawing.Color.Blue
+        Me.DD.Location = New System.Drawing.Point(393, 136)
+        Me.DD.MaxLength = 2
+        Me.DD.Name = "DD"
+        Me.DD.Size = New System.Drawing.Size(32, 17)
+        Me.DD.TabIndex = 3
+        Me.ToolTip1.SetToolTip(Me.DD, "Day: 00")
+        '
+        'IDRECIPIENT
+        '
+        Me.IDRECIPIENT.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.IDRECIPIENT.ForeColor = System.Drawing.Color.Blue
+        Me.IDRECIPIENT.Location = New System.Drawing.Point(711, 13)
+        Me.IDRECIPIENT.Multiline = True
+        Me.IDRECIPIENT.Name = "IDRECIPIENT"
+        Me.IDRECIPIENT.ReadOnly = True
+        Me.IDRECIPIENT.Size = New System.Drawing.Size(24, 18)
+        Me.IDRECIPIENT.TabIndex = 10
+        Me.IDRECIPIENT.Visible = False
+        '
+        'IDFILER
+        '
+        Me.IDFILER.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.IDFILER.ForeColor = System.Drawing.Color.Blue
+        Me.IDFILER.Location = New System.Drawing.Point(712, 13)
+        Me.IDFILER.Multiline = True
+        Me.IDFILER.Name = "IDFILER"
+        Me.IDFILER.ReadOnly = True
+        Me.IDFILER.Size = New System.Drawing.Size(24, 18)
+        Me.IDFILER.TabIndex = 46
+        Me.IDFILER.Visible = False
+        '
+        'EFILE
+        '
+        Me.EFILE.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.EFILE.ForeColor = System.Drawing.Color.Blue
+        Me.EFILE.Location = New System.Drawing.Point(711, 14)
+        Me.EFILE.Multiline = True
+        Me.EFILE.Name = "EFILE"
+        Me.EFILE.Size = New System.Drawing.Size(19, 18)
+        Me.EFILE.TabIndex = 43
+        Me.EFILE.Visible = False
+        '
+        'IDFORM
+        '
+        Me.IDFORM.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.IDFORM.ForeColor = System.Drawing.Color.Blue
+        Me.IDFORM.Location = New System.Drawing.Point(711, 13)
+        Me.IDFORM.Multiline = True
+        Me.IDFORM.Name = "IDFORM"
+        Me.IDFORM.ReadOnly = True
+        Me.IDFORM.Size = New System.Drawing.Size(22, 18)
+        Me.IDFORM.TabIndex = 44
+        Me.IDFORM.Visible = False
+        '
+        'Corrected
+        '
+        Me.Corrected.BackColor = System.Drawing.SystemColors.ControlLightLight
+        Me.Corrected.Font = New System.Drawing.Font("Courier New", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Corrected.ForeColor = System.Drawing.Color.Blue
+        Me.Corrected.Location = New System.Drawing.Point(277, 6)
+        Me.Corrected.MaxLength = 1
+        Me.Corrected.Multiline = True
+        Me.Corrected.Name = "Corrected"
+        Me.Corrected.Size = New System.Drawing.Size(20, 18)
+        Me.Corrected.TabIndex = 1
+        Me.Corrected.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'Void
+        '
+        Me.Void.BackColor = System.Drawing.SystemColors.ControlLightLight
+        Me.Void.Font = New System.Drawing.Font("Courier New", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Void.ForeColor = System.Drawing.Color.Blue
+        Me.Void.Location = New System.Drawing.Point(197, 6)
+        Me.Void.MaxLength = 1
+        Me.Void.Multiline = True
+        Me.Void.Name = "Void"
+        Me.Void.Size = New System.Drawing.Size(20, 18)
+        Me.Void.TabIndex = 0
+        Me.Void.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'DescriptionOfProperty
+        '
+        Me.DescriptionOfProperty.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.DescriptionOfProperty.BackColor = System.Drawing.Color.Gainsboro
+        Me.DescriptionOfProperty.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.DescriptionOfProperty.Font = New System.Drawing.Font("Courier New", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DescriptionOfProperty.ForeColor = System.Drawing.Color.Blue
+        Me.DescriptionOfProperty.Location = New System.Drawing.Point(352, 249)
+        Me.DescriptionOfProperty.Multiline = True
+        Me.DescriptionOfProperty.Name = "DescriptionOfProperty"
+        Me.DescriptionOfProperty.Size = New System.Drawing.Size(261, 47)
+        Me.DescriptionOfProperty.TabIndex = 9
+        '
+        'FairMarketValueOfProperty
+        '
+        Me.FairMarketValueOfProperty.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.FairMarketValueOfProperty.BackColor = System.Drawing.Color.Gainsboro
+        Me.FairMarketValueOfProperty.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.FairMarketValueOfProperty.Font = New System.Drawing.Font("Courier New", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FairMarketValueOfProperty.ForeColor = System.Drawing.Color.Blue
+        Me.FairMarketValueOfProperty.Location = New System.Drawing.Point(499, 185)
+        Me.FairMarketValueOfProperty.Name = "FairMarketValueOfProperty"
+        Me.FairMarketValueOfProperty.Size = New System.Drawing.Size(115, 17)
+        Me.FairMarketValueOfProperty.TabIndex = 6
+        Me.FairMarketValueOfProperty.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'BalanceOfPrincipalOutstanding
+        '
+        Me.BalanceOfPrincipalOutstanding.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.BalanceOfPrincipalOutstanding.BackColor = System.Drawing.Color.Gainsboro
+        Me.BalanceOfPrincipalOutstanding.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.BalanceOfPrincipalOutstanding.Font = New System.Drawing.Font("Courier New", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BalanceOfPrincipalOutstanding.ForeColor = System.Drawing.Color.Blue
+        Me.BalanceOfPrincipalOutstanding.Location = New System.Drawing.Point(498, 137)
+        Me.BalanceOfPrincipalOutstanding.Name = "BalanceOfPrincipalOutstanding"
+        Me.BalanceOfPrincipalOutstanding.Size = New System.Drawing.Size(115, 17)
+        Me.BalanceOfPrincipalOutstanding.TabIndex = 5
+        Me.BalanceOfPrincipalOutstanding.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'FilerIdentificationNumber
+        '
+        Me.FilerIdentificationNumber.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.FilerIdentificationNumber.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.FilerIdentificationNumber.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.FilerIdentificationNumber.Font = New System.Drawing.Font("Courier New", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FilerIdentificationNumber.ForeColor = System.Drawing.Color.Blue
+        Me.FilerIdentificationNumber.Location = New System.Drawing.Point(22, 136)
+        Me.FilerIdentificationNumber.Name = "FilerIdentificationNumber"
+        Me.FilerIdentificationNumber.ReadOnly = True
+        Me.FilerIdentificationNumber.Size = New System.Drawing.Size(159, 17)
+        Me.FilerIdentificationNumber.TabIndex = 33
+        '
+        'RecipientSocialSecurityNumber
+        '
+        Me.RecipientSocialSecurityNumber.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.RecipientSocialSecurityNumber.BackColor = System.Drawing.Color.Gainsboro
+        Me.RecipientSocialSecurityNumber.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.RecipientSocialSecurityNumber.Font = New System.Drawing.Font("Courier New", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.RecipientSocialSecurityNumber.ForeColor = System.Drawing.Color.Blue
+        Me.RecipientSocialSecurityNumber.Location = New System.Drawing.Point(188, 136)
+        Me.RecipientSocialSecurityNumber.Name = "RecipientSocialSecurityNumber"
+        Me.RecipientSocialSecurityNumber.ReadOnly = True
+        Me.RecipientSocialSecurityNumber.Size = New System.Drawing.Size(157, 17)
+        Me.RecipientSocialSecurityNumber.TabIndex = 34
+        '
+        'RecipientStreetAddress
+        '
+        Me.RecipientStreetAddress.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.RecipientStreetAddress.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.RecipientStreetAddress.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.RecipientStreetAddress.Font = New System.Drawing.Font("Courier New", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.RecipientStreetAddress.ForeColor = System.Drawing.Color.Blue
+        Me.RecipientStreetAddress.Location = New System.Drawing.Point(20, 218)
+        Me.RecipientStreetAddress.Name = "RecipientStreetAddress"
+        Me.RecipientStreetAddress.ReadOnly = True
+        Me.RecipientStreetAddress.Size = New System.Drawing.Size(325, 17)
+        Me.RecipientStreetAddress.TabIndex = 37
+        '
+        'RecipientName1
+        '
+        Me.RecipientName1.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.RecipientName1.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.RecipientName1.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.RecipientName1.Font = New System.Drawing.Font("Courier New", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.RecipientName1.ForeColor = System.Drawing.Color.Blue
+        Me.RecipientName1.Location = New System.Drawing.Point(21, 186)
+        Me.RecipientName1.Name = "RecipientName1"
+        Me.RecipientName1.ReadOnly = True
+        Me.RecipientName1.Size = New System.Drawing.Size(325, 17)
+        Me.RecipientName1.TabIndex = 36
+        '
+        'RecipientName
+        '
+        Me.RecipientName.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.RecipientName.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.RecipientName.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.RecipientName.Font = New System.Drawing.Font("Courier New", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.RecipientName.ForeColor = System.Drawing.Color.Blue
+        Me.RecipientName.Location = New System.Drawing.Point(21, 168)
+        Me.RecipientName.Name = "RecipientName"
+        Me.RecipientName.ReadOnly = True
+        Me.RecipientName.Size = New System.Drawing.Size(325, 17)
+        Me.RecipientName.TabIndex = 35
+        '
+        'AccountNumber
+        '
+        Me.AccountNumber.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.AccountNumber.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.AccountNumber.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.AccountNumber.Font = New System.Drawing.Font("Courier New", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.AccountNumber.ForeColor = System.Drawing.Color.Blue
+        Me.AccountNumber.Location = New System.Drawing.Point(21, 282)
+        Me.AccountNumber.Name = "AccountNumber"
+        Me.AccountNumber.Size = New System.Drawing.Size(326, 17)
+        Me.AccountNumber.TabIndex = 10
+        '
+        'RecipientCityStateZipcode
+        '
+        Me.RecipientCityStateZipcode.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.RecipientCityStateZipcode.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.RecipientCityStateZipcode.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.RecipientCityStateZipcode.Font = New System.Drawing.Font("Courier New", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.RecipientCityStateZipcode.ForeColor = System.Drawing.Color.Blue
+        Me.RecipientCityStateZipcode.Location = New System.Drawing.Point(19, 250)
+        Me.RecipientCityStateZipcode.Name = "RecipientCityStateZipcode"
+        Me.RecipientCityStateZipcode.ReadOnly = True
+        Me.RecipientCityStateZipcode.Size = New System.Drawing.Size(327, 17)
+        Me.RecipientCityStateZipcode.TabIndex = 38
+        '
+        'FilerName
+        '
+        Me.FilerName.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.FilerName.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.FilerName.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.FilerName.Font = New System.Drawing.Font("Courier New", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FilerName.ForeColor = System.Drawing.Color.Blue
+        Me.FilerName.Location = New System.Drawing.Point(22, 37)
+        Me.FilerName.Name = "FilerName"
+        Me.FilerName.ReadOnly = True
+        Me.FilerName.Size = New System.Drawing.Size(323, 17)
+        Me.FilerName.TabIndex = 28
+        '
+        'FilerTelephone
+        '
+        Me.FilerTelephone.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.FilerTelephone.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.FilerTelephone.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.FilerTelephone.Font = New System.Drawing.Font("Courier New", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FilerTelephone.ForeColor = System.Drawing.Color.Blue
+        Me.FilerTelephone.Location = New System.Drawing.Point(22, 105)
+        Me.FilerTelephone.Name = "FilerTelephone"
+        Me.FilerTelephone.ReadOnly = True
+        Me.FilerTelephone.Size = New System.Drawing.Size(323, 17)
+        Me.FilerTelephone.TabIndex = 32
+        '
+        'FilerCityStateZipcode
+        '
+        Me.FilerCityStateZipcode.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.FilerCityStateZipcode.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.FilerCityStateZipcode.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.FilerCityStateZipcode.Font = New System.Drawing.Font("Courier New", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FilerCityStateZipcode.ForeColor = System.Drawing.Color.Blue
+        Me.FilerCityStateZipcode.Location = New System.Drawing.Point(22, 88)
+        Me.FilerCityStateZipcode.Name = "FilerCityStateZipcode"
+        Me.FilerCityStateZipcode.ReadOnly = True
+        Me.FilerCityStateZipcode.Size = New System.Drawing.Size(323, 17)
+        Me.FilerCityStateZipcode.TabIndex = 31
+        '
+        'FilerStreetAddress1
+        '
+        Me.FilerStreetAddress1.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.FilerStreetAddress1.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.FilerStreetAddress1.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.FilerStreetAddress1.Font = New System.Drawing.Font("Courier New", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FilerStreetAddress1.ForeColor = System.Drawing.Color.Blue
+        Me.FilerStreetAddress1.Location = New System.Drawing.Point(22, 71)
+        Me.FilerStreetAddress1.Name = "FilerStreetAddress1"
+        Me.FilerStreetAddress1.ReadOnly = True
+        Me.FilerStreetAddress1.Size = New System.Drawing.Size(323, 17)
+        Me.FilerStreetAddress1.TabIndex = 30
+        '
+        'FilerStreetAddress
+        '
+        Me.FilerStreetAddress.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.FilerStreetAddress.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.FilerStreetAddress.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.FilerStreetAddress.Font = New System.Drawing.Font("Courier New", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FilerStreetAddress.ForeColor = System.Drawing.Color.Blue
+        Me.FilerStreetAddress.Location = New System.Drawing.Point(22, 54)
+        Me.FilerStreetAddress.Name = "FilerStreetAddress"
+        Me.FilerStreetAddress.ReadOnly = True
+        Me.FilerStreetAddress.Size = New System.Drawing.Size(323, 17)
+        Me.FilerStreetAddress.TabIndex = 29
+        '
+        'Frame1_1
+        '
+        Me.Frame1_1.BackgroundImage = CType(resources.GetObject("Frame1_1.BackgroundImage"), System.Drawing.Image)
+        Me.Frame1_1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.Frame1_1.Controls.Add(Me.Label1)
+        Me.Frame1_1.Controls.Add(Me.WasBorrowerPersonallyLiableforRepaymentOfTheDebt1_1)
+        Me.Frame1_1.Controls.Add(Me.WasBorrowerPersonallyLiableforRepaymentOfTheDebt_1)
+        Me.Frame1_1.Controls.Add(Me.YYYY_1)
+        Me.Frame1_1.Controls.Add(Me.MM_1)
+        Me.Frame1_1.Controls.Add(Me.DD_1)
+        Me.Frame1_1.Controls.Add(Me.IDRECIPIENT_1)
+        Me.Frame1_1.Controls.Add(Me.IDFILER_1)
+        Me.Frame1_1.Controls.Add(Me.EFILE_1)
+        Me.Frame1_1.Controls.Add(Me.IDFORM_1)
+        Me.Frame1_1.Controls.Add(Me.Corrected_1)
+        Me.Frame1_1.Controls.Add(Me.Void_1)
+        Me.Frame1_1.Controls.Add(Me.DescriptionOfProperty_1)
+        Me.Frame1_1.Controls.Add(Me.FairMarketValueOfProperty_1)
+        Me.Frame1_1.Controls.Add(Me.BalanceOfPrincipalOutstanding_1)
+        Me.Frame1_1.Controls.Add(Me.FilerIdentificationNumber_1)
+        Me.Frame1_1.Controls.Add(Me.RecipientSocialSecurityNumber_1)
+        Me.Frame1_1.Controls.Add(Me.RecipientStreetAddress_1)
+        Me.Frame1_1.Controls.Add(Me.RecipientName1_1)
+        Me.Frame1_1.Controls.Add(Me.RecipientName_1)
+        Me.Frame1_1.Controls.Add(Me.AccountNumber_1)
+        Me.Frame1_1.Controls.Add(Me.RecipientCityStateZipcode_1)
+        Me.Frame1_1.Controls.Add(Me.FilerName_1)
+        Me.Frame1_1.Controls.Add(Me.FilerTelephone_1)
+        Me.Frame1_1.Controls.Add(Me.FilerCityStateZipcode_1)
+        Me.Frame1_1.Controls.Add(Me.FilerStreetAddress1_1)
+        Me.Frame1_1.Controls.Add(Me.FilerStreetAddress_1)
+        Me.Frame1_1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Frame1_1.Location = New System.Drawing.Point(1, 375)
+        Me.Frame1_1.Name = "Frame1_1"
+        Me.Frame1_1.Size = New System.Drawing.Size(742, 322)
+        Me.Frame1_1.TabIndex = 65
+        Me.Frame1_1.TabStop = False
+        Me.Frame1_1.Visible = False
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.BackColor = System.Drawing.Color.Transparent
+        Me.Label1.Font = New System.Drawing.Font("Times New Roman", 25.0!, System.Drawing.FontStyle.Bold)
+        Me.Label1.ForeColor = System.Drawing.Color.Crimson
+        Me.Label1.Location = New System.Drawing.Point(490, 44)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(85, 38)
+        Me.Label1.TabIndex = 48
+        Me.Label1.Text = "2010"
+        '
+        'WasBorrowerPersonallyLiableforRepaymentOfTheDebt1_1
+        '
+        Me.WasBorrowerPersonallyLiableforRepaymentOfTheDebt1_1.BackColor = System.Drawing.SystemColors.ControlLightLight
+        Me.WasBorrowerPersonallyLiableforRepaymentOfTheDebt1_1.Font = New System.Drawing.Font("Courier New", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.WasBorrowerPersonallyLiableforRepaymentOfTheDebt1_1.ForeColor = System.Drawing.Color.Blue
+        Me.WasBorrowerPersonallyLiableforRepaymentOfTheDebt1_1.Location = New System.Drawing.Point(573, 216)
+        Me.WasBorrowerPersonallyLiableforRepaymentOfTheDebt1_1.Multiline = True
+        Me.WasBorrowerPersonallyLiableforRepaymentOfTheDebt1_1.Name = "WasBorrowerPersonallyLiableforRepaymentOfTheDebt1_1"
+        Me.WasBorrowerPersonallyLiableforRepaymentOfTheDebt1_1.Size = New System.Drawing.Size(20, 18)
+        Me.WasBorrowerPersonallyLiableforRepaymentOfTheDebt1_1.TabIndex = 8
+        Me.WasBorrowerPersonallyLiableforRepaymentOfTheDebt1_1.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'WasBorrowerPersonallyLiableforRepaymentOfTheDebt_1
+        '
+        Me.WasBorrowerPersonallyLiableforRepaymentOfTheDebt_1.BackColor = System.Drawing.SystemColors.ControlLightLight
+        Me.WasBorrowerPersonallyLiableforRepaymentOfTheDebt_1.Font = New System.Drawing.Font("Courier New", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.WasBorrowerPersonallyLiableforRepaymentOfTheDebt_1.ForeColor = System.Drawing.Color.Blue
+        Me.WasBorrowerPersonallyLiableforRepaymentOfTheDebt_1.Location = New System.Drawing.Point(533, 216)
+        Me.WasBorrowerPersonallyLiableforRepaymentOfTheDebt_1.Multiline = True
+        Me.WasBorrowerPersonallyLiableforRepaymentOfTheDebt_1.Name = "WasBorrowerPersonallyLiableforRepaymentOfTheDebt_1"
+        Me.WasBorrowerPersonallyLiableforRepaymentOfTheDebt_1.Size = New System.Drawing.Size(20, 18)
+        Me.WasBorrowerPersonallyLiableforRepaymentOfTheDebt_1.TabIndex = 7
+        Me.WasBorrowerPersonallyLiableforRepaymentOfTheDebt_1.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'YYYY_1
+        '
+        Me.YYYY_1.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.YYYY_1.BackColor = System.Drawing.Color.Gainsboro
+        Me.YYYY_1.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.YYYY_1.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.YYYY_1.ForeColor = System.Drawing.Color.Blue
+        Me.YYYY_1.Location = New System.Drawing.Point(429, 138)
+        Me.YYYY_1.MaxLength = 4
+        Me.YYYY_1.Name = "YYYY_1"
+        Me.YYYY_1.Size = New System.Drawing.Size(46, 15)
+        Me.YYYY_1.TabIndex = 4
+        '
+        'MM_1
+        '
+        Me.MM_1.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.MM_1.BackColor = System.Drawing.Color.Gainsboro
+        Me.MM_1.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.MM_1.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.MM_1.ForeColor = System.Drawing.Color.Blue
+        Me.MM_1.Location = New System.Drawing.Point(354, 137)
+        Me.MM_1.MaxLength = 2
+        Me.MM_1.Name = "MM_1"
+        Me.MM_1.Size = New System.Drawing.Size(33, 15)
+        Me.MM_1.TabIndex = 2
+        '
+        'DD_1
+        '
+        Me.DD_1.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.DD_1.BackColor = System.Drawing.Color.Gainsboro
+        Me.DD_1.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.DD_1.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DD_1.ForeColor = System.Drawing.Color.Blue
+        Me.DD_1.Location = New System.Drawing.Point(393, 138)
+        Me.DD_1.MaxLength = 2
+        Me.DD_1.Name = "DD_1"
+        Me.DD_1.Size = New System.Drawing.Size(32, 15)
+        Me.DD_1.TabIndex = 3
+        '
+        'IDRECIPIENT_1
+        '
+        Me.IDRECIPIENT_1.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.IDRECIPIENT_1.ForeColor = System.Drawing.Color.Blue
+        Me.IDRECIPIENT_1.Location = New System.Drawing.Point(626, 13)
+        Me.IDRECIPIENT_1.Multiline = True
+        Me.IDRECIPIENT_1.Name = "IDRECIPIENT_1"
+        Me.IDRECIPIENT_1.ReadOnly = True
+        Me.IDRECIPIENT_1.Size = New System.Drawing.Size(24, 18)
+        Me.IDRECIPIENT_1.TabIndex = 10
+        Me.IDRECIPIENT_1.Visible = False
+        '
+        'IDFILER_1
+        '
+        Me.IDFILER_1.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.IDFILER_1.ForeColor = System.Drawing.Color.Blue
+        Me.IDFILER_1.Location = New System.Drawing.Point(656, 13)
+        Me.IDFILER_1.Multiline = True
+        Me.IDFILER_1.Name = "IDFILER_1"
+        Me.IDFILER_1.ReadOnly = True
+        Me.IDFILER_1.Size = New System.Drawing.Size(24, 18)
+        Me.IDFILER_1.TabIndex = 46
+        Me.IDFILER_1.Visible = False
+        '
+        'EFILE_1
+        '
+        Me.EFILE_1.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.EFILE_1.ForeColor = System.Drawing.Color.Blue
+        Me.EFILE_1.Location = New System.Drawing.Point(686, 13)
+        Me.EFILE_1.Multiline = True
+        Me.EFILE_1.Name = "EFILE_1"
+        Me.EFILE_1.Size = New System.Drawing.Size(19, 18)
+        Me.EFILE_1.TabIndex = 43
+        Me.EFILE_1.Visible = False
+        '
+        'IDFORM_1
+        '
+        Me.IDFORM_1.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.IDFORM_1.ForeColor = System.Drawing.Color.Blue
+        Me.IDFORM_1.Location = New System.Drawing.Point(711, 13)
+        Me.IDFORM_1.Multiline = True
+        Me.IDFORM_1.Name = "IDFORM_1"
+        Me.IDFORM_1.ReadOnly = True
+        Me.IDFORM_1.Size = New System.Drawing.Size(22, 18)
+        Me.IDFORM_1.TabIndex = 44
+        Me.IDFORM_1.Visible = False
+        '
+        'Corrected_1
+        '
+        Me.Corrected_1.BackColor = System.Drawing.SystemColors.ControlLightLight
+        Me.Corrected_1.Font = New System.Drawing.Font("Courier New", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Corrected_1.ForeColor = System.Drawing.Color.Blue
+        Me.Corrected_1.Location = New System.Drawing.Point(277, 6)
+        Me.Corrected_1.MaxLength = 1
+        Me.Corrected_1.Multiline = True
+        Me.Corrected_1.Name = "Corrected_1"
+        Me.Corrected_1.Size = New System.Drawing.Size(20, 18)
+        Me.Corrected_1.TabIndex = 1
+        Me.Corrected_1.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'Void_1
+        '
+        Me.Void_1.BackColor = System.Drawing.SystemColors.ControlLightLight
+        Me.Void_1.Font = New System.Drawing.Font("Courier New", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Void_1.ForeColor = System.Drawing.Color.Blue
+        Me.Void_1.Location = New System.Drawing.Point(197, 6)
+        Me.Void_1.MaxLength = 1
+        Me.Void_1.Multiline = True
+        Me.Void_1.Name = "Void_1"
+        Me.Void_1.Size = New System.Drawing.Size(20, 18)
+        Me.Void_1.TabIndex = 0
+        Me.Void_1.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'DescriptionOfProperty_1
+        '
+        Me.DescriptionOfProperty_1.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.DescriptionOfProperty_1.BackColor = System.Drawing.Color.Gainsboro
+        Me.DescriptionOfProperty_1.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.DescriptionOfProperty_1.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DescriptionOfProperty_1.ForeColor = System.Drawing.Color.Blue
+        Me.DescriptionOfProperty_1.Location = New System.Drawing.Point(352, 250)
+        Me.DescriptionOfProperty_1.Multiline = True
+        Me.DescriptionOfProperty_1.Name = "DescriptionOfProperty_1"
+        Me.DescriptionOfProperty_1.Size = New System.Drawing.Size(261, 47)
+        Me.DescriptionOfProperty_1.TabIndex = 9
+        '
+        'FairMarketValueOfProperty_1
+        '
+        Me.FairMarketValueOfProperty_1.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.FairMarketValueOfProperty_1.BackColor = System.Drawing.Color.Gainsboro
+        Me.FairMarketValueOfProperty_1.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.FairMarketValueOfProperty_1.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FairMarketValueOfProperty_1.ForeColor = System.Drawing.Color.Blue
+        Me.FairMarketValueOfProperty_1.Location = New System.Drawing.Point(499, 187)
+        Me.FairMarketValueOfProperty_1.Name = "FairMarketValueOfProperty_1"
+        Me.FairMarketValueOfProperty_1.Size = New System.Drawing.Size(115, 15)
+        Me.FairMarketValueOfProperty_1.TabIndex = 6
+        Me.FairMarketValueOfProperty_1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'BalanceOfPrincipalOutstanding_1
+        '
+        Me.BalanceOfPrincipalOutstanding_1.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.BalanceOfPrincipalOutstanding_1.BackColor = System.Drawing.Color.Gainsboro
+        Me.BalanceOfPrincipalOutstanding_1.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.BalanceOfPrincipalOutstanding_1.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BalanceOfPrincipalOutstanding_1.ForeColor = System.Drawing.Color.Blue
+        Me.BalanceOfPrincipalOutstanding_1.Location = New System.Drawing.Point(498, 139)
+        Me.BalanceOfPrincipalOutstanding_1.Name = "BalanceOfPrincipalOutstanding_1"
+        Me.BalanceOfPrincipalOutstanding_1.Size = New System.Drawing.Size(115, 15)
+        Me.BalanceOfPrincipalOutstanding_1.TabIndex = 5
+        Me.BalanceOfPrincipalOutstanding_1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'FilerIdentificationNumber_1
+        '
+        Me.FilerIdentificationNumber_1.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.FilerIdentificationNumber_1.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.FilerIdentificationNumber_1.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.FilerIdentificationNumber_1.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FilerIdentificationNumber_1.ForeColor = System.Drawing.Color.Blue
+        Me.FilerIdentificationNumber_1.Location = New System.Drawing.Point(22, 138)
+        Me.FilerIdentificationNumber_1.Name = "FilerIdentificationNumber_1"
+        Me.FilerIdentificationNumber_1.ReadOnly = True
+        Me.FilerIdentificationNumber_1.Size = New System.Drawing.Size(159, 15)
+        Me.FilerIdentificationNumber_1.TabIndex = 33
+        '
+        'RecipientSocialSecurityNumber_1
+        '
+        Me.RecipientSocialSecurityNumber_1.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.RecipientSocialSecurityNumber_1.BackColor = System.Drawing.Color.Gainsboro
+        Me.RecipientSocialSecurityNumber_1.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.RecipientSocialSecurityNumber_1.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.RecipientSocialSecurityNumber_1.ForeColor = System.Drawing.Color.Blue
+        Me.RecipientSocialSecurityNumber_1.Location = New System.Drawing.Point(188, 138)
+        Me.RecipientSocialSecurityNumber_1.Name = "RecipientSocialSecurityNumber_1"
+        Me.RecipientSocialSecurityNumber_1.ReadOnly = True
+        Me.RecipientSocialSecurityNumber_1.Size = New System.Drawing.Size(157, 15)
+        Me.RecipientSocialSecurityNumber_1.TabIndex = 34
+        '
+        'RecipientStreetAddress_1
+        '
+        Me.RecipientStreetAddress_1.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.RecipientStreetAddress_1.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.RecipientStreetAddress_1.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.RecipientStreetAddress_1.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.RecipientStreetAddress_1.ForeColor = System.Drawing.Color.Blue
+        Me.RecipientStreetAddress_1.Location = New System.Drawing.Point(20, 219)
+        Me.RecipientStreetAddress_1.Name = "RecipientStreetAddress_1"
+        Me.RecipientStreetAddress_1.ReadOnly = True
+        Me.RecipientStreetAddress_1.Size = New System.Drawing.Size(325, 15)
+        Me.RecipientStreetAddress_1.TabIndex = 37
+        '
+        'RecipientName1_1
+        '
+        Me.RecipientName1_1.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.RecipientName1_1.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.RecipientName1_1.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.RecipientName1_1.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.RecipientName1_1.ForeColor = System.Drawing.Color.Blue
+        Me.RecipientName1_1.Location = New System.Drawing.Point(21, 187)
+        Me.RecipientName1_1.Name = "RecipientName1_1"
+        Me.RecipientName1_1.ReadOnly = True
+        Me.RecipientName1_1.Size = New System.Drawing.Size(325, 15)
+        Me.RecipientName1_1.TabIndex = 36
+        '
+        'RecipientName_1
+        '
+        Me.RecipientName_1.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.RecipientName_1.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.RecipientName_1.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.RecipientName_1.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.RecipientName_1.ForeColor = System.Drawing.Color.Blue
+        Me.RecipientName_1.Location = New System.Drawing.Point(21, 171)
+        Me.RecipientName_1.Name = "RecipientName_1"
+        Me.RecipientName_1.ReadOnly = True
+        Me.RecipientName_1.Size = New System.Drawing.Size(325, 15)
+        Me.RecipientName_1.TabIndex = 35
+        '
+        'AccountNumber_1
+        '
+        Me.AccountNumber_1.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.AccountNumber_1.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.AccountNumber_1.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.AccountNumber_1.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.AccountNumber_1.ForeColor = System.Drawing.Color.Blue
+        Me.AccountNumber_1.Location = New System.Drawing.Point(21, 283)
+        Me.AccountNumber_1.Name = "AccountNumber_1"
+        Me.AccountNumber_1.Size = New System.Drawing.Size(326, 15)
+        Me.AccountNumber_1.TabIndex = 10
+        '
+        'RecipientCityStateZipcode_1
+        '
+        Me.RecipientCityStateZipcode_1.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.RecipientCityStateZipcode_1.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.RecipientCityStateZipcode_1.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.RecipientCityStateZipcode_1.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.RecipientCityStateZipcode_1.ForeColor = System.Drawing.Color.Blue
+        Me.RecipientCityStateZipcode_1.Location = New System.Drawing.Point(19, 251)
+        Me.RecipientCityStateZipcode_1.Name = "RecipientCityStateZipcode_1"
+        Me.RecipientCityStateZipcode_1.ReadOnly = True
+        Me.RecipientCityStateZipcode_1.Size = New System.Drawing.Size(327, 15)
+        Me.RecipientCityStateZipcode_1.TabIndex = 38
+        '
+        'FilerName_1
+        '
+        Me.FilerName_1.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.FilerName_1.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.FilerName_1.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.FilerName_1.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FilerName_1.ForeColor = System.Drawing.Color.Blue
+        Me.FilerName_1.Location = New System.Drawing.Point(22, 41)
+        Me.FilerName_1.Name = "FilerName_1"
+        Me.FilerName_1.ReadOnly = True
+        Me.FilerName_1.Size = New System.Drawing.Size(323, 15)
+        Me.FilerName_1.TabIndex = 28
+        '
+        'FilerTelephone_1
+        '
+        Me.FilerTelephone_1.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.FilerTelephone_1.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.FilerTelephone_1.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.FilerTelephone_1.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FilerTelephone_1.ForeColor = System.Drawing.Color.Blue
+        Me.FilerTelephone_1.Location = New System.Drawing.Point(22, 105)
+        Me.FilerTelephone_1.Name = "FilerTelephone_1"
+        Me.FilerTelephone_1.ReadOnly = True
+        Me.FilerTelephone_1.Size = New System.Drawing.Size(322, 15)
+        Me.FilerTelephone_1.TabIndex = 32
+        '
+        'FilerCityStateZipcode_1
+        '
+        Me.FilerCityStateZipcode_1.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.FilerCityStateZipcode_1.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.FilerCityStateZipcode_1.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.FilerCityStateZipcode_1.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FilerCityStateZipcode_1.ForeColor = System.Drawing.Color.Blue
+        Me.FilerCityStateZipcode_1.Location = New System.Drawing.Point(22, 89)
+        Me.FilerCityStateZipcode_1.Name = "FilerCityStateZipcode_1"
+        Me.FilerCityStateZipcode_1.ReadOnly = True
+        Me.FilerCityStateZipcode_1.Size = New System.Drawing.Size(322, 15)
+        Me.FilerCityStateZipcode_1.TabIndex = 31
+        '
+        'FilerStreetAddress1_1
+        '
+        Me.FilerStreetAddress1_1.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.FilerStreetAddress1_1.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.FilerStreetAddress1_1.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.FilerStreetAddress1_1.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FilerStreetAddress1_1.ForeColor = System.Drawing.Color.Blue
+        Me.FilerStreetAddress1_1.Location = New System.Drawing.Point(22, 73)
+        Me.FilerStreetAddress1_1.Name = "FilerStreetAddress1_1"
+        Me.FilerStreetAddress1_1.ReadOnly = True
+        Me.FilerStreetAddress1_1.Size = New System.Drawing.Size(323, 15)
+        Me.FilerStreetAddress1_1.TabIndex = 30
+        '
+        'FilerStreetAddress_1
+        '
+        Me.FilerStreetAddress_1.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.FilerStreetAddress_1.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.FilerStreetAddress_1.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.FilerStreetAddress_1.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FilerStreetAddress_1.ForeColor = System.Drawing.Color.Blue
+        Me.FilerStreetAddress_1.Location = New System.Drawing.Point(22, 57)
+        Me.FilerStreetAddress_1.Name = "FilerStreetAddress_1"
+        Me.FilerStreetAddress_1.ReadOnly = True
+        Me.FilerStreetAddress_1.Size = New System.Drawing.Size(323, 15)
+        Me.FilerStreetAddress_1.TabIndex = 29
+        '
+        'Frame1_2
+        '
+        Me.Frame1_2.BackgroundImage = CType(resources.GetObject("Frame1_2.BackgroundImage"), System.Drawing.Image)
+        Me.Frame1_2.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.Frame1_2.Controls.Add(Me.Label2)
+        Me.Frame1_2.Controls.Add(Me.WasBorrowerPersonallyLiableforRepaymentOfTheDebt1_2)
+        Me.Frame1_2.Controls.Add(Me.WasBorrowerPersonallyLiableforRepaymentOfTheDebt_2)
+        Me.Frame1_2.Controls.Add(Me.YYYY_2)
+        Me.Frame1_2.Controls.Add(Me.MM_2)
+        Me.Frame1_2.Controls.Add(Me.DD_2)
+        Me.Frame1_2.Controls.Add(Me.IDRECIPIENT_2)
+        Me.Frame1_2.Controls.Add(Me.IDFILER_2)
+        Me.Frame1_2.Controls.Add(Me.EFILE_2)
+        Me.Frame1_2.Controls.Add(Me.IDFORM_2)
+        Me.Frame1_2.Controls.Add(Me.Corrected_2)
+        Me.Frame1_2.Controls.Add(Me.Void_2)
+        Me.Frame1_2.Controls.Add(Me.DescriptionOfProperty_2)
+        Me.Frame1_2.Controls.Add(Me.FairMarketValueOfProperty_2)
+        Me.Frame1_2.Controls.Add(Me.BalanceOfPrincipalOutstanding_2)
+        Me.Frame1_2.Controls.Add(Me.FilerIdentificationNumber_2)
+        Me.Frame1_2.Controls.Add(Me.RecipientSocialSecurityNumber_2)
+        Me.Frame1_2.Controls.Add(Me.RecipientStreetAddress_2)
+        Me.Frame1_2.Controls.Add(Me.RecipientName1_2)
+        Me.Frame1_2.Controls.Add(Me.RecipientName_2)
+        Me.Frame1_2.Controls.Add(Me.AccountNumber_2)
+        Me.Frame1_2.Controls.Add(Me.RecipientCityStateZipcode_2)
+        Me.Frame1_2.Controls.Add(Me.FilerName_2)
+        Me.Frame1_2.Controls.Add(Me.FilerTelephone_2)
+        Me.Frame1_2.Controls.Add(Me.FilerCityStateZipcode_2)
+        Me.Frame1_2.Controls.Add(Me.FilerStreetAddress1_2)
+        Me.Frame1_2.Controls.Add(Me.FilerStreetAddress_2)
+        Me.Frame1_2.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Frame1_2.Location = New System.Drawing.Point(1, 730)
+        Me.Frame1_2.Name = "Frame1_2"
+        Me.Frame1_2.Size = New System.Drawing.Size(742, 322)
+        Me.Frame1_2.TabIndex = 66
+        Me.Frame1_2.TabStop = False
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.BackColor = System.Drawing.Color.Transparent
+        Me.Label2.Font = New System.Drawing.Font("Times New Roman", 25.0!, System.Drawing.FontStyle.Bold)
+        Me.Label2.ForeColor = System.Drawing.Color.Crimson
+        Me.Label2.Location = New System.Drawing.Point(490, 44)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(85, 38)
+        Me.Label2.TabIndex = 48
+        Me.Label2.Text = "2010"
+        '
+        'WasBorrowerPersonallyLiableforRepaymentOfTheDebt1_2
+        '
+        Me.WasBorrowerPersonallyLiableforRepaymentOfTheDebt1_2.BackColor = System.Drawing.SystemColors.ControlLightLight
+        Me.WasBorrowerPersonallyLiableforRepaymentOfTheDebt1_2.Font = New System.Drawing.Font("Courier New", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.WasBorrowerPersonallyLiableforRepaymentOfTheDebt1_2.ForeColor = System.Drawing.Color.Blue
+        Me.WasBorrowerPersonallyLiableforRepaymentOfTheDebt1_2.Location = New System.Drawing.Point(573, 216)
+        Me.WasBorrowerPersonallyLiableforRepaymentOfTheDebt1_2.Multiline = True
+        Me.WasBorrowerPersonallyLiableforRepaymentOfTheDebt1_2.Name = "WasBorrowerPersonallyLiableforRepaymentOfTheDebt1_2"
+        Me.WasBorrowerPersonallyLiableforRepaymentOfTheDebt1_2.Size = New System.Drawing.Size(20, 18)
+        Me.WasBorrowerPersonallyLiableforRepaymentOfTheDebt1_2.TabIndex = 8
+        Me.WasBorrowerPersonallyLiableforRepaymentOfTheDebt1_2.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'WasBorrowerPersonallyLiableforRepaymentOfTheDebt_2
+        '
+        Me.WasBorrowerPersonallyLiableforRepaymentOfTheDebt_2.BackColor = System.Drawing.SystemColors.ControlLightLight
+        Me.WasBorrowerPersonallyLiableforRepaymentOfTheDebt_2.Font = New System.Drawing.Font("Courier New", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.WasBorrowerPersonallyLiableforRepaymentOfTheDebt_2.ForeColor = System.Drawing.Color.Blue
+        Me.WasBorrowerPersonallyLiableforRepaymentOfTheDebt_2.Location = New System.Drawing.Point(533, 216)
+        Me.WasBorrowerPersonallyLiableforRepaymentOfTheDebt_2.Multiline = True
+        Me.WasBorrowerPersonallyLiableforRepaymentOfTheDebt_2.Name = "WasBorrowerPersonallyLiableforRepaymentOfTheDebt_2"
+        Me.WasBorrowerPersonallyLiableforRepaymentOfTheDebt_2.Size = New System.Drawing.Size(20, 18)
+        Me.WasBorrowerPersonallyLiableforRepaymentOfTheDebt_2.TabIndex = 7
+        Me.WasBorrowerPersonallyLiableforRepaymentOfTheDebt_2.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'YYYY_2
+        '
+        Me.YYYY_2.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.YYYY_2.BackColor = System.Drawing.Color.Gainsboro
+        Me.YYYY_2.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.YYYY_2.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.YYYY_2.ForeColor = System.Drawing.Color.Blue
+        Me.YYYY_2.Location = New System.Drawing.Point(429, 138)
+        Me.YYYY_2.MaxLength = 4
+        Me.YYYY_2.Name = "YYYY_2"
+        Me.YYYY_2.Size = New System.Drawing.Size(46, 15)
+        Me.YYYY_2.TabIndex = 4
+        '
+        'MM_2
+        '
+        Me.MM_2.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.MM_2.BackColor = System.Drawing.Color.Gainsboro
+        Me.MM_2.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.MM_2.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.MM_2.ForeColor = System.Drawing.Color.Blue
+        Me.MM_2.Location = New System.Drawing.Point(354, 137)
+        Me.MM_2.MaxLength = 2
+        Me.MM_2.Name = "MM_2"
+        Me.MM_2.Size = New System.Drawing.Size(33, 15)
+        Me.MM_2.TabIndex = 2
+        '
+        'DD_2
+        '
+        Me.DD_2.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.DD_2.BackColor = System.Drawing.Color.Gainsboro
+        Me.DD_2.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.DD_2.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DD_2.ForeColor = System.Drawing.Color.Blue
+        Me.DD_2.Location = New System.Drawing.Point(393, 138)
+        Me.DD_2.MaxLength = 2
+        Me.DD_2.Name = "DD_2"
+        Me.DD_2.Size = New System.Drawing.Size(32, 15)
+        Me.DD_2.TabIndex = 3
+        '
+        'IDRECIPIENT_2
+        '
+        Me.IDRECIPIENT_2.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.IDRECIPIENT_2.ForeColor = System.Drawing.Color.Blue
+        Me.IDRECIPIENT_2.Location = New System.Drawing.Point(626, 13)
+        Me.IDRECIPIENT_2.Multiline = True
+        Me.IDRECIPIENT_2.Name = "IDRECIPIENT_2"
+        Me.IDRECIPIENT_2.ReadOnly = True
+        Me.IDRECIPIENT_2.Size = New System.Drawing.Size(24, 18)
+        Me.IDRECIPIENT_2.TabIndex = 10
+        Me.IDRECIPIENT_2.Visible = False
+        '
+        'IDFILER_2
+        '
+        Me.IDFILER_2.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.IDFILER_2.ForeColor = System.Drawing.Color.Blue
+        Me.IDFILER_2.Location = New System.Drawing.Point(656, 13)
+        Me.IDFILER_2.Multiline = True
+        Me.IDFILER_2.Name = "IDFILER_2"
+        Me.IDFILER_2.ReadOnly = True
+        Me.IDFILER_2.Size = New System.Drawing.Size(24, 18)
+        Me.IDFILER_2.TabIndex = 46
+        Me.IDFILER_2.Visible = False
+        '
+        'EFILE_2
+        '
+        Me.EFILE_2.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.EFILE_2.ForeColor = System.Drawing.Color.Blue
+        Me.EFILE_2.Location = New System.Drawing.Point(686, 13)
+        Me.EFILE_2.Multiline = True
+        Me.EFILE_2.Name = "EFILE_2"
+        Me.EFILE_2.Size = New System.Drawing.Size(19, 18)
+        Me.EFILE_2.TabIndex = 43
+        Me.EFILE_2.Visible = False
+        '
+        'IDFORM_2
+        '
+        Me.IDFORM_2.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.IDFORM_2.ForeColor = System.Drawing.Color.Blue
+        Me.IDFORM_2.Location = New System.Drawing.Point(711, 13)
+        Me.IDFORM_2.Multiline = True
+        Me.IDFORM_2.Name = "IDFORM_2"
+        Me.IDFORM_2.ReadOnly = True
+        Me.IDFORM_2.Size = New System.Drawing.Size(22, 18)
+        Me.IDFORM_2.TabIndex = 44
+        Me.IDFORM_2.Visible = False
+        '
+        'Corrected_2
+        '
+        Me.Corrected_2.BackColor = System.Drawing.SystemColors.ControlLightLight
+        Me.Corrected_2.Font = New System.Drawing.Font("Courier New", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Corrected_2.ForeColor = System.Drawing.Color.Blue
+        Me.Corrected_2.Location = New System.Drawing.Point(277, 6)
+        Me.Corrected_2.MaxLength = 1
+        Me.Corrected_2.Multiline = True
+        Me.Corrected_2.Name = "Corrected_2"
+        Me.Corrected_2.Size = New System.Drawing.Size(20, 18)
+        Me.Corrected_2.TabIndex = 1
+        Me.Corrected_2.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'Void_2
+        '
+        Me.Void_2.BackColor = System.Drawing.SystemColors.ControlLightLight
+        Me.Void_2.Font = New System.Drawing.Font("Courier New", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Void_2.ForeColor = System.Drawing.Color.Blue
+        Me.Void_2.Location = New System.Drawing.Point(197, 6)
+        Me.Void_2.MaxLength = 1
+        Me.Void_2.Multiline = True
+        Me.Void_2.Name = "Void_2"
+        Me.Void_2.Size = New System.Drawing.Size(20, 18)
+        Me.Void_2.TabIndex = 0
+        Me.Void_2.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'DescriptionOfProperty_2
+        '
+        Me.DescriptionOfProperty_2.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.DescriptionOfProperty_2.BackColor = System.Drawing.Color.Gainsboro
+        Me.DescriptionOfProperty_2.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.DescriptionOfProperty_2.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DescriptionOfProperty_2.ForeColor = System.Drawing.Color.Blue
+        Me.DescriptionOfProperty_2.Location = New System.Drawing.Point(352, 250)
+        Me.DescriptionOfProperty_2.Multiline = True
+        Me.DescriptionOfProperty_2.Name = "DescriptionOfProperty_2"
+        Me.DescriptionOfProperty_2.Size = New System.Drawing.Size(261, 47)
+        Me.DescriptionOfProperty_2.TabIndex = 9
+        '
+        'FairMarketValueOfProperty_2
+        '
+        Me.FairMarketValueOfProperty_2.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.FairMarketValueOfProperty_2.BackColor = System.Drawing.Color.Gainsboro
+        Me.FairMarketValueOfProperty_2.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.FairMarketValueOfProperty_2.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FairMarketValueOfProperty_2.ForeColor = System.Drawing.Color.Blue
+        Me.FairMarketValueOfProperty_2.Location = New System.Drawing.Point(499, 187)
+        Me.FairMarketValueOfProperty_2.Name = "FairMarketValueOfProperty_2"
+        Me.FairMarketValueOfProperty_2.Size = New System.Drawing.Size(115, 15)
+        Me.FairMarketValueOfProperty_2.TabIndex = 6
+        Me.FairMarketValueOfProperty_2.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'BalanceOfPrincipalOutstanding_2
+        '
+        Me.BalanceOfPrincipalOutstanding_2.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.BalanceOfPrincipalOutstanding_2.BackColor = System.Drawing.Color.Gainsboro
+        Me.BalanceOfPrincipalOutstanding_2.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.BalanceOfPrincipalOutstanding_2.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BalanceOfPrincipalOutstanding_2.ForeColor = System.Drawing.Color.Blue
+        Me.BalanceOfPrincipalOutstanding_2.Location = New System.Drawing.Point(498, 139)
+        Me.BalanceOfPrincipalOutstanding_2.Name = "BalanceOfPrincipalOutstanding_2"
+        Me.BalanceOfPrincipalOutstanding_2.Size = New System.Drawing.Size(115, 15)
+        Me.BalanceOfPrincipalOutstanding_2.TabIndex = 5
+        Me.BalanceOfPrincipalOutstanding_2.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'FilerIdentificationNumber_2
+        '
+        Me.FilerIdentificationNumber_2.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.FilerIdentificationNumber_2.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.FilerIdentificationNumber_2.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.FilerIdentificationNumber_2.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FilerIdentificationNumber_2.ForeColor = System.Drawing.Color.Blue
+        Me.FilerIdentificationNumber_2.Location = New System.Drawing.Point(22, 138)
+        Me.FilerIdentificationNumber_2.Name = "FilerIdentificationNumber_2"
+        Me.FilerIdentificationNumber_2.ReadOnly = True
+        Me.FilerIdentificationNumber_2.Size = New System.Drawing.Size(159, 15)
+        Me.FilerIdentificationNumber_2.TabIndex = 33
+        '
+        'RecipientSocialSecurityNumber_2
+        '
+        Me.RecipientSocialSecurityNumber_2.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.RecipientSocialSecurityNumber_2.BackColor = System.Drawing.Color.Gainsboro
+        Me.RecipientSocialSecurityNumber_2.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.RecipientSocialSecurityNumber_2.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.RecipientSocialSecurityNumber_2.ForeColor = System.Drawing.Color.Blue
+        Me.RecipientSocialSecurityNumber_2.Location = New System.Drawing.Point(188, 138)
+        Me.RecipientSocialSecurityNumber_2.Name = "RecipientSocialSecurityNumber_2"
+        Me.RecipientSocialSecurityNumber_2.ReadOnly = True
+        Me.RecipientSocialSecurityNumber_2.Size = New System.Drawing.Size(157, 15)
+        Me.RecipientSocialSecurityNumber_2.TabIndex = 34
+        '
+        'RecipientStreetAddress_2
+        '
+        Me.RecipientStreetAddress_2.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.RecipientStreetAddress_2.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.RecipientStreetAddress_2.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.RecipientStreetAddress_2.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.RecipientStreetAddress_2.ForeColor = System.Drawing.Color.Blue
+        Me.RecipientStreetAddress_2.Location = New System.Drawing.Point(20, 219)
+        Me.RecipientStreetAddress_2.Name = "RecipientStreetAddress_2"
+        Me.RecipientStreetAddress_2.ReadOnly = True
+        Me.RecipientStreetAddress_2.Size = New System.Drawing.Size(325, 15)
+        Me.RecipientStreetAddress_2.TabIndex = 37
+        '
+        'RecipientName1_2
+        '
+        Me.RecipientName1_2.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.RecipientName1_2.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.RecipientName1_2.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.RecipientName1_2.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.RecipientName1_2.ForeColor = System.Drawing.Color.Blue
+        Me.RecipientName1_2.Location = New System.Drawing.Point(21, 187)
+        Me.RecipientName1_2.Name = "RecipientName1_2"
+        Me.RecipientName1_2.ReadOnly = True
+        Me.RecipientName1_2.Size = New System.Drawing.Size(325, 15)
+        Me.RecipientName1_2.TabIndex = 36
+        '
+        'RecipientName_2
+        '
+        Me.RecipientName_2.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.RecipientName_2.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.RecipientName_2.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.RecipientName_2.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.RecipientName_2.ForeColor = System.Drawing.Color.Blue
+        Me.RecipientName_2.Location = New System.Drawing.Point(21, 171)
+        Me.RecipientName_2.Name = "RecipientName_2"
+        Me.RecipientName_2.ReadOnly = True
+        Me.RecipientName_2.Size = New System.Drawing.Size(325, 15)
+        Me.RecipientName_2.TabIndex = 35
+        '
+        'AccountNumber_2
+        '
+        Me.AccountNumber_2.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.AccountNumber_2.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.AccountNumber_2.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.AccountNumber_2.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.AccountNumber_2.ForeColor = System.Drawing.Color.Blue
+        Me.AccountNumber_2.Location = New System.Drawing.Point(21, 283)
+        Me.AccountNumber_2.Name = "AccountNumber_2"
+        Me.AccountNumber_2.Size = New System.Drawing.Size(326, 15)
+        Me.AccountNumber_2.TabIndex = 10
+        '
+        'RecipientCityStateZipcode_2
+        '
+        Me.RecipientCityStateZipcode_2.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.RecipientCityStateZipcode_2.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.RecipientCityStateZipcode_2.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.RecipientCityStateZipcode_2.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.RecipientCityStateZipcode_2.ForeColor = System.Drawing.Color.Blue
+        Me.RecipientCityStateZipcode_2.Location = New System.Drawing.Point(19, 251)
+        Me.RecipientCityStateZipcode_2.Name = "RecipientCityStateZipcode_2"
+        Me.RecipientCityStateZipcode_2.ReadOnly = True
+        Me.RecipientCityStateZipcode_2.Size = New System.Drawing.Size(327, 15)
+        Me.RecipientCityStateZipcode_2.TabIndex = 38
+        '
+        'FilerName_2
+        '
+        Me.FilerName_2.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.FilerName_2.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.FilerName_2.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.FilerName_2.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FilerName_2.ForeColor = System.Drawing.Color.Blue
+        Me.FilerName_2.Location = New System.Drawing.Point(22, 41)
+        Me.FilerName_2.Name = "FilerName_2"
+        Me.FilerName_2.ReadOnly = True
+        Me.FilerName_2.Size = New System.Drawing.Size(323, 15)
+        Me.FilerName_2.TabIndex = 28
+        '
+        'FilerTelephone_2
+        '
+        Me.FilerTelephone_2.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.FilerTelephone_2.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.FilerTelephone_2.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.FilerTelephone_2.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FilerTelephone_2.ForeColor = System.Drawing.Color.Blue
+        Me.FilerTelephone_2.Location = New System.Drawing.Point(22, 105)
+        Me.FilerTelephone_2.Name = "FilerTelephone_2"
+        Me.FilerTelephone_2.ReadOnly = True
+        Me.FilerTelephone_2.Size = New System.Drawing.Size(322, 15)
+        Me.FilerTelephone_2.TabIndex = 32
+        '
+        'FilerCityStateZipcode_2
+        '
+        Me.FilerCityStateZipcode_2.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.FilerCityStateZipcode_2.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.FilerCityStateZipcode_2.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.FilerCityStateZipcode_2.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FilerCityStateZipcode_2.ForeColor = System.Drawing.Color.Blue
+        Me.FilerCityStateZipcode_2.Location = New System.Drawing.Point(22, 89)
+        Me.FilerCityStateZipcode_2.Name = "FilerCityStateZipcode_2"
+        Me.FilerCityStateZipcode_2.ReadOnly = True
+        Me.FilerCityStateZipcode_2.Size = New System.Drawing.Size(322, 15)
+        Me.FilerCityStateZipcode_2.TabIndex = 31
+        '
+        'FilerStreetAddress1_2
+        '
+        Me.FilerStreetAddress1_2.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.FilerStreetAddress1_2.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.FilerStreetAddress1_2.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.FilerStreetAddress1_2.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FilerStreetAddress1_2.ForeColor = System.Drawing.Color.Blue
+        Me.FilerStreetAddress1_2.Location = New System.Drawing.Point(22, 73)
+        Me.FilerStreetAddress1_2.Name = "FilerStreetAddress1_2"
+        Me.FilerStreetAddress1_2.ReadOnly = True
+        Me.FilerStreetAddress1_2.Size = New System.Drawing.Size(323, 15)
+        Me.FilerStreetAddress1_2.TabIndex = 30
+        '
+        'FilerStreetAddress_2
+        '
+        Me.FilerStreetAddress_2.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.FilerStreetAddress_2.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.FilerStreetAddress_2.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.FilerStreetAddress_2.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FilerStreetAddress_2.ForeColor = System.Drawing.Color.Blue
+        Me.FilerStreetAddress_2.Location = New System.Drawing.Point(22, 57)
+        Me.FilerStreetAddress_2.Name = "FilerStreetAddress_2"
+        Me.FilerStreetAddress_2.ReadOnly = True
+        Me.FilerStreetAddress_2.Size = New System.Drawing.Size(323, 15)
+        Me.FilerStreetAddress_2.TabIndex = 29
+        '
+        'Frm1099A
+        '
+        Me.AllowDrop = True
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.WhiteSmoke
+        Me.ClientSize = New System.Drawing.Size(743, 391)
+        Me.Controls.Add(Me.closeform)
+        Me.Controls.Add(Me.Reset)
+        Me.Controls.Add(Me.Save)
+        Me.Controls.Add(Me.Frame1_2)
+        Me.Controls.Add(Me.Frame1_1)
+        Me.Controls.Add(Me.bt_close)
+        Me.Controls.Add(Me.PictureBox1)
+        Me.Controls.Add(Me.Frame1)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
+        Me.Name = "Frm1099A"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.Text = "Frm1098A"
+        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.Frame1.ResumeLayout(False)
+        Me.Frame1.PerformLayout()
+        Me.Frame1_1.ResumeLayout(False)
+        Me.Frame1_1.PerformLayout()
+        Me.Frame1_2.ResumeLayout(False)
+        Me.Frame1_2.PerformLayout()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents closeform As System.Windows.Forms.Button
+    Friend WithEvents Reset As System.Windows.Forms.Button
+    Friend WithEvents Save As System.Windows.Forms.Button
+    Friend WithEvents bt_close As System.Windows.Forms.Button
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents FilerStreetAddress As System.Windows.Forms.TextBox
+    Friend WithEvents FilerStreetAddress1 As System.Windows.Forms.TextBox
+    Friend WithEvents FilerCityStateZipcode As System.Windows.Forms.TextBox
+    Friend WithEvents FilerTelephone As System.Windows.Forms.TextBox
+    Friend WithEvents FilerName As System.Windows.Forms.TextBox
+    Friend WithEvents RecipientCityStateZipcode As System.Windows.Forms.TextBox
+    Friend WithEvents AccountNumber As System.Windows.Forms.TextBox
+    Friend WithEvents RecipientName As System.Windows.Forms.TextBox
+    Friend WithEvents RecipientName1 As System.Windows.Forms.TextBox
+    Friend WithEvents RecipientStreetAddress As System.Windows.Forms.TextBox
+    Friend WithEvents RecipientSocialSecurityNumber As System.Windows.Forms.TextBox
+    Friend WithEvents FilerIdentificationNumber As System.Windows.Forms.TextBox
+    Friend WithEvents BalanceOfPrincipalOutstanding As System.Windows.Forms.TextBox
+    Friend WithEvents FairMarketValueOfProperty As System.Windows.Forms.TextBox
+    Friend WithEvents DescriptionOfProperty As System.Windows.Forms.TextBox
+    Friend WithEvents Void As System.Windows.Forms.TextBox
+    Friend WithEvents Corrected As System.Windows.Forms.TextBox
+    Friend WithEvents IDFORM As System.Windows.Forms.TextBox
+    Friend WithEvents EFILE As System.Windows.Forms.TextBox
+    Friend WithEvents IDFILER As System.Windows.Forms.TextBox
+    Friend WithEvents IDRECIPIENT As System.Windows.Forms.TextBox
+    Friend WithEvents DD As System.Windows.Forms.TextBox
+    Friend WithEvents MM As System.Windows.Forms.TextBox
+    Friend WithEvents YYYY As System.Windows.Forms.TextBox
+    Friend WithEvents Frame1 As System.Windows.Forms.GroupBox
+    Friend WithEvents WasBorrowerPersonallyLiableforRepaymentOfTheDebt1 As System.Windows.Forms.TextBox
+    Friend WithEvents WasBorrowerPersonallyLiableforRepaymentOfTheDebt As System.Windows.Forms.TextBox
+    Friend WithEvents LabelCurrentYear As System.Windows.Forms.Label
+    Friend WithEvents Frame1_1 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents WasBorrowerPersonallyLiableforRepaymentOfTheDebt1_1 As System.Windows.Forms.TextBox
+    Friend WithEvents WasBorrowerPersonallyLiableforRepaymentOfTheDebt_1 As System.Windows.Forms.TextBox
+    Friend WithEvents YYYY_1 As System.Windows.Forms.TextBox
+    Friend WithEvents MM_1 As System.Windows.Forms.TextBox
+    Friend WithEvents DD_1 As System.Windows.Forms.TextBox
+    Friend WithEvents IDRECIPIENT_1 As System.Windows.Forms.TextBox
+    Friend WithEvents IDFILER_1 As System.Windows.Forms.TextBox
+    Friend WithEvents EFILE_1 As System.Windows.Forms.TextBox
+    Friend WithEvents IDFORM_1 As System.Windows.Forms.TextBox
+    Friend WithEvents Corrected_1 As System.Windows.Forms.TextBox
+    Friend WithEvents Void_1 As System.Windows.Forms.TextBox
+    Friend WithEvents DescriptionOfProperty_1 As System.Windows.Forms.TextBox
+    Friend WithEvents FairMarketValueOfProperty_1 As System.Windows.Forms.TextBox
+    Friend WithEvents BalanceOfPrincipalOutstanding_1 As System.Windows.Forms.TextBox
+    Friend WithEvents FilerIdentificationNumber_1 As System.Windows.Forms.TextBox
+    Friend WithEvents RecipientSocialSecurityNumber_1 As System.Windows.Forms.TextBox
+    Friend WithEvents RecipientStreetAddress_1 As System.Windows.Forms.TextBox
+    Friend WithEvents RecipientName1_1 As System.Windows.Forms.TextBox
+    Friend WithEvents RecipientName_1 As System.Windows.Forms.TextBox
+    Friend WithEvents AccountNumber_1 As System.Windows.Forms.TextBox
+    Friend WithEvents RecipientCityStateZipcode_1 As System.Windows.Forms.TextBox
+    Friend WithEvents FilerName_1 As System.Windows.Forms.TextBox
+    Friend WithEvents FilerTelephone_1 As System.Windows.Forms.TextBox
+    Friend WithEvents FilerCityStateZipcode_1 As System.Windows.Forms.TextBox
+    Friend WithEvents FilerStreetAddress1_1 As System.Windows.Forms.TextBox
+    Friend WithEvents FilerStreetAddress_1 As System.Windows.Forms.TextBox
+    Friend WithEvents Frame1_2 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents WasBorrowerPersonallyLiableforRepaymentOfTheDebt1_2 As System.Windows.Forms.TextBox
+    Friend WithEvents WasBorrowerPersonallyLiableforRepaymentOfTheDebt_2 As System.Windows.Forms.TextBox
+    Friend WithEvents YYYY_2 As System.Windows.Forms.TextBox
+    Friend WithEvents MM_2 As System.Windows.Forms.TextBox
+    Friend WithEvents DD_2 As System.Windows.Forms.TextBox
+    Friend WithEvents IDRECIPIENT_2 As System.Windows.Forms.TextBox
+    Friend WithEvents IDFILER_2 As System.Windows.Forms.TextBox
+    Friend WithEvents EFILE_2 As System.Windows.Forms.TextBox
+    Friend WithEvents IDFORM_2 As System.Windows.Forms.TextBox
+    Friend WithEvents Corrected_2 As System.Windows.Forms.TextBox
+    Friend WithEvents Void_2 As System.Windows.Forms.TextBox
+    Friend WithEvents DescriptionOfProperty_2 As System.Windows.Forms.TextBox
+    Friend WithEvents FairMarketValueOfProperty_2 As System.Windows.Forms.TextBox
+    Friend WithEvents BalanceOfPrincipalOutstanding_2 As System.Windows.Forms.TextBox
+    Friend WithEvents FilerIdentificationNumber_2 As System.Windows.Forms.TextBox
+    Friend WithEvents RecipientSocialSecurityNumber_2 As System.Windows.Forms.TextBox
+    Friend WithEvents RecipientStreetAddress_2 As System.Windows.Forms.TextBox
+    Friend WithEvents RecipientName1_2 As System.Windows.Forms.TextBox
+    Friend WithEvents RecipientName_2 As System.Windows.Forms.TextBox
+    Friend WithEvents AccountNumber_2 As System.Windows.Forms.TextBox
+    Friend WithEvents RecipientCityStateZipcode_2 As System.Windows.Forms.TextBox
+    Friend WithEvents FilerName_2 As System.Windows.Forms.TextBox
+    Friend WithEvents FilerTelephone_2 As System.Windows.Forms.TextBox
+    Friend WithEvents FilerCityStateZipcode_2 As System.Windows.Forms.TextBox
+    Friend WithEvents FilerStreetAddress1_2 As System.Windows.Forms.TextBox
+    Friend WithEvents FilerStreetAddress_2 As System.Windows.Forms.TextBox
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+End Class

@@ -1,0 +1,50 @@
+Partial Class FormMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents MenuStrip As System.Windows.Forms.MenuStrip
+    Friend WithEvents SplitFrm As System.Windows.Forms.SplitContainer
+    Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NewFilerCtrlNToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OpenFilerCtrlOToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CloseFilterCtrlWToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaveCtrlSPToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PrintToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FormsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ViewToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents AddRecipientToolStrip As System.Windows.Forms.ToolStripButton
+    Friend WithEvents FrefeshTreeviewToolStrip As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ResetFormToolStrip As System.Windows.Forms.ToolStripButton
+    Friend WithEvents W3ToolStrip As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Form1096ToolStrip As System.Windows.Forms.ToolStripButton
+    Public WithEvents ToolEasy As System.Windows.Forms.ToolStrip
+    Public WithEvents NewFilerToolStrip As System.Windows.Forms.ToolStripButton
+    Public WithEvents AddFormToolStrip As System.Windows.Forms.ToolStripButton
+    Public WithEvents SaveToolStrip As System.Windows.Forms.ToolStripButton
+    Public WithEvents PrintCurrentFormToolStrip As System.Windows.Forms.ToolStripButton
+    Friend WithEvents UtilitiesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents pbTaskProgress As System.Windows.Forms.ProgressBar
+    Friend WithEvents RestoreClientsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BackupToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PrintBlankFormToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CompactAndRepairDatabaseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ImportAccessToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RollForwardFromLastYearDatabaseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FormDBFXLSCSVToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PrintPDFToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExportCVSelToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SetupToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LoginToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CreateUserAcountToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ChangeUserAccountToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents EfileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TreeViewToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolbarToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StatusToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+End Class

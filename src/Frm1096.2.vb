@@ -1,0 +1,4 @@
+Partial Public Class Frm1096
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class Frm1099MISC
+    Inherits System.Windows.Forms.Form
+
+End Class

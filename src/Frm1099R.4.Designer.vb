@@ -1,0 +1,4 @@
+Partial Class Frm1099R
+    Inherits System.Windows.Forms.Form
+
+End Class
