@@ -5,15 +5,6 @@ Imports Microsoft.Office.Interop
 Imports System.Data.OleDb
 Imports System.Data
 Partial Module ObjFrm
-    Public Structure SCROLLINFO
-        Public cbSize As Integer
-        Public fMask As Integer
-        Public nMin As Integer
-        Public nMax As Integer
-        Public nPage As Integer
-        Public nPos As Integer
-        Public nTrackPos As Integer
-    End Structure
     Public Sub Enable_copy()
         Try
             ' W3_1096 takes precedence: "1096" or "W3" overwrites namefrm, so the transmittal
