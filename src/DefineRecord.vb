@@ -298,4 +298,126 @@ Partial Module DefineRecord
     End Function
 #End Region
 
+#Region "Sub ArrangeCodeform"
+    ' Copies CDForm(0..k) and arrayIdForm(0..k) into arrtempF and arrtempid so that the forms of
+    ' one type sit side by side, types in the order they first appear. Each code keeps its form id.
+    Public Sub ArrangeCodeform(ByVal k As Integer)
+        Try
+            Dim i, j, n As Integer
+            Dim used(k) As Boolean
+            ReDim arrtempF(k), arrtempid(k)
+            n = -1
+            For i = 0 To k
+                If used(i) = False Then
+                    For j = i To k
+                        If used(j) = False And CDForm(j) = CDForm(i) Then
+                            n = n + 1
+                            arrtempF(n) = CDForm(j)
+                            arrtempid(n) = arrayIdForm(j)
+                            used(j) = True
+                        End If
+                    Next
+                End If
+            Next
+        Catch ex As Exception
+            Write_Error(Now & " DefineRecord;ArrangeCodeform() ; " & ex.Message)
+        End Try
+    End Sub
+#End Region
+
+#Region "Function ReceiveAmountCode"
+    ' The A record's amount codes: the codes FindAmountCode marked for this payer's B records,
+    ' in slot order, left-justified in 14. The slots are then cleared for the next payer.
+    Public Function ReceiveAmountCode() As String
+        temp = ""
+        For i As Integer = 1 To 14
+            temp = temp & FAmountCode(i)
+            FAmountCode(i) = ""
+        Next
+        Return TEST_BLANK(temp, 14)
+    End Function
+#End Region
+
+#Region "Sub Write_SC"
+    ' Write Record Type C: the number of B records of payer counta and the totals of their
+    ' amounts. Its B records follow the earlier payers' ones, from tempc on.
+    Public Sub writeSC(ByVal counta As Integer)
+        Dim t(15) As Decimal
+        Try
+            prC(counta) = New PayerC()
+            countc = numsb(counta)
+            For J As Integer = tempc To tempc + countc - 1
+                With prb(J)
+                    t(0) += Val(New String(.PaymentAmount1))
+                    t(1) += Val(New String(.PaymentAmount2))
+                    t(2) += Val(New String(.PaymentAmount3))
+                    t(3) += Val(New String(.PaymentAmount4))
+                    t(4) += Val(New String(.PaymentAmount5))
+                    t(5) += Val(New String(.PaymentAmount6))
+                    t(6) += Val(New String(.PaymentAmount7))
+                    t(7) += Val(New String(.PaymentAmount8))
+                    t(8) += Val(New String(.PaymentAmount9))
+                    t(9) += Val(New String(.PaymentAmountA))
+                    t(10) += Val(New String(.PaymentAmountB))
+                    t(11) += Val(New String(.PaymentAmountC))
+                    t(12) += Val(New String(.PaymentAmountD))
+                    t(13) += Val(New String(.PaymentAmountE))
+                    t(14) += Val(New String(.PaymentAmountF))
+                    t(15) += Val(New String(.PaymentAmountG))
+                End With
+            Next
+            tempc = tempc + countc
+            With prC(counta)
+                .RecordType = "C"
+                .NumberOfPayees = StrDup(8 - Len(countc.ToString()), "0") & countc
+                .Blank = StrDup(6, " ")
+                ' Totals are in cents like the amounts, zero-filled to 18.
+                .ControlTotal1 = StrDup(18 - Len(t(0).ToString()), "0") & t(0)
+                .ControlTotal2 = StrDup(18 - Len(t(1).ToString()), "0") & t(1)
+                .ControlTotal3 = StrDup(18 - Len(t(2).ToString()), "0") & t(2)
+                .ControlTotal4 = StrDup(18 - Len(t(3).ToString()), "0") & t(3)
+                .ControlTotal5 = StrDup(18 - Len(t(4).ToString()), "0") & t(4)
+                .ControlTotal6 = StrDup(18 - Len(t(5).ToString()), "0") & t(5)
+                .ControlTotal7 = StrDup(18 - Len(t(6).ToString()), "0") & t(6)
+                .ControlTotal8 = StrDup(18 - Len(t(7).ToString()), "0") & t(7)
+                .ControlTotal9 = StrDup(18 - Len(t(8).ToString()), "0") & t(8)
+                .ControlTotalA = StrDup(18 - Len(t(9).ToString()), "0") & t(9)
+                .ControlTotalB = StrDup(18 - Len(t(10).ToString()), "0") & t(10)
+                .ControlTotalC = StrDup(18 - Len(t(11).ToString()), "0") & t(11)
+                .ControlTotalD = StrDup(18 - Len(t(12).ToString()), "0") & t(12)
+                .ControlTotalE = StrDup(18 - Len(t(13).ToString()), "0") & t(13)
+                .ControlTotalF = StrDup(18 - Len(t(14).ToString()), "0") & t(14)
+                .ControlTotalG = StrDup(18 - Len(t(15).ToString()), "0") & t(15)
+                .Blank1 = StrDup(196, " ")
+                .RecordSequenceNumber = StrDup(8 - Len(CRecorNumber.ToString()), "0") & CRecorNumber
+                .Blank2 = StrDup(241, " ")
+                .Blank3 = StrDup(2, " ")
+            End With
+        Catch ex As Exception
+            Write_Error(Now & " DefineRecord;Write_SC() ; " & ex.Message)
+        End Try
+    End Sub
+#End Region
+
+#Region "Sub Write_SF"
+    ' Write Record Type F: the number of A records and the payee total of the T record.
+    Public Sub writeSF()
+        Try
+            With prF
+                .RecordType = "F"
+                .NumberOfARecord = StrDup(8 - Len((counta + 1).ToString()), "0") & (counta + 1)
+                .Zero = StrDup(21, "0")
+                .Blank = StrDup(19, " ")
+                .TotalNumberOfPayees = New String(prT.TotalNumberOfPayees)
+                .Blank1 = StrDup(442, " ")
+                .RecordSequenceNumber = StrDup(8 - Len(CRecorNumber.ToString()), "0") & CRecorNumber
+                .Blank2 = StrDup(241, " ")
+                .Blank3 = StrDup(2, " ")
+            End With
+        Catch ex As Exception
+            Write_Error(Now & " DefineRecord;Write_SF() ; " & ex.Message)
+        End Try
+    End Sub
+#End Region
+
 End Module

@@ -492,7 +492,7 @@ Module DefineRecord2
                 Else
                     .OTHER_EIN = TEST_BLANK(dtW3.Rows(0)("OtherEINUsedThisYear"), 9)
                 End If
-                .EMPLOYER_NAME = TEST_BLANK(st, 57)
+                .EMPLOYER_NAME = TEST_BLANK(dtEmployer.Rows(0)("FilerName"), 57)
                 .LOCATION_ADDRESS = TEST_BLANK(dtEmployer.Rows(0)("FilerName"), 22)
                 .DELIVERY_ADDRESS = TEST_BLANK(dtEmployer.Rows(0)("FilerStreetAddress"), 22)
                 .CITY = TEST_BLANK(dtEmployer.Rows(0)("FilerCITY"), 22)

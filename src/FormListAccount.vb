@@ -45,7 +45,7 @@ Public Class FormListAccount
     End Sub
 
     Private Sub delete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles delete.Click
-        DeleteUser()
+        If CheckSuperKey() = True Then DeleteUser()
     End Sub
     Public Sub DeleteUser()
         Dim a As String

@@ -29,8 +29,7 @@ Partial Public Class FormMain
                         e.Cancel = True
                         SplitFrm.Panel2.Controls.Clear()
 
-                        FormRestoredBackup.ShowDialog()
-                        FormRestoredBackup.ShowListBackup()
+                        BackupToolStripMenuItem_Click(sender, e)
                         Exit Sub
 
                     End If

@@ -36,6 +36,8 @@ Public Class FormMapping
             Me.rd_excelfile.Checked = True
             Me.FileListBox.Pattern = "*.xls;*.csv"
             ObjFrm.ImFromFile = "Ex"
+            ' Recipients are imported into the open filer.
+            idFiler = ObjFrm.IDFile
             FormLoad()
         Catch ex As Exception
         End Try
@@ -93,7 +95,7 @@ Public Class FormMapping
                 excel_app.Quit()
                 System.Runtime.InteropServices.Marshal.ReleaseComObject(excel_app)
             Catch ex As Exception
-                System.Runtime.InteropServices.Marshal.ReleaseComObject(excel_app)
+                If System.Runtime.InteropServices.Marshal.IsComObject(excel_app) Then System.Runtime.InteropServices.Marshal.ReleaseComObject(excel_app)
             End Try
             excel_app = CreateObject("Excel.Application")
             excel_app.Workbooks.Open(DirDrive.Path & "\" & FileListBox.FileName)
@@ -286,7 +288,7 @@ Public Class FormMapping
                         excel_app.Quit()
                         System.Runtime.InteropServices.Marshal.ReleaseComObject(excel_app)
                     Catch ex As Exception
-                        System.Runtime.InteropServices.Marshal.ReleaseComObject(excel_app)
+                        If System.Runtime.InteropServices.Marshal.IsComObject(excel_app) Then System.Runtime.InteropServices.Marshal.ReleaseComObject(excel_app)
                     End Try
                 Else
                     MsgBox("Recipient(s) import isn't successful")
@@ -681,11 +683,11 @@ Public Class FormMapping
             Dim dv As New DataView(dtFR), rv As DataRowView
             rv = dv.AddNew
             Dim count As Integer = ListView2.Items.Count
-            For i As Integer = LBound(sort_col) To UBound(sort_col) - 1
+            For i As Integer = 0 To dtFR.Columns.Count - 1
                 Dim fname As String = dtFR.Columns(i).Caption
                 If fname = "IDFILER" Then
                     rv(fname) = idFiler
-                ElseIf Trim(ListView2.Items(i).SubItems(1).Text) = fname Then
+                ElseIf i < count AndAlso Trim(ListView2.Items(i).SubItems(1).Text) = fname Then
                     rv(fname) = ""
                 Else
                     rv(fname) = Trim(ObjFrm.dt.Rows(0)(fname).ToString)
@@ -726,7 +728,7 @@ Public Class FormMapping
             Next
             If ObjFrm.dt.Rows.Count > 0 Then
                 Dim new_idrecip As String
-                For i As Integer = 0 To ObjFrm.dt.Rows.Count - 2
+                For i As Integer = 0 To ObjFrm.dt.Rows.Count - 1
                     Try
                         ProgressBarImEx.Value += 1
                     Catch ex As Exception
@@ -798,13 +800,13 @@ Public Class FormMapping
             Dim dv As New DataView(dtFR), rv As DataRowView
             rv = dv.AddNew
             Dim count As Integer = ListView2.Items.Count
-            For i As Integer = LBound(sort_col) To UBound(sort_col) - 1
+            For i As Integer = 0 To dtFR.Columns.Count - 1
                 Dim fname As String = dtFR.Columns(i).Caption
                 If fname = "IDFILER" Then
                     rv(fname) = idFiler
                 ElseIf fname = "IDRECIPIENT" Then
                     rv(fname) = idrecip
-                ElseIf Trim(ListView2.Items(i).SubItems(1).Text) = fname Then
+                ElseIf i < count AndAlso Trim(ListView2.Items(i).SubItems(1).Text) = fname Then
                     rv(fname) = ""
                     Exit For
                 Else

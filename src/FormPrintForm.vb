@@ -624,6 +624,7 @@ Public Class FormPrintForm
             FormPrinterSetup.ShowDialog()
 
         Else
+            Enable_copy()
             comboCopys(FormPrintForms.cbbCopys)
             ' ImageIndex 1 lists every recipient of the filer, 2 prints for one recipient, and 3
             ' is a single form node.

@@ -300,7 +300,7 @@ Public Class FormTransmitter
     Private Sub btnCreateEfileFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCreateEfileFile.Click
         Try
             Dim a As Integer
-            If FormMain.RegisterToolStripMenuItem.Visible = True Then
+            If FormMain.RegisterToolStripMenuItem.Available = True Then
                 con = ObjFrm.conn.Connect
                 Try
                     con.Open()
@@ -310,9 +310,9 @@ Public Class FormTransmitter
 
                 ObjFrm.s = "select * from Filer where idFiler =" & ObjFrm.IDFile
                 ObjFrm.FillData(ObjFrm.ds, ObjFrm.s)
-                ' While the registration menu is visible and the label shows the days-left text,
-                ' only filers whose SSN or EIN starts with "41000" may go on.
-                If ObjFrm.frmRe.lbInfo.Text = sheilddefs.SS_LicenseInfo() & " day(s) left" Then
+                ' While the copy is not registered (trial days or not), only filers whose SSN or
+                ' EIN starts with "41000" may go on.
+                If ObjFrm.frmRe.lbInfo.Text = sheilddefs.SS_LicenseInfo() & " day(s) left" Or ObjFrm.frmRe.lbInfo.Text <> "Registered Version" Then
                     If Strings.Left(ObjFrm.ds.Tables(0).Rows(0).Item("FilerSocialSecurityNumber").ToString, 5) = "41000" Or Strings.Left(ObjFrm.ds.Tables(0).Rows(0).Item("FilerIdentificationNumber").ToString, 5) = "41000" Then
                     Else
                         MsgBox("Sorry! The DEMO version does NOT allow you to efile your own W2-1099s data. " & vbCrLf & _

@@ -108,9 +108,9 @@ Partial Public Class FormTransmitter2
 
             FillData(ds, s)
 
-            ' A trial copy is recognised only when the label text equals the license text plus "
-            ' day(s) left"; any other label text goes straight on to saving and creating the file.
-            If frmRe.lbInfo.Text = sheilddefs.SS_LicenseInfo() + " day(s) left" Then
+            ' A copy that is not registered (trial days or not) goes on only for a filer whose
+            ' TIN starts with "41000".
+            If frmRe.lbInfo.Text = sheilddefs.SS_LicenseInfo() + " day(s) left" Or frmRe.lbInfo.Text <> "Registered Version" Then
 
                 ' In a trial copy, only a filer whose SSN or identification number starts with
                 ' "41000" may continue.

@@ -2,5 +2,1581 @@ Partial Class Frm1099G
     Inherits System.Windows.Forms.Form
 #Region "Windows Form Designer generated code "
 
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Frm1099G))
+        Me.bt_close = New System.Windows.Forms.Button
+        Me.PictureBox1 = New System.Windows.Forms.PictureBox
+        Me.closeform = New System.Windows.Forms.Button
+        Me.Reset = New System.Windows.Forms.Button
+        Me.Save = New System.Windows.Forms.Button
+        Me.Frame1 = New System.Windows.Forms.GroupBox
+        Me.LabelCurrentYear = New System.Windows.Forms.Label
+        Me.IDRECIPIENT = New System.Windows.Forms.TextBox
+        Me.IDFILER = New System.Windows.Forms.TextBox
+        Me.EFILE = New System.Windows.Forms.TextBox
+        Me.IDFORM = New System.Windows.Forms.TextBox
+        Me.UnemploymentCompensation = New System.Windows.Forms.TextBox
+        Me.StateOrLocalIncomeTaxRefundsCreditsOrOffsets = New System.Windows.Forms.TextBox
+        Me.BonusAmountIsForTaxYear = New System.Windows.Forms.TextBox
+        Me.FederalIncomeTaxWithheld = New System.Windows.Forms.TextBox
+        Me.ATAAPayments = New System.Windows.Forms.TextBox
+        Me.TaxableGrants = New System.Windows.Forms.TextBox
+        Me.AgriculturePayments = New System.Windows.Forms.TextBox
+        Me.TradeOrBusinessIncome = New System.Windows.Forms.TextBox
+        Me.MarketGain = New System.Windows.Forms.TextBox
+        Me.State = New System.Windows.Forms.TextBox
+        Me.StateIdentificationNo = New System.Windows.Forms.TextBox
+        Me.StateIncomeTaxWithheld = New System.Windows.Forms.TextBox
+        Me.FilerIdentificationNumber = New System.Windows.Forms.TextBox
+        Me.RecipientSocialSecurityNumber = New System.Windows.Forms.TextBox
+        Me.RecipientStreetAddress = New System.Windows.Forms.TextBox
+        Me.RecipientName1 = New System.Windows.Forms.TextBox
+        Me.RecipientName = New System.Windows.Forms.TextBox
+        Me.AccountNumber = New System.Windows.Forms.TextBox
+        Me.RecipientCityStateZipcode = New System.Windows.Forms.TextBox
+        Me.FilerName = New System.Windows.Forms.TextBox
+        Me.FilerTelephone = New System.Windows.Forms.TextBox
+        Me.FilerCityStateZipcode = New System.Windows.Forms.TextBox
+        Me.FilerStreetAddress1 = New System.Windows.Forms.TextBox
+        Me.FilerStreetAddress = New System.Windows.Forms.TextBox
+        Me.Corrected = New System.Windows.Forms.TextBox
+        Me.Tinnot = New System.Windows.Forms.TextBox
+        Me.Void = New System.Windows.Forms.TextBox
+        Me.Frame1_1 = New System.Windows.Forms.GroupBox
+        Me.Label1 = New System.Windows.Forms.Label
+        Me.IDRECIPIENT_1 = New System.Windows.Forms.TextBox
+        Me.IDFILER_1 = New System.Windows.Forms.TextBox
+        Me.EFILE_1 = New System.Windows.Forms.TextBox
+        Me.IDFORM_1 = New System.Windows.Forms.TextBox
+        Me.UnemploymentCompensation_1 = New System.Windows.Forms.TextBox
+        Me.StateOrLocalIncomeTaxRefundsCreditsOrOffsets_1 = New System.Windows.Forms.TextBox
+        Me.BonusAmountIsForTaxYear_1 = New System.Windows.Forms.TextBox
+        Me.FederalIncomeTaxWithheld_1 = New System.Windows.Forms.TextBox
+        Me.ATAAPayments_1 = New System.Windows.Forms.TextBox
+        Me.TaxableGrants_1 = New System.Windows.Forms.TextBox
+        Me.AgriculturePayments_1 = New System.Windows.Forms.TextBox
+        Me.TradeOrBusinessIncome_1 = New System.Windows.Forms.TextBox
+        Me.MarketGain_1 = New System.Windows.Forms.TextBox
+        Me.State_1 = New System.Windows.Forms.TextBox
+        Me.StateIdentificationNo_1 = New System.Windows.Forms.TextBox
+        Me.StateIncomeTaxWithheld_1 = New System.Windows.Forms.TextBox
+        Me.FilerIdentificationNumber_1 = New System.Windows.Forms.TextBox
+        Me.RecipientSocialSecurityNumber_1 = New System.Windows.Forms.TextBox
+        Me.RecipientStreetAddress_1 = New System.Windows.Forms.TextBox
+        Me.RecipientName1_1 = New System.Windows.Forms.TextBox
+        Me.RecipientName_1 = New System.Windows.Forms.TextBox
+        Me.AccountNumber_1 = New System.Windows.Forms.TextBox
+        Me.RecipientCityStateZipcode_1 = New System.Windows.Forms.TextBox
+        Me.FilerName_1 = New System.Windows.Forms.TextBox
+        Me.FilerTelephone_1 = New System.Windows.Forms.TextBox
+        Me.FilerCityStateZipcode_1 = New System.Windows.Forms.TextBox
+        Me.FilerStreetAddress1_1 = New System.Windows.Forms.TextBox
+        Me.FilerStreetAddress_1 = New System.Windows.Forms.TextBox
+        Me.Corrected_1 = New System.Windows.Forms.TextBox
+        Me.Tinnot_1 = New System.Windows.Forms.TextBox
+        Me.Void_1 = New System.Windows.Forms.TextBox
+        Me.Frame1_2 = New System.Windows.Forms.GroupBox
+        Me.Label2 = New System.Windows.Forms.Label
+        Me.IDRECIPIENT_2 = New System.Windows.Forms.TextBox
+        Me.IDFILER_2 = New System.Windows.Forms.TextBox
+        Me.EFILE_2 = New System.Windows.Forms.TextBox
+        Me.IDFORM_2 = New System.Windows.Forms.TextBox
+        Me.UnemploymentCompensation_2 = New System.Windows.Forms.TextBox
+        Me.StateOrLocalIncomeTaxRefundsCreditsOrOffsets_2 = New System.Windows.Forms.TextBox
+        Me.BonusAmountIsForTaxYear_2 = New System.Windows.Forms.TextBox
+        Me.FederalIncomeTaxWithheld_2 = New System.Windows.Forms.TextBox
+        Me.ATAAPayments_2 = New System.Windows.Forms.TextBox
+        Me.TaxableGrants_2 = New System.Windows.Forms.TextBox
+        Me.AgriculturePayments_2 = New System.Windows.Forms.TextBox
+        Me.TradeOrBusinessIncome_2 = New System.Windows.Forms.TextBox
+        Me.MarketGain_2 = New System.Windows.Forms.TextBox
+        Me.State_2 = New System.Windows.Forms.TextBox
+        Me.StateIdentificationNo_2 = New System.Windows.Forms.TextBox
+        Me.StateIncomeTaxWithheld_2 = New System.Windows.Forms.TextBox
+        Me.FilerIdentificationNumber_2 = New System.Windows.Forms.TextBox
+        Me.RecipientSocialSecurityNumber_2 = New System.Windows.Forms.TextBox
+        Me.RecipientStreetAddress_2 = New System.Windows.Forms.TextBox
+        Me.RecipientName1_2 = New System.Windows.Forms.TextBox
+        Me.RecipientName_2 = New System.Windows.Forms.TextBox
+        Me.AccountNumber_2 = New System.Windows.Forms.TextBox
+        Me.RecipientCityStateZipcode_2 = New System.Windows.Forms.TextBox
+        Me.FilerName_2 = New System.Windows.Forms.TextBox
+        Me.FilerTelephone_2 = New System.Windows.Forms.TextBox
+        Me.FilerCityStateZipcode_2 = New System.Windows.Forms.TextBox
+        Me.FilerStreetAddress1_2 = New System.Windows.Forms.TextBox
+        Me.FilerStreetAddress_2 = New System.Windows.Forms.TextBox
+        Me.Corrected_2 = New System.Windows.Forms.TextBox
+        Me.Tinnot_2 = New System.Windows.Forms.TextBox
+        Me.Void_2 = New System.Windows.Forms.TextBox
+        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.Frame1.SuspendLayout()
+        Me.Frame1_1.SuspendLayout()
+        Me.Frame1_2.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'bt_close
+        '
+        Me.bt_close.BackColor = System.Drawing.Color.Transparent
+        Me.bt_close.BackgroundImage = CType(resources.GetObject("bt_close.BackgroundImage"), System.Drawing.Image)
+        Me.bt_close.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.bt_close.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.bt_close.ForeColor = System.Drawing.Color.Transparent
+        Me.bt_close.Location = New System.Drawing.Point(714, -1)
+        Me.bt_close.Name = "bt_close"
+        Me.bt_close.Size = New System.Drawing.Size(29, 28)
+        Me.bt_close.TabIndex = 44
+        Me.bt_close.UseVisualStyleBackColor = False
+        '
+        'PictureBox1
+        '
+        Me.PictureBox1.Image = CType(resources.GetObject("PictureBox1.Image"), System.Drawing.Image)
+        Me.PictureBox1.Location = New System.Drawing.Point(2, -1)
+        Me.PictureBox1.Name = "PictureBox1"
+        Me.PictureBox1.Size = New System.Drawing.Size(740, 28)
+        Me.PictureBox1.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox1.TabIndex = 64
+        Me.PictureBox1.TabStop = False
+        '
+        'closeform
+        '
+        Me.closeform.BackColor = System.Drawing.Color.White
+        Me.closeform.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.closeform.FlatAppearance.BorderColor = System.Drawing.Color.WhiteSmoke
+        Me.closeform.FlatAppearance.BorderSize = 0
+        Me.closeform.FlatAppearance.MouseDownBackColor = System.Drawing.Color.White
+        Me.closeform.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.closeform.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.closeform.ForeColor = System.Drawing.Color.Transparent
+        Me.closeform.Image = CType(resources.GetObject("closeform.Image"), System.Drawing.Image)
+        Me.closeform.Location = New System.Drawing.Point(472, 362)
+        Me.closeform.Name = "closeform"
+        Me.closeform.Size = New System.Drawing.Size(79, 32)
+        Me.closeform.TabIndex = 43
+        Me.closeform.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
+        Me.closeform.UseVisualStyleBackColor = False
+        '
+        'Reset
+        '
+        Me.Reset.BackColor = System.Drawing.Color.White
+        Me.Reset.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.Reset.FlatAppearance.BorderColor = System.Drawing.Color.WhiteSmoke
+        Me.Reset.FlatAppearance.BorderSize = 0
+        Me.Reset.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Reset.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Reset.ForeColor = System.Drawing.Color.Transparent
+        Me.Reset.Image = CType(resources.GetObject("Reset.Image"), System.Drawing.Image)
+        Me.Reset.Location = New System.Drawing.Point(327, 362)
+        Me.Reset.Name = "Reset"
+        Me.Reset.Size = New System.Drawing.Size(79, 32)
+        Me.Reset.TabIndex = 42
+        Me.Reset.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
+        Me.Reset.UseVisualStyleBackColor = False
+        '
+        'Save
+        '
+        Me.Save.BackColor = System.Drawing.Color.White
+        Me.Save.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.Save.FlatAppearance.BorderColor = System.Drawing.Color.WhiteSmoke
+        Me.Save.FlatAppearance.BorderSize = 0
+        Me.Save.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Save.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Save.ForeColor = System.Drawing.Color.Transparent
+        Me.Save.Image = CType(resources.GetObject("Save.Image"), System.Drawing.Image)
+        Me.Save.Location = New System.Drawing.Point(191, 362)
+        Me.Save.Name = "Save"
+        Me.Save.Size = New System.Drawing.Size(79, 32)
+        Me.Save.TabIndex = 41
+        Me.Save.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
+        Me.Save.UseVisualStyleBackColor = False
+        '
+        'Frame1
+        '
+        Me.Frame1.BackgroundImage = CType(resources.GetObject("Frame1.BackgroundImage"), System.Drawing.Image)
+        Me.Frame1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.Frame1.Controls.Add(Me.LabelCurrentYear)
+        Me.Frame1.Controls.Add(Me.IDRECIPIENT)
+        Me.Frame1.Controls.Add(Me.IDFILER)
+        Me.Frame1.Controls.Add(Me.EFILE)
+        Me.Frame1.Controls.Add(Me.IDFORM)
+        Me.Frame1.Controls.Add(Me.UnemploymentCompensation)
+        Me.Frame1.Controls.Add(Me.StateOrLocalIncomeTaxRefundsCreditsOrOffsets)
+        Me.Frame1.Controls.Add(Me.BonusAmountIsForTaxYear)
+        Me.Frame1.Controls.Add(Me.FederalIncomeTaxWithheld)
+        Me.Frame1.Controls.Add(Me.ATAAPayments)
+        Me.Frame1.Controls.Add(Me.TaxableGrants)
+        Me.Frame1.Controls.Add(Me.AgriculturePayments)
+        Me.Frame1.Controls.Add(Me.TradeOrBusinessIncome)
+        Me.Frame1.Controls.Add(Me.MarketGain)
+        Me.Frame1.Controls.Add(Me.State)
+        Me.Frame1.Controls.Add(Me.StateIdentificationNo)
+        Me.Frame1.Controls.Add(Me.StateIncomeTaxWithheld)
+        Me.Frame1.Controls.Add(Me.FilerIdentificationNumber)
+        Me.Frame1.Controls.Add(Me.RecipientSocialSecurityNumber)
+        Me.Frame1.Controls.Add(Me.RecipientStreetAddress)
+        Me.Frame1.Controls.Add(Me.RecipientName1)
+        Me.Frame1.Controls.Add(Me.RecipientName)
+        Me.Frame1.Controls.Add(Me.AccountNumber)
+        Me.Frame1.Controls.Add(Me.RecipientCityStateZipcode)
+        Me.Frame1.Controls.Add(Me.FilerName)
+        Me.Frame1.Controls.Add(Me.FilerTelephone)
+        Me.Frame1.Controls.Add(Me.FilerCityStateZipcode)
+        Me.Frame1.Controls.Add(Me.FilerStreetAddress1)
+        Me.Frame1.Controls.Add(Me.FilerStreetAddress)
+        Me.Frame1.Controls.Add(Me.Corrected)
+        Me.Frame1.Controls.Add(Me.Tinnot)
+        Me.Frame1.Controls.Add(Me.Void)
+        Me.Frame1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Frame1.Location = New System.Drawing.Point(1, 19)
+        Me.Frame1.Name = "Frame1"
+        Me.Frame1.Size = New System.Drawing.Size(740, 334)
+        Me.Frame1.TabIndex = 0
+        Me.Frame1.TabStop = False
+        '
+        'LabelCurrentYear
+        '
+        Me.LabelCurrentYear.AutoSize = True
+        Me.LabelCurrentYear.BackColor = System.Drawing.Color.Transparent
+        Me.LabelCurrentYear.Font = New System.Drawing.Font("Times New Roman", 22.0!, System.Drawing.FontStyle.Bold)
+        Me.LabelCurrentYear.ForeColor = System.Drawing.Color.Crimson
+        Me.LabelCurrentYear.Location = New System.Drawing.Point(496, 58)
+        Me.LabelCurrentYear.Name = "LabelCurrentYear"
+        Me.LabelCurrentYear.Size = New System.Drawing.Size(75, 35)
+        Me.LabelCurrentYear.TabIndex = 47
+        Me.LabelCurrentYear.Text = "2010"
+        '
+        'IDRECIPIENT
+        '
+        Me.IDRECIPIENT.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.IDRECIPIENT.ForeColor = System.Drawing.Color.Blue
+        Me.IDRECIPIENT.Location = New System.Drawing.Point(710, 15)
+        Me.IDRECIPIENT.Multiline = True
+        Me.IDRECIPIENT.Name = "IDRECIPIENT"
+        Me.IDRECIPIENT.ReadOnly = True
+        Me.IDRECIPIENT.Size = New System.Drawing.Size(24, 18)
+        Me.IDRECIPIENT.TabIndex = 45
+        Me.IDRECIPIENT.Visible = False
+        '
+        'IDFILER
+        '
+        Me.IDFILER.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.IDFILER.ForeColor = System.Drawing.Color.Blue
+        Me.IDFILER.Location = New System.Drawing.Point(710, 12)
+        Me.IDFILER.Multiline = True
+        Me.IDFILER.Name = "IDFILER"
+        Me.IDFILER.ReadOnly = True
+        Me.IDFILER.Size = New System.Drawing.Size(24, 18)
+        Me.IDFILER.TabIndex = 46
+        Me.IDFILER.Visible = False
+        '
+        'EFILE
+        '
+        Me.EFILE.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.EFILE.ForeColor = System.Drawing.Color.Blue
+        Me.EFILE.Location = New System.Drawing.Point(715, 15)
+        Me.EFILE.Multiline = True
+        Me.EFILE.Name = "EFILE"
+        Me.EFILE.Size = New System.Drawing.Size(19, 18)
+        Me.EFILE.TabIndex = 43
+        Me.EFILE.Visible = False
+        '
+        'IDFORM
+        '
+        Me.IDFORM.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.IDFORM.ForeColor = System.Drawing.Color.Blue
+        Me.IDFORM.Location = New System.Drawing.Point(715, 15)
+        Me.IDFORM.Multiline = True
+        Me.IDFORM.Name = "IDFORM"
+        Me.IDFORM.ReadOnly = True
+        Me.IDFORM.Size = New System.Drawing.Size(22, 18)
+        Me.IDFORM.TabIndex = 44
+        Me.IDFORM.Visible = False
+        '
+        'UnemploymentCompensation
+        '
+        Me.UnemploymentCompensation.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.UnemploymentCompensation.BackColor = System.Drawing.Color.Gainsboro
+        Me.UnemploymentCompensation.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.UnemploymentCompensation.Font = New System.Drawing.Font("Courier New", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.UnemploymentCompensation.ForeColor = System.Drawing.Color.Blue
+        Me.UnemploymentCompensation.Location = New System.Drawing.Point(366, 77)
+        Me.UnemploymentCompensation.Name = "UnemploymentCompensation"
+        Me.UnemploymentCompensation.Size = New System.Drawing.Size(115, 17)
+        Me.UnemploymentCompensation.TabIndex = 2
+        Me.UnemploymentCompensation.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'StateOrLocalIncomeTaxRefundsCreditsOrOffsets
+        '
+        Me.StateOrLocalIncomeTaxRefundsCreditsOrOffsets.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.StateOrLocalIncomeTaxRefundsCreditsOrOffsets.BackColor = System.Drawing.Color.Gainsboro
+        Me.StateOrLocalIncomeTaxRefundsCreditsOrOffsets.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.StateOrLocalIncomeTaxRefundsCreditsOrOffsets.Font = New System.Drawing.Font("Courier New", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StateOrLocalIncomeTaxRefundsCreditsOrOffsets.ForeColor = System.Drawing.Color.Blue
+        Me.StateOrLocalIncomeTaxRefundsCreditsOrOffsets.Location = New System.Drawing.Point(366, 110)
+        Me.StateOrLocalIncomeTaxRefundsCreditsOrOffsets.Name = "StateOrLocalIncomeTaxRefundsCreditsOrOffsets"
+        Me.StateOrLocalIncomeTaxRefundsCreditsOrOffsets.Size = New System.Drawing.Size(115, 17)
+        Me.StateOrLocalIncomeTaxRefundsCreditsOrOffsets.TabIndex = 3
+        Me.StateOrLocalIncomeTaxRefundsCreditsOrOffsets.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'BonusAmountIsForTaxYear
+        '
+        Me.BonusAmountIsForTaxYear.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.BonusAmountIsForTaxYear.BackColor = System.Drawing.Color.Gainsboro
+        Me.BonusAmountIsForTaxYear.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.BonusAmountIsForTaxYear.Font = New System.Drawing.Font("Courier New", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BonusAmountIsForTaxYear.ForeColor = System.Drawing.Color.Blue
+        Me.BonusAmountIsForTaxYear.Location = New System.Drawing.Point(366, 143)
+        Me.BonusAmountIsForTaxYear.Name = "BonusAmountIsForTaxYear"
+        Me.BonusAmountIsForTaxYear.Size = New System.Drawing.Size(115, 17)
+        Me.BonusAmountIsForTaxYear.TabIndex = 4
+        '
+        'FederalIncomeTaxWithheld
+        '
+        Me.FederalIncomeTaxWithheld.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.FederalIncomeTaxWithheld.BackColor = System.Drawing.Color.Gainsboro
+        Me.FederalIncomeTaxWithheld.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.FederalIncomeTaxWithheld.Font = New System.Drawing.Font("Courier New", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FederalIncomeTaxWithheld.ForeColor = System.Drawing.Color.Blue
+        Me.FederalIncomeTaxWithheld.Location = New System.Drawing.Point(502, 143)
+        Me.FederalIncomeTaxWithheld.Name = "FederalIncomeTaxWithheld"
+        Me.FederalIncomeTaxWithheld.Size = New System.Drawing.Size(115, 17)
+        Me.FederalIncomeTaxWithheld.TabIndex = 5
+        Me.FederalIncomeTaxWithheld.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'ATAAPayments
+        '
+        Me.ATAAPayments.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.ATAAPayments.BackColor = System.Drawing.Color.Gainsboro
+        Me.ATAAPayments.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.ATAAPayments.Font = New System.Drawing.Font("Courier New", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ATAAPayments.ForeColor = System.Drawing.Color.Blue
+        Me.ATAAPayments.Location = New System.Drawing.Point(366, 191)
+        Me.ATAAPayments.Name = "ATAAPayments"
+        Me.ATAAPayments.Size = New System.Drawing.Size(115, 17)
+        Me.ATAAPayments.TabIndex = 6
+        Me.ATAAPayments.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'TaxableGrants
+        '
+        Me.TaxableGrants.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.TaxableGrants.BackColor = System.Drawing.Color.Gainsboro
+        Me.TaxableGrants.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.TaxableGrants.Font = New System.Drawing.Font("Courier New", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TaxableGrants.ForeColor = System.Drawing.Color.Blue
+        Me.TaxableGrants.Location = New System.Drawing.Point(502, 191)
+        Me.TaxableGrants.Name = "TaxableGrants"
+        Me.TaxableGrants.Size = New System.Drawing.Size(115, 17)
+        Me.TaxableGrants.TabIndex = 7
+        Me.TaxableGrants.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'AgriculturePayments
+        '
+        Me.AgriculturePayments.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.AgriculturePayments.BackColor = System.Drawing.Color.Gainsboro
+        Me.AgriculturePayments.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.AgriculturePayments.Font = New System.Drawing.Font("Courier New", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.AgriculturePayments.ForeColor = System.Drawing.Color.Blue
+        Me.AgriculturePayments.Location = New System.Drawing.Point(366, 224)
+        Me.AgriculturePayments.Name = "AgriculturePayments"
+        Me.AgriculturePayments.Size = New System.Drawing.Size(115, 17)
+        Me.AgriculturePayments.TabIndex = 8
+        Me.AgriculturePayments.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'TradeOrBusinessIncome
+        '
+        Me.TradeOrBusinessIncome.BackColor = System.Drawing.SystemColors.ControlLightLight
+        Me.TradeOrBusinessIncome.Font = New System.Drawing.Font("Courier New", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TradeOrBusinessIncome.ForeColor = System.Drawing.Color.Blue
+        Me.TradeOrBusinessIncome.Location = New System.Drawing.Point(597, 222)
+        Me.TradeOrBusinessIncome.MaxLength = 1
+        Me.TradeOrBusinessIncome.Multiline = True
+        Me.TradeOrBusinessIncome.Name = "TradeOrBusinessIncome"
+        Me.TradeOrBusinessIncome.Size = New System.Drawing.Size(20, 20)
+        Me.TradeOrBusinessIncome.TabIndex = 9
+        Me.TradeOrBusinessIncome.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'MarketGain
+        '
+        Me.MarketGain.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.MarketGain.BackColor = System.Drawing.Color.Gainsboro
+        Me.MarketGain.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.MarketGain.Font = New System.Drawing.Font("Courier New", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.MarketGain.ForeColor = System.Drawing.Color.Blue
+        Me.MarketGain.Location = New System.Drawing.Point(366, 256)
+        Me.MarketGain.Name = "MarketGain"
+        Me.MarketGain.Size = New System.Drawing.Size(115, 17)
+        Me.MarketGain.TabIndex = 10
+        Me.MarketGain.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'State
+        '
+        Me.State.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.State.BackColor = System.Drawing.Color.Gainsboro
+        Me.State.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.State.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
+        Me.State.Font = New System.Drawing.Font("Courier New", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.State.ForeColor = System.Drawing.Color.Blue
+        Me.State.Location = New System.Drawing.Point(366, 289)
+        Me.State.MaxLength = 2
+        Me.State.Name = "State"
+        Me.State.Size = New System.Drawing.Size(32, 17)
+        Me.State.TabIndex = 13
+        Me.State.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'StateIdentificationNo
+        '
+        Me.StateIdentificationNo.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.StateIdentificationNo.BackColor = System.Drawing.Color.Gainsboro
+        Me.StateIdentificationNo.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.StateIdentificationNo.Font = New System.Drawing.Font("Courier New", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StateIdentificationNo.ForeColor = System.Drawing.Color.Blue
+        Me.StateIdentificationNo.Location = New System.Drawing.Point(404, 289)
+        Me.StateIdentificationNo.Name = "StateIdentificationNo"
+        Me.StateIdentificationNo.Size = New System.Drawing.Size(92, 17)
+        Me.StateIdentificationNo.TabIndex = 14
+        '
+        'StateIncomeTaxWithheld
+        '
+        Me.StateIncomeTaxWithheld.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.StateIncomeTaxWithheld.BackColor = System.Drawing.Color.Gainsboro
+        Me.StateIncomeTaxWithheld.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.StateIncomeTaxWithheld.Font = New System.Drawing.Font("Courier New", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StateIncomeTaxWithheld.ForeColor = System.Drawing.Color.Blue
+        Me.StateIncomeTaxWithheld.Location = New System.Drawing.Point(502, 289)
+        Me.StateIncomeTaxWithheld.Name = "StateIncomeTaxWithheld"
+        Me.StateIncomeTaxWithheld.Size = New System.Drawing.Size(115, 17)
+        Me.StateIncomeTaxWithheld.TabIndex = 15
+        Me.StateIncomeTaxWithheld.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'FilerIdentificationNumber
+        '
+        Me.FilerIdentificationNumber.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.FilerIdentificationNumber.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.FilerIdentificationNumber.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.FilerIdentificationNumber.Font = New System.Drawing.Font("Courier New", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FilerIdentificationNumber.ForeColor = System.Drawing.Color.Blue
+        Me.FilerIdentificationNumber.Location = New System.Drawing.Point(19, 143)
+        Me.FilerIdentificationNumber.Name = "FilerIdentificationNumber"
+        Me.FilerIdentificationNumber.ReadOnly = True
+        Me.FilerIdentificationNumber.Size = New System.Drawing.Size(160, 17)
+        Me.FilerIdentificationNumber.TabIndex = 35
+        '
+        'RecipientSocialSecurityNumber
+        '
+        Me.RecipientSocialSecurityNumber.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.RecipientSocialSecurityNumber.BackColor = System.Drawing.Color.Gainsboro
+        Me.RecipientSocialSecurityNumber.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.RecipientSocialSecurityNumber.Font = New System.Drawing.Font("Courier New", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.RecipientSocialSecurityNumber.ForeColor = System.Drawing.Color.Blue
+        Me.RecipientSocialSecurityNumber.Location = New System.Drawing.Point(189, 143)
+        Me.RecipientSocialSecurityNumber.Name = "RecipientSocialSecurityNumber"
+        Me.RecipientSocialSecurityNumber.ReadOnly = True
+        Me.RecipientSocialSecurityNumber.Size = New System.Drawing.Size(154, 17)
+        Me.RecipientSocialSecurityNumber.TabIndex = 36
+        '
+        'RecipientStreetAddress
+        '
+        Me.RecipientStreetAddress.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.RecipientStreetAddress.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.RecipientStreetAddress.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.RecipientStreetAddress.Font = New System.Drawing.Font("Courier New", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.RecipientStreetAddress.ForeColor = System.Drawing.Color.Blue
+        Me.RecipientStreetAddress.Location = New System.Drawing.Point(20, 224)
+        Me.RecipientStreetAddress.Name = "RecipientStreetAddress"
+        Me.RecipientStreetAddress.ReadOnly = True
+        Me.RecipientStreetAddress.Size = New System.Drawing.Size(322, 17)
+        Me.RecipientStreetAddress.TabIndex = 39
+        '
+        'RecipientName1
+        '
+        Me.RecipientName1.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.RecipientName1.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.RecipientName1.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.RecipientName1.Font = New System.Drawing.Font("Courier New", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.RecipientName1.ForeColor = System.Drawing.Color.Blue
+        Me.RecipientName1.Location = New System.Drawing.Point(20, 191)
+        Me.RecipientName1.Name = "RecipientName1"
+        Me.RecipientName1.ReadOnly = True
+        Me.RecipientName1.Size = New System.Drawing.Size(322, 17)
+        Me.RecipientName1.TabIndex = 38
+        '
+        'RecipientName
+        '
+        Me.RecipientName.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.RecipientName.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.RecipientName.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.RecipientName.Font = New System.Drawing.Font("Courier New", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.RecipientName.ForeColor = System.Drawing.Color.Blue
+        Me.RecipientName.Location = New System.Drawing.Point(20, 175)
+        Me.RecipientName.Name = "RecipientName"
+        Me.RecipientName.ReadOnly = True
+        Me.RecipientName.Size = New System.Drawing.Size(322, 17)
+        Me.RecipientName.TabIndex = 37
+        '
+        'AccountNumber
+        '
+        Me.AccountNumber.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.AccountNumber.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.AccountNumber.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.AccountNumber.Font = New System.Drawing.Font("Courier New", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.AccountNumber.ForeColor = System.Drawing.Color.Blue
+        Me.AccountNumber.Location = New System.Drawing.Point(22, 289)
+        Me.AccountNumber.Name = "AccountNumber"
+        Me.AccountNumber.Size = New System.Drawing.Size(263, 17)
+        Me.AccountNumber.TabIndex = 11
+        '
+        'RecipientCityStateZipcode
+        '
+        Me.RecipientCityStateZipcode.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.RecipientCityStateZipcode.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.RecipientCityStateZipcode.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.RecipientCityStateZipcode.Font = New System.Drawing.Font("Courier New", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.RecipientCityStateZipcode.ForeColor = System.Drawing.Color.Blue
+        Me.RecipientCityStateZipcode.Location = New System.Drawing.Point(20, 256)
+        Me.RecipientCityStateZipcode.Name = "RecipientCityStateZipcode"
+        Me.RecipientCityStateZipcode.ReadOnly = True
+        Me.RecipientCityStateZipcode.Size = New System.Drawing.Size(322, 17)
+        Me.RecipientCityStateZipcode.TabIndex = 40
+        '
+        'FilerName
+        '
+        Me.FilerName.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.FilerName.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.FilerName.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.FilerName.Font = New System.Drawing.Font("Courier New", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FilerName.ForeColor = System.Drawing.Color.Blue
+        Me.FilerName.Location = New System.Drawing.Point(20, 42)
+        Me.FilerName.Name = "FilerName"
+        Me.FilerName.ReadOnly = True
+        Me.FilerName.Size = New System.Drawing.Size(323, 17)
+        Me.FilerName.TabIndex = 30
+        '
+        'FilerTelephone
+        '
+        Me.FilerTelephone.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.FilerTelephone.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.FilerTelephone.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.FilerTelephone.Font = New System.Drawing.Font("Courier New", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FilerTelephone.ForeColor = System.Drawing.Color.Blue
+        Me.FilerTelephone.Location = New System.Drawing.Point(20, 110)
+        Me.FilerTelephone.Name = "FilerTelephone"
+        Me.FilerTelephone.ReadOnly = True
+        Me.FilerTelephone.Size = New System.Drawing.Size(323, 17)
+        Me.FilerTelephone.TabIndex = 34
+        '
+        'FilerCityStateZipcode
+        '
+        Me.FilerCityStateZipcode.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.FilerCityStateZipcode.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.FilerCityStateZipcode.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.FilerCityStateZipcode.Font = New System.Drawing.Font("Courier New", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FilerCityStateZipcode.ForeColor = System.Drawing.Color.Blue
+        Me.FilerCityStateZipcode.Location = New System.Drawing.Point(20, 93)
+        Me.FilerCityStateZipcode.Name = "FilerCityStateZipcode"
+        Me.FilerCityStateZipcode.ReadOnly = True
+        Me.FilerCityStateZipcode.Size = New System.Drawing.Size(323, 17)
+        Me.FilerCityStateZipcode.TabIndex = 33
+        '
+        'FilerStreetAddress1
+        '
+        Me.FilerStreetAddress1.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.FilerStreetAddress1.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.FilerStreetAddress1.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.FilerStreetAddress1.Font = New System.Drawing.Font("Courier New", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FilerStreetAddress1.ForeColor = System.Drawing.Color.Blue
+        Me.FilerStreetAddress1.Location = New System.Drawing.Point(20, 76)
+        Me.FilerStreetAddress1.Name = "FilerStreetAddress1"
+        Me.FilerStreetAddress1.ReadOnly = True
+        Me.FilerStreetAddress1.Size = New System.Drawing.Size(323, 17)
+        Me.FilerStreetAddress1.TabIndex = 32
+        '
+        'FilerStreetAddress
+        '
+        Me.FilerStreetAddress.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.FilerStreetAddress.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.FilerStreetAddress.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.FilerStreetAddress.Font = New System.Drawing.Font("Courier New", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FilerStreetAddress.ForeColor = System.Drawing.Color.Blue
+        Me.FilerStreetAddress.Location = New System.Drawing.Point(20, 59)
+        Me.FilerStreetAddress.Name = "FilerStreetAddress"
+        Me.FilerStreetAddress.ReadOnly = True
+        Me.FilerStreetAddress.Size = New System.Drawing.Size(323, 17)
+        Me.FilerStreetAddress.TabIndex = 31
+        '
+        'Corrected
+        '
+        Me.Corrected.BackColor = System.Drawing.SystemColors.ControlLightLight
+        Me.Corrected.Font = New System.Drawing.Font("Courier New", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Corrected.ForeColor = System.Drawing.Color.Blue
+        Me.Corrected.Location = New System.Drawing.Point(277, 8)
+        Me.Corrected.MaxLength = 1
+        Me.Corrected.Multiline = True
+        Me.Corrected.Name = "Corrected"
+        Me.Corrected.Size = New System.Drawing.Size(20, 20)
+        Me.Corrected.TabIndex = 1
+        Me.Corrected.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'Tinnot
+        '
+        Me.Tinnot.BackColor = System.Drawing.SystemColors.ControlLightLight
+        Me.Tinnot.Font = New System.Drawing.Font("Courier New", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Tinnot.ForeColor = System.Drawing.Color.Blue
+        Me.Tinnot.Location = New System.Drawing.Point(305, 285)
+        Me.Tinnot.MaxLength = 1
+        Me.Tinnot.Multiline = True
+        Me.Tinnot.Name = "Tinnot"
+        Me.Tinnot.Size = New System.Drawing.Size(20, 20)
+        Me.Tinnot.TabIndex = 12
+        Me.Tinnot.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'Void
+        '
+        Me.Void.BackColor = System.Drawing.SystemColors.ControlLightLight
+        Me.Void.Font = New System.Drawing.Font("Courier New", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Void.ForeColor = System.Drawing.Color.Blue
+        Me.Void.Location = New System.Drawing.Point(197, 8)
+        Me.Void.MaxLength = 1
+        Me.Void.Multiline = True
+        Me.Void.Name = "Void"
+        Me.Void.Size = New System.Drawing.Size(20, 20)
+        Me.Void.TabIndex = 0
+        Me.Void.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'Frame1_1
+        '
+        Me.Frame1_1.BackgroundImage = CType(resources.GetObject("Frame1_1.BackgroundImage"), System.Drawing.Image)
+        Me.Frame1_1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.Frame1_1.Controls.Add(Me.Label1)
+        Me.Frame1_1.Controls.Add(Me.IDRECIPIENT_1)
+        Me.Frame1_1.Controls.Add(Me.IDFILER_1)
+        Me.Frame1_1.Controls.Add(Me.EFILE_1)
+        Me.Frame1_1.Controls.Add(Me.IDFORM_1)
+        Me.Frame1_1.Controls.Add(Me.UnemploymentCompensation_1)
+        Me.Frame1_1.Controls.Add(Me.StateOrLocalIncomeTaxRefundsCreditsOrOffsets_1)
+        Me.Frame1_1.Controls.Add(Me.BonusAmountIsForTaxYear_1)
+        Me.Frame1_1.Controls.Add(Me.FederalIncomeTaxWithheld_1)
+        Me.Frame1_1.Controls.Add(Me.ATAAPayments_1)
+        Me.Frame1_1.Controls.Add(Me.TaxableGrants_1)
+        Me.Frame1_1.Controls.Add(Me.AgriculturePayments_1)
+        Me.Frame1_1.Controls.Add(Me.TradeOrBusinessIncome_1)
+        Me.Frame1_1.Controls.Add(Me.MarketGain_1)
+        Me.Frame1_1.Controls.Add(Me.State_1)
+        Me.Frame1_1.Controls.Add(Me.StateIdentificationNo_1)
+        Me.Frame1_1.Controls.Add(Me.StateIncomeTaxWithheld_1)
+        Me.Frame1_1.Controls.Add(Me.FilerIdentificationNumber_1)
+        Me.Frame1_1.Controls.Add(Me.RecipientSocialSecurityNumber_1)
+        Me.Frame1_1.Controls.Add(Me.RecipientStreetAddress_1)
+        Me.Frame1_1.Controls.Add(Me.RecipientName1_1)
+        Me.Frame1_1.Controls.Add(Me.RecipientName_1)
+        Me.Frame1_1.Controls.Add(Me.AccountNumber_1)
+        Me.Frame1_1.Controls.Add(Me.RecipientCityStateZipcode_1)
+        Me.Frame1_1.Controls.Add(Me.FilerName_1)
+        Me.Frame1_1.Controls.Add(Me.FilerTelephone_1)
+        Me.Frame1_1.Controls.Add(Me.FilerCityStateZipcode_1)
+        Me.Frame1_1.Controls.Add(Me.FilerStreetAddress1_1)
+        Me.Frame1_1.Controls.Add(Me.FilerStreetAddress_1)
+        Me.Frame1_1.Controls.Add(Me.Corrected_1)
+        Me.Frame1_1.Controls.Add(Me.Tinnot_1)
+        Me.Frame1_1.Controls.Add(Me.Void_1)
+        Me.Frame1_1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Frame1_1.Location = New System.Drawing.Point(1, 379)
+        Me.Frame1_1.Name = "Frame1_1"
+        Me.Frame1_1.Size = New System.Drawing.Size(740, 334)
+        Me.Frame1_1.TabIndex = 65
+        Me.Frame1_1.TabStop = False
+        Me.Frame1_1.Visible = False
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.BackColor = System.Drawing.Color.Transparent
+        Me.Label1.Font = New System.Drawing.Font("Times New Roman", 22.0!, System.Drawing.FontStyle.Bold)
+        Me.Label1.ForeColor = System.Drawing.Color.Crimson
+        Me.Label1.Location = New System.Drawing.Point(496, 58)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(75, 35)
+        Me.Label1.TabIndex = 47
+        Me.Label1.Text = "2010"
+        '
+        'IDRECIPIENT_1
+        '
+        Me.IDRECIPIENT_1.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.IDRECIPIENT_1.ForeColor = System.Drawing.Color.Blue
+        Me.IDRECIPIENT_1.Location = New System.Drawing.Point(685, 15)
+        Me.IDRECIPIENT_1.Multiline = True
+        Me.IDRECIPIENT_1.Name = "IDRECIPIENT_1"
+        Me.IDRECIPIENT_1.ReadOnly = True
+        Me.IDRECIPIENT_1.Size = New System.Drawing.Size(24, 18)
+        Me.IDRECIPIENT_1.TabIndex = 45
+        Me.IDRECIPIENT_1.Visible = False
+        '
+        'IDFILER_1
+        '
+        Me.IDFILER_1.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.IDFILER_1.ForeColor = System.Drawing.Color.Blue
+        Me.IDFILER_1.Location = New System.Drawing.Point(655, 15)
+        Me.IDFILER_1.Multiline = True
+        Me.IDFILER_1.Name = "IDFILER_1"
+        Me.IDFILER_1.ReadOnly = True
+        Me.IDFILER_1.Size = New System.Drawing.Size(24, 18)
+        Me.IDFILER_1.TabIndex = 46
+        Me.IDFILER_1.Visible = False
+        '
+        'EFILE_1
+        '
+        Me.EFILE_1.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.EFILE_1.ForeColor = System.Drawing.Color.Blue
+        Me.EFILE_1.Location = New System.Drawing.Point(630, 15)
+        Me.EFILE_1.Multiline = True
+        Me.EFILE_1.Name = "EFILE_1"
+        Me.EFILE_1.Size = New System.Drawing.Size(19, 18)
+        Me.EFILE_1.TabIndex = 43
+        Me.EFILE_1.Visible = False
+        '
+        'IDFORM_1
+        '
+        Me.IDFORM_1.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.IDFORM_1.ForeColor = System.Drawing.Color.Blue
+        Me.IDFORM_1.Location = New System.Drawing.Point(715, 15)
+        Me.IDFORM_1.Multiline = True
+        Me.IDFORM_1.Name = "IDFORM_1"
+        Me.IDFORM_1.ReadOnly = True
+        Me.IDFORM_1.Size = New System.Drawing.Size(22, 18)
+        Me.IDFORM_1.TabIndex = 44
+        Me.IDFORM_1.Visible = False
+        '
+        'UnemploymentCompensation_1
+        '
+        Me.UnemploymentCompensation_1.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.UnemploymentCompensation_1.BackColor = System.Drawing.Color.Gainsboro
+        Me.UnemploymentCompensation_1.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.UnemploymentCompensation_1.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.UnemploymentCompensation_1.ForeColor = System.Drawing.Color.Blue
+        Me.UnemploymentCompensation_1.Location = New System.Drawing.Point(366, 79)
+        Me.UnemploymentCompensation_1.Name = "UnemploymentCompensation_1"
+        Me.UnemploymentCompensation_1.Size = New System.Drawing.Size(115, 15)
+        Me.UnemploymentCompensation_1.TabIndex = 2
+        Me.UnemploymentCompensation_1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'StateOrLocalIncomeTaxRefundsCreditsOrOffsets_1
+        '
+        Me.StateOrLocalIncomeTaxRefundsCreditsOrOffsets_1.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.StateOrLocalIncomeTaxRefundsCreditsOrOffsets_1.BackColor = System.Drawing.Color.Gainsboro
+        Me.StateOrLocalIncomeTaxRefundsCreditsOrOffsets_1.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.StateOrLocalIncomeTaxRefundsCreditsOrOffsets_1.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StateOrLocalIncomeTaxRefundsCreditsOrOffsets_1.ForeColor = System.Drawing.Color.Blue
+        Me.StateOrLocalIncomeTaxRefundsCreditsOrOffsets_1.Location = New System.Drawing.Point(366, 112)
+        Me.StateOrLocalIncomeTaxRefundsCreditsOrOffsets_1.Name = "StateOrLocalIncomeTaxRefundsCreditsOrOffsets_1"
+        Me.StateOrLocalIncomeTaxRefundsCreditsOrOffsets_1.Size = New System.Drawing.Size(115, 15)
+        Me.StateOrLocalIncomeTaxRefundsCreditsOrOffsets_1.TabIndex = 3
+        Me.StateOrLocalIncomeTaxRefundsCreditsOrOffsets_1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'BonusAmountIsForTaxYear_1
+        '
+        Me.BonusAmountIsForTaxYear_1.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.BonusAmountIsForTaxYear_1.BackColor = System.Drawing.Color.Gainsboro
+        Me.BonusAmountIsForTaxYear_1.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.BonusAmountIsForTaxYear_1.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BonusAmountIsForTaxYear_1.ForeColor = System.Drawing.Color.Blue
+        Me.BonusAmountIsForTaxYear_1.Location = New System.Drawing.Point(366, 145)
+        Me.BonusAmountIsForTaxYear_1.Name = "BonusAmountIsForTaxYear_1"
+        Me.BonusAmountIsForTaxYear_1.Size = New System.Drawing.Size(115, 15)
+        Me.BonusAmountIsForTaxYear_1.TabIndex = 4
+        '
+        'FederalIncomeTaxWithheld_1
+        '
+        Me.FederalIncomeTaxWithheld_1.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.FederalIncomeTaxWithheld_1.BackColor = System.Drawing.Color.Gainsboro
+        Me.FederalIncomeTaxWithheld_1.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.FederalIncomeTaxWithheld_1.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FederalIncomeTaxWithheld_1.ForeColor = System.Drawing.Color.Blue
+        Me.FederalIncomeTaxWithheld_1.Location = New System.Drawing.Point(502, 145)
+        Me.FederalIncomeTaxWithheld_1.Name = "FederalIncomeTaxWithheld_1"
+        Me.FederalIncomeTaxWithheld_1.Size = New System.Drawing.Size(115, 15)
+        Me.FederalIncomeTaxWithheld_1.TabIndex = 5
+        Me.FederalIncomeTaxWithheld_1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'ATAAPayments_1
+        '
+        Me.ATAAPayments_1.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.ATAAPayments_1.BackColor = System.Drawing.Color.Gainsboro
+        Me.ATAAPayments_1.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.ATAAPayments_1.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ATAAPayments_1.ForeColor = System.Drawing.Color.Blue
+        Me.ATAAPayments_1.Location = New System.Drawing.Point(366, 193)
+        Me.ATAAPayments_1.Name = "ATAAPayments_1"
+        Me.ATAAPayments_1.Size = New System.Drawing.Size(115, 15)
+        Me.ATAAPayments_1.TabIndex = 6
+        Me.ATAAPayments_1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'TaxableGrants_1
+        '
+        Me.TaxableGrants_1.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.TaxableGrants_1.BackColor = System.Drawing.Color.Gainsboro
+        Me.TaxableGrants_1.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.TaxableGrants_1.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TaxableGrants_1.ForeColor = System.Drawing.Color.Blue
+        Me.TaxableGrants_1.Location = New System.Drawing.Point(502, 193)
+        Me.TaxableGrants_1.Name = "TaxableGrants_1"
+        Me.TaxableGrants_1.Size = New System.Drawing.Size(115, 15)
+        Me.TaxableGrants_1.TabIndex = 7
+        Me.TaxableGrants_1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'AgriculturePayments_1
+        '
+        Me.AgriculturePayments_1.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.AgriculturePayments_1.BackColor = System.Drawing.Color.Gainsboro
+        Me.AgriculturePayments_1.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.AgriculturePayments_1.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.AgriculturePayments_1.ForeColor = System.Drawing.Color.Blue
+        Me.AgriculturePayments_1.Location = New System.Drawing.Point(366, 226)
+        Me.AgriculturePayments_1.Name = "AgriculturePayments_1"
+        Me.AgriculturePayments_1.Size = New System.Drawing.Size(115, 15)
+        Me.AgriculturePayments_1.TabIndex = 8
+        Me.AgriculturePayments_1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'TradeOrBusinessIncome_1
+        '
+        Me.TradeOrBusinessIncome_1.BackColor = System.Drawing.SystemColors.ControlLightLight
+        Me.TradeOrBusinessIncome_1.Font = New System.Drawing.Font("Courier New", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TradeOrBusinessIncome_1.ForeColor = System.Drawing.Color.Blue
+        Me.TradeOrBusinessIncome_1.Location = New System.Drawing.Point(597, 224)
+        Me.TradeOrBusinessIncome_1.MaxLength = 1
+        Me.TradeOrBusinessIncome_1.Multiline = True
+        Me.TradeOrBusinessIncome_1.Name = "TradeOrBusinessIncome_1"
+        Me.TradeOrBusinessIncome_1.Size = New System.Drawing.Size(20, 18)
+        Me.TradeOrBusinessIncome_1.TabIndex = 9
+        Me.TradeOrBusinessIncome_1.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'MarketGain_1
+        '
+        Me.MarketGain_1.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.MarketGain_1.BackColor = System.Drawing.Color.Gainsboro
+        Me.MarketGain_1.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.MarketGain_1.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.MarketGain_1.ForeColor = System.Drawing.Color.Blue
+        Me.MarketGain_1.Location = New System.Drawing.Point(366, 258)
+        Me.MarketGain_1.Name = "MarketGain_1"
+        Me.MarketGain_1.Size = New System.Drawing.Size(115, 15)
+        Me.MarketGain_1.TabIndex = 10
+        Me.MarketGain_1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'State_1
+        '
+        Me.State_1.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.State_1.BackColor = System.Drawing.Color.Gainsboro
+        Me.State_1.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.State_1.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
+        Me.State_1.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.State_1.ForeColor = System.Drawing.Color.Blue
+        Me.State_1.Location = New System.Drawing.Point(366, 291)
+        Me.State_1.MaxLength = 2
+        Me.State_1.Name = "State_1"
+        Me.State_1.Size = New System.Drawing.Size(32, 15)
+        Me.State_1.TabIndex = 13
+        Me.State_1.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'StateIdentificationNo_1
+        '
+        Me.StateIdentificationNo_1.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.StateIdentificationNo_1.BackColor = System.Drawing.Color.Gainsboro
+        Me.StateIdentificationNo_1.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.StateIdentificationNo_1.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StateIdentificationNo_1.ForeColor = System.Drawing.Color.Blue
+        Me.StateIdentificationNo_1.Location = New System.Drawing.Point(404, 291)
+        Me.StateIdentificationNo_1.Name = "StateIdentificationNo_1"
+        Me.StateIdentificationNo_1.Size = New System.Drawing.Size(92, 15)
+        Me.StateIdentificationNo_1.TabIndex = 14
+        '
+        'StateIncomeTaxWithheld_1
+        '
+        Me.StateIncomeTaxWithheld_1.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.StateIncomeTaxWithheld_1.BackColor = System.Drawing.Color.Gainsboro
+        Me.StateIncomeTaxWithheld_1.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.StateIncomeTaxWithheld_1.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StateIncomeTaxWithheld_1.ForeColor = System.Drawing.Color.Blue
+        Me.StateIncomeTaxWithheld_1.Location = New System.Drawing.Point(502, 291)
+        Me.StateIncomeTaxWithheld_1.Name = "StateIncomeTaxWithheld_1"
+        Me.StateIncomeTaxWithheld_1.Size = New System.Drawing.Size(115, 15)
+        Me.StateIncomeTaxWithheld_1.TabIndex = 15
+        Me.StateIncomeTaxWithheld_1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'FilerIdentificationNumber_1
+        '
+        Me.FilerIdentificationNumber_1.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.FilerIdentificationNumber_1.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.FilerIdentificationNumber_1.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.FilerIdentificationNumber_1.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FilerIdentificationNumber_1.ForeColor = System.Drawing.Color.Blue
+        Me.FilerIdentificationNumber_1.Location = New System.Drawing.Point(19, 144)
+        Me.FilerIdentificationNumber_1.Name = "FilerIdentificationNumber_1"
+        Me.FilerIdentificationNumber_1.ReadOnly = True
+        Me.FilerIdentificationNumber_1.Size = New System.Drawing.Size(160, 15)
+        Me.FilerIdentificationNumber_1.TabIndex = 35
+        '
+        'RecipientSocialSecurityNumber_1
+        '
+        Me.RecipientSocialSecurityNumber_1.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.RecipientSocialSecurityNumber_1.BackColor = System.Drawing.Color.Gainsboro
+        Me.RecipientSocialSecurityNumber_1.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.RecipientSocialSecurityNumber_1.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.RecipientSocialSecurityNumber_1.ForeColor = System.Drawing.Color.Blue
+        Me.RecipientSocialSecurityNumber_1.Location = New System.Drawing.Point(189, 144)
+        Me.RecipientSocialSecurityNumber_1.Name = "RecipientSocialSecurityNumber_1"
+        Me.RecipientSocialSecurityNumber_1.ReadOnly = True
+        Me.RecipientSocialSecurityNumber_1.Size = New System.Drawing.Size(154, 15)
+        Me.RecipientSocialSecurityNumber_1.TabIndex = 36
+        '
+        'RecipientStreetAddress_1
+        '
+        Me.RecipientStreetAddress_1.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.RecipientStreetAddress_1.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.RecipientStreetAddress_1.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.RecipientStreetAddress_1.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.RecipientStreetAddress_1.ForeColor = System.Drawing.Color.Blue
+        Me.RecipientStreetAddress_1.Location = New System.Drawing.Point(20, 226)
+        Me.RecipientStreetAddress_1.Name = "RecipientStreetAddress_1"
+        Me.RecipientStreetAddress_1.ReadOnly = True
+        Me.RecipientStreetAddress_1.Size = New System.Drawing.Size(322, 15)
+        Me.RecipientStreetAddress_1.TabIndex = 39
+        '
+        'RecipientName1_1
+        '
+        Me.RecipientName1_1.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.RecipientName1_1.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.RecipientName1_1.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.RecipientName1_1.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.RecipientName1_1.ForeColor = System.Drawing.Color.Blue
+        Me.RecipientName1_1.Location = New System.Drawing.Point(20, 192)
+        Me.RecipientName1_1.Name = "RecipientName1_1"
+        Me.RecipientName1_1.ReadOnly = True
+        Me.RecipientName1_1.Size = New System.Drawing.Size(322, 15)
+        Me.RecipientName1_1.TabIndex = 38
+        '
+        'RecipientName_1
+        '
+        Me.RecipientName_1.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.RecipientName_1.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.RecipientName_1.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.RecipientName_1.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.RecipientName_1.ForeColor = System.Drawing.Color.Blue
+        Me.RecipientName_1.Location = New System.Drawing.Point(20, 176)
+        Me.RecipientName_1.Name = "RecipientName_1"
+        Me.RecipientName_1.ReadOnly = True
+        Me.RecipientName_1.Size = New System.Drawing.Size(322, 15)
+        Me.RecipientName_1.TabIndex = 37
+        '
+        'AccountNumber_1
+        '
+        Me.AccountNumber_1.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.AccountNumber_1.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.AccountNumber_1.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.AccountNumber_1.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.AccountNumber_1.ForeColor = System.Drawing.Color.Blue
+        Me.AccountNumber_1.Location = New System.Drawing.Point(22, 291)
+        Me.AccountNumber_1.Name = "AccountNumber_1"
+        Me.AccountNumber_1.Size = New System.Drawing.Size(263, 15)
+        Me.AccountNumber_1.TabIndex = 11
+        '
+        'RecipientCityStateZipcode_1
+        '
+        Me.RecipientCityStateZipcode_1.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.RecipientCityStateZipcode_1.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.RecipientCityStateZipcode_1.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.RecipientCityStateZipcode_1.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.RecipientCityStateZipcode_1.ForeColor = System.Drawing.Color.Blue
+        Me.RecipientCityStateZipcode_1.Location = New System.Drawing.Point(20, 258)
+        Me.RecipientCityStateZipcode_1.Name = "RecipientCityStateZipcode_1"
+        Me.RecipientCityStateZipcode_1.ReadOnly = True
+        Me.RecipientCityStateZipcode_1.Size = New System.Drawing.Size(322, 15)
+        Me.RecipientCityStateZipcode_1.TabIndex = 40
+        '
+        'FilerName_1
+        '
+        Me.FilerName_1.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.FilerName_1.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.FilerName_1.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.FilerName_1.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FilerName_1.ForeColor = System.Drawing.Color.Blue
+        Me.FilerName_1.Location = New System.Drawing.Point(20, 46)
+        Me.FilerName_1.Name = "FilerName_1"
+        Me.FilerName_1.ReadOnly = True
+        Me.FilerName_1.Size = New System.Drawing.Size(323, 15)
+        Me.FilerName_1.TabIndex = 30
+        '
+        'FilerTelephone_1
+        '
+        Me.FilerTelephone_1.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.FilerTelephone_1.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.FilerTelephone_1.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.FilerTelephone_1.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FilerTelephone_1.ForeColor = System.Drawing.Color.Blue
+        Me.FilerTelephone_1.Location = New System.Drawing.Point(20, 110)
+        Me.FilerTelephone_1.Name = "FilerTelephone_1"
+        Me.FilerTelephone_1.ReadOnly = True
+        Me.FilerTelephone_1.Size = New System.Drawing.Size(323, 15)
+        Me.FilerTelephone_1.TabIndex = 34
+        '
+        'FilerCityStateZipcode_1
+        '
+        Me.FilerCityStateZipcode_1.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.FilerCityStateZipcode_1.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.FilerCityStateZipcode_1.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.FilerCityStateZipcode_1.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FilerCityStateZipcode_1.ForeColor = System.Drawing.Color.Blue
+        Me.FilerCityStateZipcode_1.Location = New System.Drawing.Point(20, 94)
+        Me.FilerCityStateZipcode_1.Name = "FilerCityStateZipcode_1"
+        Me.FilerCityStateZipcode_1.ReadOnly = True
+        Me.FilerCityStateZipcode_1.Size = New System.Drawing.Size(323, 15)
+        Me.FilerCityStateZipcode_1.TabIndex = 33
+        '
+        'FilerStreetAddress1_1
+        '
+        Me.FilerStreetAddress1_1.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.FilerStreetAddress1_1.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.FilerStreetAddress1_1.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.FilerStreetAddress1_1.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FilerStreetAddress1_1.ForeColor = System.Drawing.Color.Blue
+        Me.FilerStreetAddress1_1.Location = New System.Drawing.Point(20, 78)
+        Me.FilerStreetAddress1_1.Name = "FilerStreetAddress1_1"
+        Me.FilerStreetAddress1_1.ReadOnly = True
+        Me.FilerStreetAddress1_1.Size = New System.Drawing.Size(323, 15)
+        Me.FilerStreetAddress1_1.TabIndex = 32
+        '
+        'FilerStreetAddress_1
+        '
+        Me.FilerStreetAddress_1.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.FilerStreetAddress_1.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.FilerStreetAddress_1.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.FilerStreetAddress_1.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FilerStreetAddress_1.ForeColor = System.Drawing.Color.Blue
+        Me.FilerStreetAddress_1.Location = New System.Drawing.Point(20, 62)
+        Me.FilerStreetAddress_1.Name = "FilerStreetAddress_1"
+        Me.FilerStreetAddress_1.ReadOnly = True
+        Me.FilerStreetAddress_1.Size = New System.Drawing.Size(323, 15)
+        Me.FilerStreetAddress_1.TabIndex = 31
+        '
+        'Corrected_1
+        '
+        Me.Corrected_1.BackColor = System.Drawing.SystemColors.ControlLightLight
+        Me.Corrected_1.Font = New System.Drawing.Font("Courier New", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Corrected_1.ForeColor = System.Drawing.Color.Blue
+        Me.Corrected_1.Location = New System.Drawing.Point(277, 10)
+        Me.Corrected_1.MaxLength = 1
+        Me.Corrected_1.Multiline = True
+        Me.Corrected_1.Name = "Corrected_1"
+        Me.Corrected_1.Size = New System.Drawing.Size(20, 18)
+        Me.Corrected_1.TabIndex = 1
+        Me.Corrected_1.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'Tinnot_1
+        '
+        Me.Tinnot_1.BackColor = System.Drawing.SystemColors.ControlLightLight
+        Me.Tinnot_1.Font = New System.Drawing.Font("Courier New", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Tinnot_1.ForeColor = System.Drawing.Color.Blue
+        Me.Tinnot_1.Location = New System.Drawing.Point(306, 287)
+        Me.Tinnot_1.MaxLength = 1
+        Me.Tinnot_1.Multiline = True
+        Me.Tinnot_1.Name = "Tinnot_1"
+        Me.Tinnot_1.Size = New System.Drawing.Size(20, 18)
+        Me.Tinnot_1.TabIndex = 12
+        Me.Tinnot_1.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'Void_1
+        '
+        Me.Void_1.BackColor = System.Drawing.SystemColors.ControlLightLight
+        Me.Void_1.Font = New System.Drawing.Font("Courier New", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Void_1.ForeColor = System.Drawing.Color.Blue
+        Me.Void_1.Location = New System.Drawing.Point(197, 10)
+        Me.Void_1.MaxLength = 1
+        Me.Void_1.Multiline = True
+        Me.Void_1.Name = "Void_1"
+        Me.Void_1.Size = New System.Drawing.Size(20, 18)
+        Me.Void_1.TabIndex = 0
+        Me.Void_1.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'Frame1_2
+        '
+        Me.Frame1_2.BackgroundImage = CType(resources.GetObject("Frame1_2.BackgroundImage"), System.Drawing.Image)
+        Me.Frame1_2.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.Frame1_2.Controls.Add(Me.Label2)
+        Me.Frame1_2.Controls.Add(Me.IDRECIPIENT_2)
+        Me.Frame1_2.Controls.Add(Me.IDFILER_2)
+        Me.Frame1_2.Controls.Add(Me.EFILE_2)
+        Me.Frame1_2.Controls.Add(Me.IDFORM_2)
+        Me.Frame1_2.Controls.Add(Me.UnemploymentCompensation_2)
+        Me.Frame1_2.Controls.Add(Me.StateOrLocalIncomeTaxRefundsCreditsOrOffsets_2)
+        Me.Frame1_2.Controls.Add(Me.BonusAmountIsForTaxYear_2)
+        Me.Frame1_2.Controls.Add(Me.FederalIncomeTaxWithheld_2)
+        Me.Frame1_2.Controls.Add(Me.ATAAPayments_2)
+        Me.Frame1_2.Controls.Add(Me.TaxableGrants_2)
+        Me.Frame1_2.Controls.Add(Me.AgriculturePayments_2)
+        Me.Frame1_2.Controls.Add(Me.TradeOrBusinessIncome_2)
+        Me.Frame1_2.Controls.Add(Me.MarketGain_2)
+        Me.Frame1_2.Controls.Add(Me.State_2)
+        Me.Frame1_2.Controls.Add(Me.StateIdentificationNo_2)
+        Me.Frame1_2.Controls.Add(Me.StateIncomeTaxWithheld_2)
+        Me.Frame1_2.Controls.Add(Me.FilerIdentificationNumber_2)
+        Me.Frame1_2.Controls.Add(Me.RecipientSocialSecurityNumber_2)
+        Me.Frame1_2.Controls.Add(Me.RecipientStreetAddress_2)
+        Me.Frame1_2.Controls.Add(Me.RecipientName1_2)
+        Me.Frame1_2.Controls.Add(Me.RecipientName_2)
+        Me.Frame1_2.Controls.Add(Me.AccountNumber_2)
+        Me.Frame1_2.Controls.Add(Me.RecipientCityStateZipcode_2)
+        Me.Frame1_2.Controls.Add(Me.FilerName_2)
+        Me.Frame1_2.Controls.Add(Me.FilerTelephone_2)
+        Me.Frame1_2.Controls.Add(Me.FilerCityStateZipcode_2)
+        Me.Frame1_2.Controls.Add(Me.FilerStreetAddress1_2)
+        Me.Frame1_2.Controls.Add(Me.FilerStreetAddress_2)
+        Me.Frame1_2.Controls.Add(Me.Corrected_2)
+        Me.Frame1_2.Controls.Add(Me.Tinnot_2)
+        Me.Frame1_2.Controls.Add(Me.Void_2)
+        Me.Frame1_2.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Frame1_2.Location = New System.Drawing.Point(2, 736)
+        Me.Frame1_2.Name = "Frame1_2"
+        Me.Frame1_2.Size = New System.Drawing.Size(740, 334)
+        Me.Frame1_2.TabIndex = 66
+        Me.Frame1_2.TabStop = False
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.BackColor = System.Drawing.Color.Transparent
+        Me.Label2.Font = New System.Drawing.Font("Times New Roman", 22.0!, System.Drawing.FontStyle.Bold)
+        Me.Label2.ForeColor = System.Drawing.Color.Crimson
+        Me.Label2.Location = New System.Drawing.Point(496, 58)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(75, 35)
+        Me.Label2.TabIndex = 47
+        Me.Label2.Text = "2010"
+        '
+        'IDRECIPIENT_2
+        '
+        Me.IDRECIPIENT_2.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.IDRECIPIENT_2.ForeColor = System.Drawing.Color.Blue
+        Me.IDRECIPIENT_2.Location = New System.Drawing.Point(685, 15)
+        Me.IDRECIPIENT_2.Multiline = True
+        Me.IDRECIPIENT_2.Name = "IDRECIPIENT_2"
+        Me.IDRECIPIENT_2.ReadOnly = True
+        Me.IDRECIPIENT_2.Size = New System.Drawing.Size(24, 18)
+        Me.IDRECIPIENT_2.TabIndex = 45
+        Me.IDRECIPIENT_2.Visible = False
+        '
+        'IDFILER_2
+        '
+        Me.IDFILER_2.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.IDFILER_2.ForeColor = System.Drawing.Color.Blue
+        Me.IDFILER_2.Location = New System.Drawing.Point(655, 15)
+        Me.IDFILER_2.Multiline = True
+        Me.IDFILER_2.Name = "IDFILER_2"
+        Me.IDFILER_2.ReadOnly = True
+        Me.IDFILER_2.Size = New System.Drawing.Size(24, 18)
+        Me.IDFILER_2.TabIndex = 46
+        Me.IDFILER_2.Visible = False
+        '
+        'EFILE_2
+        '
+        Me.EFILE_2.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.EFILE_2.ForeColor = System.Drawing.Color.Blue
+        Me.EFILE_2.Location = New System.Drawing.Point(630, 15)
+        Me.EFILE_2.Multiline = True
+        Me.EFILE_2.Name = "EFILE_2"
+        Me.EFILE_2.Size = New System.Drawing.Size(19, 18)
+        Me.EFILE_2.TabIndex = 43
+        Me.EFILE_2.Visible = False
+        '
+        'IDFORM_2
+        '
+        Me.IDFORM_2.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.IDFORM_2.ForeColor = System.Drawing.Color.Blue
+        Me.IDFORM_2.Location = New System.Drawing.Point(715, 15)
+        Me.IDFORM_2.Multiline = True
+        Me.IDFORM_2.Name = "IDFORM_2"
+        Me.IDFORM_2.ReadOnly = True
+        Me.IDFORM_2.Size = New System.Drawing.Size(22, 18)
+        Me.IDFORM_2.TabIndex = 44
+        Me.IDFORM_2.Visible = False
+        '
+        'UnemploymentCompensation_2
+        '
+        Me.UnemploymentCompensation_2.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.UnemploymentCompensation_2.BackColor = System.Drawing.Color.Gainsboro
+        Me.UnemploymentCompensation_2.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.UnemploymentCompensation_2.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.UnemploymentCompensation_2.ForeColor = System.Drawing.Color.Blue
+        Me.UnemploymentCompensation_2.Location = New System.Drawing.Point(366, 79)
+        Me.UnemploymentCompensation_2.Name = "UnemploymentCompensation_2"
+        Me.UnemploymentCompensation_2.Size = New System.Drawing.Size(115, 15)
+        Me.UnemploymentCompensation_2.TabIndex = 2
+        Me.UnemploymentCompensation_2.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'StateOrLocalIncomeTaxRefundsCreditsOrOffsets_2
+        '
+        Me.StateOrLocalIncomeTaxRefundsCreditsOrOffsets_2.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.StateOrLocalIncomeTaxRefundsCreditsOrOffsets_2.BackColor = System.Drawing.Color.Gainsboro
+        Me.StateOrLocalIncomeTaxRefundsCreditsOrOffsets_2.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.StateOrLocalIncomeTaxRefundsCreditsOrOffsets_2.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StateOrLocalIncomeTaxRefundsCreditsOrOffsets_2.ForeColor = System.Drawing.Color.Blue
+        Me.StateOrLocalIncomeTaxRefundsCreditsOrOffsets_2.Location = New System.Drawing.Point(366, 112)
+        Me.StateOrLocalIncomeTaxRefundsCreditsOrOffsets_2.Name = "StateOrLocalIncomeTaxRefundsCreditsOrOffsets_2"
+        Me.StateOrLocalIncomeTaxRefundsCreditsOrOffsets_2.Size = New System.Drawing.Size(115, 15)
+        Me.StateOrLocalIncomeTaxRefundsCreditsOrOffsets_2.TabIndex = 3
+        Me.StateOrLocalIncomeTaxRefundsCreditsOrOffsets_2.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'BonusAmountIsForTaxYear_2
+        '
+        Me.BonusAmountIsForTaxYear_2.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.BonusAmountIsForTaxYear_2.BackColor = System.Drawing.Color.Gainsboro
+        Me.BonusAmountIsForTaxYear_2.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.BonusAmountIsForTaxYear_2.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BonusAmountIsForTaxYear_2.ForeColor = System.Drawing.Color.Blue
+        Me.BonusAmountIsForTaxYear_2.Location = New System.Drawing.Point(366, 145)
+        Me.BonusAmountIsForTaxYear_2.Name = "BonusAmountIsForTaxYear_2"
+        Me.BonusAmountIsForTaxYear_2.Size = New System.Drawing.Size(115, 15)
+        Me.BonusAmountIsForTaxYear_2.TabIndex = 4
+        '
+        'FederalIncomeTaxWithheld_2
+        '
+        Me.FederalIncomeTaxWithheld_2.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.FederalIncomeTaxWithheld_2.BackColor = System.Drawing.Color.Gainsboro
+        Me.FederalIncomeTaxWithheld_2.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.FederalIncomeTaxWithheld_2.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FederalIncomeTaxWithheld_2.ForeColor = System.Drawing.Color.Blue
+        Me.FederalIncomeTaxWithheld_2.Location = New System.Drawing.Point(502, 145)
+        Me.FederalIncomeTaxWithheld_2.Name = "FederalIncomeTaxWithheld_2"
+        Me.FederalIncomeTaxWithheld_2.Size = New System.Drawing.Size(115, 15)
+        Me.FederalIncomeTaxWithheld_2.TabIndex = 5
+        Me.FederalIncomeTaxWithheld_2.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'ATAAPayments_2
+        '
+        Me.ATAAPayments_2.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.ATAAPayments_2.BackColor = System.Drawing.Color.Gainsboro
+        Me.ATAAPayments_2.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.ATAAPayments_2.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ATAAPayments_2.ForeColor = System.Drawing.Color.Blue
+        Me.ATAAPayments_2.Location = New System.Drawing.Point(366, 193)
+        Me.ATAAPayments_2.Name = "ATAAPayments_2"
+        Me.ATAAPayments_2.Size = New System.Drawing.Size(115, 15)
+        Me.ATAAPayments_2.TabIndex = 6
+        Me.ATAAPayments_2.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'TaxableGrants_2
+        '
+        Me.TaxableGrants_2.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.TaxableGrants_2.BackColor = System.Drawing.Color.Gainsboro
+        Me.TaxableGrants_2.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.TaxableGrants_2.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TaxableGrants_2.ForeColor = System.Drawing.Color.Blue
+        Me.TaxableGrants_2.Location = New System.Drawing.Point(502, 193)
+        Me.TaxableGrants_2.Name = "TaxableGrants_2"
+        Me.TaxableGrants_2.Size = New System.Drawing.Size(115, 15)
+        Me.TaxableGrants_2.TabIndex = 7
+        Me.TaxableGrants_2.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'AgriculturePayments_2
+        '
+        Me.AgriculturePayments_2.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.AgriculturePayments_2.BackColor = System.Drawing.Color.Gainsboro
+        Me.AgriculturePayments_2.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.AgriculturePayments_2.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.AgriculturePayments_2.ForeColor = System.Drawing.Color.Blue
+        Me.AgriculturePayments_2.Location = New System.Drawing.Point(366, 226)
+        Me.AgriculturePayments_2.Name = "AgriculturePayments_2"
+        Me.AgriculturePayments_2.Size = New System.Drawing.Size(115, 15)
+        Me.AgriculturePayments_2.TabIndex = 8
+        Me.AgriculturePayments_2.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'TradeOrBusinessIncome_2
+        '
+        Me.TradeOrBusinessIncome_2.BackColor = System.Drawing.SystemColors.ControlLightLight
+        Me.TradeOrBusinessIncome_2.Font = New System.Drawing.Font("Courier New", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TradeOrBusinessIncome_2.ForeColor = System.Drawing.Color.Blue
+        Me.TradeOrBusinessIncome_2.Location = New System.Drawing.Point(597, 224)
+        Me.TradeOrBusinessIncome_2.MaxLength = 1
+        Me.TradeOrBusinessIncome_2.Multiline = True
+        Me.TradeOrBusinessIncome_2.Name = "TradeOrBusinessIncome_2"
+        Me.TradeOrBusinessIncome_2.Size = New System.Drawing.Size(20, 18)
+        Me.TradeOrBusinessIncome_2.TabIndex = 9
+        Me.TradeOrBusinessIncome_2.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'MarketGain_2
+        '
+        Me.MarketGain_2.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.MarketGain_2.BackColor = System.Drawing.Color.Gainsboro
+        Me.MarketGain_2.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.MarketGain_2.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.MarketGain_2.ForeColor = System.Drawing.Color.Blue
+        Me.MarketGain_2.Location = New System.Drawing.Point(366, 258)
+        Me.MarketGain_2.Name = "MarketGain_2"
+        Me.MarketGain_2.Size = New System.Drawing.Size(115, 15)
+        Me.MarketGain_2.TabIndex = 10
+        Me.MarketGain_2.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'State_2
+        '
+        Me.State_2.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.State_2.BackColor = System.Drawing.Color.Gainsboro
+        Me.State_2.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.State_2.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
+        Me.State_2.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.State_2.ForeColor = System.Drawing.Color.Blue
+        Me.State_2.Location = New System.Drawing.Point(366, 291)
+        Me.State_2.MaxLength = 2
+        Me.State_2.Name = "State_2"
+        Me.State_2.Size = New System.Drawing.Size(32, 15)
+        Me.State_2.TabIndex = 13
+        Me.State_2.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'StateIdentificationNo_2
+        '
+        Me.StateIdentificationNo_2.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.StateIdentificationNo_2.BackColor = System.Drawing.Color.Gainsboro
+        Me.StateIdentificationNo_2.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.StateIdentificationNo_2.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StateIdentificationNo_2.ForeColor = System.Drawing.Color.Blue
+        Me.StateIdentificationNo_2.Location = New System.Drawing.Point(404, 291)
+        Me.StateIdentificationNo_2.Name = "StateIdentificationNo_2"
+        Me.StateIdentificationNo_2.Size = New System.Drawing.Size(92, 15)
+        Me.StateIdentificationNo_2.TabIndex = 14
+        '
+        'StateIncomeTaxWithheld_2
+        '
+        Me.StateIncomeTaxWithheld_2.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.StateIncomeTaxWithheld_2.BackColor = System.Drawing.Color.Gainsboro
+        Me.StateIncomeTaxWithheld_2.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.StateIncomeTaxWithheld_2.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StateIncomeTaxWithheld_2.ForeColor = System.Drawing.Color.Blue
+        Me.StateIncomeTaxWithheld_2.Location = New System.Drawing.Point(502, 291)
+        Me.StateIncomeTaxWithheld_2.Name = "StateIncomeTaxWithheld_2"
+        Me.StateIncomeTaxWithheld_2.Size = New System.Drawing.Size(115, 15)
+        Me.StateIncomeTaxWithheld_2.TabIndex = 15
+        Me.StateIncomeTaxWithheld_2.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'FilerIdentificationNumber_2
+        '
+        Me.FilerIdentificationNumber_2.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.FilerIdentificationNumber_2.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.FilerIdentificationNumber_2.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.FilerIdentificationNumber_2.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FilerIdentificationNumber_2.ForeColor = System.Drawing.Color.Blue
+        Me.FilerIdentificationNumber_2.Location = New System.Drawing.Point(19, 144)
+        Me.FilerIdentificationNumber_2.Name = "FilerIdentificationNumber_2"
+        Me.FilerIdentificationNumber_2.ReadOnly = True
+        Me.FilerIdentificationNumber_2.Size = New System.Drawing.Size(160, 15)
+        Me.FilerIdentificationNumber_2.TabIndex = 35
+        '
+        'RecipientSocialSecurityNumber_2
+        '
+        Me.RecipientSocialSecurityNumber_2.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.RecipientSocialSecurityNumber_2.BackColor = System.Drawing.Color.Gainsboro
+        Me.RecipientSocialSecurityNumber_2.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.RecipientSocialSecurityNumber_2.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.RecipientSocialSecurityNumber_2.ForeColor = System.Drawing.Color.Blue
+        Me.RecipientSocialSecurityNumber_2.Location = New System.Drawing.Point(189, 144)
+        Me.RecipientSocialSecurityNumber_2.Name = "RecipientSocialSecurityNumber_2"
+        Me.RecipientSocialSecurityNumber_2.ReadOnly = True
+        Me.RecipientSocialSecurityNumber_2.Size = New System.Drawing.Size(154, 15)
+        Me.RecipientSocialSecurityNumber_2.TabIndex = 36
+        '
+        'RecipientStreetAddress_2
+        '
+        Me.RecipientStreetAddress_2.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.RecipientStreetAddress_2.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.RecipientStreetAddress_2.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.RecipientStreetAddress_2.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.RecipientStreetAddress_2.ForeColor = System.Drawing.Color.Blue
+        Me.RecipientStreetAddress_2.Location = New System.Drawing.Point(20, 226)
+        Me.RecipientStreetAddress_2.Name = "RecipientStreetAddress_2"
+        Me.RecipientStreetAddress_2.ReadOnly = True
+        Me.RecipientStreetAddress_2.Size = New System.Drawing.Size(322, 15)
+        Me.RecipientStreetAddress_2.TabIndex = 39
+        '
+        'RecipientName1_2
+        '
+        Me.RecipientName1_2.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.RecipientName1_2.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.RecipientName1_2.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.RecipientName1_2.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.RecipientName1_2.ForeColor = System.Drawing.Color.Blue
+        Me.RecipientName1_2.Location = New System.Drawing.Point(20, 192)
+        Me.RecipientName1_2.Name = "RecipientName1_2"
+        Me.RecipientName1_2.ReadOnly = True
+        Me.RecipientName1_2.Size = New System.Drawing.Size(322, 15)
+        Me.RecipientName1_2.TabIndex = 38
+        '
+        'RecipientName_2
+        '
+        Me.RecipientName_2.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.RecipientName_2.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.RecipientName_2.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.RecipientName_2.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.RecipientName_2.ForeColor = System.Drawing.Color.Blue
+        Me.RecipientName_2.Location = New System.Drawing.Point(20, 176)
+        Me.RecipientName_2.Name = "RecipientName_2"
+        Me.RecipientName_2.ReadOnly = True
+        Me.RecipientName_2.Size = New System.Drawing.Size(322, 15)
+        Me.RecipientName_2.TabIndex = 37
+        '
+        'AccountNumber_2
+        '
+        Me.AccountNumber_2.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.AccountNumber_2.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.AccountNumber_2.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.AccountNumber_2.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.AccountNumber_2.ForeColor = System.Drawing.Color.Blue
+        Me.AccountNumber_2.Location = New System.Drawing.Point(22, 291)
+        Me.AccountNumber_2.Name = "AccountNumber_2"
+        Me.AccountNumber_2.Size = New System.Drawing.Size(263, 15)
+        Me.AccountNumber_2.TabIndex = 11
+        '
+        'RecipientCityStateZipcode_2
+        '
+        Me.RecipientCityStateZipcode_2.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.RecipientCityStateZipcode_2.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.RecipientCityStateZipcode_2.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.RecipientCityStateZipcode_2.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.RecipientCityStateZipcode_2.ForeColor = System.Drawing.Color.Blue
+        Me.RecipientCityStateZipcode_2.Location = New System.Drawing.Point(20, 258)
+        Me.RecipientCityStateZipcode_2.Name = "RecipientCityStateZipcode_2"
+        Me.RecipientCityStateZipcode_2.ReadOnly = True
+        Me.RecipientCityStateZipcode_2.Size = New System.Drawing.Size(322, 15)
+        Me.RecipientCityStateZipcode_2.TabIndex = 40
+        '
+        'FilerName_2
+        '
+        Me.FilerName_2.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.FilerName_2.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.FilerName_2.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.FilerName_2.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FilerName_2.ForeColor = System.Drawing.Color.Blue
+        Me.FilerName_2.Location = New System.Drawing.Point(20, 46)
+        Me.FilerName_2.Name = "FilerName_2"
+        Me.FilerName_2.ReadOnly = True
+        Me.FilerName_2.Size = New System.Drawing.Size(323, 15)
+        Me.FilerName_2.TabIndex = 30
+        '
+        'FilerTelephone_2
+        '
+        Me.FilerTelephone_2.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.FilerTelephone_2.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.FilerTelephone_2.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.FilerTelephone_2.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FilerTelephone_2.ForeColor = System.Drawing.Color.Blue
+        Me.FilerTelephone_2.Location = New System.Drawing.Point(20, 110)
+        Me.FilerTelephone_2.Name = "FilerTelephone_2"
+        Me.FilerTelephone_2.ReadOnly = True
+        Me.FilerTelephone_2.Size = New System.Drawing.Size(323, 15)
+        Me.FilerTelephone_2.TabIndex = 34
+        '
+        'FilerCityStateZipcode_2
+        '
+        Me.FilerCityStateZipcode_2.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.FilerCityStateZipcode_2.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.FilerCityStateZipcode_2.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.FilerCityStateZipcode_2.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FilerCityStateZipcode_2.ForeColor = System.Drawing.Color.Blue
+        Me.FilerCityStateZipcode_2.Location = New System.Drawing.Point(20, 94)
+        Me.FilerCityStateZipcode_2.Name = "FilerCityStateZipcode_2"
+        Me.FilerCityStateZipcode_2.ReadOnly = True
+        Me.FilerCityStateZipcode_2.Size = New System.Drawing.Size(323, 15)
+        Me.FilerCityStateZipcode_2.TabIndex = 33
+        '
+        'FilerStreetAddress1_2
+        '
+        Me.FilerStreetAddress1_2.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.FilerStreetAddress1_2.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.FilerStreetAddress1_2.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.FilerStreetAddress1_2.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FilerStreetAddress1_2.ForeColor = System.Drawing.Color.Blue
+        Me.FilerStreetAddress1_2.Location = New System.Drawing.Point(20, 78)
+        Me.FilerStreetAddress1_2.Name = "FilerStreetAddress1_2"
+        Me.FilerStreetAddress1_2.ReadOnly = True
+        Me.FilerStreetAddress1_2.Size = New System.Drawing.Size(323, 15)
+        Me.FilerStreetAddress1_2.TabIndex = 32
+        '
+        'FilerStreetAddress_2
+        '
+        Me.FilerStreetAddress_2.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.FilerStreetAddress_2.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.FilerStreetAddress_2.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.FilerStreetAddress_2.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FilerStreetAddress_2.ForeColor = System.Drawing.Color.Blue
+        Me.FilerStreetAddress_2.Location = New System.Drawing.Point(20, 62)
+        Me.FilerStreetAddress_2.Name = "FilerStreetAddress_2"
+        Me.FilerStreetAddress_2.ReadOnly = True
+        Me.FilerStreetAddress_2.Size = New System.Drawing.Size(323, 15)
+        Me.FilerStreetAddress_2.TabIndex = 31
+        '
+        'Corrected_2
+        '
+        Me.Corrected_2.BackColor = System.Drawing.SystemColors.ControlLightLight
+        Me.Corrected_2.Font = New System.Drawing.Font("Courier New", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Corrected_2.ForeColor = System.Drawing.Color.Blue
+        Me.Corrected_2.Location = New System.Drawing.Point(277, 10)
+        Me.Corrected_2.MaxLength = 1
+        Me.Corrected_2.Multiline = True
+        Me.Corrected_2.Name = "Corrected_2"
+        Me.Corrected_2.Size = New System.Drawing.Size(20, 18)
+        Me.Corrected_2.TabIndex = 1
+        Me.Corrected_2.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'Tinnot_2
+        '
+        Me.Tinnot_2.BackColor = System.Drawing.SystemColors.ControlLightLight
+        Me.Tinnot_2.Font = New System.Drawing.Font("Courier New", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Tinnot_2.ForeColor = System.Drawing.Color.Blue
+        Me.Tinnot_2.Location = New System.Drawing.Point(306, 287)
+        Me.Tinnot_2.MaxLength = 1
+        Me.Tinnot_2.Multiline = True
+        Me.Tinnot_2.Name = "Tinnot_2"
+        Me.Tinnot_2.Size = New System.Drawing.Size(20, 18)
+        Me.Tinnot_2.TabIndex = 12
+        Me.Tinnot_2.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'Void_2
+        '
+        Me.Void_2.BackColor = System.Drawing.SystemColors.ControlLightLight
+        Me.Void_2.Font = New System.Drawing.Font("Courier New", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Void_2.ForeColor = System.Drawing.Color.Blue
+        Me.Void_2.Location = New System.Drawing.Point(197, 10)
+        Me.Void_2.MaxLength = 1
+        Me.Void_2.Multiline = True
+        Me.Void_2.Name = "Void_2"
+        Me.Void_2.Size = New System.Drawing.Size(20, 18)
+        Me.Void_2.TabIndex = 0
+        Me.Void_2.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'Frm1099G
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.WhiteSmoke
+        Me.ClientSize = New System.Drawing.Size(742, 402)
+        Me.Controls.Add(Me.Frame1_2)
+        Me.Controls.Add(Me.closeform)
+        Me.Controls.Add(Me.Reset)
+        Me.Controls.Add(Me.Save)
+        Me.Controls.Add(Me.Frame1_1)
+        Me.Controls.Add(Me.bt_close)
+        Me.Controls.Add(Me.PictureBox1)
+        Me.Controls.Add(Me.Frame1)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
+        Me.Name = "Frm1099G"
+        Me.Text = "Frm1099G"
+        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.Frame1.ResumeLayout(False)
+        Me.Frame1.PerformLayout()
+        Me.Frame1_1.ResumeLayout(False)
+        Me.Frame1_1.PerformLayout()
+        Me.Frame1_2.ResumeLayout(False)
+        Me.Frame1_2.PerformLayout()
+        Me.ResumeLayout(False)
+
+    End Sub
+
 #End Region
 End Class

@@ -241,4 +241,178 @@ Partial Public Class Frm1099G
     End Sub
 #End Region
 
+#Region " StateOrLocalIncomeTaxRefundsCreditsOrOffsets_KeyPress()"
+    Private Sub StateOrLocalIncomeTaxRefundsCreditsOrOffsets_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles StateOrLocalIncomeTaxRefundsCreditsOrOffsets.KeyPress
+        If (Asc(e.KeyChar) >= 48 And Asc(e.KeyChar) <= 57 Or Asc(e.KeyChar) = 46 Or Asc(e.KeyChar) = 8) Then Exit Sub
+
+        e.KeyChar = Chr(0)
+    End Sub
+#End Region
+
+#Region " StateOrLocalIncomeTaxRefundsCreditsOrOffsets_LostFocus()"
+    Private Sub StateOrLocalIncomeTaxRefundsCreditsOrOffsets_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles StateOrLocalIncomeTaxRefundsCreditsOrOffsets.LostFocus
+        change_number(StateOrLocalIncomeTaxRefundsCreditsOrOffsets)
+        CTL_LOSTFOCUS_COLOR_FORM(StateOrLocalIncomeTaxRefundsCreditsOrOffsets)
+    End Sub
+#End Region
+
+#Region " UnemploymentCompensation_GotFocus()"
+    Private Sub UnemploymentCompensation_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles UnemploymentCompensation.GotFocus
+        CTL_GOTFOCUS_COLOR(UnemploymentCompensation)
+    End Sub
+#End Region
+
+#Region " UnemploymentCompensation_KeyPress()"
+    Private Sub UnemploymentCompensation_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles UnemploymentCompensation.KeyPress
+        If (Asc(e.KeyChar) >= 48 And Asc(e.KeyChar) <= 57 Or Asc(e.KeyChar) = 46 Or Asc(e.KeyChar) = 8) Then Exit Sub
+
+        e.KeyChar = Chr(0)
+    End Sub
+#End Region
+
+#Region " UnemploymentCompensation_LostFocus()"
+    Private Sub UnemploymentCompensation_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles UnemploymentCompensation.LostFocus
+        change_number(UnemploymentCompensation)
+        CTL_LOSTFOCUS_COLOR_FORM(UnemploymentCompensation)
+    End Sub
+#End Region
+
+#Region " TaxableGrants_GotFocus()"
+    Private Sub TaxableGrants_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TaxableGrants.GotFocus
+        CTL_GOTFOCUS_COLOR(TaxableGrants)
+    End Sub
+#End Region
+
+#Region " TaxableGrants_KeyPress()"
+    Private Sub TaxableGrants_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TaxableGrants.KeyPress
+        If (Asc(e.KeyChar) >= 48 And Asc(e.KeyChar) <= 57 Or Asc(e.KeyChar) = 46 Or Asc(e.KeyChar) = 8) Then Exit Sub
+
+        e.KeyChar = Chr(0)
+    End Sub
+#End Region
+
+#Region " TaxableGrants_LostFocus()"
+    Private Sub TaxableGrants_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TaxableGrants.LostFocus
+        change_number(TaxableGrants)
+        CTL_LOSTFOCUS_COLOR_FORM(TaxableGrants)
+    End Sub
+#End Region
+
+#Region " MarketGain_GotFocus()"
+    Private Sub MarketGain_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles MarketGain.GotFocus
+        CTL_GOTFOCUS_COLOR(MarketGain)
+    End Sub
+#End Region
+
+#Region " MarketGain_KeyPress()"
+    Private Sub MarketGain_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MarketGain.KeyPress
+        If (Asc(e.KeyChar) >= 48 And Asc(e.KeyChar) <= 57 Or Asc(e.KeyChar) = 46 Or Asc(e.KeyChar) = 8) Then Exit Sub
+
+        e.KeyChar = Chr(0)
+    End Sub
+#End Region
+
+#Region " MarketGain_LostFocus()"
+    Private Sub MarketGain_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles MarketGain.LostFocus
+        change_number(MarketGain)
+        CTL_LOSTFOCUS_COLOR_FORM(MarketGain)
+    End Sub
+#End Region
+
+#Region " StateIncomeTaxWithheld_GotFocus()"
+    Private Sub StateIncomeTaxWithheld_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles StateIncomeTaxWithheld.GotFocus
+        CTL_GOTFOCUS_COLOR(StateIncomeTaxWithheld)
+    End Sub
+#End Region
+
+#Region " StateIncomeTaxWithheld_KeyPress()"
+    Private Sub StateIncomeTaxWithheld_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles StateIncomeTaxWithheld.KeyPress
+        If (Asc(e.KeyChar) >= 48 And Asc(e.KeyChar) <= 57 Or Asc(e.KeyChar) = 46 Or Asc(e.KeyChar) = 8) Then Exit Sub
+
+        e.KeyChar = Chr(0)
+    End Sub
+#End Region
+
+#Region " StateIncomeTaxWithheld_LostFocus()"
+    Private Sub StateIncomeTaxWithheld_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles StateIncomeTaxWithheld.LostFocus
+        change_number(StateIncomeTaxWithheld)
+        CTL_LOSTFOCUS_COLOR_FORM(StateIncomeTaxWithheld)
+    End Sub
+#End Region
+
+#Region " TradeOrBusinessIncome Control Event "
+    Private Sub TradeOrBusinessIncome_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TradeOrBusinessIncome.GotFocus
+        CTL_GOTFOCUS_COLOR(TradeOrBusinessIncome)
+    End Sub
+    Private Sub TradeOrBusinessIncome_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TradeOrBusinessIncome.KeyPress
+        If Asc(e.KeyChar) = 88 Then
+            e.KeyChar = Chr(0)
+        ElseIf Asc(e.KeyChar) = 19 Or Asc(e.KeyChar) = 27 Or Asc(e.KeyChar) = 8 Or Asc(e.KeyChar) = 13 Then
+            Exit Sub
+        Else
+            e.KeyChar = "X"
+            TradeOrBusinessIncome.Text = mouse_click(TradeOrBusinessIncome.Text)
+        End If
+    End Sub
+    Private Sub TradeOrBusinessIncome_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TradeOrBusinessIncome.LostFocus
+        CTL_LOSTFOCUS_COLOR(TradeOrBusinessIncome)
+        TradeOrBusinessIncome.Text = TradeOrBusinessIncome.Text.Trim()
+    End Sub
+    Private Sub TradeOrBusinessIncome_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TradeOrBusinessIncome.MouseUp
+        If (e.Button = Windows.Forms.MouseButtons.Left) Then
+            TradeOrBusinessIncome.Text = mouse_click(TradeOrBusinessIncome.Text)
+        End If
+    End Sub
+#End Region
+
+#Region " AccountNumber_GotFocus()"
+    Private Sub AccountNumber_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles AccountNumber.GotFocus
+        CTL_GOTFOCUS_COLOR(AccountNumber)
+    End Sub
+#End Region
+
+#Region " AccountNumber_LostFocus()"
+    Private Sub AccountNumber_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles AccountNumber.LostFocus
+        CTL_LOSTFOCUS_COLOR_FORM(AccountNumber)
+    End Sub
+#End Region
+
+#Region " State Control Event "
+    Private Sub State_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles State.GotFocus
+        CTL_GOTFOCUS_COLOR(State)
+    End Sub
+    Private Sub State_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles State.KeyPress
+        If Asc(e.KeyChar) >= 48 And Asc(e.KeyChar) <= 57 Then
+            e.KeyChar = ChrW(0)
+        End If
+    End Sub
+    Private Sub State_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles State.LostFocus
+        CTL_LOSTFOCUS_COLOR_FORM(State)
+    End Sub
+#End Region
+
+#Region " StateIdentificationNo Control Event "
+    Private Sub StateIdentificationNo_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles StateIdentificationNo.GotFocus
+        CTL_GOTFOCUS_COLOR(StateIdentificationNo)
+    End Sub
+    Private Sub StateIdentificationNo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles StateIdentificationNo.KeyPress
+
+    End Sub
+    Private Sub StateIdentificationNo_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles StateIdentificationNo.LostFocus
+        CTL_LOSTFOCUS_COLOR_FORM(StateIdentificationNo)
+    End Sub
+#End Region
+
+#Region " Frm1099G_Load()"
+    Private Sub Frm1099G_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        If My.Forms.FormPrintForm.RadioPreFormatted.Checked = True Then
+            Frame1_1.Visible = True
+            Frame1_2.Visible = True
+        Else
+            Frame1_1.Visible = False
+            Frame1_2.Visible = False
+        End If
+    End Sub
+#End Region
+
 End Class

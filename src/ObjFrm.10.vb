@@ -147,7 +147,7 @@ Partial Module ObjFrm
             s = s & " SUM(val(LocalWagesTips)) AS LWT,"
             s = s & " SUM(val(LocalIncomeTax)) AS LIT"
             s = s & " from W2 "
-            s = s & " where (void = ' ' or void is null)"
+            s = s & " where (void = ' ' or void = '' or void is null)"
             s = s & " and idfiler = " & idfiler
             'call connect w2 table
             conW2 = conn.Connect
@@ -241,6 +241,9 @@ Partial Module ObjFrm
             If ctl.Items.Count > 0 Then
                 ctl.Items.Clear()
             End If
+            ' Under Mono a dialog being shown disables the main window, and so every button below.
+            Dim blocked As Boolean = Not FormMain.Enabled
+            If blocked Then FormMain.Enabled = True
             If FormMain.CopyA.Enabled = True Then
                 ctl.Items.Add("Copy A")
             End If
@@ -265,6 +268,7 @@ Partial Module ObjFrm
             If FormMain.FourUp.Enabled = True Then
                 ctl.Items.Add("4UP")
             End If
+            If blocked Then FormMain.Enabled = False
             ' Setting SelectedIndex to 0 on an empty list would throw, so this is skipped when no
             ' option is enabled.
             If ctl.Items.Count > 0 Then

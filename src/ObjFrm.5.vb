@@ -97,7 +97,7 @@ Partial Module ObjFrm
                                                     ' The first name is trimmed and the middle name is
                                                     ' appended after one space.
                                                     tbx.Text = Trim(ds.Tables(0).Rows(0).Item("RecipientFirstName").ToString) & " " & ds.Tables(0).Rows(0).Item("RecipientMiddleName").ToString
-                                                ElseIf tbx.Name.Equals(col) Then
+                                                ElseIf tbx.Name.Equals(col) Or col.Equals(str & "." & tbx.Name) Then
                                                     If tbx.Name = "RecipientSocialSecurityNumber" Then
                                                         If ds.Tables(0).Rows(0).Item("RecipientSocialSecurityNumber").ToString <> "" Then
                                                             tbx.Text = changeSSN_out(ds.Tables(0).Rows(0).Item("RecipientSocialSecurityNumber").ToString)

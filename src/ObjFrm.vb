@@ -68,6 +68,8 @@ Partial Module ObjFrm
     Public namefrm, mes As String
     Public URL As String
     Public codeform, ct, cl As Object
+    Public t, flag, soluongformW2 As Integer
+    Public Tname As String
     Dim WBook As Excel.Workbook
     Dim WSheet As Excel.Worksheet
     Public Declare Auto Function SetScrollInfo Lib "user32" _

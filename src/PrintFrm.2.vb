@@ -110,7 +110,7 @@ Partial Module PrintFrm
             Dim databasePDF As String = "Databases\" & namePDFcopy & ".pdf"
             Dim stamper As New PdfStamper(pdfReader, New FileStream(databasePDF, FileMode.Create))
             Dim af As AcroFields = stamper.AcroFields
-            Dim inputRecord As DictionaryEntry
+            Dim inputRecord As KeyValuePair(Of String, AcroFields.Item)
             Dim prinput As String = ""
             Dim tempKey As String
 

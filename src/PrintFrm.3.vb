@@ -11,7 +11,7 @@ Partial Module PrintFrm
     ''' </summary>
     Sub PDF(ByVal dsForm As DataSet, ByVal page As String)
         Try
-            Dim entry As DictionaryEntry
+            Dim entry As KeyValuePair(Of String, AcroFields.Item)
             Dim pdfFormFields As AcroFields = pdfStam.AcroFields
             Dim formlink As String = ""
             ' Builds the field-name prefix up to and including the second dot. For example,

@@ -255,12 +255,12 @@ Partial Module PrintFrm
     Public Sub NewPDFBlank(ByVal namePdf As String)
         Try
             ''get PDF form blank
-            pdfReader = New iTextSharp.text.pdf.PdfReader("PDF\" & namePdf & ".pdf")
+            pdfReader = New iTextSharp.text.pdf.PdfReader(System.Windows.Forms.Application.StartupPath & "\PDF\" & namePdf & ".pdf")
             Dim path As String = "Databases\Form" & namePdf & ".pdf"
             ' sPath is rooted at the startup folder, but the stream writes relative to the current
             ' directory. The listed path matches the written file only while both are the same.
             Dim sPath As String = System.Windows.Forms.Application.StartupPath & "\" & path
-            pdfStam = New iTextSharp.text.pdf.PdfStamper(pdfReader, New System.IO.FileStream(path, System.IO.FileMode.Create))
+            pdfStam = New iTextSharp.text.pdf.PdfStamper(pdfReader, NewOutput(path))
 
             ' The watermark is added only when the label text is exactly "Trial Version".
             If ObjFrm.frmRe.lbInfo.Text = "Trial Version" Then

@@ -26,10 +26,10 @@ Partial Module PrintFrm
             namePdf1 = "Databases\" & namePdf & ".pdf"
             namePDFcopy = namePdf
             pathPdfAfterScanCur = Application.StartupPath & "\" & namePdf1
-            pdfReader = New PdfReader("PDF\" & namePdf & ".pdf")
+            pdfReader = New PdfReader(Application.StartupPath & "\PDF\" & namePdf & ".pdf")
             If File.Exists(pathPdfAfterScanCur) Then
                 Try
-                    pdfStam = New PdfStamper(pdfReader, New FileStream(namePdf1, FileMode.Create))
+                    pdfStam = New PdfStamper(pdfReader, NewOutput(namePdf1))
                 Catch ex As Exception
                     ' When creating the stamper on the usual name fails, names with a suffix 0 to
                     ' 1000 are tried, and the first that does not exist is used. namePDFcopy and
@@ -39,13 +39,13 @@ Partial Module PrintFrm
                         namePdf1 = "Databases\" & namePdf & index & ".pdf"
                         namePDFcopy = namePdf & index
                         If File.Exists(pathPdfAfterScanCur) = False Then
-                            pdfStam = New PdfStamper(pdfReader, New FileStream(namePdf1, FileMode.Create))
+                            pdfStam = New PdfStamper(pdfReader, NewOutput(namePdf1))
                             Exit For
                         End If
                     Next
                 End Try
             Else
-                pdfStam = New PdfStamper(pdfReader, New FileStream(namePdf1, FileMode.Create))
+                pdfStam = New PdfStamper(pdfReader, NewOutput(namePdf1))
             End If
 
             ' Only the exact text "Trial Version" adds the watermark. Any other label text leaves
@@ -71,17 +71,17 @@ Partial Module PrintFrm
             namePdf1 = "Databases\" & namePdf & ".pdf"
             namePDFcopy = namePdf
             pathPdfAfterScanCur = Application.StartupPath & "\" & namePdf1
-            pdfReader = New PdfReader("PDF\" & namePdf & ".pdf")
+            pdfReader = New PdfReader(Application.StartupPath & "\PDF\" & namePdf & ".pdf")
 
             Try
-                pdfStam = New PdfStamper(pdfReader, New FileStream(namePdf1, FileMode.Create))
+                pdfStam = New PdfStamper(pdfReader, NewOutput(namePdf1))
             Catch ex As Exception
                 For index As Integer = 0 To 1000
                     pathPdfAfterScanCur = Application.StartupPath & "\Databases\" & namePdf & index & ".pdf"
                     namePdf1 = "Databases\" & namePdf & index & ".pdf"
                     namePDFcopy = namePdf & index & ".pdf"
                     If File.Exists(pathPdfAfterScanCur) = False Then
-                        pdfStam = New PdfStamper(pdfReader, New FileStream(namePdf1, FileMode.Create))
+                        pdfStam = New PdfStamper(pdfReader, NewOutput(namePdf1))
                         Exit For
                     End If
                 Next
@@ -107,17 +107,17 @@ Partial Module PrintFrm
             namePdf1 = "Databases\" & NewNamePdf & ".pdf"
             namePDFcopy = SourceNamePdf
             pathPdfAfterScanCur = Application.StartupPath & "\" & namePdf1
-            pdfReader = New PdfReader("PDF\" & SourceNamePdf & ".pdf")
+            pdfReader = New PdfReader(Application.StartupPath & "\PDF\" & SourceNamePdf & ".pdf")
 
             Try
-                pdfStam = New PdfStamper(pdfReader, New FileStream(namePdf1, FileMode.Create))
+                pdfStam = New PdfStamper(pdfReader, NewOutput(namePdf1))
             Catch ex As Exception
                 For index As Integer = 0 To 1000
                     pathPdfAfterScanCur = Application.StartupPath & "\Databases\" & SourceNamePdf & index & ".pdf"
                     namePdf1 = "Databases\" & SourceNamePdf & index & ".pdf"
                     namePDFcopy = SourceNamePdf & index & ".pdf"
                     If File.Exists(pathPdfAfterScanCur) = False Then
-                        pdfStam = New PdfStamper(pdfReader, New FileStream(namePdf1, FileMode.Create))
+                        pdfStam = New PdfStamper(pdfReader, NewOutput(namePdf1))
                         Exit For
                     End If
                 Next
@@ -140,12 +140,23 @@ Partial Module PrintFrm
 
 #Region "ClosePdf()"
 
+    ''' <summary>
+    ''' The file the stamper writes. The stamper's Close leaves it open, so ClosePdf closes it.
+    ''' </summary>
+    Private pdfOut As FileStream
+
+    Function NewOutput(ByVal path As String) As FileStream
+        pdfOut = New FileStream(path, FileMode.Create)
+        Return pdfOut
+    End Function
+
     Sub ClosePdf()
         Try
             ' Flattening must be set before Close, which writes the file. The filled fields become
             ' plain page content.
             pdfStam.FormFlattening = True
             pdfStam.Close()
+            pdfOut.Close()
             pdfReader.Close()
         Catch ex As Exception
             Write_Error(Now & " PrintFrm;ClosePdf() ; " & ex.Message)
@@ -409,15 +420,15 @@ Partial Module PrintFrm
     End Sub
 
 #End Region
-#Region "CreateFolder()"
+#Region "CreateFolderifNone()"
 
-    Sub CreateFolder()
+    Sub CreateFolderifNone()
         Dim dir As New DirectoryInfo(Application.StartupPath & "\Databases")
         Try
             ' Create does nothing when the folder already exists.
             dir.Create()
         Catch ex As Exception
-            Write_Error(Now & " PrintFrm;CreateFolder() ; " & ex.Message)
+            Write_Error(Now & " PrintFrm;CreateFolderifNone() ; " & ex.Message)
         End Try
     End Sub
 
@@ -433,6 +444,27 @@ Partial Module PrintFrm
             End If
         Catch ex As Exception
             Write_Error(Now & " PrintFrm;DaleteFolder() ; " & ex.Message)
+        End Try
+    End Sub
+
+#End Region
+
+#Region "DeleteFileInFolder()"
+
+    Sub DeleteFileInFolder()
+        ' Removes the generated PDF files but keeps the folder. A file still open elsewhere is
+        ' left in place.
+        Try
+            If Directory.Exists(Application.StartupPath & "\Databases") Then
+                For Each f As String In Directory.GetFiles(Application.StartupPath & "\Databases", "*.pdf")
+                    Try
+                        File.Delete(f)
+                    Catch ex As Exception
+                    End Try
+                Next
+            End If
+        Catch ex As Exception
+            Write_Error(Now & " PrintFrm;DeleteFileInFolder() ; " & ex.Message)
         End Try
     End Sub
 

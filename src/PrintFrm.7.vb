@@ -490,6 +490,72 @@ ByVal ctl As System.Windows.Forms.TextBox, ByVal txt As String, ByVal draw_box A
             Write_Error(Now & " PrintFrm;ShowAllFormPre() ; " & ex.Message)
         End Try
     End Sub
+    ''' <summary>
+    ''' Prints the first W2 of each recipient checked in FormPrintW2 on the VB6 Printer, one or two
+    ''' records a page as recordPDF gives for the copy. countchecked and StringID come from
+    ''' RowChecked.
+    ''' </summary>
+    Public Sub ShowPre_W2(ByVal countchecked As Integer)
+        Try
+            If countchecked <= 0 Then Exit Sub
+            Dim arrid() As String = Split(StringID, "|")
+            Dim cur_page As Form
+            Dim isaddform, count, i As Integer
+            isaddform = recordPDF("W2" & namelink)
+            FormMain.pbTaskProgress.Maximum = countchecked
+            i = 0
+            While i <= countchecked - 1
+                FormMain.SplitFrm.Panel2.Controls.Clear()
+                cur_page = New FrmW2
+                cur_page.TopLevel = False
+                cur_page.Parent = FormMain.SplitFrm.Panel2
+                count = 0
+                If isaddform = 2 Then
+                    For count = 0 To 1
+                        If i <= countchecked - 1 Then
+                            If count = 1 Then
+                                ShowInformationForm_Pre(count, cur_page, FirstW2Form(arrid(i)), IDFile, arrid(i))
+                            Else
+                                ShowInformationForm(cur_page, FirstW2Form(arrid(i)), IDFile, arrid(i))
+                            End If
+                            i = i + 1
+                        End If
+                    Next
+                Else
+                    ShowInformationForm(cur_page, FirstW2Form(arrid(i)), IDFile, arrid(i))
+                    i = i + 1
+                End If
+                cur_page.Show()
+                PrintTextControl(count, cur_page, True)
+                If frmRe.lbInfo.Text = "Trial Version" Then
+                    printdemo(ptr, cur_page, "D", 6000, 2000)
+                    printdemo(ptr, cur_page, "E", 6000, 5000)
+                    printdemo(ptr, cur_page, "M", 6000, 8000)
+                    printdemo(ptr, cur_page, "O", 6000, 11000)
+                End If
+                cur_page.Close()
+                ptr.NewPage()
+                FormMain.pbTaskProgress.Value = i
+            End While
+            ptr.EndDoc()
+        Catch ex As Exception
+            Write_Error(Now & " PrintFrm;ShowPre_W2() ; " & ex.Message)
+        End Try
+    End Sub
+    ''' <summary>
+    ''' The idform of the recipient's first W2 (re_forms), as Employer_EmployeeCopy takes it.
+    ''' </summary>
+    Private Function FirstW2Form(ByVal idrecipient As String) As String
+        Dim cmd As OleDbCommand = conn.Connect.CreateCommand
+        Dim da As New OleDbDataAdapter
+        Dim dsW2 As New DataSet
+        cmd.CommandText = "select * from re_forms where idfiler=? and idrecipient=? and codeform='W2'"
+        cmd.Parameters.AddWithValue("?", IDFile)
+        cmd.Parameters.AddWithValue("?", idrecipient)
+        da.SelectCommand = cmd
+        da.Fill(dsW2)
+        Return dsW2.Tables(0).Rows(0)("idform").ToString
+    End Function
     Public Sub printdemo(ByVal ptr As Object, ByVal frm As Form, ByVal txt As String, ByVal cx As Object, ByVal cy As Object)
         Try
             ptr.FontName = "Arial"

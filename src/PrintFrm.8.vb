@@ -314,6 +314,92 @@ Partial Module PrintFrm
             ObjFrm.Write_Error(Now & " ;PrintFrm.Employer_ALlCopy() ; " & ex.Message)
         End Try
     End Sub
+    '''Employer_AllCopy w2 for the recipients checked in FormPrintW2
+    Public Sub Employer_AllCopyW2()
+        Try
+            index = 0
+            countarr = 0
+            formprinting = ""
+            countchecked = FormPrintW2.ListEMPLOYEE.CheckedItems.Count
+            Dim k, m As Integer
+            ObjFrm.Enable_copy()
+            ObjFrm.comboCopys(FormPrintW2.cbbCopys)
+            ObjFrm.openconnect()
+            For k = 0 To countchecked - 1
+                index = index + 1
+                FormPrintW2.lb_name.Text = index & "/" & countchecked & " "
+                FormPrintW2.lb_name.Update()
+                Dim cmd As OleDbCommand = ObjFrm.conn.Connect.CreateCommand
+                Dim da As New OleDbDataAdapter
+                cmd.CommandText = "Select * From Filer As F, Recipient As R, W2 Where F.IDFILER=R.IDFILER And F.IDFILER=W2.IDFILER And R.IDRecipient = W2.IDRecipient and W2.IDFILER=? And R.IDRECIPIENT=?"
+                cmd.Parameters.AddWithValue("?", ObjFrm.IDFile)
+                cmd.Parameters.AddWithValue("?", FormPrintW2.ListEMPLOYEE.CheckedItems(k).SubItems(2).Text)
+                da.SelectCommand = cmd
+                ObjFrm.ds = New DataSet
+                da.Fill(ObjFrm.ds)
+                For m = 0 To ObjFrm.ds.Tables(0).Rows.Count - 1
+                    AllCopyForAForm(FormPrintW2.cbbCopys, "W2", ObjFrm.ds.Tables(0).Rows(m).Item("idform".ToString), ObjFrm.ds.Tables(0).Rows(m).Item("W2.idrecipient".ToString), k)
+                Next
+            Next
+            Dim ArrSplitcopy() As String
+            ReDim ArrSplitcopy(countarr - 1)
+            Dim n As Integer
+            For n = 0 To ArrSplitcopy.Length - 1
+                ArrSplitcopy(n) = Split(formprinting, ",")(n)
+            Next
+            With FormPrintW2
+                .ProgressBar1.Value = 0
+                .ProgressBar1.Maximum = ArrSplitcopy.Length
+                .ProgressBar1.Update()
+            End With
+            MergeFile(ArrSplitcopy)
+        Catch ex As Exception
+            ObjFrm.Write_Error(Now & " ;PrintFrm.Employer_AllCopyW2() ; " & ex.Message)
+        End Try
+    End Sub
+    '''''Print allcopy w2 of the recipient in the tree, for FormPrintW2
+    Public Sub Employee_AllCopyW2()
+        Try
+            index = 0
+            countarr = 0
+            formprinting = ""
+            Dim i As Integer
+            ObjFrm.Enable_copy()
+            ObjFrm.comboCopys(FormPrintW2.cbbCopys)
+            ObjFrm.openconnect()
+            Dim cmd As OleDbCommand = ObjFrm.conn.Connect.CreateCommand
+            Dim da As New OleDbDataAdapter
+            ' A form node (ImageIndex 3) is named by its form id, under its recipient.
+            If ObjFrm.treenode.ImageIndex = 3 Then
+                cmd.CommandText = "Select * From Filer As F, Recipient As R, W2 Where F.IDFILER=R.IDFILER And F.IDFILER=W2.IDFILER And R.IDRecipient = W2.IDRecipient and W2.IDFORM=? And R.IDRECIPIENT=? and W2.IDFILER=?"
+                cmd.Parameters.AddWithValue("?", ObjFrm.treenode.Name)
+                cmd.Parameters.AddWithValue("?", ObjFrm.treenode.Parent.Name)
+            Else
+                cmd.CommandText = "Select * From Filer As F, Recipient As R, W2 Where F.IDFILER=R.IDFILER And F.IDFILER=W2.IDFILER And R.IDRecipient = W2.IDRecipient and R.IDRECIPIENT=? and W2.IDFILER=?"
+                cmd.Parameters.AddWithValue("?", ObjFrm.treenode.Name)
+            End If
+            cmd.Parameters.AddWithValue("?", ObjFrm.IDFile)
+            da.SelectCommand = cmd
+            ObjFrm.ds = New DataSet
+            da.Fill(ObjFrm.ds)
+            For i = 0 To ObjFrm.ds.Tables(0).Rows.Count - 1
+                AllCopyForAForm(FormPrintW2.cbbCopys, "W2", ObjFrm.ds.Tables(0).Rows(i).Item("idform".ToString), ObjFrm.ds.Tables(0).Rows(i).Item("W2.idrecipient".ToString), i)
+            Next
+            Dim seperatecopy() As String
+            ReDim seperatecopy(countarr - 1)
+            For i = 0 To seperatecopy.Length - 1
+                seperatecopy(i) = Split(formprinting, ",")(i)
+            Next
+            With FormPrintW2
+                .ProgressBar1.Value = 0
+                .ProgressBar1.Maximum = seperatecopy.Length
+                .ProgressBar1.Update()
+            End With
+            MergeFile(seperatecopy)
+        Catch ex As Exception
+            ObjFrm.Write_Error(Now & " ;PrintFrm.Employee_AllCopyW2() ; " & ex.Message)
+        End Try
+    End Sub
     Public Sub Employee_Copy(ByVal progress As ProgressBar)
         Try
             page = 0

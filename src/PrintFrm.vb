@@ -97,7 +97,7 @@ Module PrintFrm
     ''' Stamps every page of sourceFile into outputFile. By default it uses non-embedded Helvetica
     ''' CP1252 at size 150, red, 0.6 opacity and 45 degrees.
     ''' </summary>
-    Public Sub AddWatermarkText(ByVal sourceFile As String, ByVal outputFile As String, ByVal watermarkText As String, Optional ByVal watermarkFont As BaseFont = Nothing, Optional ByVal watermarkFontSize As Single = 150, Optional ByVal watermarkFontColor As iTextSharp.text.Color = Nothing, Optional ByVal watermarkFontOpacity As Single = 0.6, Optional ByVal watermarkRotation As Single = 45)
+    Public Sub AddWatermarkText(ByVal sourceFile As String, ByVal outputFile As String, ByVal watermarkText As String, Optional ByVal watermarkFont As BaseFont = Nothing, Optional ByVal watermarkFontSize As Single = 150, Optional ByVal watermarkFontColor As iTextSharp.text.BaseColor = Nothing, Optional ByVal watermarkFontOpacity As Single = 0.6, Optional ByVal watermarkRotation As Single = 45)
         Dim pdfReader As PdfReader = Nothing
         Dim pdfStamper As PdfStamper = Nothing
         Dim watermarkGState As PdfGState = Nothing
@@ -118,7 +118,7 @@ Module PrintFrm
             End If
             If watermarkFontColor Is Nothing Then
                 ' Initialize the font color if nothing was passed in for it.
-                watermarkFontColor = iTextSharp.text.Color.RED
+                watermarkFontColor = iTextSharp.text.BaseColor.RED
             End If
             ' The following is needed to apply a transparency setting to the watermark.
             watermarkGState = New PdfGState
@@ -162,12 +162,12 @@ Module PrintFrm
         End Try
     End Sub
 
-    Public Sub addWaterMark(ByVal pdfReader As PdfReader, ByVal pdfstamp As PdfStamper, Optional ByVal watermarkFont As BaseFont = Nothing, Optional ByVal watermarkFontSize As Single = 120, Optional ByVal watermarkFontColor As iTextSharp.text.Color = Nothing, Optional ByVal watermarkFontOpacity As Single = 0.3, Optional ByVal watermarkRotation As Single = 45)
+    Public Sub addWaterMark(ByVal pdfReader As PdfReader, ByVal pdfstamp As PdfStamper, Optional ByVal watermarkFont As BaseFont = Nothing, Optional ByVal watermarkFontSize As Single = 120, Optional ByVal watermarkFontColor As iTextSharp.text.BaseColor = Nothing, Optional ByVal watermarkFontOpacity As Single = 0.3, Optional ByVal watermarkRotation As Single = 45)
         Dim pageSize As iTextSharp.text.Rectangle = Nothing
         Dim overContent As PdfContentByte = Nothing
         ' The caller's colour and opacity are always replaced by red and 0.6, whatever is passed
         ' in.
-        watermarkFontColor = iTextSharp.text.Color.RED
+        watermarkFontColor = iTextSharp.text.BaseColor.RED
         watermarkFontOpacity = 0.6
 
         If watermarkFont Is Nothing Then
@@ -208,13 +208,14 @@ Module PrintFrm
     ''' </summary>
     Public Sub BlankFields(ByVal frminput As String)
         Try
-            Dim reader As New PdfReader("PDF\" & frminput + ".pdf")
+            Dim reader As New PdfReader(Application.StartupPath & "\PDF\" & frminput + ".pdf")
             Dim NewFile As String = "Databases\" & frminput + ".pdf"
-            Dim stamper As New PdfStamper(reader, New FileStream(NewFile, FileMode.Create))
+            Dim stamper As New PdfStamper(reader, NewOutput(NewFile))
             Dim FormFields As AcroFields = stamper.AcroFields
 
             stamper.FormFlattening = True
             stamper.Close()
+            pdfOut.Close()
         Catch ex As Exception
             ObjFrm.Write_Error(Now & " PrintFrm;BlankFields() ; " & ex.Message)
         End Try
@@ -262,7 +263,7 @@ Module PrintFrm
     Public Function MergePdfFiles(ByVal pdfFiles() As String, ByVal outputPath As String) As Boolean
         ' By default, it is assumed that the merge will not work
         Dim success As Boolean = False
-        Dim font As iTextSharp.text.Font = FontFactory.GetFont(FontFactory.HELVETICA, 12, iTextSharp.text.Font.BOLD, iTextSharp.text.Color.BLUE)
+        Dim font As iTextSharp.text.Font = FontFactory.GetFont(FontFactory.HELVETICA, 12, iTextSharp.text.Font.BOLD, iTextSharp.text.BaseColor.BLUE)
         Dim cb As PdfContentByte = Nothing
         Try
             ' Initialize the total number of PDF files (this number will serve as the upper bound)
@@ -304,7 +305,8 @@ Module PrintFrm
                 sourceDocument = New iTextSharp.text.Document(reader.GetPageSizeWithRotation(1), 18, 18, 18, 18)
 
                 ' Create an instance of the PdfWriter class that will serve as our writer to disk. Will write the contents of sourceDocuments
-                writer = PdfWriter.GetInstance(sourceDocument, New System.IO.FileStream(outputPath, FileMode.Create))
+                Dim output As New System.IO.FileStream(outputPath, FileMode.Create)
+                writer = PdfWriter.GetInstance(sourceDocument, output)
 
                 ' Open the Document for writing
                 sourceDocument.Open()
@@ -368,6 +370,7 @@ Module PrintFrm
 
                 ' Close the PdfDocument object, we are done manipulating it
                 sourceDocument.Close()
+                output.Close()
 
                 ' Return a value of true
                 success = True
@@ -481,7 +484,7 @@ Module PrintFrm
         Dim stamper As New PdfStamper(reader, New FileStream(NewFile, FileMode.Create))
         Dim FormFields As AcroFields = stamper.AcroFields
 
-        Dim ambr As DictionaryEntry = New DictionaryEntry
+        Dim ambr As KeyValuePair(Of String, AcroFields.Item) = New KeyValuePair(Of String, AcroFields.Item)
         Dim frmprint As New Form
         Try
             For Each c As Control In FormMain.SplitFrm.Panel2.Controls
@@ -497,7 +500,7 @@ Module PrintFrm
                             For Each c2 As Control In groupbox.Controls
                                 Dim tb As New TextBox
                                 If c2.GetType.Equals(tb.GetType) Then
-                                    For Each Field As DictionaryEntry In reader.AcroFields.Fields
+                                    For Each Field As KeyValuePair(Of String, AcroFields.Item) In reader.AcroFields.Fields
                                         ambr = Field
                                         For i As Integer = 1 To 4
                                             FormFields.SetField(c2.Name & "_" & i, c2.Text)

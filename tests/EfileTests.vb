@@ -1,0 +1,209 @@
+' The e-file jobs (EFile menu) through the program's own routines, below the file dialogs.
+Imports System.Reflection
+
+Public Class EfileTests
+
+    Private ReadOnly main As FormMain = SolleRex.My.MyProject.Forms.FormMain
+
+    ' The filer, as FrmFilerDataEntries saves it; its EIN is of the trial's sample data.
+    Private Function SaveFiler() As Integer
+        Dim f As New FrmFilerDataEntries
+        f.EIN_SSN.Text = "41-0001234"
+        f.FilerName.Text = "Sample Payer Inc"
+        f.FilerStreetAddress.Text = "100 Main Street"
+        f.FilerCity.Text = "Springfield"
+        Assert.False(ObjFrm.checkexitEMPLOYERORec("Filer", "410001234"))
+        Assert.True(f.InsertFiler())
+        Return ObjFrm.IDFile
+    End Function
+
+    Private Function SaveRecipient(ByVal ssn As String, ByVal first As String, ByVal last As String) As Integer
+        Dim f As New FrmRecipientDataEntries
+        f.EIN_SSN.Text = ssn
+        f.RecipientFirstName.Text = first
+        f.RecipientLastName.Text = last
+        Assert.True(f.InsertRecipient())
+        Return ObjFrm.IDRecip
+    End Function
+
+    ' A form added as FormAddForm.AddForms adds it, with its boxes typed in.
+    Private Function AddForm(ByVal code As String, ByVal idfil As Integer, ByVal idrec As Integer, ByVal ParamArray boxes() As String) As Integer
+        Dim idf As Integer = ObjFrm.new_idform()
+        ObjFrm.InsertNewRe_Form(code, idfil, idrec, idf)
+        ObjFrm.InsertNewForm(code, idfil, idrec, idf)
+        ObjFrm.Insert_UpdateW3_1096(code)
+        For i As Integer = 0 To boxes.Length - 1 Step 2
+            Exec("update [" & code & "] set [" & boxes(i) & "] = ? where idform = ?", boxes(i + 1), idf)
+        Next
+        Return idf
+    End Function
+
+    Private Sub Exec(ByVal sql As String, ByVal ParamArray values() As Object)
+        Using con = ObjFrm.conn.Connect()
+            con.Open()
+            Dim cmd = con.CreateCommand()
+            cmd.CommandText = sql
+            For i As Integer = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    Private Function Efile(ByVal idform As Integer) As String
+        Dim dt As New DataTable
+        ObjFrm.FillDataDT(dt, "select efile from re_forms where idform = " & idform)
+        Return dt.Rows(0)(0).ToString()
+    End Function
+
+    ' The wizards are hosted in the main window, so it must be on screen for them to load.
+    Private Sub ShowMain()
+        If Not main.Visible Then main.Show()
+    End Sub
+
+    ' A mouse click on a list row: MouseDown keeps its index, then the form's Click handler runs.
+    Private Sub ClickRow(ByVal frm As Form, ByVal handler As String, ByVal list As ListView, ByVal id As Integer)
+        For i As Integer = 0 To list.Items.Count - 1
+            If list.Items(i).SubItems(1).Text = CStr(id) Then ObjFrm.indexcheck = i
+        Next
+        ObjFrm.selectindexchange = True
+        frm.GetType().GetMethod(handler, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(frm, {list, EventArgs.Empty})
+    End Sub
+
+    ' A click on the filer's check box in a tree checks all its recipients and forms.
+    Private Sub CheckAll(ByVal tree As TreeView)
+        tree.Nodes(0).Checked = True
+        ObjFrm.treenode = tree.Nodes(0)
+        ObjFrm.checkontree_1099(tree)
+    End Sub
+
+    ' EFile > Transmittal 1099s: the filer's un-filed forms, all checked, into file.
+    Private Function Efile1099s(ByVal idfil As Integer, ByVal file As String) As FormTransmitter
+        ShowMain()
+        main.Transmittal1099s.PerformClick()
+        Dim frm As FormTransmitter = SolleRex.My.MyProject.Forms.FormTransmitter
+        Assert.True(main.SplitFrm.Panel2.Controls.Contains(frm))
+        frm.TranmitterOfTIN.Text = "41-0001234"
+        frm.TCC.Text = "12A34"
+        frm.TranmitterName.Text = "Sample Payer Inc"
+        frm.CompanyNames.Text = "Sample Payer Inc"
+        frm.CompanyState.Text = "IL"
+        ClickRow(frm, "lsvFiler_Click", frm.lsvFiler, idfil)
+        CheckAll(frm.TreeView)
+        ' the create button keeps the name after the last "\", which on Linux is the whole path
+        DefineRecord.SNAME = file
+        Assert.True(frm.EfileOne(file))
+        Return frm
+    End Function
+
+    <Fact>
+    Public Sub Transmittal1099sWritesOnePayerBlockPerFormTypeWithItsTotals()
+        Dim dat As String = TestDb.Fresh()
+        Dim idfil As Integer = SaveFiler()
+        Dim ann As Integer = SaveRecipient("123-45-6789", "Ann", "Lee")
+        Dim bob As Integer = SaveRecipient("234-56-7890", "Bob", "Ray")
+        ' forms of the two types come interleaved in the tree: MISC, INT, MISC, INT
+        Dim ids() As Integer = {
+            AddForm("1099MISC", idfil, ann, "Rents", "1000.50", "NonemployeeCompensation", "200"),
+            AddForm("1099INT", idfil, ann, "InterestIncomeNotIncludeInBox3", "50.25"),
+            AddForm("1099MISC", idfil, bob, "Rents", "300", "FederalIncomeTaxWithheld", "12.34"),
+            AddForm("1099INT", idfil, bob, "InterestIncomeNotIncludeInBox3", "10")}
+        Dim file As String = Path.Combine(Path.GetDirectoryName(dat), "pub1220.txt")
+
+        Efile1099s(idfil, file)
+
+        Dim lines() As String = IO.File.ReadAllLines(file)
+        Assert.Equal("TABBCABBCF", String.Concat(lines.Select(Function(l) l.Substring(0, 1))))
+        Assert.All(lines, Sub(l) Assert.Equal(750, l.Length))
+        ' A records: type of return, then the amount codes of the payer's B records
+        Assert.Equal("A 12345678ABCDE ", lines(1).Substring(25, 16))
+        Assert.Equal("6 12345689      ", lines(5).Substring(25, 16))
+        ' the typed amounts in their B fields (Rents = amount 1, box 7 = amount 7, box 4 = amount 4)
+        Dim annMisc As String = lines.Take(4).Single(Function(l) l.StartsWith("B") And l.Substring(11, 9) = "123456789")
+        Dim bobMisc As String = lines.Take(4).Single(Function(l) l.StartsWith("B") And l.Substring(11, 9) = "234567890")
+        Assert.Equal("000000100050", annMisc.Substring(54, 12))
+        Assert.Equal("000000020000", annMisc.Substring(54 + 6 * 12, 12))
+        Assert.Equal("000000001234", bobMisc.Substring(54 + 3 * 12, 12))
+        ' C: the number of B records and, per amount, the sum over them
+        For Each c As Integer In {4, 8}
+            Assert.Equal("00000002", lines(c).Substring(1, 8))
+            For k As Integer = 0 To 15
+                Dim sum As Long = CLng(lines(c - 2).Substring(54 + k * 12, 12)) + CLng(lines(c - 1).Substring(54 + k * 12, 12))
+                Assert.Equal(sum, CLng(lines(c).Substring(15 + k * 18, 18)))
+            Next
+        Next
+        Assert.Equal("000000000000130050", lines(4).Substring(15, 18))
+        ' F: two A records, four payees; sequence numbers run 1..10
+        Assert.Equal("00000002", lines(9).Substring(1, 8))
+        Assert.Equal("00000004", lines(9).Substring(49, 8))
+        For i As Integer = 0 To lines.Length - 1
+            Assert.Equal((i + 1).ToString("00000000"), lines(i).Substring(499, 8))
+        Next
+        Assert.All(ids, Sub(id) Assert.Equal("pub1220.txt", Path.GetFileName(Efile(id))))
+    End Sub
+
+    <Fact>
+    Public Sub TransmittalW2sWritesAnRwPerW2AndTheirTotals()
+        Dim dat As String = TestDb.Fresh()
+        Dim idfil As Integer = SaveFiler()
+        Dim w1 As Integer = AddForm("W2", idfil, SaveRecipient("123-45-6789", "Ann", "Lee"), "WagesTipsOtherCompensation", "30000.10", "FederalIncometaxWithheld", "2500")
+        Dim w2 As Integer = AddForm("W2", idfil, SaveRecipient("234-56-7890", "Bob", "Ray"), "WagesTipsOtherCompensation", "12000", "FederalIncometaxWithheld", "900.55")
+        Dim file As String = Path.Combine(Path.GetDirectoryName(dat), "efw2.txt")
+
+        ShowMain()
+        main.TransmittalW2s.PerformClick()
+        Dim frm As FormTransmitter2 = SolleRex.My.MyProject.Forms.FormTransmitter2
+        Assert.True(main.SplitFrm.Panel2.Controls.Contains(frm))
+        frm.EmployerIdentificationNumber.Text = "41-0001234"
+        frm.CompanyName1.Text = "Sample Payer Inc"
+        frm.RadioSelectEmployer.Checked = True
+        frm.SinglePayer_Click()
+        ClickRow(frm, "List1_Click", frm.List1, idfil)
+        CheckAll(frm.TreeView)
+        Assert.True(frm.EfileOne(file))
+
+        Dim lines() As String = IO.File.ReadAllLines(file)
+        Assert.Equal("RA RE RW RW RT RF", String.Join(" ", lines.Select(Function(l) l.Substring(0, 2))))
+        Assert.All(lines, Sub(l) Assert.Equal(512, l.Length))
+        Assert.Equal("410001234", lines(1).Substring(7, 9))
+        Assert.Equal("Sample Payer Inc", lines(1).Substring(39, 57).Trim())
+        ' RW wages 188-198 and federal tax 199-209; RT: their sums, 15 wide, at 10 and 25
+        Dim ann As String = lines.Single(Function(l) l.StartsWith("RW123456789"))
+        Dim bob As String = lines.Single(Function(l) l.StartsWith("RW234567890"))
+        Assert.Equal("00003000010", ann.Substring(187, 11))
+        Assert.Equal("00000090055", bob.Substring(198, 11))
+        Assert.Equal("0000002", lines(4).Substring(2, 7))
+        Assert.Equal("000000004200010", lines(4).Substring(9, 15))
+        Assert.Equal("000000000340055", lines(4).Substring(24, 15))
+        Assert.Equal("000000002", lines(5).Substring(7, 9))
+        Assert.Equal("efw2.txt", Path.GetFileName(Efile(w1)))
+        Assert.Equal("efw2.txt", Path.GetFileName(Efile(w2)))
+    End Sub
+
+    <Fact>
+    Public Sub ClearingABatchUnmarksItsFormsForTheNextFile()
+        Dim dat As String = TestDb.Fresh()
+        Dim idfil As Integer = SaveFiler()
+        Dim ann As Integer = SaveRecipient("123-45-6789", "Ann", "Lee")
+        Dim misc As Integer = AddForm("1099MISC", idfil, ann, "Rents", "10")
+        Dim w2 As Integer = AddForm("W2", idfil, ann, "WagesTipsOtherCompensation", "100")
+        Exec("update re_forms set efile = 'w2.txt' where idform = ?", w2)
+        Dim frm1099 As FormTransmitter = Efile1099s(idfil, Path.Combine(Path.GetDirectoryName(dat), "batch1.txt"))
+        Assert.Equal(0, frm1099.TreeView.Nodes(0).Nodes.Count)
+
+        main.SToolStripMenuItem.PerformClick()
+        Dim frm As FormClearEfileStatus = SolleRex.My.MyProject.Forms.FormClearEfileStatus
+        Assert.True(main.SplitFrm.Panel2.Controls.Contains(frm))
+        ClickRow(frm, "ListPayer_Click", frm.ListPayer, idfil)
+        Assert.Equal({"batch1.txt"}, frm.ListW2.Items.Cast(Of ListViewItem).Select(Function(i) Path.GetFileName(i.Text)).ToArray())
+        frm.ListW2.Items(0).Checked = True
+        frm.GetType().GetMethod("btClearEfile_Click", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(frm, {frm.btClearEfile, EventArgs.Empty})
+
+        Assert.Equal("", Efile(misc))
+        Assert.Equal("w2.txt", Efile(w2))
+        ' the 1099 wizard offers the form again
+        ClickRow(frm1099, "lsvFiler_Click", frm1099.lsvFiler, idfil)
+        Assert.Equal(CStr(misc), frm1099.TreeView.Nodes(0).Nodes(0).Nodes(0).Name)
+    End Sub
+
+End Class

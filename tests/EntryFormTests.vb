@@ -1,0 +1,106 @@
+' The entry forms 1099-G, 1099-H, 1099-R and 5498: boxes typed into through their key handlers,
+' saved through their Save button and read back the way the tree opens a form.
+Imports System.Reflection
+
+Public Class EntryFormTests
+
+    Private Shared Sub Raise(ByVal ctl As Control, ByVal name As String, ByVal e As EventArgs)
+        GetType(Control).GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(ctl, New Object() {e})
+    End Sub
+
+    ''' <summary>Typing as a user does: focus in, each key through KeyPress (a key the handler turns into ChrW(0) or Handled is not inserted), focus out.</summary>
+    Private Shared Sub TypeInto(ByVal tb As TextBox, ByVal keys As String)
+        Raise(tb, "OnGotFocus", EventArgs.Empty)
+        For Each c As Char In keys
+            Dim e As New KeyPressEventArgs(c)
+            Raise(tb, "OnKeyPress", e)
+            If Not e.Handled AndAlso e.KeyChar <> ChrW(0) AndAlso tb.TextLength < tb.MaxLength Then tb.Text &= e.KeyChar
+        Next
+        Raise(tb, "OnLostFocus", EventArgs.Empty)
+    End Sub
+
+    Private Shared Sub Click(ByVal tb As TextBox)
+        Raise(tb, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+    End Sub
+
+    Private Shared Function Box(ByVal frm As Form, ByVal name As String) As TextBox
+        Return CType(frm.Controls.Find(name, True)(0), TextBox)
+    End Function
+
+    ''' <summary>Opens the form as FormMain.ShowFormOnTree does: hosted in Panel2, then filled from the data file.</summary>
+    Private Shared Function Open(ByVal code As String, ByVal idf As Integer, ByVal idfil As Integer, ByVal idrec As Integer) As Form
+        Dim frm As Form = CType(Activator.CreateInstance(GetType(FormMain).Assembly.GetType("SolleRex.Frm" & code)), Form)
+        ObjFrm.ShowForm(frm)
+        ObjFrm.ShowInformationForm(frm, idf, idfil, idrec)
+        Return frm
+    End Function
+
+    ''' <summary>Runs a click whose handler ends in a MessageBox, answering the box as a user would.</summary>
+    Private Shared Sub AnsweringMessages(ByVal click As Action)
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                   If f.Modal Then f.Close()
+                               Next
+                           End Sub
+        t.Start()
+        Try
+            click()
+        Finally
+            t.Stop()
+        End Try
+    End Sub
+
+    <Theory>
+    <InlineData("1099G", "UnemploymentCompensation=12ab34.5>1234.50|StateOrLocalIncomeTaxRefundsCreditsOrOffsets=250>250.00|TaxableGrants=5,00>500.00|MarketGain=33.3>33.30|StateIncomeTaxWithheld=4o0>40.00|State=I2L>IL|StateIdentificationNo=IL-555>IL-555|TradeOrBusinessIncome=x>X|AccountNumber=G-1>G-1")>
+    <InlineData("1099H", "Jan=1a00>100.00|Feb=200>200.00|Apr=4oo0>40.00|Aug=800>800.00|Dec=1200>1200.00")>
+    <InlineData("1099R", "GrossDistribution=10k000>10000.00|LocalDistribution1=5>5.00|StateTaxWithheld=12.5>12.50|YourPercentageOfTotalDistribution=50>50.00|DistributionCode=7>7|DistributionCodes=x>X|TotalDistribution=x>X|Rothcontrib=2008>2008|StateNo=IL 123>IL 123|NameOfLocality1=Peoria>Peoria")>
+    <InlineData("5498", "IraContributions=5o00>500.00|RothIraContributions=300>300.00|Repayment=1x00>100.00|RMDForThisYear=x>X|IRA=x>X|MM=1b2>12|Year=2009>2009|Code13c=PO>PO")>
+    Public Sub TypedRecordIsSavedAndReadBack(ByVal code As String, ByVal boxes As String)
+        TestDb.Fresh()
+        Dim filer As New FrmFilerDataEntries
+        filer.EIN_SSN.Text = "12-3456789"
+        filer.FilerName.Text = "Acme Payments"
+        Assert.False(ObjFrm.checkexitEMPLOYERORec("Filer", "123456789"))
+        Assert.True(filer.InsertFiler())
+        Dim idfil As Integer = ObjFrm.IDFile
+        Dim recip As New FrmRecipientDataEntries
+        recip.EIN_SSN.Text = "987-65-4321"
+        recip.RecipientFirstName.Text = "Jane"
+        recip.RecipientLastName.Text = "Public"
+        Assert.True(recip.InsertRecipient())
+        Dim idrec As Integer = ObjFrm.IDRecip
+        ' as FormAddForm.AddForms adds a form to a recipient
+        Dim idf As Integer = ObjFrm.new_idform()
+        ObjFrm.InsertNewRe_Form(code, idfil, idrec, idf)
+        ObjFrm.InsertNewForm(code, idfil, idrec, idf)
+
+        Dim frm As Form = Open(code, idf, idfil, idrec)
+        Assert.Equal("Jane Public", Box(frm, "RecipientName").Text)
+        Dim wanted As New Dictionary(Of String, String)
+        For Each entry As String In boxes.Split("|"c)
+            Dim name As String = entry.Split("="c)(0)
+            Dim typed As String = entry.Split("="c)(1).Split(">"c)(0)
+            wanted(name) = entry.Split(">"c)(1)
+            TypeInto(Box(frm, name), typed)
+            Assert.Equal(wanted(name), Box(frm, name).Text)
+        Next
+        ' Void and Corrected exclude each other: the last one clicked keeps its X
+        Click(Box(frm, "Void"))
+        Assert.Equal("X", Box(frm, "Void").Text)
+        Click(Box(frm, "Corrected"))
+        Assert.Equal("", Box(frm, "Void").Text)
+        Assert.Equal("X", Box(frm, "Corrected").Text)
+        ObjFrm.treenode = New TreeNode(code)
+        AnsweringMessages(Sub() Raise(frm.Controls.Find("Save", False)(0), "OnClick", EventArgs.Empty))
+
+        Dim again As Form = Open(code, idf, idfil, idrec)
+        Assert.NotSame(frm, again)
+        For Each name As String In wanted.Keys
+            Assert.Equal(wanted(name), Box(again, name).Text)
+        Next
+        Assert.Equal("X", Box(again, "Corrected").Text)
+        Assert.Equal("", Box(again, "Void").Text)
+    End Sub
+
+End Class

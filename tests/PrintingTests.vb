@@ -1,0 +1,160 @@
+' Printing through the program's own routines: the templates in PDF\ filled from the data file
+' into Databases\, as the print dialogs and the copies group run them.
+Imports System.Diagnostics
+Imports iTextSharp.text.pdf
+
+Public Class PrintingTests
+
+    Private ReadOnly Forms As SolleRex.My.MyProject.MyForms = SolleRex.My.MyProject.Forms
+
+    Private ReadOnly folder As String = Application.StartupPath & "\Databases\"
+
+    ' The program reads PDF\ and writes Databases\ in its own folder and the working folder, which
+    ' under "dotnet test" are the test host's: the templates the build put beside the tests go there.
+    Public Sub New()
+        Dim templates As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "PDF")
+        Dim target As String = Path.Combine(Application.StartupPath, "PDF")
+        Directory.CreateDirectory(target)
+        For Each f As String In Directory.GetFiles(templates, "*.pdf")
+            File.Copy(f, Path.Combine(target, Path.GetFileName(f)), True)
+        Next
+        Directory.SetCurrentDirectory(Application.StartupPath)
+    End Sub
+
+    ' A filer and a recipient saved as their entry screens do, and one form added as FormAddForm does.
+    Private Function AddForm(ByVal code As String, ByVal column As String, ByVal amount As String) As Integer
+        TestDb.Fresh()
+        ObjFrm.frmRe.startup()
+        Dim filer As New FrmFilerDataEntries
+        filer.EIN_SSN.Text = "12-3456789"
+        filer.FilerName.Text = "Acme Payroll"
+        Assert.False(ObjFrm.checkexitEMPLOYERORec("Filer", "123456789"))
+        Assert.True(filer.InsertFiler())
+        Dim recip As New FrmRecipientDataEntries
+        recip.EIN_SSN.Text = "123-45-6789"
+        recip.RecipientFirstName.Text = "Ann"
+        recip.RecipientLastName.Text = "Lee"
+        Assert.False(ObjFrm.checkexitEMPLOYERORec("Recipient", "123456789"))
+        Assert.True(recip.InsertRecipient())
+        ObjFrm.InsertNewRe_Form(code, ObjFrm.IDFile, ObjFrm.IDRecip, ObjFrm.new_idform())
+        ObjFrm.InsertNewForm(code, ObjFrm.IDFile, ObjFrm.IDRecip, ObjFrm.idfrm)
+        Using con = ObjFrm.conn.Connect()
+            con.Open()
+            Dim cmd = con.CreateCommand()
+            cmd.CommandText = "update [" & code & "] set [" & column & "]=? where IDFORM=?"
+            cmd.Parameters.AddWithValue("?", amount)
+            cmd.Parameters.AddWithValue("?", ObjFrm.idfrm)
+            cmd.ExecuteNonQuery()
+        End Using
+        ' the tree as ShowTreeView leaves it: filer, recipient, form
+        Dim node As New TreeNode("Acme Payroll", 1, 1)
+        node.Name = CStr(ObjFrm.IDFile)
+        Dim rnode As TreeNode = node.Nodes.Add(CStr(ObjFrm.IDRecip), "123-45-6789", 2, 2)
+        ObjFrm.treenode = rnode.Nodes.Add(CStr(ObjFrm.idfrm), code, 3, 3)
+        ObjFrm.namefrm = code
+        ObjFrm.W3_1096 = ""
+        PrintFrm.CreateFolderifNone()
+        PrintFrm.DeleteFileInFolder()
+        Return ObjFrm.idfrm
+    End Function
+
+    Private Shared Function Text(ByVal pdf As String) As String
+        Dim p As New ProcessStartInfo("pdftotext", """" & pdf.Replace("\", "/") & """ -")
+        p.UseShellExecute = False
+        p.RedirectStandardOutput = True
+        Using run As Process = Process.Start(p)
+            Dim s As String = run.StandardOutput.ReadToEnd()
+            run.WaitForExit()
+            Return s
+        End Using
+    End Function
+
+    Private Shared Function Watermarked(ByVal reader As PdfReader, ByVal page As Integer) As Boolean
+        Return System.Text.Encoding.GetEncoding(1252).GetString(reader.GetPageContent(page)).Contains("(" & ObjFrm.watermarkText & ")")
+    End Function
+
+    <Fact>
+    Public Sub FilledCopyBOf1099MiscHoldsTheRecordAndTheTrialWatermark()
+        AddForm("1099MISC", "Rents", "1500.00")
+        ObjFrm.treenode = ObjFrm.treenode.Parent      ' Print Form(s) for the recipient
+        PrintFrm.namelink = "_CB"
+        PrintFrm.sourcefile = folder & "SolleRex.pdf"
+        PrintFrm.Filer_RecipientCopy(New String() {"1099MISC"})
+
+        Dim reader As New PdfReader(PrintFrm.sourcefile)
+        Assert.Equal(1, reader.NumberOfPages)
+        Assert.True(Watermarked(reader, 1))
+        reader.Close()
+        Dim s As String = Text(PrintFrm.sourcefile)
+        Assert.Contains("1500.00", s)
+        Assert.Contains("Acme Payroll", s)
+        Assert.Contains("Ann Lee", s)
+        Assert.Contains("XXX-XX-6789", s)                ' Copy B shows only the last four digits
+    End Sub
+
+    <Fact>
+    Public Sub AllCopiesOfAW2MergeIntoOnePdfWithAPageACopy()
+        AddForm("W2", "WagesTipsOtherCompensation", "52000.00")
+        ObjFrm.treenode = ObjFrm.treenode.Parent
+        ObjFrm.anGroupCopies()
+        PrintFrm.sourcefile = folder & "SolleRex.pdf"
+        PrintFrm.Employee_AllCopy(Forms.FormPrintForms.ProgressBar1)
+
+        ' Copy B, C, D, 1, 2, 3UP and 4UP: every copy but A
+        Dim reader As New PdfReader(PrintFrm.sourcefile)
+        Assert.Equal(7, reader.NumberOfPages)
+        For p As Integer = 1 To 7
+            Assert.True(Watermarked(reader, p))
+        Next
+        reader.Close()
+        Dim s As String = Text(PrintFrm.sourcefile)
+        Assert.Equal(1 + 1 + 1 + 1 + 1 + 3 + 4, (s.Length - s.Replace("52000.00", "").Length) \ "52000.00".Length)
+    End Sub
+
+    <Fact>
+    Public Sub BlankFormGivesItsPageWithoutTheRecord()
+        AddForm("1099MISC", "Rents", "1500.00")
+        Dim bank As FormPrintBankForm = Forms.FormPrintBankForm
+        bank.Form1099MISC.Checked = True
+        PrintFrm.namelink = "_CC"
+        ' Print Blank Form, one copy: what its Print button runs before merging the pages
+        GetType(FormPrintBankForm).GetMethod("PrintBlankField", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(bank, Nothing)
+
+        Assert.Equal("1099MISC_CC", ObjFrm.namePDFcopy)
+        Dim reader As New PdfReader(folder & "1099MISC_CC.pdf")
+        Assert.Equal(1, reader.NumberOfPages)
+        Assert.True(Watermarked(reader, 1))
+        reader.Close()
+        Dim s As String = Text(folder & "1099MISC_CC.pdf")
+        Assert.Contains("Copy C", s)
+        Assert.DoesNotContain("1500.00", s)
+    End Sub
+
+    <Fact>
+    Public Sub PrintingTheCopyOnScreenWritesItsFileAgain()
+        AddForm("1099MISC", "Rents", "1500.00")
+        PrintFrm.namelink = "_CB"
+        ObjFrm.namePDFcopy = "1099MISC_CB"
+        ObjFrm.showlink()
+        ' then Print: the single-form dialog, Filled In, the copy on screen
+        Forms.FormPrinterSetup.AllCopyExceptA.Checked = False
+        Forms.FormPrinterSetup.RadioFilledIn.Checked = True
+        PrintFrm.PrinterSetup()
+
+        Assert.Equal("1099MISC_CB", ObjFrm.namePDFcopy)
+        Assert.Contains("1500.00", Text(folder & "1099MISC_CB.pdf"))
+    End Sub
+
+    <Fact>
+    Public Sub CopyPreviewWritesTheFileTheViewerShows()
+        AddForm("1099MISC", "Royalties", "250.00")
+        ObjFrm.namePDFcopy = "1099MISC_CA"
+        ObjFrm.showlink()
+
+        Assert.Equal(folder & "1099MISC_CA.pdf", Forms.FormViewCopy.PdfViewer1.FileName)
+        Dim s As String = Text(Forms.FormViewCopy.PdfViewer1.FileName)
+        Assert.Contains("250.00", s)
+        Assert.Contains("123-45-6789", s)                ' Copy A shows the whole number
+    End Sub
+
+End Class
