@@ -239,7 +239,8 @@ Partial Module DefineRecord
             With prA(counta)
                 .RecordType = "A"
                 .PaymentYear = FormTransmitter.PaymentYear.Text.ToString()
-                If (FormTransmitter.TestFile.Checked) Then
+                ' The filer's own "Fed/State Filer" box (a test file is marked in T alone).
+                If dtEmployer.Rows(0)("FilerFedStateFilerIndicator").ToString.Trim = "X" Then
                     .CombinedFederalStateFiler = "1"
                 Else
                     .CombinedFederalStateFiler = " "

@@ -212,7 +212,7 @@ Module DefineRecord2
                 .ZIP_CODE1 = TEST_BLANK(FormTransmitter2.Zipcode.Text, 5)
                 .ZIP_CODE_EXTENSION1 = TEST_BLANK(FormTransmitter2.ZIPCODE1.Text, 4)
                 .CONTACT_NAME = TEST_BLANK(FormTransmitter2.CONTACTNAME.Text, 27)
-                .CONTACT_PHONE_NUMBER = TEST_BLANK(FormTransmitter2.Telephone.Text, 15)
+                .CONTACT_PHONE_NUMBER = TEST_BLANK(changphone_in(FormTransmitter2.Telephone.Text), 15)
                 .CONTACT_PHONE_EXTENSION = TEST_BLANK(FormTransmitter2.Telephone1.Text, 5)
                 .Blank2 = StrDup(3, " ")
                 .Blank3 = StrDup(3, " ")

@@ -25,11 +25,12 @@ Partial Public Class FormMain
                     ' the prompt. No, or closing before a successful login, lets the form close
                     ' without a backup.
                     If MsgBack = vbYes Then
-                        ObjFrm.MainUnLoad = True
                         e.Cancel = True
                         SplitFrm.Panel2.Controls.Clear()
 
                         BackupToolStripMenuItem_Click(sender, e)
+                        ' After the dialog, whose FormClosed clears it.
+                        ObjFrm.MainUnLoad = True
                         Exit Sub
 
                     End If

@@ -79,19 +79,18 @@ Partial Public Class FormMain
             frm.MinimizeBox = False
             frm.StartPosition = FormStartPosition.CenterParent
             frm.ClientSize = New Size(320, 150)
-            For Each t As KeyValuePair(Of String, TextBox) In New KeyValuePair(Of String, TextBox)() { _
-                    New KeyValuePair(Of String, TextBox)("Old Password:", OldPassword), _
-                    New KeyValuePair(Of String, TextBox)("New Password:", NewPassword), _
-                    New KeyValuePair(Of String, TextBox)("Retype Password:", Repassword)}
+            Dim captions() As String = {"Old Password:", "New Password:", "Retype Password:"}
+            Dim boxes() As TextBox = {OldPassword, NewPassword, Repassword}
+            For i As Integer = 0 To 2
                 Dim lb As New Label
-                lb.Text = t.Key
+                lb.Text = captions(i)
                 lb.AutoSize = True
                 lb.Location = New Point(20, y + 3)
-                t.Value.UseSystemPasswordChar = True
-                t.Value.Location = New Point(130, y)
-                t.Value.Size = New Size(170, 20)
+                boxes(i).UseSystemPasswordChar = True
+                boxes(i).Location = New Point(130, y)
+                boxes(i).Size = New Size(170, 20)
                 frm.Controls.Add(lb)
-                frm.Controls.Add(t.Value)
+                frm.Controls.Add(boxes(i))
                 y += 30
             Next
             ok.Text = "OK"

@@ -169,10 +169,9 @@ Partial Public Class FormMain
             ' Empty, so the new filer's EIN/SSN always goes through the duplicate check.
             ObjFrm.Filereinssn = ""
             ObjFrm.anGroupCopies()
+            ' Save_Filer enables these again once the filer is stored.
             AddRecipientToolStrip.Enabled = False
-            AddRecipientToolStripMenuItem.Enabled = False
             AddFormToolStrip.Enabled = False
-            AddFormsToolStripMenuItem.Enabled = False
             SetNothingForm()
             ShowFormFiler()
         Catch ex As Exception
@@ -229,8 +228,8 @@ Partial Public Class FormMain
             ObjFrm.treenode = TreeView.Nodes(1).Nodes.Add("-1", "New Recipient", 2, 2)
             TreeView.SelectedNode = ObjFrm.treenode
             ObjFrm.treenode.EnsureVisible()
+            ' Save_Click of the recipient screen enables it again.
             AddFormToolStrip.Enabled = False
-            AddFormsToolStripMenuItem.Enabled = False
             SetNothingForm()
             ShowFormRecipient()
         Catch ex As Exception
@@ -271,6 +270,9 @@ Partial Public Class FormMain
             If Not FilerOpen() Then Exit Sub
             Dim str As String = Replace(Trim(InputBox("Enter the Recipient's SSN or EIN:", "Find Recipient")), "-", "")
             If str = "" Then Exit Sub
+            ' The shared recipient screen shows its number in the plain box, as TreeView_Click does.
+            FrmRecipientDataEntries.EIN_SSN.Visible = True
+            FrmRecipientDataEntries.EIN_SSN1.Visible = False
             ' Recipient nodes show the SSN as 123-45-6789, or the EIN as 12-3456789.
             If ObjFrm.SearchNode(ObjFrm.changeEIN_out(str), TreeView) = 1 Then
                 ObjFrm.goto_SSn(ObjFrm.changeEIN_out(str))
@@ -286,6 +288,9 @@ Partial Public Class FormMain
         Try
             If Not FilerOpen() Then Exit Sub
             ObjFrm.anGroupCopies()
+            ' OK shows the shared recipient screen; its number goes in the plain box.
+            FrmRecipientDataEntries.EIN_SSN.Visible = True
+            FrmRecipientDataEntries.EIN_SSN1.Visible = False
             ObjFrm.ShowForm(FormListEmployee)
             FormListEmployee.ShowListRecipient()
             lblForm.Text = "Filer:  " & TreeView.Nodes(1).Text & "   Search Recipient"
@@ -336,6 +341,7 @@ Partial Public Class FormMain
                 node.Remove()
                 TreeView.SelectedNode = ObjFrm.treenode
                 ObjFrm.CloseCurrentForm()
+                ShowFormRecipient()
             End If
         Catch ex As Exception
             Call ObjFrm.Write_Error(Now() & " ;" & "FormMain.DeleteToolStrip_Click()" & " ; " & ex.Message)

@@ -85,6 +85,8 @@ Public Class FormMapping
             ListView1.Items.Clear()
             ListView2.Items.Clear()
             ComboBox2.SelectedIndex = 0
+            ' Refills the list just cleared when the index was 0 already.
+            Combo2_Click()
             Out_Combo1()
         Catch ex As Exception
         End Try
@@ -486,12 +488,12 @@ Public Class FormMapping
                         If Trim(excel_sheet.Cells(1, i).Value) = Trim(ListView2.Items(0).Text) Then
                             If Trim(excel_sheet.Cells(row, i).Value).Equals("") Then
                                 str = Trim(excel_sheet.Cells(row, i + 1).Value)
-                                strFD = Trim(ListView2.Items(i).SubItems(1).Text)
+                                strFD = Trim(ListView2.Items(1).SubItems(1).Text)
                                 ObjFrm.s = ObjFrm.s & strFD & " = '" & Replace(str, "'", "''") & "'"
                                 Exit For
                             Else
                                 str = Trim(excel_sheet.Cells(row, i).Value)
-                                strFD = Trim(ListView2.Items(i).SubItems(1).Text)
+                                strFD = Trim(ListView2.Items(0).SubItems(1).Text)
                                 ObjFrm.s = ObjFrm.s & strFD & " = '" & Replace(str, "'", "''") & "'"
                                 Exit For
                             End If

@@ -45,6 +45,7 @@ Public Class FormPrintBankForm
                 s(i) = Split(PrintFrm.formprinting, ",")(i)
             Next
             PrintFrm.MergePdfFiles1(s, PrintFrm.sourcefile)
+            ObjFrm.namePDFcopy = PrintFrm.filenamepdf
             PrintFrm.Thread_PrintForm()
             ObjFrm.finishprocessoutmain()
         Catch ex As Exception

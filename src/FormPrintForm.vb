@@ -410,8 +410,8 @@ Public Class FormPrintForm
             ElseIf Frm1099s.Checked Then
                 filenamepdf = "SolleRex"
             End If
-            ' GroupBox8 is disabled at load and enabled only by Frm1099s_Click. So which branch
-            ' runs depends on whether the 1099 family was chosen.
+            ' GroupBox8 is disabled at load and enabled only by Frm1099s_Click, so nothing is
+            ' printed until the 1099 family was chosen.
             If GroupBox8.Enabled = True Then
                 startprocessoutfrmmain()
                 CreateFolderifNone()
@@ -441,7 +441,8 @@ Public Class FormPrintForm
                         Filer_RecipientCopy(Checked)
                     End If
                 End If
-            Else
+            End If
+            If GroupBox8.Enabled = True Then
                 If RadioBlank.Checked = True Then
                     If ChekAllCopy.Checked Then
                         If Checked.Length > 0 Then

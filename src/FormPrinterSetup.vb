@@ -45,7 +45,8 @@ Public Class FormPrinterSetup
             CreateFolderifNone()
             PrinterSetup()
             finishprocessoutmain()
-            Thread_PrintForm()
+            ' Pre-Formatted has printed its page already and made no PDF.
+            If Not RadioPreformatted.Checked Then Thread_PrintForm()
             Try
                 GroupBox2.Update()
                 System.Threading.Thread.Sleep(1000)

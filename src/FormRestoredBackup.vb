@@ -382,6 +382,9 @@ Public Class FormRestoredBackup
     Sub restore_filer()
         Try
             ObjFrm.startprocessoutfrmmain()
+            ' The form's connection is otherwise only opened by a backup.
+            Me.con = ObjFrm.conn.Connect()
+            con.Open()
             Dim dsf As New DataSet
             Dim sfiletxt As String = ""
             Dim idfiler As Integer
@@ -459,7 +462,7 @@ Public Class FormRestoredBackup
                                     For j = 1 To dsFileForm.Tables(0).Columns.Count
 
                                         Dim text As String = ""
-                                        text = Replace(Split(line, ";")(j), "||", vbCrLf)
+                                        text = Split(line, ";")(j).Replace("||", vbCrLf)
                                         cmd.Parameters.AddWithValue("@p" & j, text)
                                         strvalue = strvalue & "?" & ","
                                     Next j

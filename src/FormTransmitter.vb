@@ -398,9 +398,9 @@ Public Class FormTransmitter
             Dim num As Object = 0
             'tinh tong so Payees
             Dim j As Integer
-            ' Sums NumberOfPayees over prC and stops at the first empty slot. Val turns
-            ' non-numeric text into 0 instead of throwing.
-            For j = 0 To (UBound(DefineRecord.prC) - 1)
+            ' Sums NumberOfPayees over this file's C records (slots past counta hold an earlier
+            ' run's). Val turns non-numeric text into 0 instead of throwing.
+            For j = 0 To DefineRecord.counta
                 If DefineRecord.prC(j) Is Nothing Then Exit For
                 num = num + Val(DefineRecord.prC(j).NumberOfPayees)
             Next

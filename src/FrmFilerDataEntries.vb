@@ -984,7 +984,8 @@ no:
         If e.KeyCode = Keys.Delete Or e.KeyCode = Keys.Back Then
             ObjFrm.reset_Masktextbox(EIN_SSN1)
         End If
-
+        ' Mono's MaskedTextBox raises no KeyPress, so the key is taken from KeyUp here.
+        ObjFrm.keychar = If(e.KeyCode = Keys.OemMinus Or e.KeyCode = Keys.Subtract, 45, 0)
         ObjFrm.event_MaskTextBox_KeyUP(EIN_SSN1)
 
     End Sub

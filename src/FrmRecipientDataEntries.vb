@@ -835,7 +835,8 @@ Public Class FrmRecipientDataEntries
                 ObjFrm.reset_Masktextbox(EIN_SSN1)
             End If
         End If
-
+        ' Mono's MaskedTextBox raises no KeyPress, so the key is taken from KeyUp here.
+        ObjFrm.keychar = If(e.KeyCode = Keys.OemMinus Or e.KeyCode = Keys.Subtract, 45, 0)
         ObjFrm.event_MaskTextBox_KeyUP(EIN_SSN1)
 
     End Sub

@@ -236,7 +236,8 @@ Partial Module ObjFrm
                 s = "SELECT IDform, codeform,IDFILER,IDRecipient,efile FROM RE_FORMS WHERE IDFILER=" & IDFile & " and IDRecipient=" & idrecipient
                 FillData(ds3, s)
                 For Each dr_u2 As DataRow In ds3.Tables(0).Rows
-                    node3 = node2.Nodes.Insert(ix, dr_u2.Item("IDFORM").ToString, dr_u2.Item("codeform").ToString, 3, 3)
+                    ' Past the end means at the end (as .NET takes it; Mono throws there).
+                    node3 = node2.Nodes.Insert(Math.Min(ix, node2.Nodes.Count), dr_u2.Item("IDFORM").ToString, dr_u2.Item("codeform").ToString, 3, 3)
                     node3.Tag = dr_u2.Item("IDFORM").ToString
                     ' A form counts as e-filed when efile is neither empty nor a single space.
                     If dr_u2.Item("efile").ToString <> " " And dr_u2.Item("efile").ToString <> "" Then

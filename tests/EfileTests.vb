@@ -88,6 +88,7 @@ Public Class EfileTests
         frm.TranmitterName.Text = "Sample Payer Inc"
         frm.CompanyNames.Text = "Sample Payer Inc"
         frm.CompanyState.Text = "IL"
+        frm.TestFile.Checked = True
         ClickRow(frm, "lsvFiler_Click", frm.lsvFiler, idfil)
         CheckAll(frm.TreeView)
         ' the create button keeps the name after the last "\", which on Linux is the whole path
@@ -115,6 +116,9 @@ Public Class EfileTests
         Dim lines() As String = IO.File.ReadAllLines(file)
         Assert.Equal("TABBCABBCF", String.Concat(lines.Select(Function(l) l.Substring(0, 1))))
         Assert.All(lines, Sub(l) Assert.Equal(750, l.Length))
+        ' a test file is marked in T; the payer is no combined federal/state filer
+        Assert.Equal("T", lines(0).Substring(27, 1))
+        Assert.Equal(" ", lines(1).Substring(5, 1))
         ' A records: type of return, then the amount codes of the payer's B records
         Assert.Equal("A 12345678ABCDE ", lines(1).Substring(25, 16))
         Assert.Equal("6 12345689      ", lines(5).Substring(25, 16))
@@ -140,6 +144,15 @@ Public Class EfileTests
             Assert.Equal((i + 1).ToString("00000000"), lines(i).Substring(499, 8))
         Next
         Assert.All(ids, Sub(id) Assert.Equal("pub1220.txt", Path.GetFileName(Efile(id))))
+
+        ' a later file in the same session (one new form) counts only its own payees
+        AddForm("1099MISC", idfil, ann, "Rents", "5")
+        Dim file2 As String = Path.Combine(Path.GetDirectoryName(dat), "pub1220b.txt")
+        Efile1099s(idfil, file2)
+        lines = IO.File.ReadAllLines(file2)
+        Assert.Equal("TABCF", String.Concat(lines.Select(Function(l) l.Substring(0, 1))))
+        Assert.Equal("00000001", lines(0).Substring(295, 8))
+        Assert.Equal("00000001", lines(4).Substring(49, 8))
     End Sub
 
     <Fact>
@@ -156,6 +169,7 @@ Public Class EfileTests
         Assert.True(main.SplitFrm.Panel2.Controls.Contains(frm))
         frm.EmployerIdentificationNumber.Text = "41-0001234"
         frm.CompanyName1.Text = "Sample Payer Inc"
+        frm.Telephone.Text = "(217) 555-1234"    ' as the box shows it after typing
         frm.RadioSelectEmployer.Checked = True
         frm.SinglePayer_Click()
         ClickRow(frm, "List1_Click", frm.List1, idfil)
@@ -165,6 +179,7 @@ Public Class EfileTests
         Dim lines() As String = IO.File.ReadAllLines(file)
         Assert.Equal("RA RE RW RW RT RF", String.Join(" ", lines.Select(Function(l) l.Substring(0, 2))))
         Assert.All(lines, Sub(l) Assert.Equal(512, l.Length))
+        Assert.Equal("2175551234     ", lines(0).Substring(422, 15))
         Assert.Equal("410001234", lines(1).Substring(7, 9))
         Assert.Equal("Sample Payer Inc", lines(1).Substring(39, 57).Trim())
         ' RW wages 188-198 and federal tax 199-209; RT: their sums, 15 wide, at 10 and 25

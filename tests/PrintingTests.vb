@@ -1,13 +1,14 @@
 ' Printing through the program's own routines: the templates in PDF\ filled from the data file
 ' into Databases\, as the print dialogs and the copies group run them.
-Imports System.Diagnostics
 Imports iTextSharp.text.pdf
 
 Public Class PrintingTests
+    Implements IDisposable
 
     Private ReadOnly Forms As SolleRex.My.MyProject.MyForms = SolleRex.My.MyProject.Forms
 
     Private ReadOnly folder As String = Application.StartupPath & "\Databases\"
+    Private ReadOnly workingFolder As String = Directory.GetCurrentDirectory()
 
     ' The program reads PDF\ and writes Databases\ in its own folder and the working folder, which
     ' under "dotnet test" are the test host's: the templates the build put beside the tests go there.
@@ -19,6 +20,10 @@ Public Class PrintingTests
             File.Copy(f, Path.Combine(target, Path.GetFileName(f)), True)
         Next
         Directory.SetCurrentDirectory(Application.StartupPath)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Directory.SetCurrentDirectory(workingFolder)
     End Sub
 
     ' A filer and a recipient saved as their entry screens do, and one form added as FormAddForm does.
@@ -58,15 +63,16 @@ Public Class PrintingTests
         Return ObjFrm.idfrm
     End Function
 
+    ' Every stream of the file decoded: the page contents and the flattened field values.
     Private Shared Function Text(ByVal pdf As String) As String
-        Dim p As New ProcessStartInfo("pdftotext", """" & pdf.Replace("\", "/") & """ -")
-        p.UseShellExecute = False
-        p.RedirectStandardOutput = True
-        Using run As Process = Process.Start(p)
-            Dim s As String = run.StandardOutput.ReadToEnd()
-            run.WaitForExit()
-            Return s
-        End Using
+        Dim reader As New PdfReader(pdf)
+        Dim s As New System.Text.StringBuilder
+        For i As Integer = 1 To reader.XrefSize - 1
+            Dim stream As PRStream = TryCast(reader.GetPdfObject(i), PRStream)
+            If stream IsNot Nothing Then s.Append(System.Text.Encoding.GetEncoding(1252).GetString(PdfReader.GetStreamBytes(stream)))
+        Next
+        reader.Close()
+        Return s.ToString()
     End Function
 
     Private Shared Function Watermarked(ByVal reader As PdfReader, ByVal page As Integer) As Boolean
