@@ -738,7 +738,7 @@ Module DefineRecord
                         .RepaymentCode = ObjFrm.TEST_BLANK(rs.Tables(0).Rows(0)("Code14b").ToString, 2)
                         .Blank1 = StrDup(2, " ")
                         ' RMD date uses the same unpadded 4 + 2 + 2 join.
-                        .RMDDate = rs.Tables(0).Rows(0)("YYYY").ToString + rs.Tables(0).Rows(0)("MM").ToString + rs.Tables(0).Rows(0)("DD").ToString
+                        .RMDDate = ObjFrm.TEST_BLANK(rs.Tables(0).Rows(0)("YYYY").ToString + rs.Tables(0).Rows(0)("MM").ToString + rs.Tables(0).Rows(0)("DD").ToString, 8)
                         .Blank2 = StrDup(93, " ")
                         .SpecialDataEntries = StrDup(60, " ")
                         .Blank3 = StrDup(24, " ")

@@ -159,7 +159,7 @@ Module DefineRecord2
             With rcra
                 .RECORD_IDENTIFIER = "RA"
                 .sein = changeEIN_in(FormTransmitter2.EmployerIdentificationNumber.Text)
-                .PIN = TEST_BLANK(FormTransmitter2.PIN.Text, 8)
+                .PIN = TEST_BLANK(FormTransmitter2.TextBox12.Text, 8)
                 .Softwarevendorcode = "1244"
                 .Blank = StrDup(5, " ")
                 If FormTransmitter2.ResubIndicator.Text = "X" Then

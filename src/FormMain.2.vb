@@ -421,7 +421,7 @@ Partial Public Class FormMain
                     If SplitFrm.Panel2.Controls.Count > 0 Then
                         ' If the recipient screen is already the one displayed, only its fields
                         ' are refilled.
-                        If SplitFrm.Panel2.Controls(0).Name = FrmRecipientDataEntries.Name Then
+                        If SplitFrm.Panel2.Controls(0) Is FrmRecipientDataEntries Then
                             ObjFrm.ShowInformationRecipient(ObjFrm.treenode.Name)
                         Else
 

@@ -8,10 +8,7 @@ Partial Class FormMain
         Try
             If ObjFrm.W3_1096 <> "" Or ObjFrm.treenode.ImageIndex = 3 Then
                 ObjFrm.Enable_copy()
-                ' A copy being viewed keeps the copy that printcopy chose.
-                If Not SplitFrm.Panel2.Controls.ContainsKey("FormViewCopy") Then
-                    ObjFrm.comboCopys(FormPrinterSetup.ComboBoxCopys)
-                End If
+                ObjFrm.comboCopys(FormPrinterSetup.ComboBoxCopys)
                 FormPrinterSetup.TopLevel = True
                 FormPrinterSetup.StartPosition = FormStartPosition.CenterScreen
                 FormPrinterSetup.ShowDialog()

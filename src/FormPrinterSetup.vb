@@ -13,6 +13,8 @@ Public Class FormPrinterSetup
         RadioFilledIn.Checked = True
         RadioPreformatted.Checked = False
         AllCopyExceptA.Checked = False
+        ' The last print's "completed" box is put away, or it covers the style options.
+        GroupBox2.Visible = False
         comboCopys(ComboBoxCopys)
         ComboName.Items.Clear()
         Dim Line As String

@@ -305,7 +305,7 @@ Partial Public Class FormTransmitter2
             Year.Text = row("Year").ToString
             ResubIndicator.Text = row("ResubIndicator").ToString
             WFID.Text = row("WFID").ToString
-            PIN.Text = row("PIN").ToString
+            TextBox12.Text = row("PIN").ToString
             CompanyName1.Text = row("CompanyName").ToString
 
             ComLocationAddress.Text = row("ComLocationAddress").ToString()

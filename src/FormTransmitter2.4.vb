@@ -11,7 +11,7 @@ Partial Public Class FormTransmitter2
             !ResubIndicator = ResubIndicator.Text
             !WFID = WFID.Text
             !EmployerIdentificationNumber = ObjFrm.changeEIN_in(EmployerIdentificationNumber.Text)
-            !PIN = PIN.Text
+            !PIN = TextBox12.Text
             !Softwarevendorcode = Softwarevendorcode.Text
             !CompanyName = CompanyName1.Text
             !ComLocationAddress = ComLocationAddress.Text

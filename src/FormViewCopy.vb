@@ -69,6 +69,11 @@ Public Class FormViewCopy
             anGroupCopies()
         End If
     End Sub
+    Private Sub FormViewCopy_ParentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ParentChanged
+        ' Under Mono a form put into the panel again gets its windows rebuilt, the viewer last and
+        ' so over the Printer box; this puts the viewer back under it, as the designer has it.
+        PdfViewer1.SendToBack()
+    End Sub
     Private Sub FormViewCopy_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         PdfViewer1.Dispose()
     End Sub

@@ -116,6 +116,7 @@ Public Class FrmFilerDataEntries
                     ' The showfiler column is always written as "0".
                     txt.Text = CStr(0)
                 ElseIf a = "FilerTelephone" Or a = "FilerFax" Then
+                    txt = Me.Controls.Find(a, True)(0)
                     txt.Text = ObjFrm.changphone_out(txt.Text)
 
                 Else

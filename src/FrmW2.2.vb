@@ -399,7 +399,8 @@ Partial Public Class FrmW2
     Private Sub SocialSecurityTips_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles SocialSecurityTips.LostFocus
         ' Tips are formatted here instead of through change_number. Empty tips skip the format and
         ' the limit check, because FormatNumber cannot convert an empty string.
-        If (SocialSecurityTips.Text <> "") Then
+        ' Trim: under Mono a box can lose focus before GotFocus has trimmed a new form's " " (a MsgBox from the box left).
+        If (Trim(SocialSecurityTips.Text) <> "") Then
             SocialSecurityTips.Text = FormatNumber(SocialSecurityTips.Text, 2, TriState.UseDefault, TriState.UseDefault, TriState.False)
             ' Tips are added to the wages box as it reads now; that box is formatted without
             ' separators on its own LostFocus, so Val reads it whole, and empty wages count as 0.
@@ -434,7 +435,8 @@ Partial Public Class FrmW2
         ' convert an empty string; the tax box then keeps whatever it held before. Example of the
         ' tax step: wages 12345.67 give 12345.67 * 6.2 / 100 = 765.43154, shown as 765.43; wages
         ' 50000 give 3100.00, written without a thousands separator.
-        If (SocialSecurityWages.Text <> "") Then
+        ' Trim: under Mono a box can lose focus before GotFocus has trimmed a new form's " " (a MsgBox from the box left).
+        If (Trim(SocialSecurityWages.Text) <> "") Then
             ' Digit grouping is turned off so the text never holds thousands separators. Val stops
             ' at the first character it cannot read, so "102,000.00" would come back as 102 and
             ' break the limit check and the tax below. Val also only takes a period as the decimal

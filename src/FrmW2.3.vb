@@ -3,7 +3,8 @@ Partial Public Class FrmW2
 
     Private Sub WagesTipsOtherCompensation_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles WagesTipsOtherCompensation.LostFocus
         ' An empty box leaves all four derived boxes as they were.
-        If WagesTipsOtherCompensation.Text <> "" Then
+        ' Trim: under Mono a box can lose focus before GotFocus has trimmed a new form's " " (a MsgBox from the box left).
+        If Trim(WagesTipsOtherCompensation.Text) <> "" Then
             ' The 102000 cap is the social security wage base. Above it, wages are pinned to the
             ' base and the tax is the fixed maximum: 102000 * 6.2 / 100 = 6324.00. Exactly 102000
             ' takes the Else branch and gives the same figures.

@@ -35,22 +35,6 @@ Public Class EntryFormTests
         Return frm
     End Function
 
-    ''' <summary>Runs a click whose handler ends in a MessageBox, answering the box as a user would.</summary>
-    Private Shared Sub AnsweringMessages(ByVal click As Action)
-        Dim t As New Timer With {.Interval = 100}
-        AddHandler t.Tick, Sub()
-                               For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                   If f.Modal Then f.Close()
-                               Next
-                           End Sub
-        t.Start()
-        Try
-            click()
-        Finally
-            t.Stop()
-        End Try
-    End Sub
-
     <Theory>
     <InlineData("1099G", "UnemploymentCompensation=12ab34.5>1234.50|StateOrLocalIncomeTaxRefundsCreditsOrOffsets=250>250.00|TaxableGrants=5,00>500.00|MarketGain=33.3>33.30|StateIncomeTaxWithheld=4o0>40.00|State=I2L>IL|StateIdentificationNo=IL-555>IL-555|TradeOrBusinessIncome=x>X|AccountNumber=G-1>G-1")>
     <InlineData("1099H", "Jan=1a00>100.00|Feb=200>200.00|Apr=4oo0>40.00|Aug=800>800.00|Dec=1200>1200.00")>
@@ -92,7 +76,9 @@ Public Class EntryFormTests
         Assert.Equal("", Box(frm, "Void").Text)
         Assert.Equal("X", Box(frm, "Corrected").Text)
         ObjFrm.treenode = New TreeNode(code)
-        AnsweringMessages(Sub() Raise(frm.Controls.Find("Save", False)(0), "OnClick", EventArgs.Empty))
+        Using New MessageBoxAnswer(DialogResult.OK)
+            Raise(frm.Controls.Find("Save", False)(0), "OnClick", EventArgs.Empty)
+        End Using
 
         Dim again As Form = Open(code, idf, idfil, idrec)
         Assert.NotSame(frm, again)
@@ -101,6 +87,31 @@ Public Class EntryFormTests
         Next
         Assert.Equal("X", Box(again, "Corrected").Text)
         Assert.Equal("", Box(again, "Void").Text)
+    End Sub
+
+    ''' <summary>Under Mono the box clicked next loses focus without having gained it when the warning of the box left takes the focus; a new W-2's " " boxes must take that.</summary>
+    <Fact>
+    Public Sub NewW2BoxLosesFocusBeforeGainingIt()
+        TestDb.Fresh()
+        Dim filer As New FrmFilerDataEntries
+        filer.EIN_SSN.Text = "41-0001234"
+        filer.FilerName.Text = "Acme Widgets"
+        Assert.False(ObjFrm.checkexitEMPLOYERORec("Filer", "410001234"))
+        Assert.True(filer.InsertFiler())
+        Dim recip As New FrmRecipientDataEntries
+        recip.EIN_SSN.Text = "123-45-6789"
+        Assert.True(recip.InsertRecipient())
+        Dim idf As Integer = ObjFrm.new_idform()
+        ObjFrm.InsertNewRe_Form("W2", ObjFrm.IDFile, ObjFrm.IDRecip, idf)
+        ObjFrm.InsertNewForm("W2", ObjFrm.IDFile, ObjFrm.IDRecip, idf)
+        Dim frm As Form = Open("W2", idf, ObjFrm.IDFile, ObjFrm.IDRecip)
+        For Each name As String In {"WagesTipsOtherCompensation", "SocialSecurityWages", "SocialSecurityTips"}
+            Assert.Equal(" ", Box(frm, name).Text)
+            Raise(Box(frm, name), "OnLostFocus", EventArgs.Empty)
+        Next
+        TypeInto(Box(frm, "WagesTipsOtherCompensation"), "50000")
+        Assert.Equal("50000.00", Box(frm, "SocialSecurityWages").Text)
+        Assert.Equal("3100.00", Box(frm, "SocialSecurityTaxWithheld").Text)
     End Sub
 
 End Class

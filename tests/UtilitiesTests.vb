@@ -1,32 +1,6 @@
 ' Backup, Restore, Compact and Repair, Roll forward through the program's own routines.
 Imports System.Reflection
 
-''' <summary>
-''' Answers the program's message boxes while a job runs: a timer on the UI thread, which ticks in
-''' the message box's own modal loop, closes each one with the given answer.
-''' </summary>
-Friend Class MessageBoxAnswer
-    Implements IDisposable
-    Private ReadOnly timer As New Timer With {.Interval = 100}
-    Public ReadOnly Shown As New List(Of String)
-
-    Public Sub New(ByVal answer As DialogResult)
-        AddHandler timer.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                       If f.GetType().DeclaringType Is GetType(MessageBox) Then
-                                           Shown.Add(String.Join(" ", f.Controls.Cast(Of Control)().Select(Function(c) c.Text)) & f.Text)
-                                           f.DialogResult = answer
-                                       End If
-                                   Next
-                               End Sub
-        timer.Start()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        timer.Dispose()
-    End Sub
-End Class
-
 Public Class UtilitiesTests
 
     Private Function NewFiler(ByVal name As String) As Integer
