@@ -187,8 +187,6 @@ Partial Public Class FormMain
             ObjFrm.IDFile = 0
             ObjFrm.CloseCurrentForm()
             SetNothingForm()
-            AddRecipientToolStrip.Enabled = False
-            AddRecipientToolStripMenuItem.Enabled = False
             AddFormToolStrip.Enabled = False
             AddFormsToolStripMenuItem.Enabled = False
             lblForm.Text = "Form:  "

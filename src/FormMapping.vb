@@ -750,6 +750,7 @@ Public Class FormMapping
                         MsgBox("EIN or SSN of Recipient is empty! Data cannot be imported.")
                         Exit Function
                     End If
+                    ObjFrm.s = ObjFrm.s & " and idfiler = " & idFiler
                     Dim dt As New DataTable, da As New OleDbDataAdapter, con As New OleDbConnection
                     con = ObjFrm.conn.Connect()
                     con.Open()
@@ -766,10 +767,10 @@ Public Class FormMapping
                     Else
                         msg = MsgBox("EIN of current Recipient is existed. Do you want to OVERWIRTE ?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Message!!!")
                         If (msg = MsgBoxResult.Yes) Then
-                            For Index As Integer = 0 To ObjFrm.dt.Rows.Count - 1
-                                ObjFrm.DeleteRecip(ObjFrm.dt.Rows(Index).Item("IDRECIPIENT").ToString)
+                            For Index As Integer = 0 To dt.Rows.Count - 1
+                                ObjFrm.DeleteRecip(dt.Rows(Index).Item("IDRECIPIENT").ToString)
                             Next
-                            dt = New DataTable
+                            dt.Clear()
                             idrecip = ObjFrm.new_idform()
                             new_idrecip = new_idrecip & idrecip & ","
                             If (ImportCSV_Recipient(dt, da, obd, sort_col, i) = False) Then

@@ -479,14 +479,14 @@ Public Class FormRestoredBackup
                             tenfile = Dir()
                         Loop
                     Next
+                    MsgBox("Restore is sucessfull.", MsgBoxStyle.Information, "Message")
+                    FormMain.DeleteToolStrip.Enabled = True
+                    ObjFrm.ShowForm(FormListPayer)
+                    FormListPayer.ShowListPayer()
                 End If
             End If
 
 
-            MsgBox("Restore is sucessfull.", MsgBoxStyle.Information, "Message")
-            FormMain.DeleteToolStrip.Enabled = True
-            ObjFrm.ShowForm(FormListPayer)
-            FormListPayer.ShowListPayer()
             ObjFrm.finishprocessoutmain()
         Catch ex As Exception
             ObjFrm.finishprocessoutmain()

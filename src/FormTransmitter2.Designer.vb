@@ -1056,7 +1056,7 @@ Partial Class FormTransmitter2
         'Combo2
         '
         Me.Combo2.FormattingEnabled = True
-        Me.Combo2.Items.AddRange(New Object() {"Accouting Firm", "Self-Prepared", "Service Bureau", "Parent Company", "Other"})
+        Me.Combo2.Items.AddRange(New Object() {"Accounting Firm", "Self-Prepared", "Service Bureau", "Parent Company", "Other"})
         Me.Combo2.Location = New System.Drawing.Point(464, 353)
         Me.Combo2.Name = "Combo2"
         Me.Combo2.Size = New System.Drawing.Size(122, 21)

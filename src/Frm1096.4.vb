@@ -40,6 +40,13 @@ Partial Public Class Frm1096
                 tongtiendongin += Val(dt.Rows(0)("NondividendsDistributions").ToString)
                 tongtiendongin += Val(dt.Rows(0)("CashLiquidationDistr").ToString)
                 tongtiendongin += Val(dt.Rows(0)("NoncashLiquidationDistr").ToString)
+            Case "C1099G"
+                tongtiendongin = Val(dt.Rows(0)("UnemploymentCompensation").ToString)
+                tongtiendongin += Val(dt.Rows(0)("StateOrLocalIncomeTaxRefundsCreditsOrOffsets").ToString)
+                tongtiendongin += Val(dt.Rows(0)("ATAAPayments").ToString)
+                tongtiendongin += Val(dt.Rows(0)("TaxableGrants").ToString)
+                tongtiendongin += Val(dt.Rows(0)("AgriculturePayments").ToString)
+                tongtiendongin += Val(dt.Rows(0)("MarketGain").ToString)
             Case "C1099H"
                 tongtiendongin = Val(dt.Rows(0)("GrossAmountOfHealthInsuranceAdvancePayments").ToString)
             Case "C1099INT"

@@ -137,7 +137,8 @@ Public Class Frm5498SA
         ObjFrm.CTL_GOTFOCUS_COLOR(EmployeeSelfEmployed)
     End Sub
     Private Sub EmployeeSelfEmployed_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles EmployeeSelfEmployed.KeyPress
-
+        If (Asc(e.KeyChar) >= 48 And Asc(e.KeyChar) <= 57 Or Asc(e.KeyChar) = 46 Or Asc(e.KeyChar) = 8) Then Exit Sub
+        e.KeyChar = Chr(0)
     End Sub
     Private Sub EmployeeSelfEmployed_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles EmployeeSelfEmployed.LostFocus
         ' The amount boxes restore their colour and then go through change_number. AccountNumber
@@ -148,7 +149,8 @@ Public Class Frm5498SA
         ObjFrm.CTL_GOTFOCUS_COLOR(FairMarketValue)
     End Sub
     Private Sub FairMarketValue_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles FairMarketValue.KeyPress
-
+        If (Asc(e.KeyChar) >= 48 And Asc(e.KeyChar) <= 57 Or Asc(e.KeyChar) = 46 Or Asc(e.KeyChar) = 8) Then Exit Sub
+        e.KeyChar = Chr(0)
     End Sub
     Private Sub FairMarketValue_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles FairMarketValue.LostFocus
         ObjFrm.CTL_LOSTFOCUS_COLOR_FORM(FairMarketValue) : ObjFrm.change_number(FairMarketValue)
@@ -157,7 +159,8 @@ Public Class Frm5498SA
         ObjFrm.CTL_GOTFOCUS_COLOR(RolloverContributions)
     End Sub
     Private Sub RolloverContributions_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles RolloverContributions.KeyPress
-
+        If (Asc(e.KeyChar) >= 48 And Asc(e.KeyChar) <= 57 Or Asc(e.KeyChar) = 46 Or Asc(e.KeyChar) = 8) Then Exit Sub
+        e.KeyChar = Chr(0)
     End Sub
     Private Sub RolloverContributions_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles RolloverContributions.LostFocus
         ObjFrm.CTL_LOSTFOCUS_COLOR_FORM(RolloverContributions) : ObjFrm.change_number(RolloverContributions)
@@ -166,7 +169,8 @@ Public Class Frm5498SA
         ObjFrm.CTL_GOTFOCUS_COLOR(TotalContributions)
     End Sub
     Private Sub TotalContributions_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TotalContributions.KeyPress
-
+        If (Asc(e.KeyChar) >= 48 And Asc(e.KeyChar) <= 57 Or Asc(e.KeyChar) = 46 Or Asc(e.KeyChar) = 8) Then Exit Sub
+        e.KeyChar = Chr(0)
     End Sub
     Private Sub TotalContributions_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TotalContributions.LostFocus
         ObjFrm.CTL_LOSTFOCUS_COLOR_FORM(TotalContributions) : ObjFrm.change_number(TotalContributions)
@@ -175,7 +179,8 @@ Public Class Frm5498SA
         ObjFrm.CTL_GOTFOCUS_COLOR(TotalHSAArcherMSA)
     End Sub
     Private Sub TotalHSAArcherMSA_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TotalHSAArcherMSA.KeyPress
-
+        If (Asc(e.KeyChar) >= 48 And Asc(e.KeyChar) <= 57 Or Asc(e.KeyChar) = 46 Or Asc(e.KeyChar) = 8) Then Exit Sub
+        e.KeyChar = Chr(0)
     End Sub
     Private Sub TotalHSAArcherMSA_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TotalHSAArcherMSA.LostFocus
         ObjFrm.CTL_LOSTFOCUS_COLOR_FORM(TotalHSAArcherMSA) : ObjFrm.change_number(TotalHSAArcherMSA)

@@ -557,8 +557,7 @@ Public Class FrmW3
         change_number(WagesTipsOtherCompensation)
     End Sub
     Public Sub recalculate_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles recalculate.Click
-        ' Recalculate only re-runs the Load handler. With the code shown, that copies IDFORM.Text
-        ' into idfrm again; no box on the form is changed by this handler.
+        update_w3formw2(IDFile) : DisplayForm(Me, IDFile) : ShowInformationFiler(Me, IDFile)
         FrmW3_Load(sender, e)
     End Sub
     Private Sub FrmW3_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -163,7 +163,7 @@ Partial Module ObjFrm
                                                         tbx.Text = changphone_out(ds.Tables(0).Rows(0).Item("FilerTelephone").ToString)
                                                     ElseIf tbx.Name = "FilerFax" Then
 
-                                                    ElseIf tbx.Name = "BondIssuerEIN" And tbx.Text <> "" Then
+                                                    ElseIf tbx.Name = "BondIssuerEIN" AndAlso ds.Tables(0).Rows(0).Item("BondIssuerEIN").ToString.Trim <> "" Then
                                                         tbx.Text = changeEIN_out(ds.Tables(0).Rows(0).Item("BondIssuerEIN").ToString)
                                                     Else
                                                         ' Zero amounts show as blank, but only the exact
@@ -265,6 +265,7 @@ Partial Module ObjFrm
         ' A top-level form cannot be given a control as its parent, so TopLevel must be cleared
         ' before Parent is set.
         f.TopLevel = False
+        f.StartPosition = FormStartPosition.Manual
         f.Parent = FormMain.SplitFrm.Panel2
         FormMain.CenterInParent(FormMain.SplitFrm.Panel2, f)
         Try
@@ -285,6 +286,7 @@ Partial Module ObjFrm
                 fnew = CType(o, Form)
             End If
             fnew.TopLevel = False
+            fnew.StartPosition = FormStartPosition.Manual
             fnew.Parent = FormMain.SplitFrm.Panel2
             FormMain.CenterInParent(FormMain.SplitFrm.Panel2, fnew)
             fnew.Show()

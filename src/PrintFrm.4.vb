@@ -162,7 +162,7 @@ Partial Module PrintFrm
             If ObjFrm.namefrm = "1097BTC" Then
                 ' Dates print as MM/DD/YYYY from separate day, month and year columns.
                 frmFieldMap.SetField("BondIssueDate" & index_, dsForm.Tables(0).Rows(0).Item("BondIssueMM").ToString & "/" & dsForm.Tables(0).Rows(0).Item("BondIssueDD").ToString & "/" & dsForm.Tables(0).Rows(0).Item("BondIssueYYYY").ToString)
-                frmFieldMap.SetField("MaturityDate" & index_, dsForm.Tables(0).Rows(0).Item("MaturityMM").ToString & "/" & dsForm.Tables(0).Rows(0).Item("MaturityDD").ToString & "/" & dsForm.Tables(0).Rows(0).Item("BondIssueYYYY").ToString)
+                frmFieldMap.SetField("MaturityDate" & index_, dsForm.Tables(0).Rows(0).Item("MaturityMM").ToString & "/" & dsForm.Tables(0).Rows(0).Item("MaturityDD").ToString & "/" & dsForm.Tables(0).Rows(0).Item("MaturityYYYY").ToString)
             End If
 
         Catch ex As Exception

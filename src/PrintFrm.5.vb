@@ -28,22 +28,18 @@ Partial Module PrintFrm
             pathPdfAfterScanCur = Application.StartupPath & "\" & namePdf1
             pdfReader = New PdfReader(Application.StartupPath & "\PDF\" & namePdf & ".pdf")
             If File.Exists(pathPdfAfterScanCur) Then
-                Try
-                    pdfStam = New PdfStamper(pdfReader, NewOutput(namePdf1))
-                Catch ex As Exception
-                    ' When creating the stamper on the usual name fails, names with a suffix 0 to
-                    ' 1000 are tried, and the first that does not exist is used. namePDFcopy and
-                    ' the recorded path follow the name actually chosen.
-                    For index As Integer = 0 To 1000
-                        pathPdfAfterScanCur = Application.StartupPath & "\Databases\" & namePdf & index & ".pdf"
-                        namePdf1 = "Databases\" & namePdf & index & ".pdf"
-                        namePDFcopy = namePdf & index
-                        If File.Exists(pathPdfAfterScanCur) = False Then
-                            pdfStam = New PdfStamper(pdfReader, NewOutput(namePdf1))
-                            Exit For
-                        End If
-                    Next
-                End Try
+                ' When the usual name is already there, names with a suffix 0 to 1000 are
+                ' tried, and the first that does not exist is used. namePDFcopy and the
+                ' recorded path follow the name actually chosen.
+                For index As Integer = 0 To 1000
+                    pathPdfAfterScanCur = Application.StartupPath & "\Databases\" & namePdf & index & ".pdf"
+                    namePdf1 = "Databases\" & namePdf & index & ".pdf"
+                    namePDFcopy = namePdf & index
+                    If File.Exists(pathPdfAfterScanCur) = False Then
+                        pdfStam = New PdfStamper(pdfReader, NewOutput(namePdf1))
+                        Exit For
+                    End If
+                Next
             Else
                 pdfStam = New PdfStamper(pdfReader, NewOutput(namePdf1))
             End If

@@ -217,12 +217,12 @@ Partial Module PrintFrm
                 Else
                     For j = 0 To ObjFrm.ds.Tables(0).Rows.Count - 1
                         If pdffrom = 1 Then
-                            ARecordPDF(ObjFrm.ds, filenamepdf, j)
+                            ARecordPDF(ObjFrm.ds, filenamepdf, k)
                         ElseIf pdffrom = 2 Then
                             ' This is always true inside the loop, since the loop only runs when
                             ' rows exist.
                             If ObjFrm.ds.Tables(0).Rows.Count > 0 Then
-                                TwoRecordPDF(ObjFrm.ds, filenamepdf, j)
+                                TwoRecordPDF(ObjFrm.ds, filenamepdf, k)
                             End If
 
                         End If

@@ -161,6 +161,8 @@ Public Class EfileTests
         Dim idfil As Integer = SaveFiler()
         Dim w1 As Integer = AddForm("W2", idfil, SaveRecipient("123-45-6789", "Ann", "Lee"), "WagesTipsOtherCompensation", "30000.10", "FederalIncometaxWithheld", "2500")
         Dim w2 As Integer = AddForm("W2", idfil, SaveRecipient("234-56-7890", "Bob", "Ray"), "WagesTipsOtherCompensation", "12000", "FederalIncometaxWithheld", "900.55")
+        Exec("update Filer set State = 'IL'")                    ' a state: an RS per employee
+        Exec("update Recipient set RecipientZipcodeExt = ''")      ' no ZIP extension
         Dim file As String = Path.Combine(Path.GetDirectoryName(dat), "efw2.txt")
 
         ShowMain()
@@ -170,6 +172,7 @@ Public Class EfileTests
         frm.EmployerIdentificationNumber.Text = "41-0001234"
         frm.CompanyName1.Text = "Sample Payer Inc"
         frm.Telephone.Text = "(217) 555-1234"    ' as the box shows it after typing
+        frm.Combo2.SelectedIndex = 0              ' preparer: Accounting Firm
         frm.RadioSelectEmployer.Checked = True
         frm.SinglePayer_Click()
         ClickRow(frm, "List1_Click", frm.List1, idfil)
@@ -177,9 +180,11 @@ Public Class EfileTests
         Assert.True(frm.EfileOne(file))
 
         Dim lines() As String = IO.File.ReadAllLines(file)
-        Assert.Equal("RA RE RW RW RT RF", String.Join(" ", lines.Select(Function(l) l.Substring(0, 2))))
+        Assert.Equal("RA RE RW RS RW RS RT RV RF", String.Join(" ", lines.Select(Function(l) l.Substring(0, 2))))
         Assert.All(lines, Sub(l) Assert.Equal(512, l.Length))
         Assert.Equal("2175551234     ", lines(0).Substring(422, 15))
+        Assert.Equal("A", lines(0).Substring(499, 1))    ' RA preparer code; RE agent indicator 2
+        Assert.Equal("2", lines(1).Substring(6, 1))
         Assert.Equal("410001234", lines(1).Substring(7, 9))
         Assert.Equal("Sample Payer Inc", lines(1).Substring(39, 57).Trim())
         ' RW wages 188-198 and federal tax 199-209; RT: their sums, 15 wide, at 10 and 25
@@ -187,10 +192,10 @@ Public Class EfileTests
         Dim bob As String = lines.Single(Function(l) l.StartsWith("RW234567890"))
         Assert.Equal("00003000010", ann.Substring(187, 11))
         Assert.Equal("00000090055", bob.Substring(198, 11))
-        Assert.Equal("0000002", lines(4).Substring(2, 7))
-        Assert.Equal("000000004200010", lines(4).Substring(9, 15))
-        Assert.Equal("000000000340055", lines(4).Substring(24, 15))
-        Assert.Equal("000000002", lines(5).Substring(7, 9))
+        Assert.Equal("0000002", lines(6).Substring(2, 7))
+        Assert.Equal("000000004200010", lines(6).Substring(9, 15))
+        Assert.Equal("000000000340055", lines(6).Substring(24, 15))
+        Assert.Equal("000000002", lines(8).Substring(7, 9))
         Assert.Equal("efw2.txt", Path.GetFileName(Efile(w1)))
         Assert.Equal("efw2.txt", Path.GetFileName(Efile(w2)))
     End Sub

@@ -1,5 +1,6 @@
-' The entry forms 1099-G, 1099-H, 1099-R and 5498: boxes typed into through their key handlers,
-' saved through their Save button and read back the way the tree opens a form.
+' The entry forms 1099-G, 1099-H, 1099-R, 5498, 1097-BTC, 1098-C, 1098-E, 1099-B, 1099-C and
+' 1099-Q: boxes typed into through their key handlers, saved through their Save button and read
+' back the way the tree opens a form.
 Imports System.Reflection
 
 Public Class EntryFormTests
@@ -40,6 +41,12 @@ Public Class EntryFormTests
     <InlineData("1099H", "Jan=1a00>100.00|Feb=200>200.00|Apr=4oo0>40.00|Aug=800>800.00|Dec=1200>1200.00")>
     <InlineData("1099R", "GrossDistribution=10k000>10000.00|LocalDistribution1=5>5.00|StateTaxWithheld=12.5>12.50|YourPercentageOfTotalDistribution=50>50.00|DistributionCode=7>7|DistributionCodes=x>X|TotalDistribution=x>X|Rothcontrib=2008>2008|StateNo=IL 123>IL 123|NameOfLocality1=Peoria>Peoria")>
     <InlineData("5498", "IraContributions=5o00>500.00|RothIraContributions=300>300.00|Repayment=1x00>100.00|RMDForThisYear=x>X|IRA=x>X|MM=1b2>12|Year=2009>2009|Code13c=PO>PO")>
+    <InlineData("1097BTC", "StatedPrincipal=10o00>1000.00|AllowanceDateCredit4d=2.5>2.50|BondIssueMM=1a2>12|CUSIPNo=AB12>AB12|AnEntity=x>X")>
+    <InlineData("1098C", "GrossProceeds=4k500>4500.00|ValueGoodAndServicesProvided=75>75.00|MakeModelAndYearVehicle=Ford T>Ford T|No=x>X")>
+    <InlineData("1098E", "StudentLoanInterestReceivedByLender=6o00.5>600.50|OriginationFeesAndOrCapitalizedInterest=x>X")>
+    <InlineData("1099B", "StockBonds=9z00>900.00|FederalIncomeTaxWithheld=90>90.00|CusipNo=CU5>CU5")>
+    <InlineData("1099C", "AmountOfDebtCanceled=3p00>300.00|InterestIfIncludedInBox2=30>30.00|DebtDescription=Card>Card")>
+    <InlineData("1099Q", "GrossDistribution=5q00>500.00|Earnings=50>50.00|Basis=450>450.00")>
     Public Sub TypedRecordIsSavedAndReadBack(ByVal code As String, ByVal boxes As String)
         TestDb.Fresh()
         Dim filer As New FrmFilerDataEntries
@@ -69,12 +76,16 @@ Public Class EntryFormTests
             TypeInto(Box(frm, name), typed)
             Assert.Equal(wanted(name), Box(frm, name).Text)
         Next
-        ' Void and Corrected exclude each other: the last one clicked keeps its X
+        ' Void and Corrected exclude each other: the last one clicked keeps its X (Void's on a form without Corrected)
+        Dim marked As String = "Void"
         Click(Box(frm, "Void"))
         Assert.Equal("X", Box(frm, "Void").Text)
-        Click(Box(frm, "Corrected"))
-        Assert.Equal("", Box(frm, "Void").Text)
-        Assert.Equal("X", Box(frm, "Corrected").Text)
+        If frm.Controls.Find("Corrected", True).Length > 0 Then
+            marked = "Corrected"
+            Click(Box(frm, "Corrected"))
+            Assert.Equal("", Box(frm, "Void").Text)
+            Assert.Equal("X", Box(frm, "Corrected").Text)
+        End If
         ObjFrm.treenode = New TreeNode(code)
         Using New MessageBoxAnswer(DialogResult.OK)
             Raise(frm.Controls.Find("Save", False)(0), "OnClick", EventArgs.Empty)
@@ -85,8 +96,8 @@ Public Class EntryFormTests
         For Each name As String In wanted.Keys
             Assert.Equal(wanted(name), Box(again, name).Text)
         Next
-        Assert.Equal("X", Box(again, "Corrected").Text)
-        Assert.Equal("", Box(again, "Void").Text)
+        Assert.Equal("X", Box(again, marked).Text)
+        If marked = "Corrected" Then Assert.Equal("", Box(again, "Void").Text)
     End Sub
 
     ''' <summary>Under Mono the box clicked next loses focus without having gained it when the warning of the box left takes the focus; a new W-2's " " boxes must take that.</summary>

@@ -76,16 +76,19 @@ Public Class ExcelTests
         SolleRex.My.MyProject.Forms.FormMain.ExportCSV(csv, "Recipient", acme)
         Dim exported As List(Of String) = Recipients(acme)
 
-        ' Into a filer of another data file, as the CSV import looks recipients up in every filer.
-        TestDb.Fresh()
+        ' Into another filer, which holds none of them; then again, over the ones it now holds.
         ObjFrm.IDFile = NewFiler("Beta Corp")
-        Using answer As New MessageBoxAnswer(DialogResult.OK)
-            Dim f As FormMapping = Mapping(csv, "Recipient.csv")
-            Assert.True(f.RecipientCSV())
-            f.Close()
-            Assert.Empty(answer.Shown)
-        End Using
-        Assert.Equal(exported, Recipients(CInt(ObjFrm.IDFile)))
+        For Each overwrites As Integer In {0, 3}
+            Using answer As New MessageBoxAnswer(DialogResult.Yes)
+                Dim f As FormMapping = Mapping(csv, "Recipient.csv")
+                Assert.True(f.RecipientCSV())
+                f.Close()
+                ' one "Do you want to OVERWIRTE ?" (titled Message!!!) a recipient, nothing else
+                Assert.Equal(Enumerable.Repeat("Yes NoMessage!!!", overwrites), answer.Shown)
+            End Using
+            Assert.Equal(exported, Recipients(CInt(ObjFrm.IDFile)))
+        Next
+        Assert.Equal(exported, Recipients(acme))
     End Sub
 
 End Class

@@ -1,5 +1,5 @@
 ' The main window's jobs through its own menus and toolbar: a new filer, a recipient, forms added
-' with FormAddForm, a form deleted, Find Recipient and the W3 totals.
+' with FormAddForm, a form deleted, Find Recipient and the W3 and 1096 totals.
 
 Public Class MainWindowTests
 
@@ -161,6 +161,21 @@ Public Class MainWindowTests
         Assert.Equal("2", Box(Hosted(), "TotalNumberOfFormsW2").Text)
         Assert.Equal("3000.75", Box(Hosted(), "WagesTipsOtherCompensation").Text)
         Assert.Equal("200.00", Box(Hosted(), "FederalIncomeTaxWithheld").Text)
+        ' a W-2 changed, then Form(s) > Recalculate on the open W-3
+        ObjFrm.executesql("update W2 set WagesTipsOtherCompensation = '500' where IDRECIPIENT = " & ObjFrm.IDRecip)
+        main.RecalculateToolStripMenuItem.PerformClick()
+        Assert.Equal("1500.50", Box(Hosted(), "WagesTipsOtherCompensation").Text)
+    End Sub
+
+    <Fact>
+    Public Sub Form1096TotalsTheAmountBoxesOfA1099G()
+        NewFiler()
+        AddRecipient("987-65-4321", "Jane")
+        AddForm("Form1099G")
+        ' saved as UpdateForm writes it: Void '' and the amounts as text
+        ObjFrm.executesql("update [1099G] set Void = '', UnemploymentCompensation = '100', StateOrLocalIncomeTaxRefundsCreditsOrOffsets = '20', ATAAPayments = '3', TaxableGrants = '0.40', AgriculturePayments = '0.05', MarketGain = '1000'")
+        main.Form1096ToolStrip.PerformClick()
+        Assert.Equal("1123.45", Box(Hosted(), "TotalAmounReportedWithThisForm1096").Text)
     End Sub
 
 End Class

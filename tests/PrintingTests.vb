@@ -35,22 +35,7 @@ Public Class PrintingTests
         filer.FilerName.Text = "Acme Payroll"
         Assert.False(ObjFrm.checkexitEMPLOYERORec("Filer", "123456789"))
         Assert.True(filer.InsertFiler())
-        Dim recip As New FrmRecipientDataEntries
-        recip.EIN_SSN.Text = "123-45-6789"
-        recip.RecipientFirstName.Text = "Ann"
-        recip.RecipientLastName.Text = "Lee"
-        Assert.False(ObjFrm.checkexitEMPLOYERORec("Recipient", "123456789"))
-        Assert.True(recip.InsertRecipient())
-        ObjFrm.InsertNewRe_Form(code, ObjFrm.IDFile, ObjFrm.IDRecip, ObjFrm.new_idform())
-        ObjFrm.InsertNewForm(code, ObjFrm.IDFile, ObjFrm.IDRecip, ObjFrm.idfrm)
-        Using con = ObjFrm.conn.Connect()
-            con.Open()
-            Dim cmd = con.CreateCommand()
-            cmd.CommandText = "update [" & code & "] set [" & column & "]=? where IDFORM=?"
-            cmd.Parameters.AddWithValue("?", amount)
-            cmd.Parameters.AddWithValue("?", ObjFrm.idfrm)
-            cmd.ExecuteNonQuery()
-        End Using
+        AddRecipient("123-45-6789", "Ann", code, column, amount)
         ' the tree as ShowTreeView leaves it: filer, recipient, form
         Dim node As New TreeNode("Acme Payroll", 1, 1)
         node.Name = CStr(ObjFrm.IDFile)
@@ -62,6 +47,26 @@ Public Class PrintingTests
         PrintFrm.DeleteFileInFolder()
         Return ObjFrm.idfrm
     End Function
+
+    ' A recipient of the filer, saved as its entry screen does, and its form.
+    Private Sub AddRecipient(ByVal ssn As String, ByVal first As String, ByVal code As String, ByVal column As String, ByVal amount As String)
+        Dim recip As New FrmRecipientDataEntries
+        recip.EIN_SSN.Text = ssn
+        recip.RecipientFirstName.Text = first
+        recip.RecipientLastName.Text = "Lee"
+        Assert.False(ObjFrm.checkexitEMPLOYERORec("Recipient", ssn.Replace("-", "")))
+        Assert.True(recip.InsertRecipient())
+        ObjFrm.InsertNewRe_Form(code, ObjFrm.IDFile, ObjFrm.IDRecip, ObjFrm.new_idform())
+        ObjFrm.InsertNewForm(code, ObjFrm.IDFile, ObjFrm.IDRecip, ObjFrm.idfrm)
+        Using con = ObjFrm.conn.Connect()
+            con.Open()
+            Dim cmd = con.CreateCommand()
+            cmd.CommandText = "update [" & code & "] set [" & column & "]=? where IDFORM=?"
+            cmd.Parameters.AddWithValue("?", amount)
+            cmd.Parameters.AddWithValue("?", ObjFrm.idfrm)
+            cmd.ExecuteNonQuery()
+        End Using
+    End Sub
 
     ' Every stream of the file decoded: the page contents and the flattened field values.
     Private Shared Function Text(ByVal pdf As String) As String
@@ -115,6 +120,34 @@ Public Class PrintingTests
         reader.Close()
         Dim s As String = Text(PrintFrm.sourcefile)
         Assert.Equal(1 + 1 + 1 + 1 + 1 + 3 + 4, (s.Length - s.Replace("52000.00", "").Length) \ "52000.00".Length)
+    End Sub
+
+    ' File > Print with the filer selected, W2(s), every employee checked: 3UP, and All Copies
+    <Theory>
+    <InlineData("_3UP", 2)>
+    <InlineData("", 14)>
+    Public Sub TheW2ListPrintsEachCheckedEmployee(ByVal link As String, ByVal pages As Integer)
+        AddForm("W2", "WagesTipsOtherCompensation", "48213.57")
+        AddRecipient("987-65-4321", "Bob", "W2", "WagesTipsOtherCompensation", "39876.12")
+        ObjFrm.treenode = ObjFrm.treenode.Parent.Parent
+        ObjFrm.ShowListRecipient_IdFiler(Forms.FormPrintForms.ListEMPLOYEE)
+        For Each item As ListViewItem In Forms.FormPrintForms.ListEMPLOYEE.Items
+            item.Checked = True
+        Next
+        PrintFrm.namelink = link
+        PrintFrm.sourcefile = folder & "SolleRex.pdf"
+        If link = "" Then PrintFrm.Employer_AllCopy() Else PrintFrm.Employer_Copy()
+
+        Dim reader As New PdfReader(PrintFrm.sourcefile)
+        Assert.Equal(pages, reader.NumberOfPages)
+        For p As Integer = 1 To pages
+            Assert.True(Watermarked(reader, p))
+        Next
+        reader.Close()
+        Dim s As String = Text(PrintFrm.sourcefile)
+        ' each employee's name box: first name, a blank middle initial, last name
+        Assert.Contains("(Ann  Lee)", s)
+        Assert.Contains("(Bob  Lee)", s)
     End Sub
 
     <Fact>

@@ -22,18 +22,6 @@ Module MakeTemplates
     ReadOnly helv As BaseFont = BaseFont.CreateFont(BaseFont.HELVETICA, BaseFont.WINANSI, BaseFont.NOT_EMBEDDED)
 
     ReadOnly HIDDEN As String() = {"IDFILER", "IDFORM", "IDRECIPIENT", "EFILE", "Efile", "sent"}
-    ' Entry screens missing from the source: the columns their tables have (e-file and print readers).
-    ReadOnly COMMON As String = "FilerName FilerStreetAddress FilerStreetAddress1 FilerCityStateZipcode FilerTelephone " &
-        "FilerIdentificationNumber RecipientSocialSecurityNumber RecipientName RecipientName1 " &
-        "RecipientStreetAddress RecipientCityStateZipcode AccountNumber Corrected Void"
-    ReadOnly NO_SCREEN As New Dictionary(Of String, String) From {
-        {"1097BTC", "IssuerOfBondOrItsAgent AnEntity BondIssueDate MaturityDate CUSIPNo Code BondIssuerEIN BondIssuerName StatedPrincipal AllowanceDateCredit4a AllowanceDateCredit4b AllowanceDateCredit4c AllowanceDateCredit4d"},
-        {"1098C", "DoneeCertifies DoneeCertifies1 DoneeCertifies2 DoneeCertifies3 MakeModelAndYearVehicle VehicleOtherIdentificationNumber YYYY MM DD Yes No IfCheck UnderTheLaw YYYYS MMS DDS DescribeTheGoodAndServices GrossProceeds ValueGoodAndServicesProvided"},
-        {"1098E", "OriginationFeesAndOrCapitalizedInterest StudentLoanInterestReceivedByLender"},
-        {"1099B", "TinNot GrossProceeds GrossProceedsLess YYYY MM DD CusipNo NoOfSharesExchanged ClassesOfStockExchanged StockBonds Bartering FederalIncomeTaxWithheld Profit UnrealizedProfitOpenContractsLastYear UnrealizedProfitOpenContractsNowYear AggregateProfit"},
-        {"1099C", "CheckForBankruptcy YYYY MM DD DebtDescription Yes No AmountOfDebtCanceled InterestIfIncludedInBox2 FairMarketValueOfProperty"},
-        {"1099Q", "TrusteeToTrusteeRollover CheckPrivate State State1 DesignatedBeneficiary GrossDistribution Earnings Basis"}}
-
     Sub Main(ByVal args As String())
         src = Path.GetFullPath(If(args.Length > 0, args(0), Path.Combine("..", "..")))
 
@@ -108,16 +96,12 @@ Module MakeTemplates
         Return Regex.Matches(text, pattern).Cast(Of Match)().Select(Function(m) m.Groups(1).Value).ToList()
     End Function
 
-    ' The fields of a form: its entry screen's Frame1 TextBoxes (or the listed columns), the 1096
+    ' The fields of a form: its entry screen's Frame1 TextBoxes, the 1096
     ' check boxes, and the names PDF_FromDB computes; the hidden keys left out, each name once.
     Function FormFields(ByVal code As String) As List(Of String)
         Dim cls As String = "Frm" & code
-        Dim names As IEnumerable(Of String)
-        If frame1.ContainsKey(cls) Then
-            names = frame1(cls).Where(Function(f) declared(cls).Contains(f))
-        Else
-            names = (COMMON & " " & NO_SCREEN(code)).Split(" "c)
-        End If
+        ' a box named as a Filer column (State) comes back from the join as <code>.State
+        Dim names As IEnumerable(Of String) = frame1(cls).Where(Function(f) declared(cls).Contains(f)).Select(Function(f) If(f = "State", code & "." & f, f))
         If code = "1096" Then names = names.Concat(c1096)
         Dim extra = computed.Where(Function(f) code = "1097BTC" OrElse (f <> "BondIssueDate" AndAlso f <> "MaturityDate"))
         Return names.Concat(extra).Except(HIDDEN).ToList()
