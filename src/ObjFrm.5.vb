@@ -273,6 +273,8 @@ Partial Module ObjFrm
             ' instance of the same class.
             f.Show()
         Catch ex As Exception
+            ' The disposed form leaves Panel2, else Mono selects it when the new one closes.
+            f.Parent = Nothing
             Dim fnew As New Form
             Dim str As String = ""
             Dim foldr As New Form

@@ -98,6 +98,9 @@ Public Class FormListPayer
 
     Private Sub ListPayer_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListPayer.DoubleClick
         Try
+            ' the number goes in the plain box, shown as TreeView_Click shows it (Mono re-stacks the two boxes)
+            FrmFilerDataEntries.EIN_SSN.Visible = True
+            FrmFilerDataEntries.EIN_SSN1.Visible = False
             ObjFrm.ShowForm(FrmFilerDataEntries)
             ObjFrm.ShowInformationFiler(FrmFilerDataEntries, ObjFrm.IDFile)
             ObjFrm.ShowTreeView()
@@ -115,6 +118,8 @@ Public Class FormListPayer
             For i As Integer = 0 To ListPayer.Items.Count - 1
                 If ListPayer.Items(i).Selected Then
                     ObjFrm.IDFile = ListPayer.SelectedItems.Item(0).SubItems(2).Text
+                    FrmFilerDataEntries.EIN_SSN.Visible = True
+                    FrmFilerDataEntries.EIN_SSN1.Visible = False
                     ObjFrm.ShowForm(FrmFilerDataEntries)
                     ObjFrm.ShowInformationFiler(FrmFilerDataEntries, ObjFrm.IDFile)
                     FrmFilerDataEntries.EIN_SSN.BackColor = Color.LightCyan

@@ -125,4 +125,20 @@ Public Class EntryFormTests
         Assert.Equal("3100.00", Box(frm, "SocialSecurityTaxWithheld").Text)
     End Sub
 
+    ''' <summary>A form node opened, its Close pressed, opened again and closed again: the closed form must not stay in Panel2, where Mono selects it as the new one closes and FormMain dies.</summary>
+    <Fact>
+    Public Sub FormClosedAndOpenedAgainFromTheTreeCloses()
+        TestDb.Fresh()
+        Dim main As FormMain = SolleRex.My.MyProject.Forms.FormMain
+        If Not main.Visible Then main.Show()
+        ObjFrm.treenode = main.TreeView.Nodes.Add("1", "Jane", 2, 2).Nodes.Add("1", "1097BTC", 3, 3)
+        For i As Integer = 1 To 2
+            Raise(main.TreeView, "OnClick", EventArgs.Empty)
+            Dim frm As Form = CType(main.SplitFrm.Panel2.Controls(main.SplitFrm.Panel2.Controls.Count - 1), Form)
+            Raise(frm.Controls.Find("closeform", False)(0), "OnClick", EventArgs.Empty)
+            Assert.True(frm.IsDisposed)
+        Next
+        Assert.False(main.IsDisposed)
+    End Sub
+
 End Class
