@@ -170,7 +170,7 @@ Module DefineRecord
                         stemp1 = Replace(rs.Tables(0).Rows(0)("DescriptionOfProperty").ToString, vbCrLf, " ")
                         ' Text longer than 39 characters is cut to exactly 39 with Left. Text of
                         ' 39 or fewer goes through TEST_BLANK at width 39.
-                        If Len(stemp1.ToString) <= 39 Then
+                        If Len(stemp1) <= 39 Then
                             .DescriptionOfProperty = ObjFrm.TEST_BLANK(stemp1, 39)
                         Else
                             .DescriptionOfProperty = Microsoft.VisualBasic.Left(stemp1, 39)
@@ -247,7 +247,7 @@ Module DefineRecord
                         .DateCanceled = rs.Tables(0).Rows(0)("YYYY").ToString & rs.Tables(0).Rows(0)("MM") & rs.Tables(0).Rows(0)("DD").ToString
                         stemp1 = Replace(rs.Tables(0).Rows(0)("DebtDescription").ToString, vbCrLf, " ")
                         ' Same 39-character cut-or-pad rule as the 1099A property description.
-                        If Len(stemp1.ToString) <= 39 Then
+                        If Len(stemp1) <= 39 Then
                             .DebtDescription = ObjFrm.TEST_BLANK(stemp1, 39)
                         Else
                             .DebtDescription = Microsoft.VisualBasic.Left(stemp1, 39)
@@ -466,7 +466,7 @@ Module DefineRecord
                         .Blank = StrDup(2, " ")
                         ' Same 39-character cut-or-pad rule as the other description fields.
                         stemp1 = Replace(rs.Tables(0).Rows(0)("Description").ToString, vbCrLf, " ")
-                        If Len(stemp1.ToString) <= 39 Then
+                        If Len(stemp1) <= 39 Then
                             .Description = ObjFrm.TEST_BLANK(stemp1, 39)
                         Else
                             .Description = Microsoft.VisualBasic.Left(stemp1, 39)
@@ -606,7 +606,7 @@ Module DefineRecord
                         ' Same CR+LF-to-space replacement and 39-character cut-or-pad as the 1099A
                         ' description.
                         stemp1 = Replace(rs.Tables(0).Rows(0)("AddressOrLegalDescription").ToString, vbCrLf, " ")
-                        If Len(stemp1.ToString) <= 39 Then
+                        If Len(stemp1) <= 39 Then
                             .AddressOrLegalDescription = ObjFrm.TEST_BLANK(stemp1, 39)
                         Else
                             .AddressOrLegalDescription = Microsoft.VisualBasic.Left(stemp1, 39)

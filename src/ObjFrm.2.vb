@@ -103,9 +103,9 @@ Partial Module ObjFrm
     ''' longer text is cut.
     ''' </summary>
     Public Function TEST_BLANK(ByVal txt As String, ByVal LENNUM As Integer) As String
-        If Len(txt.ToString) < LENNUM Then
-            Return txt & StrDup(LENNUM - Len(txt.ToString), " ")
-        ElseIf Len(txt.ToString) > LENNUM Then
+        If Len(txt) < LENNUM Then
+            Return txt & StrDup(LENNUM - Len(txt), " ")
+        ElseIf Len(txt) > LENNUM Then
             Return Left(txt, LENNUM)
         Else
             Return txt
