@@ -114,10 +114,9 @@ Module DefineRecord
                         ' than the single space used for the property descriptions. A lone LF
                         ' stays in the text.
                         .VehicleDescription = ObjFrm.TEST_BLANK(Replace(rs.Tables(0).Rows(0)("DoneeCertifies2").ToString, vbCrLf, sReplace), 39)
-                        ' The three parts are joined without padding or checks. The 8-character
-                        ' date depends on the row holding a 4-digit year and a 2-digit month and
-                        ' day. An empty part shortens the field and shifts every later column.
-                        .DateOfContribution = rs.Tables(0).Rows(0)("YYYY").ToString + rs.Tables(0).Rows(0)("MM").ToString + rs.Tables(0).Rows(0)("DD").ToString
+                        ' The three parts are joined and padded to 8 characters, so an empty part
+                        ' gives blanks and the later columns stay in place.
+                        .DateOfContribution = ObjFrm.TEST_BLANK(rs.Tables(0).Rows(0)("YYYY").ToString + rs.Tables(0).Rows(0)("MM").ToString + rs.Tables(0).Rows(0)("DD").ToString, 8)
                         'Donee Indicator
                         If (rs.Tables(0).Rows(0)("Yes") = "X") Then
                             .DoneeIndicator = "1"
@@ -143,8 +142,8 @@ Module DefineRecord
                             .Deduction = " "
                         End If
                         .SpecialDataEntries = StrDup(60, " ")
-                        ' This date follows the same 4 + 2 + 2 rule, using the S-suffixed columns.
-                        .DateOfSale = rs.Tables(0).Rows(0)("YYYYS").ToString + rs.Tables(0).Rows(0)("MMS").ToString + rs.Tables(0).Rows(0)("DDS").ToString
+                        ' This date follows the same padded 4 + 2 + 2 rule, using the S-suffixed columns.
+                        .DateOfSale = ObjFrm.TEST_BLANK(rs.Tables(0).Rows(0)("YYYYS").ToString + rs.Tables(0).Rows(0)("MMS").ToString + rs.Tables(0).Rows(0)("DDS").ToString, 8)
 
                         .GoodsAndServices = ObjFrm.TEST_Right_BLANK(rs.Tables(0).Rows(0)("DescribeTheGoodAndServices").ToString, 16)
                         .Blank2 = StrDup(2, " ")
@@ -155,6 +154,7 @@ Module DefineRecord
                     prb4(numsb) = New PayeeB4
                     With prb4(numsb)
                         .Blank = StrDup(3, " ")
+                        .PersonalLiabilityIndicator = " "
                         If (rs.Tables(0).Rows(0)("WasBorrowerPersonallyLiableforRepaymentOfTheDebt").ToString <> "") Then
                             .PersonalLiabilityIndicator = "1"
 
@@ -164,7 +164,7 @@ Module DefineRecord
                             End If
                         End If
 
-                        .DateOfLender = rs.Tables(0).Rows(0)("YYYY").ToString + rs.Tables(0).Rows(0)("MM").ToString + rs.Tables(0).Rows(0)("DD").ToString
+                        .DateOfLender = ObjFrm.TEST_BLANK(rs.Tables(0).Rows(0)("YYYY").ToString + rs.Tables(0).Rows(0)("MM").ToString + rs.Tables(0).Rows(0)("DD").ToString, 8)
                         ' CR+LF pairs become single spaces before the length test, so each pair
                         ' shrinks the text by one character before the 39 limit is applied.
                         stemp1 = Replace(rs.Tables(0).Rows(0)("DescriptionOfProperty").ToString, vbCrLf, " ")
@@ -205,7 +205,7 @@ Module DefineRecord
                             End If
                         End If
                         'date of sale
-                        .DateOfSaleOrExchange = rs.Tables(0).Rows(0)("YYYY") & rs.Tables(0).Rows(0)("MM").ToString & rs.Tables(0).Rows(0)("DD").ToString
+                        .DateOfSaleOrExchange = ObjFrm.TEST_BLANK(rs.Tables(0).Rows(0)("YYYY") & rs.Tables(0).Rows(0)("MM").ToString & rs.Tables(0).Rows(0)("DD").ToString, 8)
                         'cusipno
                         .CUSIPNumber = ObjFrm.TEST_Right_BLANK(rs.Tables(0).Rows(0)("CusipNo").ToString, 13)
 
@@ -243,8 +243,8 @@ Module DefineRecord
                             .BankruptcyIndicator = " "
                         End If
 
-                        ' Same 4 + 2 + 2 date rule as the other forms.
-                        .DateCanceled = rs.Tables(0).Rows(0)("YYYY").ToString & rs.Tables(0).Rows(0)("MM") & rs.Tables(0).Rows(0)("DD").ToString
+                        ' Same padded 4 + 2 + 2 date rule as the other forms.
+                        .DateCanceled = ObjFrm.TEST_BLANK(rs.Tables(0).Rows(0)("YYYY").ToString & rs.Tables(0).Rows(0)("MM") & rs.Tables(0).Rows(0)("DD").ToString, 8)
                         stemp1 = Replace(rs.Tables(0).Rows(0)("DebtDescription").ToString, vbCrLf, " ")
                         ' Same 39-character cut-or-pad rule as the 1099A property description.
                         If Len(stemp1) <= 39 Then
@@ -253,6 +253,7 @@ Module DefineRecord
                             .DebtDescription = Microsoft.VisualBasic.Left(stemp1, 39)
                         End If
 
+                        .PersonalLiabilityIndicator = " "
                         If rs.Tables(0).Rows(0)("Yes").ToString = "X" Then
                             .PersonalLiabilityIndicator = "1"
 
@@ -274,7 +275,7 @@ Module DefineRecord
                     With prb7(numsb)
                         .Blank = StrDup(4, " ")
 
-                        .DateOfSaleOrExchange = rs.Tables(0).Rows(0)("YYYY").ToString + rs.Tables(0).Rows(0)("MM").ToString + rs.Tables(0).Rows(0)("DD").ToString
+                        .DateOfSaleOrExchange = ObjFrm.TEST_BLANK(rs.Tables(0).Rows(0)("YYYY").ToString + rs.Tables(0).Rows(0)("MM").ToString + rs.Tables(0).Rows(0)("DD").ToString, 8)
                         .Blank1 = StrDup(52, " ")
                         'SHARE
                         rs.Tables(0).Rows(0)("NoOfSharesExchanged") = Microsoft.VisualBasic.Left(rs.Tables(0).Rows(0)("NoOfSharesExchanged").ToString, Len(rs.Tables(0).Rows(0)("NoOfSharesExchanged").ToString) - InStr(rs.Tables(0).Rows(0)("NoOfSharesExchanged").ToString, ".") + 1)
@@ -408,7 +409,7 @@ Module DefineRecord
                             End If
                         End If
 
-                        .DateCertified = rs.Tables(0).Rows(0)("YYYY").ToString + rs.Tables(0).Rows(0)("MM").ToString + rs.Tables(0).Rows(0)("DD").ToString
+                        .DateCertified = ObjFrm.TEST_BLANK(rs.Tables(0).Rows(0)("YYYY").ToString + rs.Tables(0).Rows(0)("MM").ToString + rs.Tables(0).Rows(0)("DD").ToString, 8)
                         'qualified
                         If (rs.Tables(0).Rows(0)("QualifiedContract").ToString <> "") Then
                             .QualifiedContractIndicator = "1"
@@ -601,8 +602,8 @@ Module DefineRecord
                             .PropertyOrServicesIndicator = " "
                         End If
 
-                        ' Same unpadded 4 + 2 + 2 date join.
-                        .DateOfClosing = rs.Tables(0).Rows(0)("YYYY").ToString + rs.Tables(0).Rows(0)("MM").ToString + rs.Tables(0).Rows(0)("DD").ToString
+                        ' Same padded 4 + 2 + 2 date join.
+                        .DateOfClosing = ObjFrm.TEST_BLANK(rs.Tables(0).Rows(0)("YYYY").ToString + rs.Tables(0).Rows(0)("MM").ToString + rs.Tables(0).Rows(0)("DD").ToString, 8)
                         ' Same CR+LF-to-space replacement and 39-character cut-or-pad as the 1099A
                         ' description.
                         stemp1 = Replace(rs.Tables(0).Rows(0)("AddressOrLegalDescription").ToString, vbCrLf, " ")
@@ -658,10 +659,10 @@ Module DefineRecord
                     prb20(numsb) = New PayeeB20
                     With prb20(numsb)
                         .Blank = StrDup(3, " ")
-                        ' These two dates are joined bare, without TEST_BLANK. They fill 8
-                        ' characters only when the stored parts are full length.
-                        .DateOptionGranted = rs.Tables(0).Rows(0)("YYYYG").ToString + rs.Tables(0).Rows(0)("MMG").ToString + rs.Tables(0).Rows(0)("DDG").ToString
-                        .DatedOptionExercised = rs.Tables(0).Rows(0)("YYYYE").ToString + rs.Tables(0).Rows(0)("MME").ToString + rs.Tables(0).Rows(0)("DDE").ToString
+                        ' These two dates go through TEST_BLANK at width 8, so an empty date gives
+                        ' 8 blanks.
+                        .DateOptionGranted = ObjFrm.TEST_BLANK(rs.Tables(0).Rows(0)("YYYYG").ToString + rs.Tables(0).Rows(0)("MMG").ToString + rs.Tables(0).Rows(0)("DDG").ToString, 8)
+                        .DatedOptionExercised = ObjFrm.TEST_BLANK(rs.Tables(0).Rows(0)("YYYYE").ToString + rs.Tables(0).Rows(0)("MME").ToString + rs.Tables(0).Rows(0)("DDE").ToString, 8)
                         'Number of shares
                         rs.Tables(0).Rows(0)("NoOfShare") = Microsoft.VisualBasic.Left(rs.Tables(0).Rows(0)("NoOfShare").ToString, Len(rs.Tables(0).Rows(0)("NoOfShare").ToString) - InStr(rs.Tables(0).Rows(0)("NoOfShare").ToString, ".") + 1)
                         .NumberOfSharesTransferred = StrDup(8 - Microsoft.VisualBasic.Len(rs.Tables(0).Rows(0)("NoOfShare").ToString), "0") & rs.Tables(0).Rows(0)("NoOfShare").ToString
@@ -678,7 +679,7 @@ Module DefineRecord
                     prb21(numsb) = New PayeeB21
                     With prb21(numsb)
                         .Blank = StrDup(3, " ")
-                        ' These dates are wrapped in TEST_BLANK at width 8, unlike the bare 3921
+                        ' These dates are wrapped in TEST_BLANK at width 8, as the 3921
                         ' dates above.
                         .DateOptionGrantedToTransferor = ObjFrm.TEST_BLANK(rs.Tables(0).Rows(0)("YYYYG").ToString + rs.Tables(0).Rows(0)("MMG").ToString + rs.Tables(0).Rows(0)("DDG").ToString, 8)
                         .DateOptionExercisedbyTransferor = ObjFrm.TEST_BLANK(rs.Tables(0).Rows(0)("YYYYE").ToString + rs.Tables(0).Rows(0)("MME").ToString + rs.Tables(0).Rows(0)("DDE").ToString, 8)
@@ -737,7 +738,7 @@ Module DefineRecord
                         .PostponedContribution = ObjFrm.TEST_BLANK(rs.Tables(0).Rows(0)("PostponedContribution").ToString, 2)
                         .RepaymentCode = ObjFrm.TEST_BLANK(rs.Tables(0).Rows(0)("Code14b").ToString, 2)
                         .Blank1 = StrDup(2, " ")
-                        ' RMD date uses the same unpadded 4 + 2 + 2 join.
+                        ' RMD date uses the same padded 4 + 2 + 2 join.
                         .RMDDate = ObjFrm.TEST_BLANK(rs.Tables(0).Rows(0)("YYYY").ToString + rs.Tables(0).Rows(0)("MM").ToString + rs.Tables(0).Rows(0)("DD").ToString, 8)
                         .Blank2 = StrDup(93, " ")
                         .SpecialDataEntries = StrDup(60, " ")
@@ -884,8 +885,8 @@ Module DefineRecord
                         End If
 
 
-                        .BondIssueDate = rs.Tables(0).Rows(0)("BondIssueYYYY").ToString + rs.Tables(0).Rows(0)("BondIssueMM").ToString + rs.Tables(0).Rows(0)("BondIssueDD").ToString
-                        .MaturityDate = rs.Tables(0).Rows(0)("MaturityYYYY").ToString + rs.Tables(0).Rows(0)("MaturityMM").ToString + rs.Tables(0).Rows(0)("MaturityDD").ToString
+                        .BondIssueDate = ObjFrm.TEST_BLANK(rs.Tables(0).Rows(0)("BondIssueYYYY").ToString + rs.Tables(0).Rows(0)("BondIssueMM").ToString + rs.Tables(0).Rows(0)("BondIssueDD").ToString, 8)
+                        .MaturityDate = ObjFrm.TEST_BLANK(rs.Tables(0).Rows(0)("MaturityYYYY").ToString + rs.Tables(0).Rows(0)("MaturityMM").ToString + rs.Tables(0).Rows(0)("MaturityDD").ToString, 8)
 
                         ' The CUSIP here goes through TEST_BLANK, while the 1099B and 1099INT
                         ' CUSIP fields use TEST_Right_BLANK.

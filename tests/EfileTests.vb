@@ -156,13 +156,13 @@ Public Class EfileTests
     End Sub
 
     <Fact>
-    Public Sub AnEmptyDescriptionIsPaddedAndTheFieldsAfterItStayInPlace()
+    Public Sub AnEmptyDescriptionDateOrIndicatorIsPaddedAndTheFieldsAfterItStayInPlace()
         Dim dat As String = TestDb.Fresh()
         Dim idfil As Integer = SaveFiler()
         Dim ann As Integer = SaveRecipient("123-45-6789", "Ann", "Lee")
-        ' the descriptions as the entry screens save an empty box
-        AddForm("1098C", idfil, ann, "YYYY", "2010", "MM", "05", "DD", "17", "Yes", "X", "YYYYS", "2010", "MMS", "08", "DDS", "02", "DoneeCertifies2", "")
-        AddForm("1099C", idfil, ann, "YYYY", "2010", "MM", "06", "DD", "30", "Yes", "X", "AmountOfDebtCanceled", "75", "DebtDescription", "")
+        ' the descriptions as the entry screens save an empty box; no date of sale, no liability box checked
+        AddForm("1098C", idfil, ann, "YYYY", "2010", "MM", "05", "DD", "17", "Yes", "X", "YYYYS", "", "MMS", "", "DDS", "", "DescribeTheGoodAndServices", "Tickets", "DoneeCertifies2", "")
+        AddForm("1099C", idfil, ann, "YYYY", "2010", "MM", "06", "DD", "30", "Yes", "", "No", "", "AmountOfDebtCanceled", "75", "DebtDescription", "")
         Dim file As String = Path.Combine(Path.GetDirectoryName(dat), "pub1220.txt")
 
         Efile1099s(idfil, file)
@@ -170,10 +170,13 @@ Public Class EfileTests
         Dim lines() As String = IO.File.ReadAllLines(file)
         Assert.Equal("TABCABCF", String.Concat(lines.Select(Function(l) l.Substring(0, 1))))
         Assert.All(lines, Sub(l) Assert.Equal(750, l.Length))
+        Assert.All(lines, Sub(l) Assert.DoesNotContain(vbNullChar, l))
         ' 1098-C: the vehicle description at 613-651, then the date of contribution and the donee indicator
         Assert.Equal(New String(" "c, 39) & "201005171", lines(2).Substring(612, 48))
-        ' 1099-C: the debt description at 556-594, then the personal liability indicator
-        Assert.Equal(New String(" "c, 39) & "1", lines(5).Substring(555, 40))
+        ' 1098-C: the empty date of sale at 723-730, then the goods and services
+        Assert.Equal(New String(" "c, 8) & "         Tickets", lines(2).Substring(722, 24))
+        ' 1099-C: the debt description at 556-594, then the blank personal liability indicator
+        Assert.Equal(New String(" "c, 40), lines(5).Substring(555, 40))
     End Sub
 
     <Fact>
