@@ -127,7 +127,7 @@ Partial Module DefineRecord
                 conrecip.Open()
                 dsrecip.Clear()
                 da = New OleDb.OleDbDataAdapter
-                cmt = conrecip.CreateCommand
+                cmdrecip = conrecip.CreateCommand
                 cmdrecip.CommandText = s
                 ' Only the first matching form row is used. If no row matches, this throws and the
                 ' form is never marked.
@@ -137,15 +137,14 @@ Partial Module DefineRecord
 
                 .NameControl = (StrDup(4, " ")).ToCharArray
 
-                ' A blank SSN gives type "1" with the identification number. A blank
-                ' identification number gives type "2" with the SSN. If both are filled, neither
-                ' branch runs and both fields keep the values PayeeB() gave them.
+                ' A blank SSN gives type "1" with the identification number. Otherwise type "2"
+                ' goes with the SSN.
                 If dsrecip.Tables(0).Rows(0)("RecipientSocialSecurityNumber").ToString.Trim = "" Then
                     .TypeOfTIN = ("1".ToCharArray)
                     .PayeeOfTIN = dsrecip.Tables(0).Rows(0)("RecipientIdentificationNumber").ToString.ToCharArray
 
 
-                ElseIf dsrecip.Tables(0).Rows(0)("RecipientIdentificationNumber").ToString.Trim = "" Then
+                Else
                     .TypeOfTIN = ("2".ToCharArray)
                     .PayeeOfTIN = dsrecip.Tables(0).Rows(0)("RecipientSocialSecurityNumber").ToString.ToCharArray
                 End If
@@ -195,6 +194,10 @@ Partial Module DefineRecord
             End With
         Catch ex As Exception
             Write_Error(Now() & " DefineRecord;WriteSB() ; " & ex.Message)
+        Finally
+            If con IsNot Nothing Then con.Close()
+            If conrecip IsNot Nothing Then conrecip.Close()
+            If conop IsNot Nothing Then conop.Close()
         End Try
     End Sub
 End Module
