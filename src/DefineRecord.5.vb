@@ -326,9 +326,10 @@ Partial Module DefineRecord
             End With
         Catch ex As Exception
             ' Any exception stops the build and leaves in the file whatever lines were already
-            ' written. The error is only logged with a timestamp and is not rethrown, so the
-            ' caller gets no failure signal.
+            ' written. The error is logged with a timestamp and then rethrown, so the caller
+            ' learns that the file is incomplete.
             ObjFrm.Write_Error(Now & " DefineRecord;CONNECT_STRING() ; " & ex.Message)
+            Throw
         End Try
     End Sub
 End Module
