@@ -159,7 +159,7 @@ Partial Module DefineRecord
         Friend DateCanceled(8) As Char   ' ''Position = 19        Length = 9    8 Date Canceled-Mm/dd/yyyy 
         Friend DebtDescription(39) As Char   ''Position = 28        Length = 40   39 Debt Description. 
         Friend PersonalLiabilityIndicator(1) As Char ''Position = 68    Length = 2    1 Personal Liability Indicator.		B
-        Friend Blank1(68) As Char    ''Position = 70      Length = 69 
+        Friend Blank1(67) As Char    ''Position = 70      Length = 68 
         Friend SpecialDataEntries(60) As Char ''Position = 139  Length = 61   60 Special Data Entries. 
         Friend Blank2(26) As Char ''Position = 199  Length = 27   26 Blank. 
         Friend Blank3(2) As Char ''Position = 227 Length = 3 2 Blank. 
@@ -483,7 +483,7 @@ Partial Module DefineRecord
         Friend BondIssuerName(40) As Char '    Position 95 
         Friend Blank2(3) As Char
         Friend SpecialDataEntries(60) As Char
-        Friend Blank3(18) As Char
+        Friend Blank3(26) As Char
         Friend Blank4(2) As Char
     End Class
 
