@@ -217,6 +217,8 @@ Partial Module DefineRecord
             End With
         Catch ex As Exception
             Write_Error(Now & " DefineRecord;Write_ST() ; " & ex.Message)
+        Finally
+            If con IsNot Nothing Then con.Close()
         End Try
     End Sub
 
@@ -246,11 +248,10 @@ Partial Module DefineRecord
                     .CombinedFederalStateFiler = " "
                 End If
                 .Blank = StrDup(5, " ")
-                ' An empty EIN uses the SSN, and an empty SSN uses the EIN. If both are filled,
-                ' PayerOfTIN stays unset.
+                ' An empty EIN uses the SSN. Otherwise the EIN is used.
                 If dtEmployer.Rows(0)("FilerIdentificationNumber").ToString() = "" Then
                     .PayerOfTIN = dtEmployer.Rows(0)("FilerSocialSecurityNumber").ToString()
-                ElseIf dtEmployer.Rows(0)("FilerSocialSecurityNumber").ToString() = "" Then
+                Else
                     .PayerOfTIN = dtEmployer.Rows(0)("FilerIdentificationNumber")
                 End If
                 ' Pads the name control to 4 characters, so "AB" becomes "AB  ". Longer values are
