@@ -1,6 +1,6 @@
 Module Favorites
     '///OpenFav///
-    Public Declare Function SHGetFolderPath Lib "shfolder.dll" Alias "SHGetFolderPathA" (ByVal hwndOwner&, ByVal nFolder&, ByVal hToken&, ByVal dwReserved&, ByVal lpszPath$) As Long
+    Public Declare Function SHGetFolderPath Lib "shfolder.dll" Alias "SHGetFolderPathA" (ByVal hwndOwner As IntPtr, ByVal nFolder As Integer, ByVal hToken As IntPtr, ByVal dwReserved As Integer, ByVal lpszPath As String) As Integer
     Public Const SHGFP_TYPE_CURRENT = &H0&
     Public Const MAX_LENGTH = 260&
     Public Const S_OK = 0&
@@ -49,7 +49,7 @@ Module Favorites
         ' Fixed buffer of MAX_LENGTH (260) spaces that SHGetFolderPath fills with a
         ' null-terminated path.
         sPath = Space$(MAX_LENGTH)
-        RetVal = SHGetFolderPath(FrmBrowser.Handle, CSIDL, 0&, 0&, sPath)
+        RetVal = SHGetFolderPath(FrmBrowser.Handle, CInt(CSIDL), IntPtr.Zero, 0, sPath)
 
         ' Any non-zero result leaves sTmp empty, so callers get "" instead of an error.
         If RetVal = S_OK Then               'RETRIEVES PATH
@@ -64,14 +64,14 @@ Module Favorites
 
         favpath = GetFolderPath(CSIDL_FAVORITES)
 
-        LoadTreeView("Internet Favorites", True, True)
-
         ' An empty path means the folder could not be found, and the program shuts down.
         If Len(favpath) > 0 Then
 
             FP.sFileRoot = favpath
             FP.sFileNameExt = "*.url"
             FP.bRecurse = True
+
+            LoadTreeView("Internet Favorites", True, True)
 
         Else
 
