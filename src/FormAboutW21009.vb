@@ -25,13 +25,13 @@ Public Class FormAboutW21009
 
     '~~> Private declarations of the API calls
     Private Declare Function RegOpenKeyEx Lib "advapi32" Alias _
-               "RegOpenKeyExA" (ByVal hKey As Long, ByVal lpSubKey As String, _
-               ByVal ulOptions As Long, ByVal samDesired As Long, ByRef phkResult As Long) As Long
+               "RegOpenKeyExA" (ByVal hKey As IntPtr, ByVal lpSubKey As String, _
+               ByVal ulOptions As Integer, ByVal samDesired As Integer, ByRef phkResult As IntPtr) As Integer
     Private Declare Function RegQueryValueEx Lib "advapi32" Alias _
-               "RegQueryValueExA" (ByVal hKey As Long, ByVal lpValueName As String, _
-               ByVal lpReserved As Long, ByRef lpType As Long, ByVal lpData As String, _
-               ByRef lpcbData As Long) As Long
-    Private Declare Function RegCloseKey Lib "advapi32" (ByVal hKey As Long) As Long
+               "RegQueryValueExA" (ByVal hKey As IntPtr, ByVal lpValueName As String, _
+               ByVal lpReserved As IntPtr, ByRef lpType As Integer, ByVal lpData As String, _
+               ByRef lpcbData As Integer) As Integer
+    Private Declare Function RegCloseKey Lib "advapi32" (ByVal hKey As IntPtr) As Integer
     ''' <summary>
     ''' Tries MSINFO\PATH first and runs that value as it is. Otherwise it takes the folder from
     ''' Shared Tools Location and adds MSINFO32.EXE only if that file exists. Every failure ends at
@@ -70,7 +70,7 @@ SysInfoErr:
     ''' </summary>
     Public Function GetKeyValue(KeyRoot As Long, KeyName As String, SubKeyRef As String, ByRef KeyVal As String) As Boolean
         Dim m_lRetVal As Long         '~~> RegOpenKeyEx return value
-        Dim m_hKey As Long            '~~> Registry key from RegOpenKeyEx
+        Dim m_hKey As IntPtr          '~~> Registry key from RegOpenKeyEx
         Dim m_lBufferSize As Long     '~~> Length of value data
         Dim m_lRegDataType As Long    '~~> Value of Registry data type
         Dim m_sKeyVal As String       '~~> Variable to hold value data
@@ -78,7 +78,7 @@ SysInfoErr:
         Dim m_lBufferDumpNum As Long  '~~> Different display types
 
         '~~> Open the key (KeyName) within KeyRoot
-        m_lRetVal = RegOpenKeyEx(KeyRoot, KeyName, 0, KEY_ALL_ACCESS, m_hKey)
+        m_lRetVal = RegOpenKeyEx(New IntPtr(KeyRoot), KeyName, 0, KEY_QUERY_VALUE, m_hKey)
 
         '~~> Check returns
         If m_lRetVal Then GoTo GetKeyError
@@ -90,7 +90,7 @@ SysInfoErr:
         m_lBufferSize = 1024
 
         '~~> Return value type and data
-        m_lRetVal = RegQueryValueEx(m_hKey, SubKeyRef, 0, _
+        m_lRetVal = RegQueryValueEx(m_hKey, SubKeyRef, IntPtr.Zero, _
           m_lRegDataType, m_sKeyVal, m_lBufferSize)
 
         '~~> Check returns
@@ -115,12 +115,12 @@ SysInfoErr:
                 For m_lBufferDumpNum = Len(m_sKeyVal) To 1 Step -1
                     ' DWORD bytes are stored least significant first, so reading them from last to
                     ' first builds the hex digits in the right order.
-                    KeyVal = KeyVal & Hex(Asc(Mid(m_sKeyVal, _
-                      m_lBufferDumpNum, 1)))
+                    KeyVal = KeyVal & Microsoft.VisualBasic.Right("0" & Hex(Asc(Mid(m_sKeyVal, _
+                      m_lBufferDumpNum, 1))), 2)
                 Next
 
                 '~~> Convert Hex to Dec
-                KeyVal = Format$("&h" + KeyVal)
+                KeyVal = CStr(Convert.ToUInt32(KeyVal, 16))
 
         End Select
 
