@@ -75,7 +75,7 @@ Public Class FormAddForm
             ObjFrm.ShowInformationRecipient(ObjFrm.IDRecip)
 
         Catch ex As Exception
-
+            Throw
         End Try
 
     End Sub
