@@ -92,7 +92,7 @@ Public Class FormClearEfileStatus
                 ListW2.Items.Add(itemX)
             Next
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -186,6 +186,7 @@ Public Class FormClearEfileStatus
             ' batches.
             LoadListEmployer()
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
     '---Cancel----
