@@ -3,8 +3,8 @@ Public Class FormListAccount
     Private con As New OleDbConnection
     Private username As String
     Public Sub ShowListAccount()
-        ' Cleared first so a refresh does not duplicate rows. Any failure below leaves the list
-        ' empty without a message.
+        ' Cleared first so a refresh does not duplicate rows. Any failure below is logged and
+        ' reported to the user.
         ListAccount.Items.Clear()
         Dim scon As New OleDbConnection
         Dim scmd As New OleDbCommand
@@ -35,7 +35,8 @@ Public Class FormListAccount
 
             Next
         Catch ex As Exception
-
+            ObjFrm.Write_Error(Now() & " ;FormListAccount.ShowListAccount() ; " & ex.Message)
+            MsgBox("Account list can not be loaded!", MsgBoxStyle.OkOnly, "Warning!")
         End Try
 
     End Sub
