@@ -32,14 +32,14 @@ Public Class FormListEmployee
                 Dim itmX As New ListViewItem()
                 ' The identification number wins over the social security number; if both are
                 ' empty, the first column stays blank.
-                If (objDs.Tables(0).Rows(i)("RecipientIdentificationNumber")) <> "" Then
-                    itmX.Text = objDs.Tables(0).Rows(i)("RecipientIdentificationNumber")
+                If (objDs.Tables(0).Rows(i)("RecipientIdentificationNumber").ToString()) <> "" Then
+                    itmX.Text = objDs.Tables(0).Rows(i)("RecipientIdentificationNumber").ToString()
                 Else
-                    If objDs.Tables(0).Rows(i)("RecipientSocialSecurityNumber") <> "" Then
-                        itmX.Text = objDs.Tables(0).Rows(i)("RecipientSocialSecurityNumber")
+                    If objDs.Tables(0).Rows(i)("RecipientSocialSecurityNumber").ToString() <> "" Then
+                        itmX.Text = objDs.Tables(0).Rows(i)("RecipientSocialSecurityNumber").ToString()
                     End If
                 End If
-                itmX.SubItems.Add(objDs.Tables(0).Rows(i)("RecipientName"))
+                itmX.SubItems.Add(objDs.Tables(0).Rows(i)("RecipientName").ToString())
                 ' IDRecipient goes into the third column, which the designer gives zero width, so
                 ' it stays hidden; btnOK_Click reads it back as SubItems(2).
                 itmX.SubItems.Add(objDs.Tables(0).Rows(i)("IDRecipient"))
@@ -73,16 +73,32 @@ Public Class FormListEmployee
                 Me.Hide()
                 Call ObjFrm.ShowInformationRecipient(RecipientID)
                 Call ObjFrm.ShowForm(FrmRecipientDataEntries)
+                ObjFrm.treenode.BackColor = System.Drawing.Color.AliceBlue
+                ObjFrm.SearchNode(ObjFrm.changeSSN_out(SSNRe), FormMain.TreeView)
             Else
                 MsgBox("Please select a Employee to work on !")
                 ListRecipient.Focus()
             End If
-            ObjFrm.treenode.BackColor = System.Drawing.Color.AliceBlue
-            ObjFrm.SearchNode(ObjFrm.changeSSN_out(SSNRe), FormMain.TreeView)
         Catch ex As Exception
+            MsgBox("Error: " & ex.Source & ": " & ex.Message, , "Error !!")
         End Try
 
     End Sub
+    Private Function EscapeLike(ByVal value As String) As String
+        Dim sb As New System.Text.StringBuilder()
+        For Each c As Char In value
+            Select Case c
+                Case "["c, "]"c, "*"c, "%"c
+                    sb.Append("[").Append(c).Append("]")
+                Case "'"c
+                    sb.Append("''")
+                Case Else
+                    sb.Append(c)
+            End Select
+        Next
+        Return sb.ToString()
+    End Function
+
     Function selected_row() As Boolean
         Dim i As Integer
         selected_row = False
@@ -118,12 +134,12 @@ Public Class FormListEmployee
             If tb_search.Text <> String.Empty Then
                 ' Quotes are doubled to keep the typed text inside the RowFilter literal, e.g.
                 ' O'Brien becomes 'O''Brien'; the % on both sides makes it a substring match.
-                s_Filte = "RecipientSocialSecurityNumber LIKE '%" & Trim(tb_search.Text).Replace("'", "''") & "%' or RecipientIdentificationNumber like '%" & Trim(tb_search.Text).Replace("'", "''") & "%'   "
+                s_Filte = "RecipientSocialSecurityNumber LIKE '%" & EscapeLike(Trim(tb_search.Text)) & "%' or RecipientIdentificationNumber like '%" & EscapeLike(Trim(tb_search.Text)) & "%'   "
             End If
         Else
             ObjFrm.s = "select * from Recipient where IDFILER = " & ObjFrm.IDFile & " order by RecipientName"
             If tb_search.Text <> String.Empty Then
-                s_Filte = "RecipientName LIKE '%" & tb_search.Text.Trim.Replace("'", "''") & "%'"
+                s_Filte = "RecipientName LIKE '%" & EscapeLike(tb_search.Text.Trim) & "%'"
             End If
         End If
         Call ObjFrm.FillData(ObjFrm.ds, ObjFrm.s)
