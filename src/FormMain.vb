@@ -44,8 +44,8 @@ Partial Public Class FormMain
      SetLastError:=True, CharSet:=CharSet.Ansi)> _
     Private Shared Function HTMLHelp_BaseCall(ByVal hWnd As Integer, _
          <MarshalAs(UnmanagedType.VBByRefStr)> ByRef lpHelpFile As String, _
-           ByVal wCommand As Long, _
-           ByVal dwData As Long) As Long
+           ByVal wCommand As Integer, _
+           ByVal dwData As Integer) As Integer
     End Function
 
     Dim f As Form
