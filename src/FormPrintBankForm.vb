@@ -8,12 +8,9 @@ Public Class FormPrintBankForm
             PrintFrm.sourcefile = Application.StartupPath & "\Databases\SolleRex.pdf"
             ObjFrm.startprocessoutfrmmain()
             PrintFrm.CreateFolderifNone()
-            ' For 3UP and 4UP, namelink is set only when W2 is ticked; otherwise it keeps its
-            ' earlier value.
+            ' For 3UP and 4UP, namelink is the copy name used as a prefix.
             If cbbCopys.Text = "3UP" Or cbbCopys.Text = "4UP" Then
-                If FormW2.Checked Then
-                    PrintFrm.namelink = cbbCopys.Text & "-"
-                End If
+                PrintFrm.namelink = cbbCopys.Text & "-"
 
             Else
                 ' The sixth character of the copy name becomes the suffix, so an item named "Copy
@@ -51,6 +48,7 @@ Public Class FormPrintBankForm
         Catch ex As Exception
             ' Every exit path must call finishprocessoutmain to pair with startprocessoutfrmmain.
             ObjFrm.finishprocessoutmain()
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Message!!!")
         End Try
 
     End Sub
@@ -94,7 +92,7 @@ Public Class FormPrintBankForm
                 Next
             Next
         Catch ex As Exception
-            ObjFrm.finishprocessoutmain()
+            Throw
         End Try
     End Sub
     Private Sub PrintallcopyExceptCopyABlank(ByVal codeform As String)
@@ -144,7 +142,7 @@ Public Class FormPrintBankForm
                 End Try
             Next
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
     Private Function Checked() As String()
@@ -210,10 +208,10 @@ Public Class FormPrintBankForm
             For Each sPrinter In System.Drawing.Printing.PrinterSettings.InstalledPrinters
                 ComboName.Items.Add(sPrinter)
             Next
-            ' Needs at least two installed printers; with fewer this throws and the rest of Load
-            ' is skipped. The change also fires ComboName_SelectedIndexChanged, which stores the
+            ' Selects the second installed printer, or the only one when just one is installed.
+            ' The change also fires ComboName_SelectedIndexChanged, which stores the
             ' printer name.
-            ComboName.SelectedIndex = 1
+            ComboName.SelectedIndex = Math.Min(1, ComboName.Items.Count - 1)
 
             txtMarginLeft.Text = "0.00"
             txtMarginTop.Text = "0.00"
