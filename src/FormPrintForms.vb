@@ -145,7 +145,7 @@ Public Class FormPrintForms
         Next
         ' Setting the index raises SelectedIndexChanged, which stores the chosen printer in
         ' ObjFrm.nameprinter.
-        ComboName.SelectedIndex = 1
+        ComboName.SelectedIndex = Math.Min(1, ComboName.Items.Count - 1)
     End Sub
 
     Private Sub cbbCopys_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbbCopys.Click
