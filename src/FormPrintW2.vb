@@ -61,6 +61,7 @@ Public Class FormPrintW2
                         PrintFrm.Employer_EmployeeCopy(countchecked)
                     ElseIf RadioBlank.Checked Then
                         PrintFrm.Blank_CopyW2(1, "W2" + PrintFrm.namelink)
+                        PrintFrm.sourcefile = Application.StartupPath + "\Databases\SolleRex.pdf"
                     ElseIf RadioPreFormatted.Checked Then
                     End If
                 End If
@@ -118,10 +119,11 @@ Public Class FormPrintW2
             lb_name.Text = ""
 
         Catch ex As Exception
-            ' Any failure only hides the panel and clears the name; nothing is shown to the user.
+            ' Any failure hides the panel, clears the name and shows the error message.
             lb_name.Text = ""
             GroupBox1.Visible = False
             GroupBox1.Update()
+            MsgBox(ex.Message)
         End Try
   End Sub
 
@@ -150,9 +152,8 @@ Public Class FormPrintW2
             For Each printername As String In System.Drawing.Printing.PrinterSettings.InstalledPrinters
                 ComboName.Items.Add(printername)
             Next
-            ' With fewer than two installed printers this throws. The empty Catch then skips the
-            ' margin reset and the ChekAllCopy enable below.
-            ComboName.SelectedIndex = 1
+            ' Selects the second installed printer, or the only one when just one is installed.
+            ComboName.SelectedIndex = Math.Min(1, ComboName.Items.Count - 1)
             txtMarginLeft.Text = "0.00"
             txtMarginTop.Text = "0.00"
             ChekAllCopy.Enabled = True
@@ -235,8 +236,8 @@ Public Class FormPrintW2
             For Each printername As Printer In Printers
                 ComboName.Items.Add(printername.DeviceName)
             Next
-            ' This has the same fewer-than-two-printers failure as the Load handler.
-            ComboName.SelectedIndex = 1
+            ' Selects the second printer, or the only one, as the Load handler does.
+            ComboName.SelectedIndex = Math.Min(1, ComboName.Items.Count - 1)
         Catch ex As Exception
 
         End Try
