@@ -53,12 +53,15 @@ Public Class FormPrinterSetup
                 GroupBox2.Update()
                 System.Threading.Thread.Sleep(1000)
                 Label1.Text = "Form(s) Printing is completed"
+                Label1.Refresh()
                 System.Threading.Thread.Sleep(2500)
             Catch ex As Exception
 
             End Try
             Me.Close()
         Catch ex As Exception
+            Write_Error(Now & " ;FormPrinterSetup.btnOK_Click() ; " & ex.Message)
+            MsgBox(ex.Message)
             GroupBox2.Visible = False
             FormMain.pbTaskProgress.Visible = False
         End Try
@@ -172,6 +175,7 @@ Public Class FormPrinterSetup
                 End If
                 finishprocessoutmain()
             Catch ex As Exception
+                Throw
             End Try
         Catch ex As Exception
             finishprocessoutmain()
@@ -183,9 +187,8 @@ Public Class FormPrinterSetup
         Try
             ComboName.Items.Clear()
             ComboPrint()
-            ' Needs at least two printers. Otherwise the error is swallowed and nothing is
-            ' selected.
-            ComboName.SelectedIndex = 1
+            ' The second printer, or the only one when just one is installed.
+            ComboName.SelectedIndex = Math.Min(1, ComboName.Items.Count - 1)
         Catch ex As Exception
 
         End Try
