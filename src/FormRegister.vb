@@ -25,7 +25,7 @@ Public Class FormRegister
                 Call createUserAccount()
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Error")
         End Try
     End Sub
 
@@ -44,13 +44,13 @@ Public Class FormRegister
         ObjFrm.FillDataDT(ObjFrm.dt, ObjFrm.s)
         If ObjFrm.dt.Rows.Count <= 0 Then
             ObjFrm.s = "insert into Login values ('" & UserName.Text.Replace("'", "''") & "', '" & Password.Text.Replace("'", "''") & "', '" & "Yes" & "')"
-            ObjFrm.executesql(ObjFrm.s)
+            If Not ObjFrm.executesql(ObjFrm.s) Then Throw New Exception("The account could not be saved.")
             MsgBox("Registration is Ok. Please remember your login info to access the software later.", MsgBoxStyle.Information, "Message!!!")
             Me.Hide()
             FormMain.SplitFrm.Panel2.Controls.Clear()
         Else
             ObjFrm.s = "insert into Login values ('" & UserName.Text.Replace("'", "''") & "', '" & Password.Text.Replace("'", "''") & "', '" & "No" & "')"
-            ObjFrm.executesql(ObjFrm.s)
+            If Not ObjFrm.executesql(ObjFrm.s) Then Throw New Exception("The account could not be saved.")
             MsgBox("Create Account is sucessfully!")
             UserName.Text = ""
             Password.Text = ""
