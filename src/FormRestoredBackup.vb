@@ -64,7 +64,7 @@ Public Class FormRestoredBackup
                     Dim Listview As ListViewItem
                     listlines = DirDrive.Path & "\" & gettfile
                     Dim file As FileInfo = My.Computer.FileSystem.GetFileInfo(listlines)
-                    Dim reader As StreamReader = New StreamReader(listlines)
+                    Using reader As StreamReader = New StreamReader(listlines)
                     tenbang = Split(gettfile, " ")(0)
                     path = DirDrive.Path & "\" & DirDrive.Text & "\" & gettfile
 
@@ -76,7 +76,7 @@ Public Class FormRestoredBackup
                             Listview.SubItems.Add((Split(idfiler, "|")(0)))
                         End If
                     End If
-                    reader.Close()
+                    End Using
                     gettfile = Dir()
                 Loop
             Catch
@@ -92,6 +92,7 @@ Public Class FormRestoredBackup
             reader = New StreamReader(files)
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
 
         Dim gia As Integer = 0
@@ -187,8 +188,9 @@ Public Class FormRestoredBackup
                             .Maximum = .Maximum + 5
                         End With
                     End Try
+                    tenfile = Dir(s & "\" & "*.eas", vbNormal)
                     Do Until (tenfile = "")
-                        If InStr(1, tenfile, Listfiler.CheckedItems.Item(i).SubItems(1).Text, 1) Then
+                        If StrComp(tenfile, Listfiler.CheckedItems.Item(i).Text & ".eas", CompareMethod.Text) = 0 Then
                             Dim file As FileInfo = My.Computer.FileSystem.GetFileInfo(s & "\" & tenfile)
                             file.IsReadOnly = False
                             Kill(s & "\" & tenfile)
@@ -312,13 +314,13 @@ Public Class FormRestoredBackup
                     sFileTxt = sFileTxt & (codeforms & ";")
                     For st As Integer = 0 To dsFileForm.Tables(0).Columns.Count - 1
                         Dim temp As String = ""
-                        temp = Replace(dsFileForm.Tables(0).Rows(0)(st).ToString.Trim, vbCrLf, "||")
+                        temp = Replace(dsFileForm.Tables(0).Rows(j)(st).ToString.Trim, vbCrLf, "||")
                         sFileTxt = sFileTxt & temp & ";"
 
                     Next st
                     sFileTxt = sFileTxt & vbCrLf
-                    dsFileForm.Tables(0).Columns.Clear()
                 Next j
+                dsFileForm.Tables(0).Columns.Clear()
             Next iform
 
             sFileTxt = Mid(sFileTxt, 1, Len(sFileTxt) - 1)
@@ -339,6 +341,7 @@ Public Class FormRestoredBackup
             w3file = My.Computer.FileSystem.GetFileInfo(filefinish)
             w3file.IsReadOnly = True
         Catch ex As Exception
+            Throw
         End Try
     End Sub
 
@@ -411,12 +414,13 @@ Public Class FormRestoredBackup
                             End With
                         End Try
                         System.Threading.Thread.Sleep(50)
+                        tenfile = Dir(files, vbNormal)
                         Do Until (tenfile = "")
                             Dim path As String = Me.DirDrive.Path & "\" & tenfile
                             Dim file As FileInfo = My.Computer.FileSystem.GetFileInfo(path)
                             file.IsReadOnly = False
-                            If InStr(1, tenfile, Listfiler.CheckedItems.Item(i).SubItems(0).Text, 1) Then
-                                Dim reader As StreamReader = New StreamReader(path)
+                            If StrComp(tenfile, Listfiler.CheckedItems.Item(i).Text & ".eas", CompareMethod.Text) = 0 Then
+                                Using reader As StreamReader = New StreamReader(path)
                                 Dim line As String
                                 Dim tenbang
                                 Dim sql
@@ -473,7 +477,7 @@ Public Class FormRestoredBackup
                                     cmd.CommandText = "insert into " & tenbang & "( " & rinh & " ) values (" & strvalue & ")"
                                     cmd.ExecuteNonQuery()
                                 Loop
-                                reader.Close()
+                                End Using
                                 Exit Do
                             End If
                             tenfile = Dir()
@@ -490,6 +494,7 @@ Public Class FormRestoredBackup
             ObjFrm.finishprocessoutmain()
         Catch ex As Exception
             ObjFrm.finishprocessoutmain()
+            MsgBox("Error: " & ex.Message, , "Message")
         End Try
 
     End Sub
