@@ -103,7 +103,7 @@ Partial Public Class FormTransmitter2
 
         Try
             ' Rows(0) below throws when no Filer row matches IDFile; the Catch then logs it and
-            ' the user sees no message.
+            ' tells the user the file could not be created.
             s = "select * from Filer where idFiler =" & IDFile
 
             FillData(ds, s)
@@ -130,7 +130,7 @@ Partial Public Class FormTransmitter2
             End If
 
             ' Saving runs before CreateEfile; if the save throws, no file is built and the error
-            ' is only logged.
+            ' is logged and shown to the user.
             Call save_updatetransmittal()
 
             If CreateEfile() Then
@@ -155,6 +155,7 @@ Partial Public Class FormTransmitter2
 
         Catch ex As Exception
             ObjFrm.Write_Error(Now & "; TRANSMITTER2.CmdEfile_Click; " & ex.Message)
+            MsgBox("Efile data cant not be created!" & vbCrLf & ex.Message, MsgBoxStyle.Critical)
         End Try
 
     End Sub
