@@ -1,6 +1,7 @@
 Imports System.Drawing.Printing
 Public Class FormViewCopy
     Dim ExecuteAdobe As String = "AcroRd32.exe"
+    Dim copyBuilt As Boolean = False
 
     Public Sub openfilePDF()
         Try
@@ -20,13 +21,17 @@ Public Class FormViewCopy
             ' This is opened only after showcopy has closed the PDF built under namePDFcopy.
             nameFull = Application.StartupPath & "\Databases\" & namePDFcopy & ".pdf"
 
-            PdfViewer1.SelectFile(nameFull)
+            If copyBuilt Then
+                PdfViewer1.SelectFile(nameFull)
+            End If
         Catch ex As Exception
             Write_Error(Now & " ;" & "FormViewCopy.openfilePDF() ; " & ex.Message)
         End Try
     End Sub
 
     Public Sub showcopy()
+        Dim pdfOpen As Boolean = False
+        copyBuilt = False
         Try
             CreateFolderifNone()
             Dim DS1 As New DataSet
@@ -42,11 +47,12 @@ Public Class FormViewCopy
                 ' namefrm is overwritten with the node text, so the W2 check below follows the
                 ' tree.
                 namefrm = treenode.Text
-                sql = "Select * From Filer As F, Recipient As R, " & namefrm & " Where F.IDFILER=R.IDFILER And F.IDFILER=[" & namefrm & "].IDFILER And [" & namefrm & "].IDFORM=" & numbrecep & " And R.IDRECIPIENT=" & IDRecip
+                sql = "Select * From Filer As F, Recipient As R, [" & namefrm & "] Where F.IDFILER=R.IDFILER And F.IDFILER=[" & namefrm & "].IDFILER And [" & namefrm & "].IDFORM=" & numbrecep & " And R.IDRECIPIENT=" & IDRecip
             End If
             FormMain.SplitFrm.Panel2.Controls.Clear()
             FillData(DS1, sql)
             NewSimplePDF(namePDFcopy)
+            pdfOpen = True
             If namefrm = "W2" Then
                 ' The 3-up and 4-up W2 layouts take the whole data set. Other layouts start at row
                 ' 0.
@@ -58,9 +64,15 @@ Public Class FormViewCopy
             Else
                 PDF_FromDB(DS1, 0)
             End If
+            pdfOpen = False
             ClosePdf()
+            copyBuilt = True
         Catch ex As Exception
             Write_Error(Now & " ;" & "FormViewCopy.showcopy() ; " & ex.Message)
+            If pdfOpen Then
+                pdfOpen = False
+                ClosePdf()
+            End If
         End Try
     End Sub
 
@@ -85,17 +97,17 @@ Public Class FormViewCopy
             Catch
             End Try
         Next NamePrinting
-        If ComboName.Items.Count > 1 Then
-            ' Setting the index also sets nameprinter through SelectedIndexChanged. With one
-            ' printer or none, nameprinter keeps its earlier value.
-            ComboName.SelectedIndex = 1
+        If ComboName.Items.Count > 0 Then
+            ' Setting the index also sets nameprinter through SelectedIndexChanged: the second
+            ' printer, or the only one. With no printer, nameprinter keeps its earlier value.
+            ComboName.SelectedIndex = Math.Min(1, ComboName.Items.Count - 1)
         End If
     End Sub
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
         Try
             PrintFormPDF(namePDFcopy, nameprinter)
         Catch ex As Exception
-
+            Write_Error(Now & " ;" & "FormViewCopy.btnOK_Click() ; " & ex.Message)
         End Try
     End Sub
 
