@@ -120,7 +120,7 @@ Partial Public Class Frm1096
         C1098C.Text = C_1098C
         C1098E.Text = C_1098E
         C1098T.Text = C_1098T
-        C1098.Text = C_1099A
+        C1099A.Text = C_1099A
         C1099B.Text = C_1099B
         C1099C.Text = C_1099C
         C1099CAP.Text = C_1099CAP
@@ -248,8 +248,9 @@ Partial Public Class Frm1096
                         sql += " and idrecipient = " & dtCheck.Rows(i)("idrecipient").ToString
                         sql += " and idform = " & dtCheck.Rows(i)("idform").ToString
                     End If
-                    ' Errors are swallowed, so the return is then judged by whatever dt_w2gdata
-                    ' already holds.
+                    ' Errors are swallowed; rows from the previous return are cleared first, so
+                    ' a failed query leaves the return uncounted.
+                    dt_w2gdata.Clear()
                     Try
                         ObjFrm.FillDataDT(dt_w2gdata, sql)
                         ObjFrm.Recieve_1096(ObjFrm.IDFile)
