@@ -49,8 +49,11 @@ Partial Public Class Frm1096
                     ' Statements run one per column in column order with no surrounding
                     ' transaction. If one throws, the outer Catch ends the loop: columns before it
                     ' stay reset in the database and the rest keep their old values.
-                    ObjFrm.executesql(strq)
-                    cnt1096.Close()
+                    Try
+                        ObjFrm.executesql(strq)
+                    Finally
+                        cnt1096.Close()
+                    End Try
                 Next
             End If
         Catch ex As Exception
