@@ -9,7 +9,7 @@ Public Class Frm1098
             ' the shared save routine.
             ObjFrm.bt_save_Form(IDFORM, ObjFrm.treenode.Text)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     Private Sub Reset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Reset.Click
