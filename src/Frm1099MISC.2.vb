@@ -287,7 +287,6 @@ Partial Public Class Frm1099MISC
     End Sub
 
     Private Sub StateNo_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles StateNo.LostFocus
-        ObjFrm.change_number(StateTaxWithheld1)
         ObjFrm.CTL_LOSTFOCUS_COLOR_FORM(StateNo)
     End Sub
 
