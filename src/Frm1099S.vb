@@ -215,7 +215,7 @@ Public Class Frm1099S
 
     Private Sub AddressOrLegalDescription_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles AddressOrLegalDescription.KeyPress
         If Asc(e.KeyChar) = 13 Then
-            System.Windows.Forms.SendKeys.Send("{^}{Enter}")
+            System.Windows.Forms.SendKeys.Send("^{Enter}")
         End If
     End Sub
 
