@@ -578,6 +578,7 @@ Partial Class Frm1099SA
 		Me.MAMSA.Font = New System.Drawing.Font("Courier New", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.MAMSA.ForeColor = System.Drawing.Color.Blue
 		Me.MAMSA.Location = New System.Drawing.Point(413, 248)
+		Me.MAMSA.MaxLength = 1
 		Me.MAMSA.Multiline = True
 		Me.MAMSA.Name = "MAMSA"
 		Me.MAMSA.Size = New System.Drawing.Size(20, 20)

@@ -129,6 +129,7 @@ Partial Public Class Frm1099SA
         ElseIf (Asc(e.KeyChar) = 19 Or Asc(e.KeyChar) = 27 Or Asc(e.KeyChar) = 13) Then
             'Do nothing
         Else
+            e.KeyChar = Chr(88)
             ' HSA, ArcherMSA and MAMSA exclude each other. Marking any one clears the other two,
             ' both on a key press and on a left click.
             Me.ArcherMSA.Text = ""
@@ -159,6 +160,7 @@ Partial Public Class Frm1099SA
         ElseIf (Asc(e.KeyChar) = 19 Or Asc(e.KeyChar) = 27 Or Asc(e.KeyChar) = 13) Then
             'Do nothing
         Else
+            e.KeyChar = Chr(88)
             Me.ArcherMSA.Text = ""
             Me.MAMSA.Text = ""
             Me.HSA.Text = ObjFrm.mouse_click(Me.HSA.Text)
@@ -189,6 +191,7 @@ Partial Public Class Frm1099SA
         ElseIf (Asc(e.KeyChar) = 19 Or Asc(e.KeyChar) = 27 Or Asc(e.KeyChar) = 13) Then
             'Do nothing
         Else
+            e.KeyChar = Chr(88)
             Me.HSA.Text = ""
             Me.MAMSA.Text = ""
             Me.ArcherMSA.Text = ObjFrm.mouse_click(Me.ArcherMSA.Text)
