@@ -310,7 +310,7 @@ Partial Class Frm5498
         Me.Year.Font = New System.Drawing.Font("Courier New", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Year.ForeColor = System.Drawing.Color.Blue
         Me.Year.Location = New System.Drawing.Point(525, 346)
-        Me.Year.MaxLength = 5
+        Me.Year.MaxLength = 4
         Me.Year.Name = "Year"
         Me.Year.Size = New System.Drawing.Size(42, 17)
         Me.Year.TabIndex = 21
