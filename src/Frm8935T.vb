@@ -18,9 +18,9 @@ Public Class Frm8935T
     End Sub
     Public Sub fillform8935t()
 
+        Dim conn As New OleDb.OleDbConnection
         Try
             Dim cntRows As Integer
-            Dim conn As New OleDb.OleDbConnection
             conn = objfrm.conn.Connect
 
             ' A failed Open is ignored here; the first query then throws and the outer handler
@@ -88,6 +88,8 @@ Public Class Frm8935T
             conn.Close()
 
         Catch msg As Exception
+        Finally
+            conn.Close()
         End Try
 
     End Sub
@@ -103,8 +105,8 @@ Public Class Frm8935T
     End Sub
 
     Private Sub NumberofForms8935Transmitted_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles NumberofForms8935Transmitted.KeyPress
-        ' Allows digits and character codes 19 and 27; everything else is blocked.
-        If (Asc(e.KeyChar) >= 48 And Asc(e.KeyChar) <= 57) Then
+        ' Allows digits, backspace and character codes 19 and 27; everything else is blocked.
+        If (Asc(e.KeyChar) >= 48 And Asc(e.KeyChar) <= 57) Or Asc(e.KeyChar) = 8 Then
             GoTo maintext
         ElseIf Asc(e.KeyChar) = 19 Or Asc(e.KeyChar) = 27 Then
             GoTo maintext
