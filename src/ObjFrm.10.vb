@@ -40,6 +40,7 @@ Partial Module ObjFrm
                 lvi.SubItems.Add(dtv(i)("IdRecipient"))
                 ListRecipient.Items.Add(lvi)
             Next
+            con.Close()
 
         Catch ex As Exception
             Write_Error(Now & " Objform;ShowListRecipient_IdRecipient() ; " & ex.Message)
@@ -95,6 +96,7 @@ Partial Module ObjFrm
             con.Close()
 
         Catch ex As Exception
+            Throw
         End Try
     End Sub
     ''' <summary>
