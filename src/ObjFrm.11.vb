@@ -164,6 +164,7 @@ Partial Module ObjFrm
                 Count = Count + 1
                 Sheet.Rows = ""
             Next Sheet
+            If Count < 2 Then excel_app.Worksheets.Add()
 
             'Export Data to Excel
             Call FillDataDT(dtexport, s)
@@ -184,6 +185,14 @@ Partial Module ObjFrm
             Return True
 
         Catch ex As Exception
+            If excel_app IsNot Nothing Then
+                Try
+                    excel_app.DisplayAlerts = False
+                    excel_app.Quit()
+                Catch
+                End Try
+                excel_app = Nothing
+            End If
             Return False
         End Try
     End Function
@@ -248,13 +257,13 @@ Partial Module ObjFrm
         top = 0
         numbWage = 0
         numbtranmital = 0
+        Dim cnFile As New OleDbConnection
         Try
             Dim Cmd As New OleDbCommand
             da = New OleDbDataAdapter
             Dim ds As New DataSet
             ds.Clear()
 
-            Dim cnFile As New OleDbConnection
             cnFile = conn.Connect
             cnFile.Open()
             s = "select * from FILER where idfiler = " & IDFile
@@ -309,6 +318,8 @@ Partial Module ObjFrm
             ' A partly built tree is still expanded on error.
             tree.ExpandAll()
             Write_Error(Now & " ;Formmain.Init_TreeViewEfileW21() ; " & ex.Message)
+        Finally
+            cnFile.Close()
         End Try
     End Sub
     Public Sub open_allfiler()

@@ -46,6 +46,11 @@ Namespace Global.Microsoft.Office.Interop.Excel
             End Get
         End Property
 
+        ''' <summary>
+        ''' The stand-in asks nothing, so this only keeps the value.
+        ''' </summary>
+        Public Property DisplayAlerts As Boolean = True
+
         Public ReadOnly Property Version As String
             Get
                 Return "12.0"
@@ -180,6 +185,13 @@ Namespace Global.Microsoft.Office.Interop.Excel
                 Return New Worksheet(_wb, _wb.Book.GetSheetAt(CInt(Index) - 1))
             End Get
         End Property
+
+        ''' <summary>
+        ''' A new empty sheet after the last one.
+        ''' </summary>
+        Public Function Add() As Worksheet
+            Return New Worksheet(_wb, _wb.Book.CreateSheet())
+        End Function
 
         Public ReadOnly Property Count As Integer
             Get
