@@ -112,9 +112,9 @@ Partial Module ObjFrm
         End If
     End Function
     Public Sub savetextfile(ByVal strFILENAME As String, ByVal s As String)
-        ' The file is made writable before it is opened for append. SetAttr throws if the file
-        ' does not exist yet.
-        SetAttr(strFILENAME, vbNormal)
+        ' An existing file is made writable before it is opened for append; a missing file is
+        ' created by the append.
+        If File.Exists(strFILENAME) Then SetAttr(strFILENAME, vbNormal)
         Dim fs As New FileStream(strFILENAME, FileMode.Append, FileAccess.Write)
         Dim sr As New StreamWriter(fs)
         Try
@@ -320,6 +320,7 @@ Partial Module ObjFrm
             End If
         Catch ex As Exception
             Write_Error(Now & " ; ObjectForms;checkexitFilerORec() ; " & ex.Message)
+            Return True
 
         End Try
     End Function
