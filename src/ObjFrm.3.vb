@@ -92,7 +92,7 @@ Partial Module ObjFrm
         If (str <> "") And (Left(str, 1) <> "(") Then
             ' Everything after the sixth character becomes the last group. For example,
             ' "7035551234" becomes "(703) 555-1234".
-            changphone_out = "(" + Left(str, 3) + ") " + Mid(str, 4, 3) + "-" + Right(str, Len(str) - 6)
+            changphone_out = "(" + Left(str, 3) + ") " + Mid(str, 4, 3) + "-" + Mid(str, 7)
         Else
             changphone_out = str
         End If
@@ -199,8 +199,8 @@ Partial Module ObjFrm
     End Sub
 
     Sub FillData(ByRef ds As DataSet, ByVal s As String)
+        Dim con As New OleDbConnection
         Try
-            Dim con As New OleDbConnection
             Dim cmd As OleDbCommand
 
             Dim da As OleDbDataAdapter
@@ -227,14 +227,16 @@ Partial Module ObjFrm
             ' Errors are logged and never reach the caller, so ds may still hold its earlier
             ' contents.
             Write_Error(Now & " Objform" & ";" & "FillData() ; " & ex.Message)
+        Finally
+            con.Close()
         End Try
 
 
     End Sub
     Sub FillDataDT(ByRef dt As DataTable, ByVal s As String)
+        'tao connection
+        Dim con As New OleDbConnection
         Try
-            'tao connection
-            Dim con As New OleDbConnection
             Dim cmd As OleDbCommand
 
             Dim da As OleDbDataAdapter
@@ -258,6 +260,8 @@ Partial Module ObjFrm
             con.Close()
         Catch ex As Exception
             Write_Error(Now & " Objform" & ";" & "FillDataDT() ; " & ex.Message)
+        Finally
+            con.Close()
         End Try
     End Sub
 
@@ -410,6 +414,8 @@ Partial Module ObjFrm
         Catch ex As Exception
             Write_Error(Now & " Objform;" & "ShowInformationFiler() ; " & ex.Message)
 
+        Finally
+            If con IsNot Nothing Then con.Close()
         End Try
 
     End Sub
