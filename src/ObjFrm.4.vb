@@ -42,13 +42,12 @@ Partial Module ObjFrm
                 Dim txt As New TextBox
                 If name = "RecipientFirstName" Then
                     ' The split only runs when RecipientName has text. If RecipientName is empty,
-                    ' all three name boxes are blanked, even when separate name columns hold
-                    ' values.
+                    ' the three name boxes show the separate name columns as stored.
                     If ds.Tables(0).Rows(0).Item("RecipientName").ToString = "" Then
                         ' Passing 1 searches nested containers too. The result is assigned to a
                         ' TextBox, so a control of another type with this name throws.
                         txt = frRe.Controls.Find("RecipientFirstName", 1)(0)
-                        txt.Text = ""
+                        txt.Text = ds.Tables(0).Rows(0).Item("RecipientFirstName").ToString
                     ElseIf ds.Tables(0).Rows(0).Item("RecipientFirstName").ToString = "" Then
                         txt = frRe.Controls.Find("RecipientFirstName", 1)(0)
                         Dim arr() As String
@@ -66,14 +65,14 @@ Partial Module ObjFrm
                 ElseIf name = "RecipientMiddleName" Then
                     If ds.Tables(0).Rows(0).Item("RecipientName").ToString = "" Then
                         txt = frRe.Controls.Find("RecipientMiddleName", 1)(0)
-                        txt.Text = ""
+                        txt.Text = ds.Tables(0).Rows(0).Item("RecipientMiddleName").ToString
                     ElseIf ds.Tables(0).Rows(0).Item("RecipientMiddleName").ToString = "" Then
                         txt = frRe.Controls.Find("RecipientMiddleName", 1)(0)
                         Dim arr() As String
                         Dim Opstring As String
                         Opstring = ds.Tables(0).Rows(0).Item("RecipientName").ToString
                         arr = Split(Opstring, " ")
-                        If arr.Length = 2 Then
+                        If arr.Length <= 2 Then
                             txt.Text = ""
                         Else
                             txt.Text = arr(1)
@@ -85,14 +84,16 @@ Partial Module ObjFrm
                 ElseIf name = "RecipientLastName" Then
                     If ds.Tables(0).Rows(0).Item("RecipientName").ToString = "" Then
                         txt = frRe.Controls.Find("RecipientLastName", 1)(0)
-                        txt.Text = ""
+                        txt.Text = ds.Tables(0).Rows(0).Item("RecipientLastName").ToString
                     ElseIf ds.Tables(0).Rows(0).Item("RecipientLastName").ToString = "" Then
                         txt = frRe.Controls.Find("RecipientLastName", 1)(0)
                         Dim arr() As String
                         Dim Opstring As String
                         Opstring = ds.Tables(0).Rows(0).Item("RecipientName").ToString
                         arr = Split(Opstring, " ")
-                        If arr.Length = 2 Then
+                        If arr.Length = 1 Then
+                            txt.Text = ""
+                        ElseIf arr.Length = 2 Then
                             txt.Text = arr(1)
                         Else
                             txt.Text = arr(2)
@@ -253,9 +254,9 @@ Partial Module ObjFrm
                                                             txt.Text = changeEIN_out(ds.Tables(0).Rows(0).Item("RecipientSocialSecurityNumber").ToString)
                                                         End If
                                                     ElseIf txt.Name = "RecipientTelephone" Then
-                                                        txt.Text = changphone_out(txt.Text)
+                                                        txt.Text = changphone_out(ds.Tables(0).Rows(0).Item(i).ToString)
                                                     ElseIf txt.Name = "RecipientFax" Then
-                                                        txt.Text = changphone_out(txt.Text)
+                                                        txt.Text = changphone_out(ds.Tables(0).Rows(0).Item(i).ToString)
                                                     ElseIf txt.Name = "FilerSocialSecurityNumber" Then
                                                         If ds.Tables(0).Rows(0).Item("FilerSocialSecurityNumber").ToString <> "" Then
                                                             txt.Text = changeSSN_out(ds.Tables(0).Rows(0).Item("FilerSocialSecurityNumber").ToString)
@@ -269,9 +270,9 @@ Partial Module ObjFrm
                                                             txt.Text = changeSSN_out(ds.Tables(0).Rows(0).Item("FilerSocialSecurityNumber").ToString)
                                                         End If
                                                     ElseIf txt.Name = "FilerTelephone" Then
-                                                        txt.Text = changphone_out(txt.Text)
+                                                        txt.Text = changphone_out(ds.Tables(0).Rows(0).Item(i).ToString)
                                                     ElseIf txt.Name = "FilerFax" Then
-                                                        txt.Text = changphone_out(txt.Text)
+                                                        txt.Text = changphone_out(ds.Tables(0).Rows(0).Item(i).ToString)
                                                     Else
                                                         txt.Text = ds.Tables(0).Rows(0).Item(i).ToString
                                                     End If
