@@ -12,7 +12,6 @@ Partial Module ObjFrm
     Public Sub BlankForm(ByVal frm As Form)
         Try
             For Each panel As Control In FormMain.SplitFrm.Panel2.Controls
-                panel.Name = frm.Name
                 If panel.Name.Equals(frm.Name) Then
                     For Each control As Control In panel.Controls
                         Dim tabC As TabControl = New TabControl
@@ -254,7 +253,6 @@ Partial Module ObjFrm
             For Each Form As Control In FormMain.SplitFrm.Panel2.Controls
                 Dim Frm As Form = New Form
                 Frm.Name = "Frm" & name_frm
-                Form.Name = Frm.Name
                 If Form.Name.Equals(Frm.Name) Then
 
                     For Each Frm_conf As Control In Form.Controls
@@ -305,7 +303,6 @@ Partial Module ObjFrm
                         End If
 
                     Next
-                End If
                 ' If no box matched, the statement has no comma, Substring gets -1 and throws, and
                 ' the function returns False.
                 update = update.Substring(0, update.LastIndexOf(","))
@@ -317,6 +314,7 @@ Partial Module ObjFrm
                     Return True
                 Else
                     Return False
+                End If
                 End If
             Next
 
