@@ -27,7 +27,7 @@ Partial Module ObjFrm
                 ' Only these form codes get the withheld-tax step; every other code skips it.
                 Select Case sfrm
 
-                    Case "W2G", "1099R", "1099PATR", "1099OID", "1099MISC", "1099INT", "1099G", "F1099DIV", "1099B"
+                    Case "W2G", "1099R", "1099PATR", "1099OID", "1099MISC", "1099INT", "1099G", "1099DIV", "1099B"
                         countbox4(sfrm, dt, dtFrm1096)
 
                 End Select
@@ -126,6 +126,7 @@ Partial Module ObjFrm
 
                 ' Per-form counter column, e.g. sfrm "1099MISC" gives column C1099MISC.
                 Dim sField As Object = "C" & sfrm
+                sql = ""
 
                 If sfrm = "FormW2G" Then
 
@@ -149,9 +150,11 @@ Partial Module ObjFrm
 
                 End Try
 
-                Dim cmd As OleDbCommand = con.CreateCommand
-                cmd.CommandText = sql
-                cmd.ExecuteNonQuery()
+                If sql <> "" Then
+                    Dim cmd As OleDbCommand = con.CreateCommand
+                    cmd.CommandText = sql
+                    cmd.ExecuteNonQuery()
+                End If
                 ' Reached only when the update succeeds; if it throws, the outer Catch logs the
                 ' error and the connection stays open.
                 con.Close()
@@ -172,18 +175,20 @@ Partial Module ObjFrm
 
         Try
 
-            Dim bCheck As Boolean
+            Dim bCheck As Boolean = True
 
             If sfrm <> "FormW2G" Then
-                If dt.Rows(0).Item("Void") <> "X" Then
+                If dt.Rows(0).Item("Void").ToString <> "X" Then
                     ' ToString turns a null cell into "", so the empty-string test is what catches
                     ' nulls. IsDBNull of a string is never true.
                     bCheck = dt.Rows(0).Item(snamecontrol).ToString = "0" Or IsDBNull(dt.Rows(0).Item(snamecontrol).ToString) Or dt.Rows(0).Item(snamecontrol).ToString = ""
                     If bCheck = True Then
                     Else
                         ' Example: total "1500" and Rents "200.50" give '1299.5'. Val reads only
-                        ' the leading number, so text such as "abc" counts as 0.
-                        sql = "UPDATE 1096 SET TotalAmounReportedWithThisForm1096 ='" & Val(dttemp1096.Rows(0).Item("TotalAmounReportedWithThisForm1096")) - Val(dt.Rows(0).Item(snamecontrol).ToString) & "' WHERE IDFILER =" & IDFile
+                        ' the leading number, so text such as "abc" counts as 0. The cached total
+                        ' is lowered as well, so the form's next amount column subtracts from it.
+                        dttemp1096.Rows(0).Item("TotalAmounReportedWithThisForm1096") = Val(dttemp1096.Rows(0).Item("TotalAmounReportedWithThisForm1096").ToString) - Val(dt.Rows(0).Item(snamecontrol).ToString)
+                        sql = "UPDATE 1096 SET TotalAmounReportedWithThisForm1096 ='" & dttemp1096.Rows(0).Item("TotalAmounReportedWithThisForm1096").ToString & "' WHERE IDFILER =" & IDFile
 
                     End If
                 End If
@@ -200,9 +205,11 @@ Partial Module ObjFrm
 
             End If
 
-            Dim cmd As OleDbCommand = con.CreateCommand
-            cmd.CommandText = s
-            cmd.ExecuteNonQuery()
+            If bCheck = False Then
+                Dim cmd As OleDbCommand = con.CreateCommand
+                cmd.CommandText = sql
+                cmd.ExecuteNonQuery()
+            End If
         Catch ex As Exception
             Write_Error(Now & " Objform;countbox5() ; " & ex.Message)
         End Try
@@ -214,17 +221,16 @@ Partial Module ObjFrm
     Private Sub countbox4(ByVal sfrm As String, ByVal dt As DataTable, ByVal dttemp1096 As DataTable)
 
         Try
-            Dim bCheck As Boolean
+            Dim bCheck As Boolean = True
 
             If sfrm <> "FormW2G" Then
                 If dt.Rows(0).Item("Void").ToString <> "X" Then
-                    bCheck = dt.Rows(0).Item("FederalIncomeTaxWithheld").ToString = "0" Or IsDBNull(dt.Rows(0).Item("FederalIncomeTaxWithheld").ToString) Or dt.Rows(0).Item("FederalIncomeTaxWithheld").Value = ""
+                    bCheck = dt.Rows(0).Item("FederalIncomeTaxWithheld").ToString = "0" Or IsDBNull(dt.Rows(0).Item("FederalIncomeTaxWithheld").ToString) Or dt.Rows(0).Item("FederalIncomeTaxWithheld").ToString = ""
                     If bCheck = True Then
                     Else
-                        ' The subtraction here uses the raw total cell before Val. A null or
-                        ' non-numeric total therefore raises a conversion error, and the Catch
-                        ' logs it.
-                        sql = "UPDATE [1096] SET FederalIncomeTaxWithheld ='" & Val(dttemp1096.Rows(0).Item("FederalIncomeTaxWithheld") - Val(dt.Rows(0).Item("FederalIncomeTaxWithheld").ToString)) & "' WHERE IDFILER =" & IDFile
+                        ' The total cell is read through Val, so a null or non-numeric total
+                        ' counts as 0.
+                        sql = "UPDATE [1096] SET FederalIncomeTaxWithheld ='" & Val(dttemp1096.Rows(0).Item("FederalIncomeTaxWithheld").ToString) - Val(dt.Rows(0).Item("FederalIncomeTaxWithheld").ToString) & "' WHERE IDFILER =" & IDFile
                     End If
 
                 End If
@@ -238,9 +244,11 @@ Partial Module ObjFrm
 
             End If
 
-            Dim cmd As OleDbCommand = con.CreateCommand
-            cmd.CommandText = s
-            cmd.ExecuteNonQuery()
+            If bCheck = False Then
+                Dim cmd As OleDbCommand = con.CreateCommand
+                cmd.CommandText = sql
+                cmd.ExecuteNonQuery()
+            End If
         Catch ex As Exception
             Write_Error(Now & " Objform;countbox4() ; " & ex.Message)
         End Try
@@ -248,7 +256,7 @@ Partial Module ObjFrm
     End Sub
     ''' <summary>
     ''' Called when a form of type table is added. It raises the matching summary counts: W3 for W2,
-    ''' the 1096 counters, and 8935T for 8935. A summary row is created when it is missing. After
+    ''' the 1096 counters for every type except W2 and 8935, and 8935T for 8935. A summary row is created when it is missing. After
     ''' each checkeixtForm call, the code reads dsFrm.Tables(0).Rows(0) as that summary's row.
     ''' </summary>
     Public Sub Insert_UpdateW3_1096(ByVal table As String)
@@ -263,6 +271,7 @@ Partial Module ObjFrm
             If bCheck = True Then
                 If table = "W2" Then
                     sql = "UPDATE W3 SET TotalNumberOfFormsW2 ='" & Integer.Parse(dsFrm.Tables(0).Rows(0)("TotalNumberOfFormsW2")) + 1 & "' WHERE IDfiler =" & IDFile
+                    executesql(sql)
                 End If
             Else
                 InsertNewForm("W3", IDFile, 0, new_idform())
@@ -272,13 +281,12 @@ Partial Module ObjFrm
             s = "C" & table
             bCheck = checkeixtForm("1096")
             If bCheck = True Then
-                bCheck = s <> "CW2" Or s <> "C8935"
+                bCheck = s <> "CW2" And s <> "C8935"
                 If bCheck = True Then
 
-                    ' An empty total is written as 0. An empty per-form count below starts at 1
-                    ' instead.
+                    ' An empty total starts at 1, as does an empty per-form count below.
                     If dsFrm.Tables(0).Rows(0)("TotalNumberOfForms").ToString.Trim = "" Then
-                        stotal = "0"
+                        stotal = "1"
                     Else
                         ' Integer.Parse throws on text such as "3.0" or "abc". The Catch then logs
                         ' the error, and no update is run.
@@ -295,17 +303,16 @@ Partial Module ObjFrm
                     End If
                     sql = "UPDATE 1096 SET TotalNumberOfForms ='" & stotal.ToString & "'," & s & "= '" & sPartfix.ToString & "' WHERE IDFILER =" & IDFile
 
+                    Dim cmd As OleDbCommand = con.CreateCommand
+                    cmd.CommandText = sql
+                    cmd.ExecuteNonQuery()
                 End If
-
-                Dim cmd As OleDbCommand = con.CreateCommand
-                cmd.CommandText = sql
-                cmd.ExecuteNonQuery()
 
                 dsFrm.Tables(0).Columns.Clear()
             Else
                 InsertNewForm("1096", IDFile, 0, new_idform())
 
-                bCheck = s <> "CW2"
+                bCheck = s <> "CW2" And s <> "C8935"
                 If bCheck = True Then
 
                     ' The freshly inserted row is not in dsFrm, so it is read back before
@@ -342,7 +349,7 @@ Partial Module ObjFrm
             If bCheck = True Then
                 If table = "8935" Then
                     If dsFrm.Tables(0).Rows(0)("NumberofForms8935Transmitted").ToString.Trim = "" Then
-                        stotal = "0"
+                        stotal = "1"
                     Else
                         stotal = Integer.Parse(dsFrm.Tables(0).Rows(0)("NumberofForms8935Transmitted").ToString()) + 1
                     End If
