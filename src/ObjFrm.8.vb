@@ -331,8 +331,8 @@ end1:
 
                         End If
                     Next
-                    ' If another recipient is still checked, only this branch is cleared. If
-                    ' another recipient is unchecked, the root is cleared too.
+                    ' If another recipient is still checked, only this branch is cleared. Otherwise
+                    ' (another recipient unchecked, or this is the only one) the root is cleared too.
                     For k = 0 To Tree.Nodes(0).Nodes.Count - 1
                         If checkEfile Then
                             Tree.Nodes(0).Nodes(treenode.Index).Checked = False
@@ -347,7 +347,7 @@ end1:
                             Exit For
 
                         Else
-                            If k <> treenode.Index And Tree.Nodes(0).Nodes(k).Checked = False Then
+                            If Tree.Nodes(0).Nodes.Count = 1 Or (k <> treenode.Index And Tree.Nodes(0).Nodes(k).Checked = False) Then
                                 Tree.Nodes(0).Checked = False
                                 Normal(Tree.Nodes(0))
                                 Tree.Nodes(0).Nodes(treenode.Index).Checked = False
@@ -393,7 +393,7 @@ end1:
                             Exit For
 
                         Else
-                            If k <> treenode.Parent.Index And Tree.Nodes(0).Nodes(k).Checked = False Then
+                            If Tree.Nodes(0).Nodes.Count = 1 Or (k <> treenode.Parent.Index And Tree.Nodes(0).Nodes(k).Checked = False) Then
                                 Tree.Nodes(0).Checked = False
                                 Normal(Tree.Nodes(0))
                                 Tree.Nodes(0).Nodes(treenode.Parent.Index).Checked = False
