@@ -73,7 +73,7 @@ Partial Module ObjFrm
                             ' would otherwise carry over into the next call.
                             checkEfile = False
                             Exit For
-                        ElseIf t <> treenode.Index And Tree.Nodes(0).Nodes(t).Checked = False Then
+                        ElseIf Tree.Nodes(0).Nodes(t).Checked = False Then
                             Tree.Nodes(0).Checked = False
                             Normal(Tree.Nodes(0))
                             Tree.Nodes(0).Nodes(treenode.Index).Checked = False
@@ -120,13 +120,12 @@ Partial Module ObjFrm
                             Normal(Tree.Nodes(0).Nodes(treenode.Parent.Index).Nodes(treenode.Index))
                             checkEfile = False
                             Exit For
-                        ElseIf h <> treenode.Index And checkEfileForm = True And Tree.Nodes(0).Nodes(treenode.Parent.Index).Nodes(h).Checked = False Then
+                        ElseIf checkEfileForm = True And Tree.Nodes(0).Nodes(treenode.Parent.Index).Nodes(h).Checked = False Then
                             Tree.Nodes(0).Nodes(treenode.Parent.Index).Checked = False
                             Normal(Tree.Nodes(0).Nodes(treenode.Parent.Index))
                             Tree.Nodes(0).Nodes(treenode.Parent.Index).Nodes(treenode.Index).Checked = False
                             Normal(Tree.Nodes(0).Nodes(treenode.Parent.Index).Nodes(treenode.Index))
-                            checkEfileForm = False
-                        ElseIf h <> treenode.Index And checkEfileForm = False And Tree.Nodes(0).Nodes(treenode.Parent.Index).Nodes(h).Checked = False Then
+                        ElseIf checkEfileForm = False And Tree.Nodes(0).Nodes(treenode.Parent.Index).Nodes(h).Checked = False Then
                             Tree.Nodes(0).Checked = False
                             Normal(Tree.Nodes(0))
                             Tree.Nodes(0).Nodes(treenode.Parent.Index).Checked = False
@@ -135,6 +134,7 @@ Partial Module ObjFrm
                             Normal(Tree.Nodes(0).Nodes(treenode.Parent.Index).Nodes(treenode.Index))
                         End If
                     Next
+                    checkEfileForm = False
                 End If
             End If
 
