@@ -130,9 +130,12 @@ Partial Module ObjFrm
         For i = 0 To prs.Length - 1
             p = prs(i)
             ' ModuleName includes the file extension, so pro must be given with it.
-            If p.MainModule.ModuleName = pro Then
-                p.Kill()
-            End If
+            Try
+                If p.MainModule.ModuleName = pro Then
+                    p.Kill()
+                End If
+            Catch ex As Exception
+            End Try
         Next i
     End Sub
 
@@ -198,10 +201,11 @@ Partial Module ObjFrm
             cm = con.CreateCommand
             cm.CommandText = sql
             cm.ExecuteNonQuery()
-            con.Close()
         Catch ex As Exception
             Write_Error(Now & " execsql; " & ex.Message)
             Return False
+        Finally
+            con.Close()
         End Try
         Return True
     End Function
@@ -238,8 +242,11 @@ Partial Module ObjFrm
             ' once for each placeholder. A Nothing Filereinssn is bound as an empty string.
             ocom2.Parameters.AddWithValue("@p1", If(Filereinssn, ""))
             ocom2.Parameters.AddWithValue("@p2", If(Filereinssn, ""))
-            ocom1.ExecuteNonQuery()
-            ocon1.Close()
+            Try
+                ocom1.ExecuteNonQuery()
+            Finally
+                ocon1.Close()
+            End Try
             ' ocon2 is opened only after ocon1 has been closed, so the two updates do not hold the
             ' database open together.
             If ocon2.State = ConnectionState.Closed Then
@@ -249,8 +256,11 @@ Partial Module ObjFrm
 
                 End Try
             End If
-            ocom2.ExecuteNonQuery()
-            ocon2.Close()
+            Try
+                ocom2.ExecuteNonQuery()
+            Finally
+                ocon2.Close()
+            End Try
         Catch ex As Exception
             Write_Error(Now & " ;update_showemployer; " & ex.Message)
         End Try
@@ -370,7 +380,7 @@ Partial Module ObjFrm
                                 checkEfile = False
                                 Exit For
                             End If
-                            If j <> treenode.Index And Not Tree.Nodes(0).Nodes(j).Checked Then
+                            If Not checkEfile Then
                                 Tree.Nodes(0).Checked = False
                                 Normal(Tree.Nodes(0))
                                 Tree.Nodes(0).Nodes(treenode.Index).Checked = False
@@ -421,13 +431,13 @@ Partial Module ObjFrm
                                 End If
                                 ' With no checked sibling form but another checked recipient, this
                                 ' recipient and form are cleared and the filer stays checked.
-                                If j <> treenode.Index And checkEfileForm And Not Tree.Nodes(0).Nodes(treenode.Parent.Index).Nodes(j).Checked Then
+                                If checkEfileForm And Not Tree.Nodes(0).Nodes(treenode.Parent.Index).Nodes(j).Checked Then
                                     Tree.Nodes(0).Nodes(treenode.Parent.Index).Checked = False
                                     Normal(Tree.Nodes(0).Nodes(treenode.Parent.Index))
                                     Tree.Nodes(0).Nodes(treenode.Parent.Index).Nodes(treenode.Index).Checked = False
                                     Normal(Tree.Nodes(0).Nodes(treenode.Parent.Index).Nodes(treenode.Index))
-                                    checkEfileForm = False
-                                ElseIf j <> treenode.Index And Not checkEfileForm And Not Tree.Nodes(0).Nodes(treenode.Parent.Index).Nodes(j).Checked Then
+                                    Exit For
+                                ElseIf Not checkEfileForm And Not Tree.Nodes(0).Nodes(treenode.Parent.Index).Nodes(j).Checked Then
                                     Tree.Nodes(0).Checked = False
                                     Normal(Tree.Nodes(0))
                                     Tree.Nodes(0).Nodes(treenode.Parent.Index).Checked = False
@@ -436,6 +446,7 @@ Partial Module ObjFrm
                                     Normal(Tree.Nodes(0).Nodes(treenode.Parent.Index).Nodes(treenode.Index))
                                 End If
                             Next
+                            checkEfileForm = False
                         End If
                     End If
                 End If
