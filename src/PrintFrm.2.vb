@@ -100,15 +100,19 @@ Partial Module PrintFrm
     ''' write data just for one form
     ''' </summary>
     Public Sub DataPDF(ByVal dsForm As DataSet, ByVal namePDFcopy As String)
+        Dim pdfReader As PdfReader = Nothing
+        Dim fsOut As FileStream = Nothing
+        Dim stamper As PdfStamper = Nothing
 
         Try
 
 
             ' The paths are relative to the working directory. FileMode.Create overwrites an
             ' earlier output of the same copy.
-            Dim pdfReader As New PdfReader("PDF\" & namePDFcopy & ".pdf")
+            pdfReader = New PdfReader("PDF\" & namePDFcopy & ".pdf")
             Dim databasePDF As String = "Databases\" & namePDFcopy & ".pdf"
-            Dim stamper As New PdfStamper(pdfReader, New FileStream(databasePDF, FileMode.Create))
+            fsOut = New FileStream(databasePDF, FileMode.Create)
+            stamper = New PdfStamper(pdfReader, fsOut)
             Dim af As AcroFields = stamper.AcroFields
             Dim inputRecord As KeyValuePair(Of String, AcroFields.Item)
             Dim prinput As String = ""
@@ -241,6 +245,12 @@ Partial Module PrintFrm
             pdfReader.Close()
         Catch ex As Exception
             ObjFrm.Write_Error(Now & " PrintFrm;DataPDF() ; " & ex.Message)
+            Try
+                If stamper IsNot Nothing Then stamper.Close()
+            Catch
+            End Try
+            If fsOut IsNot Nothing Then fsOut.Close()
+            If pdfReader IsNot Nothing Then pdfReader.Close()
             Exit Sub
 
         End Try
