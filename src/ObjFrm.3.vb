@@ -308,11 +308,9 @@ Partial Module ObjFrm
                                             If t.Name = "FilerCityStateZipcode" Then
                                                 ' Row 0 is read directly, so an unknown id ends in
                                                 ' the logged error.
-                                                t.Text = ds.Tables(0).Rows(0)("FilerCity").ToString & ", " & ds.Tables(0).Rows(0)("FilerState").ToString & ", " & ds.Tables(0).Rows(0)("FilerZipcode").ToString & "-" & _
-                                                ds.Tables(0).Rows(0)("FilerZipcodeExt").ToString
+                                                t.Text = ds.Tables(0).Rows(0)("FilerCity").ToString & ", " & ds.Tables(0).Rows(0)("FilerState").ToString & ", " & JoinZip(ds.Tables(0).Rows(0)("FilerZipcode").ToString, ds.Tables(0).Rows(0)("FilerZipcodeExt").ToString)
                                             ElseIf t.Name = "FilerZipcode" Then
-                                                t.Text = ds.Tables(0).Rows(0)("FilerZipcode").ToString & "-" & _
-                                                ds.Tables(0).Rows(0)("FilerZipcodeExt").ToString
+                                                t.Text = JoinZip(ds.Tables(0).Rows(0)("FilerZipcode").ToString, ds.Tables(0).Rows(0)("FilerZipcodeExt").ToString)
                                             ElseIf t.Name = "FilerFullStreetAddress" Then
                                                 t.Text = ds.Tables(0).Rows(0)("FilerStreetAddress").ToString & ", " & ds.Tables(0).Rows(0)("FilerStreetAddress1").ToString
                                             ElseIf t.Name = "FilerEmployersStateIDNumber" Then

@@ -211,9 +211,9 @@ Partial Module ObjFrm
                                                     ' Recipient city and state are joined by a space,
                                                     ' but the filer's by a comma, e.g. "Austin TX,
                                                     ' 78701-1234".
-                                                    txt.Text = ds.Tables(0).Rows(0).Item("RecipientCity").ToString + " " + ds.Tables(0).Rows(0).Item("RecipientState").ToString + ", " + ds.Tables(0).Rows(0).Item("RecipientZipcode").ToString + "-" + ds.Tables(0).Rows(0).Item("RecipientZipcodeExt").ToString
+                                                    txt.Text = ds.Tables(0).Rows(0).Item("RecipientCity").ToString + " " + ds.Tables(0).Rows(0).Item("RecipientState").ToString + ", " + JoinZip(ds.Tables(0).Rows(0).Item("RecipientZipcode").ToString, ds.Tables(0).Rows(0).Item("RecipientZipcodeExt").ToString)
                                                 ElseIf txt.Name = "RecipientZipcode" Then
-                                                    txt.Text = ds.Tables(0).Rows(0).Item("RecipientZipcode").ToString + "-" + ds.Tables(0).Rows(0).Item("RecipientZipcodeExt").ToString
+                                                    txt.Text = JoinZip(ds.Tables(0).Rows(0).Item("RecipientZipcode").ToString, ds.Tables(0).Rows(0).Item("RecipientZipcodeExt").ToString)
                                                 ElseIf txt.Name = "EmployeeSSN" Then
                                                     If ds.Tables(0).Rows(0).Item("RecipientSocialSecurityNumber").ToString <> "" Then
                                                         txt.Text = changeSSN_out(ds.Tables(0).Rows(0).Item("RecipientSocialSecurityNumber").ToString)
@@ -223,7 +223,7 @@ Partial Module ObjFrm
                                                         txt.Text = changeSSN_out(ds.Tables(0).Rows(0).Item("RecipientIdentificationNumber").ToString)
                                                     End If
                                                 ElseIf txt.Name = "FilerCityStateZipcode" Then
-                                                    txt.Text = ds.Tables(0).Rows(0).Item("FilerCity").ToString + ", " + ds.Tables(0).Rows(0).Item("FilerState").ToString + ", " + ds.Tables(0).Rows(0).Item("FilerZipcode").ToString + "-" + ds.Tables(0).Rows(0).Item("FilerZipcodeExt").ToString
+                                                    txt.Text = ds.Tables(0).Rows(0).Item("FilerCity").ToString + ", " + ds.Tables(0).Rows(0).Item("FilerState").ToString + ", " + JoinZip(ds.Tables(0).Rows(0).Item("FilerZipcode").ToString, ds.Tables(0).Rows(0).Item("FilerZipcodeExt").ToString)
                                                 ElseIf txt.Name = "FilerFullStreetAddress" Then
                                                     txt.Text = ds.Tables(0).Rows(0).Item("FilerStreetAddress").ToString + ", " + ds.Tables(0).Rows(0).Item("FilerStreetAddress1").ToString
                                                 ElseIf txt.Name = "IDFILER" Then

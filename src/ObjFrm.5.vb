@@ -64,11 +64,11 @@ Partial Module ObjFrm
                                                 End If
                                                 If tbx.Name = "RecipientCityStateZipcode" Then
                                                     ' Gives e.g. "Springfield IL, 62701-1234". The
-                                                    ' hyphen is always added, so an empty extension
-                                                    ' leaves "62701-".
-                                                    tbx.Text = ds.Tables(0).Rows(0).Item("RecipientCity").ToString & " " & ds.Tables(0).Rows(0).Item("RecipientState").ToString & ", " & ds.Tables(0).Rows(0).Item("RecipientZipcode").ToString & "-" & ds.Tables(0).Rows(0).Item("RecipientZipcodeExt").ToString
+                                                    ' hyphen is added only with an extension, so an
+                                                    ' empty one leaves "62701".
+                                                    tbx.Text = ds.Tables(0).Rows(0).Item("RecipientCity").ToString & " " & ds.Tables(0).Rows(0).Item("RecipientState").ToString & ", " & JoinZip(ds.Tables(0).Rows(0).Item("RecipientZipcode").ToString, ds.Tables(0).Rows(0).Item("RecipientZipcodeExt").ToString)
                                                 ElseIf tbx.Name = "RecipientZipcode" Then
-                                                    tbx.Text = ds.Tables(0).Rows(0).Item("RecipientZipcode").ToString & "-" & ds.Tables(0).Rows(0).Item("RecipientZipcodeExt").ToString
+                                                    tbx.Text = JoinZip(ds.Tables(0).Rows(0).Item("RecipientZipcode").ToString, ds.Tables(0).Rows(0).Item("RecipientZipcodeExt").ToString)
                                                 ElseIf tbx.Name = "EmployeeSSN" Then
                                                     ' A stored SSN takes priority, and the EIN is shown
                                                     ' only when the SSN is empty.
@@ -78,7 +78,7 @@ Partial Module ObjFrm
                                                         tbx.Text = changeEIN_out(ds.Tables(0).Rows(0).Item("RecipientIdentificationNumber").ToString)
                                                     End If
                                                 ElseIf tbx.Name = "FilerCityStateZipcode" Then
-                                                    tbx.Text = ds.Tables(0).Rows(0).Item("FilerCity").ToString & " " & ds.Tables(0).Rows(0).Item("FilerState").ToString & ", " & ds.Tables(0).Rows(0).Item("FilerZipcode").ToString & "-" & ds.Tables(0).Rows(0).Item("FilerZipcodeExt").ToString
+                                                    tbx.Text = ds.Tables(0).Rows(0).Item("FilerCity").ToString & " " & ds.Tables(0).Rows(0).Item("FilerState").ToString & ", " & JoinZip(ds.Tables(0).Rows(0).Item("FilerZipcode").ToString, ds.Tables(0).Rows(0).Item("FilerZipcodeExt").ToString)
                                                 ElseIf tbx.Name = "FilerFullStreetAddress" Then
                                                     tbx.Text = ds.Tables(0).Rows(0).Item("FilerStreetAddress").ToString & ", " & ds.Tables(0).Rows(0).Item("FilerStreetAddress1").ToString
                                                 ElseIf tbx.Name = "IDFILER" Then
@@ -377,7 +377,7 @@ Partial Module ObjFrm
                                             ' output.
                                             c2.Text = changphone_out(c2.Text)
                                         ElseIf c2.Name = "FilerCityStateZipcode" Then
-                                            c2.Text = ds.Tables(0).Rows(0).Item("FilerCity").ToString & " " & ds.Tables(0).Rows(0).Item("FilerState").ToString & ", " & ds.Tables(0).Rows(0).Item("FilerZipcode").ToString & "-" & ds.Tables(0).Rows(0).Item("FilerZipcodeExt").ToString
+                                            c2.Text = ds.Tables(0).Rows(0).Item("FilerCity").ToString & " " & ds.Tables(0).Rows(0).Item("FilerState").ToString & ", " & JoinZip(ds.Tables(0).Rows(0).Item("FilerZipcode").ToString, ds.Tables(0).Rows(0).Item("FilerZipcodeExt").ToString)
 
                                         End If
 

@@ -63,15 +63,15 @@ Partial Module PrintFrm
                     ElseIf entry.Key.ToString.Equals(formlink & "RecipientCityStateZipcode" & namePage_ & "[" & col & "]") Then
                         Dim Recipcitystcode As String
                         ' Produces "City ST, Zip-Ext", for example "Austin TX, 78701-1234".
-                        Recipcitystcode = dsForm.Tables(0).Rows(0).Item("RecipientCity").ToString & " " & dsForm.Tables(0).Rows(0).Item("RecipientState").ToString & ", " & dsForm.Tables(0).Rows(0).Item("RecipientZipcode").ToString & "-" & dsForm.Tables(0).Rows(0).Item("RecipientZipcodeExt").ToString
+                        Recipcitystcode = dsForm.Tables(0).Rows(0).Item("RecipientCity").ToString & " " & dsForm.Tables(0).Rows(0).Item("RecipientState").ToString & ", " & JoinZip(dsForm.Tables(0).Rows(0).Item("RecipientZipcode").ToString, dsForm.Tables(0).Rows(0).Item("RecipientZipcodeExt").ToString)
                         pdfFormFields.SetField(entry.Key.ToString, Recipcitystcode)
                     ElseIf entry.Key.ToString.Equals(formlink & "FilerCityStateZipcode" & namePage_ & "[" & col & "]") Then
                         Dim Filercitystcode As String
-                        Filercitystcode = dsForm.Tables(0).Rows(0).Item("FilerCity").ToString & " " & dsForm.Tables(0).Rows(0).Item("FilerState").ToString & ", " & dsForm.Tables(0).Rows(0).Item("FilerZipcode").ToString & "-" & dsForm.Tables(0).Rows(0).Item("FilerZipcodeExt").ToString
+                        Filercitystcode = dsForm.Tables(0).Rows(0).Item("FilerCity").ToString & " " & dsForm.Tables(0).Rows(0).Item("FilerState").ToString & ", " & JoinZip(dsForm.Tables(0).Rows(0).Item("FilerZipcode").ToString, dsForm.Tables(0).Rows(0).Item("FilerZipcodeExt").ToString)
                         pdfFormFields.SetField(entry.Key.ToString, Filercitystcode)
                     ElseIf entry.Key.ToString = formlink & "RecipientZipcode" & namePage_ & "[" & col & "]" Then
-                        pdfFormFields.SetField(entry.Key.ToString, dsForm.Tables(0).Rows(0).Item("RecipientZipcode").ToString & "-" & dsForm.Tables(0).Rows(0).Item("RecipientZipcodeExt").ToString)
-                    ElseIf entry.Key.ToString = formlink & "RecipientSocialSecurityNumber" & namePage_ & "[" & col & "]" Or entry.Key.ToString = formlink & "RecipientIdentificationNumber" & namePage_ & "[" & col & "]" Then
+                        pdfFormFields.SetField(entry.Key.ToString, JoinZip(dsForm.Tables(0).Rows(0).Item("RecipientZipcode").ToString, dsForm.Tables(0).Rows(0).Item("RecipientZipcodeExt").ToString))
+                    ElseIf entry.Key.ToString = formlink & "RecipientSocialSecurityNumber" & namePage_ & "[" & col & "]" Or (entry.Key.ToString = formlink & "RecipientIdentificationNumber" & namePage_ & "[" & col & "]" And dsForm.Tables(0).Rows(0).Item("RecipientIdentificationNumber").ToString = "") Then
                         If dsForm.Tables(0).Rows(0).Item("RecipientSocialSecurityNumber").ToString <> "" Then
                             ' W2 forms always show the full formatted SSN.
                             If ObjFrm.namefrm <> "W2" Then
@@ -181,5 +181,9 @@ Partial Module PrintFrm
 
     End Sub
 
+    Friend Function JoinZip(ByVal zip As String, ByVal ext As String) As String
+        If ext = "" Then Return zip
+        Return zip & "-" & ext
+    End Function
 
 End Module

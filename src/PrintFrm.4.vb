@@ -80,9 +80,9 @@ Partial Module PrintFrm
 
             Try
                 ' Combines city, state and ZIP+4, e.g. City ST, 12345-6789. An empty extension
-                ' leaves the value ending in "-".
-                frmFieldMap.SetField("RecipientCityStateZipcode" & index_, dsForm.Tables(0).Rows(0).Item("RecipientCity").ToString & " " & dsForm.Tables(0).Rows(0).Item("RecipientState").ToString & ", " & dsForm.Tables(0).Rows(0).Item("RecipientZipcode").ToString & "-" & dsForm.Tables(0).Rows(0).Item("RecipientZipcodeExt").ToString)
-                frmFieldMap.SetField("RecipientZipcode" & index_, dsForm.Tables(0).Rows(0).Item("RecipientZipcode").ToString & "-" & dsForm.Tables(0).Rows(0).Item("RecipientZipcodeExt").ToString)
+                ' leaves the ZIP alone, without "-".
+                frmFieldMap.SetField("RecipientCityStateZipcode" & index_, dsForm.Tables(0).Rows(0).Item("RecipientCity").ToString & " " & dsForm.Tables(0).Rows(0).Item("RecipientState").ToString & ", " & JoinZip(dsForm.Tables(0).Rows(0).Item("RecipientZipcode").ToString, dsForm.Tables(0).Rows(0).Item("RecipientZipcodeExt").ToString))
+                frmFieldMap.SetField("RecipientZipcode" & index_, JoinZip(dsForm.Tables(0).Rows(0).Item("RecipientZipcode").ToString, dsForm.Tables(0).Rows(0).Item("RecipientZipcodeExt").ToString))
                 ' With no SSN, the SSN field shows the formatted EIN.
                 ' RecipientIdentificationNumber below falls back the other way, so both fields
                 ' show whichever number exists.
@@ -121,7 +121,7 @@ Partial Module PrintFrm
 
             End Try
 
-            frmFieldMap.SetField("FilerCityStateZipcode" & index_, dsForm.Tables(0).Rows(0).Item("FilerCity").ToString & " " & dsForm.Tables(0).Rows(0).Item("FilerState").ToString & ", " & dsForm.Tables(0).Rows(0).Item("FilerZipcode").ToString & "-" & dsForm.Tables(0).Rows(0).Item("FilerZipcodeExt").ToString)
+            frmFieldMap.SetField("FilerCityStateZipcode" & index_, dsForm.Tables(0).Rows(0).Item("FilerCity").ToString & " " & dsForm.Tables(0).Rows(0).Item("FilerState").ToString & ", " & JoinZip(dsForm.Tables(0).Rows(0).Item("FilerZipcode").ToString, dsForm.Tables(0).Rows(0).Item("FilerZipcodeExt").ToString))
             ' For the 1096 summary, an absent SSN or EIN leaves its field blank instead of
             ' substituting the other number.
             If ObjFrm.W3_1096 = "Form1096" Then
@@ -153,7 +153,7 @@ Partial Module PrintFrm
             End If
 
 
-            frmFieldMap.SetField("FilerCityStateZipcode" & index_, dsForm.Tables(0).Rows(0).Item("FilerCity").ToString & " " & dsForm.Tables(0).Rows(0).Item("FilerState").ToString & ", " & dsForm.Tables(0).Rows(0).Item("FilerZipcode").ToString & "-" & dsForm.Tables(0).Rows(0).Item("FilerZipcodeExt").ToString)
+            frmFieldMap.SetField("FilerCityStateZipcode" & index_, dsForm.Tables(0).Rows(0).Item("FilerCity").ToString & " " & dsForm.Tables(0).Rows(0).Item("FilerState").ToString & ", " & JoinZip(dsForm.Tables(0).Rows(0).Item("FilerZipcode").ToString, dsForm.Tables(0).Rows(0).Item("FilerZipcodeExt").ToString))
 
             frmFieldMap.SetField("FilerFullStreetAddress" & index_, dsForm.Tables(0).Rows(0).Item("FilerStreetAddress").ToString & ", " & dsForm.Tables(0).Rows(0).Item("FilerStreetAddress1").ToString)
             frmFieldMap.SetField("FilerTelephone" & index_, ObjFrm.changphone_out(dsForm.Tables(0).Rows(0).Item("FilerTelephone").ToString))

@@ -41,8 +41,8 @@ Partial Module PrintFrm
             pdfFields.SetField("FilerStreetAddress1" & TextPage, dsForm.Tables(0).Rows(0)("FilerStreetAddress1").ToString)
             pdfFields.SetField("FilerZipcode" & TextPage, dsForm.Tables(0).Rows(0)("FilerZipcode").ToString)
             ' Example: "Dover", "DE", "19901", "1234" gives "Dover DE, 19901-1234". An empty
-            ' extension leaves the text ending in "-".
-            pdfFields.SetField("FilerCityStateZipcode" & TextPage, dsForm.Tables(0).Rows(0)("FilerCity").ToString & " " & dsForm.Tables(0).Rows(0)("FilerState").ToString & ", " & dsForm.Tables(0).Rows(0)("FilerZipcode").ToString & "-" & dsForm.Tables(0).Rows(0)("FilerZipcodeExt").ToString)
+            ' extension leaves "Dover DE, 19901".
+            pdfFields.SetField("FilerCityStateZipcode" & TextPage, dsForm.Tables(0).Rows(0)("FilerCity").ToString & " " & dsForm.Tables(0).Rows(0)("FilerState").ToString & ", " & JoinZip(dsForm.Tables(0).Rows(0)("FilerZipcode").ToString, dsForm.Tables(0).Rows(0)("FilerZipcodeExt").ToString))
             pdfFields.SetField("ControlNumber" & TextPage, dsForm.Tables(0).Rows(0)("ControlNumber").ToString)
             ' First and middle names share one field here, with the last name in its own field.
             ' PDF_34UP joins all three into RecipientName.
@@ -51,7 +51,7 @@ Partial Module PrintFrm
             pdfFields.SetField("RecipientSuff" & TextPage, dsForm.Tables(0).Rows(0)("RecipientSuff").ToString)
             pdfFields.SetField("RecipientStreetAddress" & TextPage, dsForm.Tables(0).Rows(0)("RecipientStreetAddress").ToString)
             pdfFields.SetField("RecipientStreetAddress1" & TextPage, dsForm.Tables(0).Rows(0)("RecipientStreetAddress1").ToString)
-            pdfFields.SetField("RecipientCityStateZipcode" & TextPage, dsForm.Tables(0).Rows(0)("RecipientCity").ToString & " " & dsForm.Tables(0).Rows(0)("RecipientState").ToString & ", " & dsForm.Tables(0).Rows(0)("RecipientZipcode").ToString & "-" & dsForm.Tables(0).Rows(0)("RecipientZipcodeExt").ToString)
+            pdfFields.SetField("RecipientCityStateZipcode" & TextPage, dsForm.Tables(0).Rows(0)("RecipientCity").ToString & " " & dsForm.Tables(0).Rows(0)("RecipientState").ToString & ", " & JoinZip(dsForm.Tables(0).Rows(0)("RecipientZipcode").ToString, dsForm.Tables(0).Rows(0)("RecipientZipcodeExt").ToString))
             ' This field is always written empty, whatever the data row holds.
             pdfFields.SetField("RecipientStreetAddress12" & TextPage, "")
             pdfFields.SetField("WagesTipsOtherCompensation" & TextPage, dsForm.Tables(0).Rows(0)("WagesTipsOtherCompensation").ToString)
@@ -291,7 +291,7 @@ Partial Module PrintFrm
                 pdfFields.SetField("FilerStreetAddress" & TextPage, dsForm.Tables(0).Rows(0)("FilerStreetAddress").ToString)
                 pdfFields.SetField("FilerStreetAddress1" & TextPage, dsForm.Tables(0).Rows(0)("FilerStreetAddress1").ToString)
                 pdfFields.SetField("FilerZipcode" & TextPage, dsForm.Tables(0).Rows(0)("FilerZipcode").ToString)
-                pdfFields.SetField("FilerCityStateZipcode" & TextPage, dsForm.Tables(0).Rows(0)("FilerCity").ToString & " " & dsForm.Tables(0).Rows(0)("FilerState").ToString & ", " & dsForm.Tables(0).Rows(0)("FilerZipcode").ToString & "-" & dsForm.Tables(0).Rows(0)("FilerZipcodeExt").ToString)
+                pdfFields.SetField("FilerCityStateZipcode" & TextPage, dsForm.Tables(0).Rows(0)("FilerCity").ToString & " " & dsForm.Tables(0).Rows(0)("FilerState").ToString & ", " & JoinZip(dsForm.Tables(0).Rows(0)("FilerZipcode").ToString, dsForm.Tables(0).Rows(0)("FilerZipcodeExt").ToString))
                 pdfFields.SetField("ControlNumber" & TextPage, dsForm.Tables(0).Rows(0)("ControlNumber").ToString)
                 ' With a first name the result is "First Middle Last", and an empty middle name
                 ' leaves two spaces. Without one the result is " Last" with a leading space.
@@ -304,7 +304,7 @@ Partial Module PrintFrm
                 pdfFields.SetField("RecipientSuff" & TextPage, dsForm.Tables(0).Rows(0)("RecipientSuff").ToString)
                 pdfFields.SetField("RecipientStreetAddress" & TextPage, dsForm.Tables(0).Rows(0)("RecipientStreetAddress").ToString)
                 pdfFields.SetField("RecipientStreetAddress1" & TextPage, dsForm.Tables(0).Rows(0)("RecipientStreetAddress1").ToString)
-                pdfFields.SetField("RecipientCityStateZipcode" & TextPage, dsForm.Tables(0).Rows(0)("RecipientCity").ToString & " " & dsForm.Tables(0).Rows(0)("RecipientState").ToString & ", " & dsForm.Tables(0).Rows(0)("RecipientZipcode").ToString & "-" & dsForm.Tables(0).Rows(0)("RecipientZipcodeExt").ToString)
+                pdfFields.SetField("RecipientCityStateZipcode" & TextPage, dsForm.Tables(0).Rows(0)("RecipientCity").ToString & " " & dsForm.Tables(0).Rows(0)("RecipientState").ToString & ", " & JoinZip(dsForm.Tables(0).Rows(0)("RecipientZipcode").ToString, dsForm.Tables(0).Rows(0)("RecipientZipcodeExt").ToString))
                 pdfFields.SetField("RecipientStreetAddress12" & TextPage, "")
                 pdfFields.SetField("WagesTipsOtherCompensation" & TextPage, dsForm.Tables(0).Rows(0)("WagesTipsOtherCompensation").ToString)
                 pdfFields.SetField("FederalIncomeTaxWithheld" & TextPage, dsForm.Tables(0).Rows(0)("FederalIncomeTaxWithheld").ToString)
