@@ -220,8 +220,8 @@ Partial Module PrintFrm
         Dim startinfo As New System.Diagnostics.ProcessStartInfo()
         ' The reader's /t switch prints the file to the named printer without user interaction.
         startinfo = New ProcessStartInfo(ExecuteAdobe, "/t " & Chr(34) & FileName & Chr(34) & " " & nmprinter & "")
-        process.StartInfo.WindowStyle = ProcessWindowStyle.Minimized
         process.StartInfo = startinfo
+        process.StartInfo.WindowStyle = ProcessWindowStyle.Minimized
         Try
             Try
 
@@ -229,12 +229,14 @@ Partial Module PrintFrm
             Catch ex As Exception
                 Dim Ex2 As String = "Acrobat.exe"
                 startinfo = New ProcessStartInfo(Ex2, "/t " & Chr(34) & FileName & Chr(34) & " " & nmprinter & "")
-                process.StartInfo.WindowStyle = ProcessWindowStyle.Minimized
                 process.StartInfo = startinfo
+                process.StartInfo.WindowStyle = ProcessWindowStyle.Minimized
                 Try
                     process.Start()
                 Catch ex1 As Exception
                     MsgBox("To print a PDF document, you need to install Adobe Reader in your machine", MsgBoxStyle.OkOnly, "Warning!!!")
+                    process.Dispose()
+                    Return functcomplete
                 End Try
             End Try
 
@@ -292,9 +294,10 @@ Partial Module PrintFrm
                                 For Each Ctrl In group1.Controls
                                     If Ctrl.GetType.Equals(New TextBox().GetType) Then
 
-                                        ' This appends to the name on every call, so names keep
-                                        ' growing. Subtraction binds before &, so an index of 3
+                                        ' This appends to the name for this call only; the original
+                                        ' name is restored below. Subtraction binds before &, so an index of 3
                                         ' turns "txtA" into "txtA_2".
+                                        Dim origName As String = Ctrl.Name
                                         Ctrl.Name = Ctrl.Name & "_" & index - 1
                                         Dim TxtStr As TextBox = CType(Ctrl, TextBox)
                                         If TxtStr.Visible = True Then
@@ -302,20 +305,23 @@ Partial Module PrintFrm
                                             If TxtStr.Multiline = True Then
                                                 Dim txt() As String = Split(TxtStr.Text, vbCrLf)
                                                 Dim k As Integer
+                                                Dim origTop As Integer = TxtStr.Top
                                                 For k = 0 To UBound(txt)
                                                     Dim istr As String = txt(k)
                                                     PrintText_AllPre(ConvertPixelToTwip(Yname), frm, TxtStr, istr, False)
                                                     ' Each printed line moves the text box itself down
-                                                    ' 15 pixels. The box is left lower by 15 times the
-                                                    ' line count.
+                                                    ' 15 pixels. The original position is restored
+                                                    ' after the loop.
                                                     TxtStr.Top = TxtStr.Top + 15
                                                 Next
+                                                TxtStr.Top = origTop
                                             Else
                                                 PrintText_AllPre(ConvertPixelToTwip(Yname), frm, TxtStr, TxtStr.Text, False)
                                             End If
 
                                         End If
 
+                                        Ctrl.Name = origName
                                     End If
                                 Next
                             Else
@@ -327,12 +333,14 @@ Partial Module PrintFrm
                                             If TxtStr.Multiline = True Then
                                                 Dim txt() As String = Split(TxtStr.Text, vbCrLf)
                                                 Dim k As Integer
+                                                Dim origTop As Integer = TxtStr.Top
                                                 For k = 0 To UBound(txt)
                                                     Dim istr As String = txt(k)
 
                                                     PrintText(ConvertPixelToTwip(Xname), frm, TxtStr, istr, False)
                                                     TxtStr.Top = TxtStr.Top + 15
                                                 Next
+                                                TxtStr.Top = origTop
                                             Else
                                                 PrintText(ConvertPixelToTwip(Xname), frm, TxtStr, TxtStr.Text, False)
                                             End If
