@@ -182,7 +182,7 @@ ByVal ctl As System.Windows.Forms.TextBox, ByVal txt As String, ByVal draw_box A
             Write_Error(Now & " PrintFrm;Wraptext() ; " & ex.Message)
         End Try
     End Sub
-    Public Sub NonPrintToSpace(ByVal txt As String)
+    Public Sub NonPrintToSpace(ByRef txt As String)
         Try
             Dim t As String
             Dim i As Integer
