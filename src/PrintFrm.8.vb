@@ -35,7 +35,7 @@ Partial Module PrintFrm
             ' On a node with ImageIndex 3, Name holds the form ID and the parent's Name holds the
             ' recipient ID. Otherwise the node's own Name is the recipient ID.
             If ObjFrm.treenode.ImageIndex = 3 Then
-                ObjFrm.sql = "Select * From Filer As F, Recipient As R, W2 Where F.IDFILER=R.IDFILER And F.IDFILER=W2.IDFILER And R.IDRecipient = W2.IDRecipient and W2.IDFORM=" & ObjFrm.treenode.Name & " And R.IDRECIPIENT=" & ObjFrm.treenode.Parent.Name & " and idfiler = " & ObjFrm.IDFile
+                ObjFrm.sql = "Select * From Filer As F, Recipient As R, W2 Where F.IDFILER=R.IDFILER And F.IDFILER=W2.IDFILER And R.IDRecipient = W2.IDRecipient and W2.IDFORM=" & ObjFrm.treenode.Name & " And R.IDRECIPIENT=" & ObjFrm.treenode.Parent.Name & " and W2.IDFILER = " & ObjFrm.IDFile
             End If
 
             ObjFrm.FillData(ObjFrm.ds, ObjFrm.sql)
@@ -74,7 +74,7 @@ Partial Module PrintFrm
                     MergePdfFiles1(arr, sourcefile)
                 End If
             Else
-                System.IO.File.Replace(arr(0), sourcefile, True)
+                System.IO.File.Replace(arr(0), sourcefile, Nothing)
             End If
         Catch ex As Exception
 
@@ -146,8 +146,9 @@ Partial Module PrintFrm
                 ' A value of 1 goes to ARecordPDF and 2 goes to TwoRecordPDF. Any other value adds
                 ' nothing for this employee, but mem1 still advances.
                 pdffrom = recordPDF(nameflag)
-                ' Each checked recipient needs at least one W2 row in re_forms. If one has none,
-                ' Rows(0) throws and the rest of the employees are skipped by the Catch.
+                ' Each checked recipient needs at least one W2 row in re_forms. One with none
+                ' adds no page, and mem1 still advances.
+                If ds.Tables(0).Rows.Count > 0 Then
                 idformprint = CInt(ds.Tables(0).Rows(0).Item("idform"))
                 Dim idrecipient As Integer = CInt(ds.Tables(0).Rows(0).Item("idrecipient"))
                 Dim dtr As New DataSet
@@ -162,6 +163,7 @@ Partial Module PrintFrm
                     If dtr.Tables(0).Rows.Count > 0 Then
                         TwoRecordPDF(dtr, nameflag, mem1)
                     End If
+                End If
                 End If
 
                 ' mem1 is the zero-based slot passed to the PDF writers. It counts employees, not
@@ -268,6 +270,7 @@ Partial Module PrintFrm
             Dim dt As New DataTable
             ObjFrm.Enable_copy()
             FormPrintForms.ProgressBar1.Visible = False
+            Dim barwidth As Integer = FormPrintForms.ProgressBar1.Width
             FormPrintForms.ProgressBar1.Width = FormPrintForms.ProgressBar1.Width * 2
             ObjFrm.comboCopys(FormPrintForms.cbbCopys)
             ObjFrm.openconnect()
@@ -282,7 +285,7 @@ Partial Module PrintFrm
                     FormPrintForms.lb_name.Update()
                     ObjFrm.sql = "Select * From Filer As F, Recipient As R, W2 Where F.IDFILER=R.IDFILER And F.IDFILER=W2.IDFILER And R.IDRecipient = W2.IDRecipient and  W2.IDFILER=" & ObjFrm.IDFile & " And R.IDRECIPIENT=" & FormPrintForms.ListEMPLOYEE.CheckedItems(k).SubItems(2).Text
                 ElseIf ObjFrm.treenode.ImageIndex = 2 Then
-                    ObjFrm.sql = "Select * From Filer As F, Recipient As R, W2 Where F.IDFILER=R.IDFILER And F.IDFILER=W2.IDFILER And R.IDRecipient = W2.IDRecipient and  W2.IDFiler=" & ObjFrm.IDFile & " And R.IDRECIPIENT=" & ObjFrm.treenode.Parent.Name & " and W2.IDFILER= " & ObjFrm.IDFile
+                    ObjFrm.sql = "Select * From Filer As F, Recipient As R, W2 Where F.IDFILER=R.IDFILER And F.IDFILER=W2.IDFILER And R.IDRecipient = W2.IDRecipient and  W2.IDFiler=" & ObjFrm.IDFile & " And R.IDRECIPIENT=" & ObjFrm.treenode.Name & " and W2.IDFILER= " & ObjFrm.IDFile
                 ElseIf ObjFrm.treenode.ImageIndex = 3 Then
                     ObjFrm.sql = "Select * From Filer As F, Recipient As R, W2 Where F.IDFILER=R.IDFILER And F.IDFILER=W2.IDFILER And R.IDRecipient = W2.IDRecipient and W2.IDFORM=" & ObjFrm.treenode.Name & " And R.IDRECIPIENT=" & ObjFrm.treenode.Parent.Name & " and W2.IDFILER= " & ObjFrm.IDFile
                 End If
@@ -293,9 +296,9 @@ Partial Module PrintFrm
                     AllCopyForAForm(FormPrintForms.cbbCopys, "W2", ObjFrm.ds.Tables(0).Rows(m).Item("idform".ToString), ObjFrm.ds.Tables(0).Rows(m).Item("W2.idrecipient".ToString), k)
                 Next
                 ' index only advances for ImageIndex 1, where it equals k + 1, so the exit comes
-                ' at the last checked item. For other node types every checked item runs the same
-                ' query.
-                If index = countchecked Then Exit For
+                ' at the last checked item. For other node types the query is the same for every
+                ' checked item, so it runs only once.
+                If index = countchecked OrElse ObjFrm.treenode.ImageIndex <> 1 Then Exit For
             Next
             Dim ArrSplitcopy() As String
             ReDim ArrSplitcopy(countarr - 1)
@@ -306,7 +309,7 @@ Partial Module PrintFrm
             With FormPrintForms
                 .ProgressBar1.Value = 0
                 .ProgressBar1.Maximum = ArrSplitcopy.Length
-                .ProgressBar1.Width = FormPrintForms.ProgressBar1.Width
+                .ProgressBar1.Width = barwidth
                 .ProgressBar1.Update()
             End With
             MergeFile(ArrSplitcopy)
