@@ -181,7 +181,7 @@ Partial Module PrintFrm
             If pdfFiles.Length > 1 Then
                 MergePdfFiles1(pdfFiles, sourcefile)
             Else
-                File.Replace(pdfFiles(0), sourcefile, True)
+                File.Replace(pdfFiles(0), sourcefile, Nothing)
             End If
         Catch ex As Exception
             Write_Error(Now & " PrintFrm;MergeFile() ; " & ex.Message)

@@ -138,7 +138,7 @@ Partial Module PrintFrm
                 ' File.Replace throws if the destination is missing, which is why the empty file
                 ' is created just before. It moves the BlankFields output at pdf(0) into W2{m}.pdf
                 ' and removes the source, so BlankFields must run again on every pass.
-                File.Replace(pdf(0), formprinting, True)
+                File.Replace(pdf(0), formprinting, Nothing)
                 readers(i) += formprinting
                 FormPrintW2.lb_name.Update()
                 FormPrintW2.lb_name.Text = ""
@@ -160,7 +160,7 @@ Partial Module PrintFrm
                 Next
 
             Else
-                File.Replace(readers(0), formprinting, True)
+                File.Replace(readers(0), formprinting, Nothing)
 
             End If
 
@@ -220,7 +220,7 @@ Partial Module PrintFrm
                         File.Delete(pdfchuaï16UP(j))
                     Next
                 Else
-                    File.Replace(pdfchuaï16UP(0), formprinting, True)
+                    File.Replace(pdfchuaï16UP(0), formprinting, Nothing)
                 End If
                 readers(i) += formprinting
                 FormPrintW2.lb_name.Update()
@@ -236,7 +236,7 @@ Partial Module PrintFrm
                     File.Delete(readers(i))
                 Next
             Else
-                File.Replace(readers(0), formprinting, True)
+                File.Replace(readers(0), formprinting, Nothing)
             End If
         Catch ex As Exception
             ObjFrm.Write_Error(Now & " ;PrintFrm.Printallcopy_ExceptCopyABlank() ; " & ex.Message)
