@@ -179,8 +179,12 @@ Module PrintFrm
             ' keeps ownership of the reader and stamper, which are not closed here.
             pageSize = pdfReader.GetPageSizeWithRotation(1)
             overContent = pdfstamp.GetUnderContent(1)
+            Dim watermarkGState As New PdfGState
+            watermarkGState.FillOpacity = watermarkFontOpacity
+            watermarkGState.StrokeOpacity = watermarkFontOpacity
             With overContent
                 .SaveState()
+                .SetGState(watermarkGState)
                 ' Assign font and color.
                 .SetColorFill(watermarkFontColor)
                 ' Begin adding the watermark as text.
@@ -426,6 +430,9 @@ Module PrintFrm
 
         Catch ex As Exception
             ObjFrm.Write_Error(Now & " PrintFrm;MergePdfFiles1() ; " & ex.Message)
+        Finally
+            If ft IsNot Nothing Then ft.Close()
+            If fs IsNot Nothing Then fs.Close()
         End Try
     End Function
     Public Sub AllCopyExceptA_Blank(ByVal combo As ComboBox)
@@ -444,10 +451,10 @@ Module PrintFrm
                     FormMain.pbTaskProgress.Maximum += 5
                 End Try
                 Thread.Sleep(50)
-                inputfiles(j) = Application.StartupPath & "\Databases\" & copyprinted & ".pdf"
+                inputfiles(j) = Application.StartupPath & "\Databases\" & namefrm & ".pdf"
                 j = j + 1
             Next
-            formprinting = Application.StartupPath & "\Databases\" & namefrm & ".pdf"
+            formprinting = Application.StartupPath & "\Databases\Form" & namefrm & ".pdf"
             Dim stream As FileStream = File.Create(formprinting)
             stream.Close()
             ' When inputfiles has fewer than two entries, MergePdfFiles writes nothing and the
@@ -481,7 +488,8 @@ Module PrintFrm
         End Try
         Dim reader As New PdfReader("PDF\" & frminput + ".pdf")
         Dim NewFile As String = "Databases\" & frminput + ".pdf"
-        Dim stamper As New PdfStamper(reader, New FileStream(NewFile, FileMode.Create))
+        Dim outStream As New FileStream(NewFile, FileMode.Create)
+        Dim stamper As New PdfStamper(reader, outStream)
         Dim FormFields As AcroFields = stamper.AcroFields
 
         Dim ambr As KeyValuePair(Of String, AcroFields.Item) = New KeyValuePair(Of String, AcroFields.Item)
@@ -524,6 +532,11 @@ Module PrintFrm
             stamper.Close()
         Catch ex As Exception
             ObjFrm.Write_Error(Now & " PrintFrm;Print4UP_W2() ; " & ex.Message)
+            Try
+                stamper.Close()
+            Catch
+            End Try
+            outStream.Close()
         End Try
     End Sub
 
