@@ -49,7 +49,8 @@ Public Class FormListPayer
             Next
 
         Catch ex As Exception
-
+            ObjFrm.Write_Error(Now() & " ;FormListPayer.ShowListPayer ; " & ex.Message)
+            MsgBox("The payer list could not be loaded: " & ex.Message)
         End Try
         ' Sorting runs outside the Try, so it still runs on whatever items were added before a
         ' load failure.
@@ -159,15 +160,14 @@ Public Class FormListPayer
                     ObjFrm.IDFile = ListPayer.SelectedItems.Item(0).SubItems(2).Text
                     ObjFrm.DeleteFiler(ObjFrm.IDFile)
 
+
+                    ' The tree reset and list reload run only when the deletion was confirmed.
+                    Dim TN As New TreeNode
+                    FormMain.TreeView.Nodes.Clear()
+                    ' The tree is left with a single welcome node keyed "-1".
+                    FormMain.TreeView.Nodes.Add("-1", "Welcome ! ", 0, 0)
+                    ShowListPayer()
                 End If
-
-
-                ' The tree reset and list reload run whether or not the deletion was confirmed.
-                Dim TN As New TreeNode
-                FormMain.TreeView.Nodes.Clear()
-                ' The tree is left with a single welcome node keyed "-1".
-                FormMain.TreeView.Nodes.Add("-1", "Welcome ! ", 0, 0)
-                ShowListPayer()
 
             Else
                 MsgBox("Please select a Payer !")
