@@ -374,6 +374,7 @@ Public Class FormTransmitter
 
             End With
         Catch ex As Exception
+            MsgBox("Efile data isn't created Ok." & vbCrLf & ex.Message, MsgBoxStyle.Information, "Message! ")
         End Try
     End Sub
 
