@@ -46,7 +46,7 @@ Public Class FormPrintForm
             Catch ex As System.Exception
             End Try
         Next
-        ComboName.SelectedIndex = 1
+        ComboName.SelectedIndex = Math.Min(1, ComboName.Items.Count - 1)
         txtMarginLeft.Text = "0.00"
         txtMarginTop.Text = "0.00"
         ' Form choices and print options stay locked until a form family radio is clicked.
@@ -580,7 +580,7 @@ Public Class FormPrintForm
             For Each item As Printer In Printers
                 ComboName.Items.Add(item.DeviceName)
             Next
-            ComboName.SelectedIndex = 1
+            ComboName.SelectedIndex = Math.Min(1, ComboName.Items.Count - 1)
         Catch ex As System.Exception
 
         End Try
