@@ -179,6 +179,25 @@ Public Class EfileTests
         Assert.Equal(New String(" "c, 40), lines(5).Substring(555, 40))
     End Sub
 
+    ' The Excel import can store both an EIN and an SSN for a filer or a recipient.
+    <Fact>
+    Public Sub AFilerOrRecipientWithBothNumbersGetsOneTinAndTheRecordsStay750Wide()
+        Dim dat As String = TestDb.Fresh()
+        Dim idfil As Integer = SaveFiler()
+        Dim ann As Integer = SaveRecipient("123-45-6789", "Ann", "Lee")
+        Exec("update Filer set FilerSocialSecurityNumber = '987654321'")
+        Exec("update Recipient set RecipientIdentificationNumber = '361234567'")
+        AddForm("1099MISC", idfil, ann, "Rents", "10")
+        Dim file As String = Path.Combine(Path.GetDirectoryName(dat), "pub1220.txt")
+
+        Efile1099s(idfil, file)
+
+        Dim lines() As String = IO.File.ReadAllLines(file)
+        Assert.All(lines, Sub(l) Assert.Equal(750, l.Length))
+        Assert.Equal("410001234", lines(1).Substring(11, 9))
+        Assert.Equal("2123456789", lines(2).Substring(10, 10))
+    End Sub
+
     <Fact>
     Public Sub TransmittalW2sWritesAnRwPerW2AndTheirTotals()
         Dim dat As String = TestDb.Fresh()

@@ -1,6 +1,6 @@
-' The entry forms 1099-G, 1099-H, 1099-R, 5498, 1097-BTC, 1098-C, 1098-E, 1099-B, 1099-C and
-' 1099-Q: boxes typed into through their key handlers, saved through their Save button and read
-' back the way the tree opens a form.
+' The entry forms 1099-G, 1099-H, 1099-R, 5498, 1097-BTC, 1098-C, 1098-E, 1099-B, 1099-C, 1099-Q,
+' 1099-INT and 1099-SA: boxes typed into through their key handlers, saved through their Save
+' button and read back the way the tree opens a form.
 Imports System.Reflection
 
 Public Class EntryFormTests
@@ -47,6 +47,8 @@ Public Class EntryFormTests
     <InlineData("1099B", "StockBonds=9z00>900.00|FederalIncomeTaxWithheld=90>90.00|CusipNo=CU5>CU5")>
     <InlineData("1099C", "AmountOfDebtCanceled=3p00>300.00|InterestIfIncludedInBox2=30>30.00|DebtDescription=Card>Card")>
     <InlineData("1099Q", "GrossDistribution=5q00>500.00|Earnings=50>50.00|Basis=450>450.00")>
+    <InlineData("1099INT", "InterestIncomeNotIncludeInBox3=1o00>100.00|TaxExemptBondCuripNo=912#2CAB1>912#2CAB1")>
+    <InlineData("1099SA", "GrossDistribution=12o0>120.00|MAMSA=a>X")>
     Public Sub TypedRecordIsSavedAndReadBack(ByVal code As String, ByVal boxes As String)
         TestDb.Fresh()
         Dim filer As New FrmFilerDataEntries

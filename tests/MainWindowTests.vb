@@ -1,5 +1,6 @@
 ' The main window's jobs through its own menus and toolbar: a new filer, a recipient, forms added
-' with FormAddForm, a form deleted, Find Recipient and the W3 and 1096 totals.
+' with FormAddForm, a form deleted, Find Recipient, the W3 and 1096 totals, and the menu shortcuts
+' beside an entry box's copy and cut.
 
 Public Class MainWindowTests
 
@@ -130,6 +131,38 @@ Public Class MainWindowTests
         Assert.Equal(0, Rows("select * from 1099MISC").Rows.Count)
         Assert.Equal({"W2"}, Rows("select codeform from RE_FORMS").Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString))
         Assert.Same(recip, ObjFrm.treenode)
+    End Sub
+
+    <Fact>
+    Public Sub DeletedFormLowersThe1096Totals()
+        NewFiler()
+        Dim recip As TreeNode = AddRecipient("987-65-4321", "Jane")
+        AddForm("Form1099MISC")
+        AddForm("Form1099MISC")
+        Dim gone As TreeNode = recip.Nodes(0)
+        ObjFrm.executesql("update [1099MISC] set Void = '', Rents = '200', Royalties = '100', FederalIncomeTaxWithheld = '10' where IDFORM = " & gone.Name)
+        ObjFrm.executesql("update [1099MISC] set Void = '', Rents = '50' where IDFORM = " & recip.Nodes(1).Name)
+        ObjFrm.executesql("update [1096] set TotalAmounReportedWithThisForm1096 = '350', FederalIncomeTaxWithheld = '10'")
+        ObjFrm.treenode = gone
+        Answering(Sub() main.DeleteToolStrip.PerformClick())
+        Dim stored As DataTable = Rows("select TotalAmounReportedWithThisForm1096, FederalIncomeTaxWithheld, C1099MISC from [1096]")
+        Assert.Equal({"50", "0", "1"}, stored.Rows(0).ItemArray.Select(Function(v) v.ToString))
+    End Sub
+
+    <Fact>
+    Public Sub CopyAndCutInAnEntryBoxStayWithTheBox()
+        TestDb.Fresh()
+        If Not main.Visible Then main.Show()
+        main.NewFilerToolStrip.PerformClick()
+        Dim entry As Form = Hosted()
+        Dim tb As TextBox = Box(entry, "FilerName")
+        Dim cmdKey As System.Reflection.MethodInfo = GetType(Control).GetMethod("ProcessCmdKey", System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic)
+        For Each k As Keys In {Keys.Control Or Keys.C, Keys.Control Or Keys.X}
+            Dim msg As Message = Message.Create(tb.Handle, &H100, New IntPtr(CInt(k And Keys.KeyCode)), IntPtr.Zero)
+            Assert.False(CBool(cmdKey.Invoke(tb, New Object() {msg, k})), k.ToString & " went to a menu command")
+        Next
+        Assert.Same(entry, Hosted())
+        Assert.True(main.Visible)
     End Sub
 
     <Fact>

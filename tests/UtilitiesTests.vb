@@ -87,6 +87,44 @@ Public Class UtilitiesTests
     End Sub
 
     <Fact>
+    Public Sub RestoreTakesTheFilersOwnFileNotOneWhoseNameHoldsIt()
+        TestDb.Fresh()
+        Dim acme As Integer = NewFiler("Acme")
+        NewRecipient(acme, "123456789", "Ann Lee")
+        Dim payroll As Integer = NewFiler("Acme Payroll")
+        NewRecipient(payroll, "223456789", "Bob Lee")
+        Dim before = Rows("Recipient", acme)
+        Dim dir As String = Folder("backup")
+        Dim backup As New FormRestoredBackup
+        backup.Show()
+        backup.DirDrive.Path = dir
+        backup.ShowListBackup()
+        For Each item As ListViewItem In backup.Listfiler.Items
+            item.Checked = True
+        Next
+        Using New MessageBoxAnswer(DialogResult.OK)
+            backup.bt_Backup.PerformClick()
+        End Using
+        backup.Close()
+        ObjFrm.DeleteFiler(acme)
+        ObjFrm.DeleteFiler(payroll)
+
+        Dim restore As New FormRestoredBackup
+        restore.Show()
+        restore.DirDrive.Path = dir
+        restore.output_ListRestore()
+        For Each item As ListViewItem In restore.Listfiler.Items
+            item.Checked = (item.Text = "Acme")
+        Next
+        Using New MessageBoxAnswer(DialogResult.OK)
+            restore.bt_restore.PerformClick()
+        End Using
+        restore.Close()
+        Assert.Equal(before, Rows("Recipient", acme))
+        Assert.Empty(Rows("Recipient", payroll))
+    End Sub
+
+    <Fact>
     Public Sub CompactLeavesTheSameRows()
         Dim fresh As String = TestDb.Fresh()
         ' CompactRepair works on the data file beside the program.
