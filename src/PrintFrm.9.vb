@@ -165,7 +165,7 @@ Partial Module PrintFrm
             End If
 
         Catch ex As Exception
-            ObjFrm.Write_Error(Now & " PrintFrm;Blank_Copỳ() ; " & ex.Message)
+            ObjFrm.Write_Error(Now & " PrintFrm;Blank_CopyW2() ; " & ex.Message)
         End Try
     End Sub
     ''' <summary>
@@ -188,9 +188,9 @@ Partial Module PrintFrm
                 FormPrintW2.lb_name.Update()
                 ' Upper bound Count - 2 gives Count - 1 slots, one for each item from index 1. For
                 ' example, 5 items give bound 3 and slots 0..3. With only one item the array is
-                ' empty and pdfchuaï16UP(0) below throws.
-                Dim soluongcopychua16UP As Integer = cbb.Items.Count - 2
-                Dim pdfchuaï16UP(soluongcopychua16UP) As String
+                ' empty and copyFiles(0) below throws.
+                Dim lastCopySlot As Integer = cbb.Items.Count - 2
+                Dim copyFiles(lastCopySlot) As String
                 For j As Integer = 1 To cbb.Items.Count - 1
                     ' Multi-up copies use their own template name, e.g. "4UP-W2". Only these items
                     ' set the module-level copy that PDF_34UP reads to choose the slot count, and
@@ -201,11 +201,11 @@ Partial Module PrintFrm
                     Else
                         ' Only the last character of the item text is used, so "Copy B" gives
                         ' "W2_CB". Two items ending in the same character map to the same file.
-                        copyname = "W2_C" & CStr(cbb.Items(j).ToString.Substring((cbb.Items(j).ToString.Length - 1), 1)) 'Tạo các tên copy để tiện cho việc blankform tạo file pdf và hiển thị các file pdf rỗng lên
+                        copyname = "W2_C" & cbb.Items(j).ToString.Substring((cbb.Items(j).ToString.Length - 1), 1) 'Tạo các tên copy để tiện cho việc blankform tạo file pdf và hiển thị các file pdf rỗng lên
                     End If
                     ' Slots are filled in combo order, so the merged file lists copies in the
                     ' order the combo shows them.
-                    pdfchuaï16UP(j - 1) = Application.StartupPath & "\Databases\" & copyname & ".pdf"
+                    copyFiles(j - 1) = Application.StartupPath & "\Databases\" & copyname & ".pdf"
                     BlankFields(copyname)
                 Next
                 'Xử lý trường hợp chưa lòng ghép 16-UP
@@ -214,13 +214,13 @@ Partial Module PrintFrm
                 fs.Close()
                 ' A single copy is moved instead of merged, matching the outer step. The per-copy
                 ' blanks are deleted only after the merge.
-                If (pdfchuaï16UP.Length > 1) Then
-                    MergePdfFiles(pdfchuaï16UP, formprinting)
-                    For j As Integer = 0 To pdfchuaï16UP.Length - 1
-                        File.Delete(pdfchuaï16UP(j))
+                If (copyFiles.Length > 1) Then
+                    MergePdfFiles(copyFiles, formprinting)
+                    For j As Integer = 0 To copyFiles.Length - 1
+                        File.Delete(copyFiles(j))
                     Next
                 Else
-                    File.Replace(pdfchuaï16UP(0), formprinting, Nothing)
+                    File.Replace(copyFiles(0), formprinting, Nothing)
                 End If
                 readers(i) += formprinting
                 FormPrintW2.lb_name.Update()
