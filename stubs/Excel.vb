@@ -1,5 +1,5 @@
 ' Stand-in for Microsoft Excel (Microsoft.Office.Interop.Excel), a host program that can't be had
-' here. It has only the members the program calls (FormMapping.vb, ObjFrm.vb, ObjFrm.11.vb) and
+' here. It has only the members the program calls (FormMapping.vb, ObjFrm.vb, ObjFrm.W2EfileAndCopies.vb) and
 ' reads and writes real workbooks through NPOI. CreateObject("Excel.Application") finds Application
 ' by its ProgId. Nothing is loaded until a workbook is opened or added.
 Imports System.IO

@@ -1,5 +1,0 @@
-Partial Class Frm1099H
-    Inherits System.Windows.Forms.Form
-
-
-End Class

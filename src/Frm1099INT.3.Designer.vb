@@ -1,5 +1,0 @@
-Partial Class Frm1099INT
-    Inherits System.Windows.Forms.Form
-
-  
-End Class
