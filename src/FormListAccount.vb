@@ -52,8 +52,7 @@ Public Class FormListAccount
         Dim a As String
         Dim b As String
         Try
-            ' 68 is Yes/No buttons (4) plus the information icon (64).
-            a = MsgBox("Do you want to delete this Account?", 68, "Message")
+            a = MsgBox("Do you want to delete this Account?", MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Message")
             ObjFrm.sql = ""
             Dim i As Integer
             If a = vbYes Then

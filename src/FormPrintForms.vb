@@ -54,7 +54,7 @@ Public Class FormPrintForms
                         If ListEMPLOYEE.CheckedItems.Count <= 0 Then
                             GroupBox1.Visible = False
                             GroupBox1.Update()
-                            MsgBox("Check Recipient you want to print", 0 + 0)
+                            MsgBox("Check Recipient you want to print", MsgBoxStyle.OkOnly)
                             Exit Sub
                         End If
                         Employer_Copy()
