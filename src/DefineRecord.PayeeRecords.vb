@@ -189,7 +189,6 @@ Partial Module DefineRecord
                 cmof.Parameters.AddWithValue("@efile", If(SNAME, ""))
                 cmof.Parameters.AddWithValue("@codeform", If(formName, ""))
                 cmof.ExecuteNonQuery()
-                conop.Close()
 
             End With
         Catch ex As Exception

@@ -177,7 +177,6 @@ Public Class FormRestoredBackup
                 MsgBox(" Please SELECT client(s) you want to BACKUP!", MsgBoxStyle.Information, "Message")
             Else
                 i = 0
-                tenfile = Dir(s & "\" & "*.eas", vbNormal)
                 For i = 0 To Listfiler.CheckedItems.Count - 1
                     Try
                         With FormMain.pbTaskProgress

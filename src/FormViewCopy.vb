@@ -69,10 +69,7 @@ Public Class FormViewCopy
             copyBuilt = True
         Catch ex As Exception
             Write_Error(Now & " ;" & "FormViewCopy.showcopy() ; " & ex.Message)
-            If pdfOpen Then
-                pdfOpen = False
-                ClosePdf()
-            End If
+            If pdfOpen Then ClosePdf()
         End Try
     End Sub
 

@@ -85,7 +85,6 @@ Public Class Frm8935T
             cmd11.ExecuteNonQuery()
             TotalAmountReported.Text = FormatNumber(total, 2, , , TriState.False)
             NumberofForms8935Transmitted.Text = nbr
-            conn.Close()
 
         Catch msg As Exception
         Finally

@@ -222,7 +222,6 @@ Partial Module ObjFrm
             cmd.CommandText = s
             da.SelectCommand = cmd
             da.Fill(ds)
-            con.Close()
         Catch ex As Exception
             ' Errors are logged and never reach the caller, so ds may still hold its earlier
             ' contents.
@@ -257,7 +256,6 @@ Partial Module ObjFrm
             da.SelectCommand = cmd
             da.Fill(dt)
 
-            con.Close()
         Catch ex As Exception
             Write_Error(Now & " Objform" & ";" & "FillDataDT() ; " & ex.Message)
         Finally

@@ -311,7 +311,6 @@ Partial Module ObjFrm
                 ' node1 is not set in this method; treenode takes whatever it holds.
                 treenode = node1
                 treenode.EnsureVisible()
-                cnFile.Close()
             End If
 
         Catch ex As Exception
