@@ -88,8 +88,8 @@ Partial Public Class Frm1099INT
     End Sub
 
     ''' <summary>
-    ''' This box accepts letters, digits, * @ # as a CUSIP number may hold, the decimal point and backspace. Its
-    ''' LostFocus does not call change_number, so its text is never reformatted.
+    ''' This box accepts letters, digits, * @ # as a CUSIP number may hold, the decimal point and
+    ''' backspace. Its LostFocus does not call change_number, so its text is never reformatted.
     ''' </summary>
     Private Sub TaxExemptBondCuripNo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TaxExemptBondCuripNo.KeyPress
         If Asc(e.KeyChar) >= 48 And Asc(e.KeyChar) <= 57 Or Asc(e.KeyChar) >= 65 And Asc(e.KeyChar) <= 90 Or Asc(e.KeyChar) >= 97 And Asc(e.KeyChar) <= 122 Or InStr(".*@#", e.KeyChar) > 0 Or Asc(e.KeyChar) = 8 Then Exit Sub

@@ -332,7 +332,8 @@ end1:
                         End If
                     Next
                     ' If another recipient is still checked, only this branch is cleared. Otherwise
-                    ' (another recipient unchecked, or this is the only one) the root is cleared too.
+                    ' (another recipient unchecked, or this is the only one) the root is cleared
+                    ' too.
                     For k = 0 To Tree.Nodes(0).Nodes.Count - 1
                         If checkEfile Then
                             Tree.Nodes(0).Nodes(treenode.Index).Checked = False

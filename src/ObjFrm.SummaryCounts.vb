@@ -256,8 +256,9 @@ Partial Module ObjFrm
     End Sub
     ''' <summary>
     ''' Called when a form of type table is added. It raises the matching summary counts: W3 for W2,
-    ''' the 1096 counters for every type except W2 and 8935, and 8935T for 8935. A summary row is created when it is missing. After
-    ''' each checkeixtForm call, the code reads dsFrm.Tables(0).Rows(0) as that summary's row.
+    ''' the 1096 counters for every type except W2 and 8935, and 8935T for 8935. A summary row is
+    ''' created when it is missing. After each checkeixtForm call, the code reads
+    ''' dsFrm.Tables(0).Rows(0) as that summary's row.
     ''' </summary>
     Public Sub Insert_UpdateW3_1096(ByVal table As String)
         Dim sPartfix As String

@@ -295,8 +295,8 @@ Partial Module PrintFrm
                                     If Ctrl.GetType.Equals(New TextBox().GetType) Then
 
                                         ' This appends to the name for this call only; the original
-                                        ' name is restored below. Subtraction binds before &, so an index of 3
-                                        ' turns "txtA" into "txtA_2".
+                                        ' name is restored below. Subtraction binds before &, so
+                                        ' an index of 3 turns "txtA" into "txtA_2".
                                         Dim origName As String = Ctrl.Name
                                         Ctrl.Name = Ctrl.Name & "_" & index - 1
                                         Dim TxtStr As TextBox = CType(Ctrl, TextBox)

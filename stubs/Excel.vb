@@ -1,7 +1,8 @@
 ' Stand-in for Microsoft Excel (Microsoft.Office.Interop.Excel), a host program that can't be had
-' here. It has only the members the program calls (FormMapping.vb, ObjFrm.vb, ObjFrm.W2EfileAndCopies.vb) and
-' reads and writes real workbooks through NPOI. CreateObject("Excel.Application") finds Application
-' by its ProgId. Nothing is loaded until a workbook is opened or added.
+' here. It has only the members the program calls (FormMapping.vb, ObjFrm.vb,
+' ObjFrm.W2EfileAndCopies.vb) and reads and writes real workbooks through NPOI.
+' CreateObject("Excel.Application") finds Application by its ProgId. Nothing is loaded until a
+' workbook is opened or added.
 Imports System.IO
 Imports System.Runtime.InteropServices
 Imports NPOI.SS.UserModel
