@@ -22,7 +22,7 @@ Partial Module ObjFrm
             If str = "W3" Or str = "1096" Then
                 ' idFiler and idRecip are joined into the SQL text unquoted, so they must be plain
                 ' numeric ids.
-                s = "Select * From Filer As F, Recipient As R, " & str & " Where F.IDFILER=R.IDFILER And F.IDFILER=[" & str & "].IDFILER And F.IDFILER=" & idFiler & " And R.IDRECIPIENT=" & idRecip
+                s = "Select * From Filer As F, Recipient As R, [" & str & "] Where F.IDFILER=R.IDFILER And F.IDFILER=[" & str & "].IDFILER And F.IDFILER=" & idFiler & " And R.IDRECIPIENT=" & idRecip
             Else
                 ' Brackets let a table name that starts with a digit, such as 1099 forms, be used
                 ' as an identifier in Jet SQL.
@@ -314,11 +314,11 @@ Partial Module ObjFrm
             ' returns the filer row when no form row exists.
             If str = "W3" Or str = "1096" Or str = "8935T" Then
 
-                cmd.CommandText = "Select *  from  Filer left  join " & str & "  on [" & str & "].IDFILER =Filer.IDFILER where Filer.IDFILER= ?"
+                cmd.CommandText = "Select *  from  Filer left  join [" & str & "]  on [" & str & "].IDFILER =Filer.IDFILER where Filer.IDFILER= ?"
 
             Else
                 ' For every other form, id is an IDForm.
-                cmd.CommandText = "select *  from " & str & " as F where F.IDForm= ?"
+                cmd.CommandText = "select *  from [" & str & "] as F where F.IDForm= ?"
 
             End If
             ' OLE DB binds ? parameters by position, so the name "@id" is not used for matching.
