@@ -84,13 +84,16 @@ Public Class PrintingTests
         Return System.Text.Encoding.GetEncoding(1252).GetString(reader.GetPageContent(page)).Contains("(" & ObjFrm.watermarkText & ")")
     End Function
 
-    <Fact>
-    Public Sub FilledCopyBOf1099MiscHoldsTheRecordAndTheTrialWatermark()
-        AddForm("1099MISC", "Rents", "1500.00")
+    <Theory>
+    <InlineData("1099MISC", "Rents")>
+    <InlineData("5498SA", "TotalContributions")>
+    <InlineData("1098C", "GrossProceeds")>
+    Public Sub FilledCopyBHoldsTheRecordAndTheTrialWatermark(ByVal code As String, ByVal column As String)
+        AddForm(code, column, "1500.00")
         ObjFrm.treenode = ObjFrm.treenode.Parent      ' Print Form(s) for the recipient
         PrintFrm.namelink = "_CB"
         PrintFrm.sourcefile = folder & "SolleRex.pdf"
-        PrintFrm.Filer_RecipientCopy(New String() {"1099MISC"})
+        PrintFrm.Filer_RecipientCopy(New String() {code})
 
         Dim reader As New PdfReader(PrintFrm.sourcefile)
         Assert.Equal(1, reader.NumberOfPages)
