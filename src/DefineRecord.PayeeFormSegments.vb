@@ -213,7 +213,7 @@ Module DefineRecord
                         ' not read from the row.
                         .Description = StrDup(39, " ")
                         'number of shares
-                        rs.Tables(0).Rows(0)("NoOfSharesExchanged") = Microsoft.VisualBasic.Left(rs.Tables(0).Rows(0)("NoOfSharesExchanged").ToString, Len(rs.Tables(0).Rows(0)("NoOfSharesExchanged").ToString) - InStr(rs.Tables(0).Rows(0)("NoOfSharesExchanged").ToString, ".") + 1)
+                        rs.Tables(0).Rows(0)("NoOfSharesExchanged") = Microsoft.VisualBasic.Left(rs.Tables(0).Rows(0)("NoOfSharesExchanged").ToString, InStr(rs.Tables(0).Rows(0)("NoOfSharesExchanged").ToString & ".", ".") - 1)
                         ' Left-pads with "0" to 8 characters, so "125" becomes "00000125". A value
                         ' longer than 8 makes StrDup's count negative, which throws
                         ' ArgumentException and lands in the Catch below.
@@ -278,7 +278,7 @@ Module DefineRecord
                         .DateOfSaleOrExchange = ObjFrm.TEST_BLANK(rs.Tables(0).Rows(0)("YYYY").ToString + rs.Tables(0).Rows(0)("MM").ToString + rs.Tables(0).Rows(0)("DD").ToString, 8)
                         .Blank1 = StrDup(52, " ")
                         'SHARE
-                        rs.Tables(0).Rows(0)("NoOfSharesExchanged") = Microsoft.VisualBasic.Left(rs.Tables(0).Rows(0)("NoOfSharesExchanged").ToString, Len(rs.Tables(0).Rows(0)("NoOfSharesExchanged").ToString) - InStr(rs.Tables(0).Rows(0)("NoOfSharesExchanged").ToString, ".") + 1)
+                        rs.Tables(0).Rows(0)("NoOfSharesExchanged") = Microsoft.VisualBasic.Left(rs.Tables(0).Rows(0)("NoOfSharesExchanged").ToString, InStr(rs.Tables(0).Rows(0)("NoOfSharesExchanged").ToString & ".", ".") - 1)
                         .NumberOfSharesExchanged = StrDup(8 - Microsoft.VisualBasic.Len(rs.Tables(0).Rows(0)("NoOfSharesExchanged").ToString), "0") + rs.Tables(0).Rows(0)("NoOfSharesExchanged").ToString
                         'class
                         .ClassesOfStockExchanged = ObjFrm.TEST_BLANK(rs.Tables(0).Rows(0)("ClassesOfStockExchanged").ToString, 10)
@@ -664,7 +664,7 @@ Module DefineRecord
                         .DateOptionGranted = ObjFrm.TEST_BLANK(rs.Tables(0).Rows(0)("YYYYG").ToString + rs.Tables(0).Rows(0)("MMG").ToString + rs.Tables(0).Rows(0)("DDG").ToString, 8)
                         .DatedOptionExercised = ObjFrm.TEST_BLANK(rs.Tables(0).Rows(0)("YYYYE").ToString + rs.Tables(0).Rows(0)("MME").ToString + rs.Tables(0).Rows(0)("DDE").ToString, 8)
                         'Number of shares
-                        rs.Tables(0).Rows(0)("NoOfShare") = Microsoft.VisualBasic.Left(rs.Tables(0).Rows(0)("NoOfShare").ToString, Len(rs.Tables(0).Rows(0)("NoOfShare").ToString) - InStr(rs.Tables(0).Rows(0)("NoOfShare").ToString, ".") + 1)
+                        rs.Tables(0).Rows(0)("NoOfShare") = Microsoft.VisualBasic.Left(rs.Tables(0).Rows(0)("NoOfShare").ToString, InStr(rs.Tables(0).Rows(0)("NoOfShare").ToString & ".", ".") - 1)
                         .NumberOfSharesTransferred = StrDup(8 - Microsoft.VisualBasic.Len(rs.Tables(0).Rows(0)("NoOfShare").ToString), "0") & rs.Tables(0).Rows(0)("NoOfShare").ToString
                         .Blank1 = StrDup(4, " ")
                         ' CR+LF pairs become sReplace, and the result is fitted to 40 characters.
@@ -685,7 +685,7 @@ Module DefineRecord
                         .DateOptionExercisedbyTransferor = ObjFrm.TEST_BLANK(rs.Tables(0).Rows(0)("YYYYE").ToString + rs.Tables(0).Rows(0)("MME").ToString + rs.Tables(0).Rows(0)("DDE").ToString, 8)
                         ' Trims and writes back NoOfShare just as the 3921 case does. The
                         ' 8-character limit for the padding still applies.
-                        rs.Tables(0).Rows(0)("NoOfShare") = Microsoft.VisualBasic.Left(rs.Tables(0).Rows(0)("NoOfShare").ToString, Len(rs.Tables(0).Rows(0)("NoOfShare").ToString) - InStr(rs.Tables(0).Rows(0)("NoOfShare").ToString, ".") + 1)
+                        rs.Tables(0).Rows(0)("NoOfShare") = Microsoft.VisualBasic.Left(rs.Tables(0).Rows(0)("NoOfShare").ToString, InStr(rs.Tables(0).Rows(0)("NoOfShare").ToString & ".", ".") - 1)
                         .NumberOfSharesTransferred = StrDup(8 - Microsoft.VisualBasic.Len(rs.Tables(0).Rows(0)("NoOfShare").ToString), "0") + rs.Tables(0).Rows(0)("NoOfShare").ToString
 
                         .DateLegalTitleTransferredbyTranferor = ObjFrm.TEST_BLANK(rs.Tables(0).Rows(0)("YYYYLegal").ToString + rs.Tables(0).Rows(0)("MMLegal").ToString + rs.Tables(0).Rows(0)("DDLegal").ToString, 8)

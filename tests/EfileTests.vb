@@ -179,6 +179,27 @@ Public Class EfileTests
         Assert.Equal(New String(" "c, 40), lines(5).Substring(555, 40))
     End Sub
 
+    ' The share boxes take a decimal point; the record carries the whole shares, zero-filled to 8.
+    <Fact>
+    Public Sub AShareCountWithDecimalsIsWrittenAsItsWholeShares()
+        Dim dat As String = TestDb.Fresh()
+        Dim idfil As Integer = SaveFiler()
+        Dim ann As Integer = SaveRecipient("123-45-6789", "Ann", "Lee")
+        AddForm("1099B", idfil, ann, "NoOfSharesExchanged", "1234.5")
+        AddForm("1099CAP", idfil, ann, "NoOfSharesExchanged", "1234.5")
+        AddForm("3921", idfil, ann, "NoOfShare", "1234.25")
+        AddForm("3922", idfil, ann, "NoOfShare", "1234.25")
+        Dim file As String = Path.Combine(Path.GetDirectoryName(dat), "pub1220.txt")
+
+        Efile1099s(idfil, file)
+
+        Dim b() As String = IO.File.ReadAllLines(file).Where(Function(l) l.StartsWith("B")).ToArray()
+        Assert.Equal(4, b.Length)
+        ' 1099-B and 1099-CAP at 608-615, 3921 and 3922 at 563-570
+        Assert.Equal(2, b.Count(Function(l) l.Substring(607, 8) = "00001234"))
+        Assert.Equal(2, b.Count(Function(l) l.Substring(562, 8) = "00001234"))
+    End Sub
+
     ' The Excel import can store both an EIN and an SSN for a filer or a recipient.
     <Fact>
     Public Sub AFilerOrRecipientWithBothNumbersGetsOneTinAndTheRecordsStay750Wide()
