@@ -322,6 +322,8 @@ Partial Public Class FormMain
 
     Private Sub TreeView_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TreeView.MouseDown
         Try
+            ' A press below the last node hits no node and keeps the current one.
+            If TreeView.GetNodeAt(e.X, e.Y) Is Nothing Then Exit Sub
 
             Call ObjFrm.anGroupCopies()
             ObjFrm.node1.BackColor = Color.AliceBlue

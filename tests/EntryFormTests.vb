@@ -143,4 +143,21 @@ Public Class EntryFormTests
         Assert.False(main.IsDisposed)
     End Sub
 
+    ''' <summary>A press on the tree below its last node, then on a node: the tree goes on taking presses.</summary>
+    <Fact>
+    Public Sub PressBelowTheLastTreeNodeKeepsTheTreeWorking()
+        TestDb.Fresh()
+        Dim main As FormMain = SolleRex.My.MyProject.Forms.FormMain
+        If Not main.Visible Then main.Show()
+        main.TreeView.Nodes.Clear()
+        Dim welcome As TreeNode = main.TreeView.Nodes.Add("-1", "Welcome ! ", 0, 0)
+        ObjFrm.treenode = welcome
+        For Each y As Integer In {main.TreeView.ClientSize.Height - 5, welcome.Bounds.Y + 2}
+            Dim e As New MouseEventArgs(MouseButtons.Left, 1, welcome.Bounds.X + 2, y, 0)
+            Raise(main.TreeView, "OnMouseDown", e)
+            Raise(main.TreeView, "OnClick", e)
+        Next
+        Assert.Same(welcome, ObjFrm.treenode)
+    End Sub
+
 End Class
