@@ -117,7 +117,7 @@ Public Class FrmFilerDataEntries
                     txt.Text = CStr(0)
                 ElseIf a = "FilerTelephone" Or a = "FilerFax" Then
                     txt = Me.Controls.Find(a, True)(0)
-                    txt.Text = ObjFrm.changphone_out(txt.Text)
+                    txt.Text = ObjFrm.changphone_in(txt.Text)
 
                 Else
                     txt = Me.Controls.Find(a, True)(0)

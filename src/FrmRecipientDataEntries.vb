@@ -95,8 +95,8 @@ Public Class FrmRecipientDataEntries
                     End If
 
                 ElseIf (dsRECIPIENT.Tables(0).Columns(i).Caption = "RecipientTelephone" Or dsRECIPIENT.Tables(0).Columns(i).Caption = "RecipientFax") Then
-                    btn = DirectCast(Me.Controls.Find(colName, True)(0), TextBox)
-                    btn.Text = ObjFrm.changphone_out(btn.Text.Trim)
+                    ' The digits go into the fresh box, so the screen keeps the number as shown.
+                    btn.Text = ObjFrm.changphone_in(Me.Controls.Find(colName, True)(0).Text.Trim)
                 ElseIf (dsRECIPIENT.Tables(0).Columns(i).Caption = "RecipientLastName") Then
                     btn.Text = ObjFrm.replace_text(RecipientLastName.Text.Trim)
                 Else

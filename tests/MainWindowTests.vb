@@ -58,6 +58,7 @@ Public Class MainWindowTests
         main.NewFilerToolStrip.PerformClick()
         Box(Hosted(), "EIN_SSN").Text = "12-3456789"
         Box(Hosted(), "FilerName").Text = "Acme Payroll"
+        Box(Hosted(), "FilerTelephone").Text = "(703) 555-1234"    ' as the box shows it after typing
         Answering(Sub() main.SaveToolStrip.PerformClick())
     End Sub
 
@@ -68,6 +69,7 @@ Public Class MainWindowTests
         Box(Hosted(), "EIN_SSN").Text = ssn
         Box(Hosted(), "RecipientFirstName").Text = first
         Box(Hosted(), "RecipientLastName").Text = "Public"
+        Box(Hosted(), "RecipientFax").Text = "(703) 555-9876"
         Answering(Sub() main.SaveToolStrip.PerformClick())
         Return node
     End Function
@@ -84,8 +86,9 @@ Public Class MainWindowTests
     <Fact>
     Public Sub NewFilerIsSavedAndShownInTheTree()
         NewFiler()
-        Dim filer As DataTable = Rows("select IDFILER, FilerName from Filer")
+        Dim filer As DataTable = Rows("select IDFILER, FilerName, FilerTelephone from Filer")
         Assert.Equal(1, filer.Rows.Count)
+        Assert.Equal("7035551234", filer.Rows(0)("FilerTelephone").ToString)    ' stored as an update stores it
         Assert.Equal("Acme Payroll", main.TreeView.Nodes(1).Text)
         Assert.Equal(filer.Rows(0)("IDFILER").ToString, main.TreeView.Nodes(1).Name)
         Assert.True(main.AddRecipientToolStrip.Enabled)
@@ -95,8 +98,9 @@ Public Class MainWindowTests
     Public Sub RecipientIsAddedUnderTheFiler()
         NewFiler()
         Dim node As TreeNode = AddRecipient("987-65-4321", "Jane")
-        Dim recip As DataTable = Rows("select IDRECIPIENT, IDFILER from Recipient")
+        Dim recip As DataTable = Rows("select IDRECIPIENT, IDFILER, RecipientFax from Recipient")
         Assert.Equal(1, recip.Rows.Count)
+        Assert.Equal("7035559876", recip.Rows(0)("RecipientFax").ToString)
         Assert.Equal(main.TreeView.Nodes(1).Name, recip.Rows(0)("IDFILER").ToString)
         Assert.Same(main.TreeView.Nodes(1), node.Parent)
         Assert.Equal("987-65-4321", node.Text)
