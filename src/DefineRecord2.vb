@@ -42,11 +42,11 @@ Module DefineRecord2
     ''' This maps one box 12 code to its RW field. A code not listed changes nothing, so its amount
     ''' is not written. MEBQS_AND_CP has no code here and always keeps the zeros from init_12.
     ''' </summary>
-    Public Sub check_12(ByVal str As String, ByVal I As Integer, ByVal sfield As String, ByVal dt As DataTable)
+    Public Sub check_12(ByVal str As String, ByVal I As Integer, ByVal sfield As String, ByVal dt As DataTable, ByVal j As Integer)
         Dim nr As String
         ' The amount column is sfield with "1" appended, so "C12a" reads column "C12a1". The value
-        ' is taken from row 0 of dt.
-        nr = TEST_ZERO(dt.Rows(0)(sfield & 1).ToString, 11)
+        ' is taken from row j of dt, the current employee's form.
+        nr = TEST_ZERO(dt.Rows(j)(sfield & 1).ToString, 11)
         With RCRW(I)
             Select Case str
                 Case "D"
@@ -60,7 +60,7 @@ Module DefineRecord2
                     ' Code G fills three fields. DCCS457 and NON_QUALIFIED_PLAN_SECTION_4571 both
                     ' get the box 12 amount, and NON_QUALIFIED_PLAN_SECTION_457 comes from the
                     ' NonqualifiedPlans column.
-                    .NON_QUALIFIED_PLAN_SECTION_457 = TEST_ZERO(dt.Rows(0)("NonqualifiedPlans").ToString, 11)
+                    .NON_QUALIFIED_PLAN_SECTION_457 = TEST_ZERO(dt.Rows(j)("NonqualifiedPlans").ToString, 11)
                     .NON_QUALIFIED_PLAN_SECTION_4571 = nr
                 Case "H"
                     .DCCS501 = nr
@@ -82,10 +82,10 @@ Module DefineRecord2
         End With
     End Sub
     ''' <summary>
-    ''' This builds one RO line for the current employee from row 0 of dt. The widths used add up to
+    ''' This builds one RO line for the current employee from row j of dt. The widths used add up to
     ''' 512: 2 + 9 + 8×11 + 175 + 7×11 + 11 + 2×11 + 128.
     ''' </summary>
-    Public Sub WRITE_RO(ByVal dt As DataTable, ByVal FILENAME As String)
+    Public Sub WRITE_RO(ByVal dt As DataTable, ByVal FILENAME As String, ByVal j As Integer)
         Dim temp As String
         Try
             ' TEMP_CNO is both the slot index and the count of RO lines written since WRITE_RA
@@ -95,7 +95,7 @@ Module DefineRecord2
             With RCRO(TEMP_CNO)
                 .RECORD_IDENTIFIER = "RO"
                 .Blank = StrDup(9, " ")
-                .ALLOCATED_TIPS = TEST_ZERO(dt.Rows(0)("AllocatedTips"), 11)
+                .ALLOCATED_TIPS = TEST_ZERO(dt.Rows(j)("AllocatedTips"), 11)
                 .UNCOLLECTED_EMPLOYEE = StrDup(11, "0")
                 .USSRTCGTLIO = StrDup(11, "0")
                 .UMTCGTLIO = StrDup(11, "0")
@@ -570,7 +570,7 @@ Module DefineRecord2
     ''' <summary>
     ''' This builds one RS line per employee. The widths used add up to 512.
     ''' </summary>
-    Public Sub WRITE_RS(ByVal RW As DataTable, ByVal RE As DataTable, ByVal FILENAME As String)
+    Public Sub WRITE_RS(ByVal RW As DataTable, ByVal RE As DataTable, ByVal FILENAME As String, ByVal j As Integer)
         Try
             Dim ERS As New ERS
             With ERS
@@ -610,12 +610,12 @@ Module DefineRecord2
                 .STATE_EMPLOYER_ACCOUNT_NUMBER = TEST_BLANK(dtEmployer.Rows(0)("FilerStateID"), 20)
                 .Blank3 = StrDup(6, " ")
                 .STATE_CODE1 = TEST_BLANK(dtEmployer.Rows(0)("FilerState"), 2)
-                .STATE_TAXABLE_WAGES = TEST_ZERO(RW.Rows(0)("StateWagesTips"), 11)
-                .STATE_INCOME_TAX_WITHHELD = TEST_ZERO(RW.Rows(0)("StateIncomeTax"), 11)
+                .STATE_TAXABLE_WAGES = TEST_ZERO(RW.Rows(j)("StateWagesTips"), 11)
+                .STATE_INCOME_TAX_WITHHELD = TEST_ZERO(RW.Rows(j)("StateIncomeTax"), 11)
                 .OTHER_STATE_DATA = StrDup(10, " ")
                 .TAX_TYPE_CODE = " "
-                .LOCAL_TAXABLE_WAGES = TEST_ZERO(RW.Rows(0)("LocalWagesTips"), 11)
-                .LOCAL_INCOME_TAX_WITHHELD = TEST_ZERO(RW.Rows(0)("LocalIncometax"), 11)
+                .LOCAL_TAXABLE_WAGES = TEST_ZERO(RW.Rows(j)("LocalWagesTips"), 11)
+                .LOCAL_INCOME_TAX_WITHHELD = TEST_ZERO(RW.Rows(j)("LocalIncometax"), 11)
                 .STATE_CONTROL_NUMBER = StrDup(7, " ")
                 .SUPPLEMENTAL_DATA1 = StrDup(75, " ")
                 .SUPPLEMENTAL_DATA2 = StrDup(75, " ")
@@ -687,10 +687,10 @@ Module DefineRecord2
                     ' zeros. The four slots C12a to C12d then overwrite them in order, so when two
                     ' slots carry the same code the later slot wins.
                     init_12(I)
-                    check_12(dt.Rows(j)("C12a").ToString, I, "C12a", dt)
-                    check_12(dt.Rows(j)("C12b").ToString, I, "C12b", dt)
-                    check_12(dt.Rows(j)("C12c").ToString, I, "C12c", dt)
-                    check_12(dt.Rows(j)("C12d").ToString, I, "C12d", dt)
+                    check_12(dt.Rows(j)("C12a").ToString, I, "C12a", dt, j)
+                    check_12(dt.Rows(j)("C12b").ToString, I, "C12b", dt, j)
+                    check_12(dt.Rows(j)("C12c").ToString, I, "C12c", dt, j)
+                    check_12(dt.Rows(j)("C12d").ToString, I, "C12d", dt, j)
                     .Blank1 = StrDup(11, " ")
                     .Blank2 = StrDup(23, " ")
                     If dt.Rows(j)("StatutoryEmployee").ToString.Trim = "X" Then
@@ -741,8 +741,8 @@ Module DefineRecord2
                     Loop
                     ' For each employee the order is RW, then RO, then RS, so each optional and
                     ' state line follows its own RW line.
-                    WRITE_RO(dt, FILENAME)
-                    WRITE_RS(dt, dtEMPLOYEE, FILENAME)
+                    WRITE_RO(dt, FILENAME, j)
+                    WRITE_RS(dt, dtEMPLOYEE, FILENAME, j)
                     ' Single quotes in the file name are doubled so the SQL literal stays intact.
                     ' The form is marked only after its lines have been written.
                     s = ("update  RE_FORMS  set efile = '") & Replace(CStr(STR1), "'", "''") & ("' where idform = ") & dt.Rows(j)("idform")

@@ -264,6 +264,30 @@ Public Class EfileTests
         Assert.Equal("efw2.txt", Path.GetFileName(Efile(w2)))
     End Sub
 
+    ' A table of several employees' W-2s, as "Select All" hands it to WRITE_RW: each employee's RW,
+    ' RO and RS take the box 12, tips and state amounts from that employee's own row.
+    <Fact>
+    Public Sub EachEmployeeOfAMultiRowTableGetsItsOwnBox12TipsAndStateAmounts()
+        Dim dat As String = TestDb.Fresh()
+        Dim idfil As Integer = SaveFiler()
+        AddForm("W2", idfil, SaveRecipient("123-45-6789", "Ann", "Lee"), "C12a", "D", "C12a1", "100", "AllocatedTips", "10", "StateWagesTips", "1000")
+        AddForm("W2", idfil, SaveRecipient("234-56-7890", "Bob", "Ray"), "C12a", "D", "C12a1", "200", "AllocatedTips", "20", "StateWagesTips", "2000")
+        Exec("update Filer set State = 'IL'")
+        Dim dt As New DataTable
+        ObjFrm.FillDataDT(dt, "select * from W2 where idfiler = " & idfil & " order by C12a1")
+        Dim file As String = Path.Combine(Path.GetDirectoryName(dat), "efw2rows.txt")
+        IO.File.Delete(file)                      ' the writer appends
+
+        DefineRecord2.WRITE_RW(0, 2, dt, file)
+
+        Dim lines() As String = IO.File.ReadAllLines(file)
+        Assert.Equal("RW RO RS RW RO RS", String.Join(" ", lines.Select(Function(l) l.Substring(0, 2))))
+        ' RW 287-297 401(k) deferrals, RO 12-22 allocated tips, RS 276-286 state taxable wages
+        Assert.Equal({"00000010000", "00000020000"}, {lines(0).Substring(286, 11), lines(3).Substring(286, 11)})
+        Assert.Equal({"00000001000", "00000002000"}, {lines(1).Substring(11, 11), lines(4).Substring(11, 11)})
+        Assert.Equal({"00000100000", "00000200000"}, {lines(2).Substring(275, 11), lines(5).Substring(275, 11)})
+    End Sub
+
     <Fact>
     Public Sub ClearingABatchUnmarksItsFormsForTheNextFile()
         Dim dat As String = TestDb.Fresh()
