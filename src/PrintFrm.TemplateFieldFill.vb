@@ -132,9 +132,9 @@ Partial Module PrintFrm
                 End If
             Else
                 If dsForm.Tables(0).Rows(0).Item("FilerSocialSecurityNumber").ToString <> "" Then
-                    frmFieldMap.SetField("FilerSocialSecurityNumber", ObjFrm.changeSSN_out(dsForm.Tables(0).Rows(0).Item("FilerSocialSecurityNumber").ToString))
+                    frmFieldMap.SetField("FilerSocialSecurityNumber" & index_, ObjFrm.changeSSN_out(dsForm.Tables(0).Rows(0).Item("FilerSocialSecurityNumber").ToString))
                 Else
-                    frmFieldMap.SetField("FilerIdentificationNumber", ObjFrm.changeEIN_out(dsForm.Tables(0).Rows(0).Item("FilerIdentificationNumber").ToString))
+                    frmFieldMap.SetField("FilerIdentificationNumber" & index_, ObjFrm.changeEIN_out(dsForm.Tables(0).Rows(0).Item("FilerIdentificationNumber").ToString))
                 End If
             End If
 

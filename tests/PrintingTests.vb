@@ -153,6 +153,27 @@ Public Class PrintingTests
         Assert.Contains("(Bob  Lee)", s)
     End Sub
 
+    ' Copy A of 1099-MISC: two records a sheet, each with the filer's SSN in its SSN and ID boxes
+    <Fact>
+    Public Sub TheSecondRecordOfASheetShowsTheFilersSsn()
+        AddForm("1099MISC", "Rents", "1500.00")
+        AddRecipient("987-65-4321", "Bob", "1099MISC", "Rents", "700.00")
+        Using con = ObjFrm.conn.Connect()
+            con.Open()
+            Dim cmd = con.CreateCommand()
+            cmd.CommandText = "update Filer set FilerIdentificationNumber='', FilerSocialSecurityNumber='555123456'"
+            cmd.ExecuteNonQuery()
+        End Using
+        ObjFrm.treenode = ObjFrm.treenode.Parent.Parent
+        PrintFrm.namelink = "_CA"
+        PrintFrm.sourcefile = folder & "SolleRex.pdf"
+        PrintFrm.Filer_RecipientCopy(New String() {"1099MISC"})
+
+        Dim s As String = Text(PrintFrm.sourcefile)
+        Assert.Contains("700.00", s)
+        Assert.Equal(4, (s.Length - s.Replace("(555-12-3456)", "").Length) \ "(555-12-3456)".Length)
+    End Sub
+
     <Fact>
     Public Sub BlankFormGivesItsPageWithoutTheRecord()
         AddForm("1099MISC", "Rents", "1500.00")
