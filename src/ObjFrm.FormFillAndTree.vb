@@ -57,9 +57,8 @@ Partial Module ObjFrm
                                                 If str = "W2" Then
                                                     If tbx.Name = "State" Then
                                                         tbx.Text = ds.Tables(0).Rows(0).Item("FilerState").ToString
-                                                        If tbx.Name = "EmployersStateIDNumber" Then
-                                                            tbx.Text = ds.Tables(0).Rows(0).Item("FilerStateID").ToString
-                                                        End If
+                                                    ElseIf tbx.Name = "EmployersStateIDNumber" Then
+                                                        tbx.Text = ds.Tables(0).Rows(0).Item("FilerStateID").ToString
                                                     End If
                                                 End If
                                                 If tbx.Name = "RecipientCityStateZipcode" Then
