@@ -162,6 +162,8 @@ Public Class FormTransmitter
     Private Sub TreeView_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TreeView.MouseDown
 
         Try
+            ' A press below the last node hits no node and keeps the current one.
+            If Me.TreeView.GetNodeAt(e.X, e.Y) Is Nothing Then Return
             ObjFrm.treenode = Me.TreeView.GetNodeAt(e.X, e.Y)
             If ObjFrm.treenode Is Nothing Then
 

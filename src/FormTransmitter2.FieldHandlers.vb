@@ -110,7 +110,8 @@ Partial Public Class FormTransmitter2
         Try
 
             ' Coordinates come from the mouse event. A press off any node gives Nothing and skips
-            ' TreeView_Click.
+            ' TreeView_Click and keeps the current node.
+            If TreeView.GetNodeAt(e.X, e.Y) Is Nothing Then Exit Sub
             ObjFrm.treenode = TreeView.GetNodeAt(e.X, e.Y)
 
             If ObjFrm.treenode Is Nothing Then Exit Sub

@@ -157,6 +157,9 @@ Public Class EntryFormTests
             Raise(main.TreeView, "OnMouseDown", e)
             Raise(main.TreeView, "OnClick", e)
         Next
+        For Each tree As TreeView In {New FormTransmitter().TreeView, New FormTransmitter2().TreeView}    ' the e-file trees share the current node
+            Raise(tree, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 2, tree.Height - 5, 0))
+        Next
         Assert.Same(welcome, ObjFrm.treenode)
     End Sub
 
