@@ -399,6 +399,9 @@ Partial Public Class FrmW2
     Private Sub SocialSecurityTips_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles SocialSecurityTips.LostFocus
         ' Tips are formatted here instead of through change_number. Empty tips skip the format and
         ' the limit check, because FormatNumber cannot convert an empty string.
+        ' Text that is no number, such as a lone "." the key filter lets through or pasted
+        ' letters, is rejected: the box is cleared.
+        If Not IsNumeric(SocialSecurityTips.Text) Then SocialSecurityTips.Text = ""
         ' Trim: under Mono a box can lose focus before GotFocus has trimmed a new form's " " (a MsgBox from the box left).
         If (Trim(SocialSecurityTips.Text) <> "") Then
             SocialSecurityTips.Text = FormatNumber(SocialSecurityTips.Text, 2, TriState.UseDefault, TriState.UseDefault, TriState.False)
@@ -435,6 +438,9 @@ Partial Public Class FrmW2
         ' convert an empty string; the tax box then keeps whatever it held before. Example of the
         ' tax step: wages 12345.67 give 12345.67 * 6.2 / 100 = 765.43154, shown as 765.43; wages
         ' 50000 give 3100.00, written without a thousands separator.
+        ' Text that is no number, such as a lone "." the key filter lets through or pasted
+        ' letters, is rejected: the box is cleared.
+        If Not IsNumeric(SocialSecurityWages.Text) Then SocialSecurityWages.Text = ""
         ' Trim: under Mono a box can lose focus before GotFocus has trimmed a new form's " " (a MsgBox from the box left).
         If (Trim(SocialSecurityWages.Text) <> "") Then
             ' Digit grouping is turned off so the text never holds thousands separators. Val stops

@@ -3,12 +3,15 @@ Partial Public Class FrmW2
 
     Private Sub WagesTipsOtherCompensation_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles WagesTipsOtherCompensation.LostFocus
         ' An empty box leaves all four derived boxes as they were.
+        ' Text that is no number, such as a lone "." the key filter lets through or pasted
+        ' letters, is rejected: the box is cleared.
+        If Not IsNumeric(WagesTipsOtherCompensation.Text) Then WagesTipsOtherCompensation.Text = ""
         ' Trim: under Mono a box can lose focus before GotFocus has trimmed a new form's " " (a MsgBox from the box left).
         If Trim(WagesTipsOtherCompensation.Text) <> "" Then
             ' The 102000 cap is the social security wage base. Above it, wages are pinned to the
             ' base and the tax is the fixed maximum: 102000 * 6.2 / 100 = 6324.00. Exactly 102000
             ' takes the Else branch and gives the same figures.
-            If Double.Parse(Me.WagesTipsOtherCompensation.Text) > 102000 Then
+            If CDbl(Me.WagesTipsOtherCompensation.Text) > 102000 Then
                 SocialSecurityWages.Text = "102000.00"
                 SocialSecurityTaxWithheld.Text = FormatNumber(6324.0, 2, , , 0)
             Else

@@ -102,7 +102,7 @@ Public Class EntryFormTests
         If marked = "Corrected" Then Assert.Equal("", Box(again, "Void").Text)
     End Sub
 
-    ''' <summary>Under Mono the box clicked next loses focus without having gained it when the warning of the box left takes the focus; a new W-2's " " boxes must take that.</summary>
+    ''' <summary>Under Mono the box clicked next loses focus without having gained it when the warning of the box left takes the focus; a new W-2's " " boxes must take that, and a box left holding a lone "." too.</summary>
     <Fact>
     Public Sub NewW2BoxLosesFocusBeforeGainingIt()
         TestDb.Fresh()
@@ -124,6 +124,13 @@ Public Class EntryFormTests
         Next
         TypeInto(Box(frm, "WagesTipsOtherCompensation"), "50000")
         Assert.Equal("50000.00", Box(frm, "SocialSecurityWages").Text)
+        Assert.Equal("3100.00", Box(frm, "SocialSecurityTaxWithheld").Text)
+        ' a lone point passes the key filter but is no amount: leaving the box rejects it
+        For Each name As String In {"WagesTipsOtherCompensation", "SocialSecurityWages", "SocialSecurityTips"}
+            Box(frm, name).Text = ""
+            TypeInto(Box(frm, name), ".")
+            Assert.Equal("", Box(frm, name).Text)
+        Next
         Assert.Equal("3100.00", Box(frm, "SocialSecurityTaxWithheld").Text)
     End Sub
 
