@@ -24,7 +24,7 @@ Public Class Frm8935T
             conn = objfrm.conn.Connect
 
             ' A failed Open is ignored here; the first query then throws and the outer handler
-            ' leaves every field as it was.
+            ' shows the error and leaves every field as it was.
             Try
                 conn.Open()
             Catch ex As Exception
@@ -87,6 +87,7 @@ Public Class Frm8935T
             NumberofForms8935Transmitted.Text = nbr
 
         Catch msg As Exception
+            MessageBox.Show(msg.Message)
         Finally
             conn.Close()
         End Try
@@ -94,8 +95,11 @@ Public Class Frm8935T
     End Sub
 
     Public Sub Save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Save.Click
-        objfrm.UpdateForm("8935T", IDFORM.Text)
-        MessageBox.Show("This record was updated successful !")
+        If objfrm.UpdateForm("8935T", IDFORM.Text) = True Then
+            MessageBox.Show("This record was updated successful !")
+        Else
+            MessageBox.Show("This record wasn't updated successful !")
+        End If
     End Sub
 
   

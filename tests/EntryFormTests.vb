@@ -170,4 +170,16 @@ Public Class EntryFormTests
         Assert.Same(welcome, ObjFrm.treenode)
     End Sub
 
+    ''' <summary>8935T totals that cannot be worked out (here the data file cannot be opened) must tell the user, not fail in silence.</summary>
+    <Fact>
+    Public Sub Form8935TRecalculateFailureIsShown()
+        Dim frm As New Frm8935T
+        ObjFrm.conn = New DataAccessLayer.ConnectDatabase(Path.Combine(Path.GetTempPath(), "no-such-folder", "W21099s.dat"))
+        Using answer As New MessageBoxAnswer(DialogResult.OK)
+            frm.recalculate_Click(Nothing, Nothing)
+            Assert.Single(answer.Shown)
+        End Using
+        TestDb.Fresh()
+    End Sub
+
 End Class
