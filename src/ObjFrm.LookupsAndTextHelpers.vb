@@ -404,10 +404,11 @@ Partial Module ObjFrm
         anGroupCopies()
     End Sub
     Public Sub change_number(ByVal text As TextBox)
+        ' Text that is no number, such as a lone "." the key filters let through, is rejected.
+        If Not IsNumeric(text.Text) Then text.Text = ""
         If IsDBNull(text) Or text.Text = " " Or text.Text.Trim = "" Then Exit Sub
 
-        ' Two decimals with no digit grouping, so "1234.5" becomes "1234.50". Non-numeric text
-        ' throws.
+        ' Two decimals with no digit grouping, so "1234.5" becomes "1234.50".
         text.Text = FormatNumber(text.Text, 2, TriState.UseDefault, TriState.UseDefault, TriState.False)
     End Sub
     Public Function change_number_out(ByVal text As String)    '' only 2 number after point

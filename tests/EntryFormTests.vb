@@ -126,7 +126,7 @@ Public Class EntryFormTests
         Assert.Equal("50000.00", Box(frm, "SocialSecurityWages").Text)
         Assert.Equal("3100.00", Box(frm, "SocialSecurityTaxWithheld").Text)
         ' a lone point passes the key filter but is no amount: leaving the box rejects it
-        For Each name As String In {"WagesTipsOtherCompensation", "SocialSecurityWages", "SocialSecurityTips"}
+        For Each name As String In {"WagesTipsOtherCompensation", "SocialSecurityWages", "SocialSecurityTips", "FederalIncomeTaxWithheld"}
             Box(frm, name).Text = ""
             TypeInto(Box(frm, name), ".")
             Assert.Equal("", Box(frm, name).Text)
