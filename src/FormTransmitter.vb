@@ -162,14 +162,14 @@ Public Class FormTransmitter
     Private Sub TreeView_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TreeView.MouseDown
 
         Try
+            Dim node As TreeNode = Me.TreeView.GetNodeAt(e.X, e.Y)
             ' A press below the last node hits no node and keeps the current one.
-            If Me.TreeView.GetNodeAt(e.X, e.Y) Is Nothing Then Return
-            ObjFrm.treenode = Me.TreeView.GetNodeAt(e.X, e.Y)
-            If ObjFrm.treenode Is Nothing Then
+            If node Is Nothing Then
 
                 Return
 
             End If
+            ObjFrm.treenode = node
 
             Me.TreeView_Click(sender, e)
         Catch ex As Exception

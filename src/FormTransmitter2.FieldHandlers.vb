@@ -109,12 +109,12 @@ Partial Public Class FormTransmitter2
     Private Sub TreeView_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TreeView.MouseDown
         Try
 
-            ' Coordinates come from the mouse event. A press off any node gives Nothing and skips
+            ' Coordinates come from the mouse event. A press off any node gives Nothing, skips
             ' TreeView_Click and keeps the current node.
-            If TreeView.GetNodeAt(e.X, e.Y) Is Nothing Then Exit Sub
-            ObjFrm.treenode = TreeView.GetNodeAt(e.X, e.Y)
+            Dim node As TreeNode = TreeView.GetNodeAt(e.X, e.Y)
 
-            If ObjFrm.treenode Is Nothing Then Exit Sub
+            If node Is Nothing Then Exit Sub
+            ObjFrm.treenode = node
             TreeView_Click(sender, e)
 
 
