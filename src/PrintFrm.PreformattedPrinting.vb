@@ -38,12 +38,11 @@ ByVal ctl As System.Windows.Forms.TextBox, ByVal txt As String, ByVal draw_box A
                     End If
                 End If
                 If (FormPrintW2.txtMarginTop.Text <> "0.00") Then
-                    ' The top margin is subtracted from 300. When no margin is set, ymin is 0, not
-                    ' 300.
-                    ymin = 300 - ConvertInchToTwip(FormPrintW2.txtMarginTop.Text)
+                    ' The top margin is subtracted from 0, the offset when no margin is set.
+                    ymin = -ConvertInchToTwip(FormPrintW2.txtMarginTop.Text)
                 Else
                     If (FormPrinterSetup.txtMarginTop.Text <> "0.00") Then
-                        ymin = 300 - ConvertInchToTwip(FormPrinterSetup.txtMarginTop.Text)
+                        ymin = -ConvertInchToTwip(FormPrinterSetup.txtMarginTop.Text)
                     Else
                         ymin = 0
                     End If
@@ -55,7 +54,7 @@ ByVal ctl As System.Windows.Forms.TextBox, ByVal txt As String, ByVal draw_box A
                     xmin = 432
                 End If
                 If (FormPrinterSetup.txtMarginTop.Text <> "0.00") Then
-                    ymin = 300 - ConvertInchToTwip(FormPrinterSetup.txtMarginTop.Text)
+                    ymin = -ConvertInchToTwip(FormPrinterSetup.txtMarginTop.Text)
                 Else
                     ymin = 0
                 End If

@@ -394,10 +394,10 @@ Partial Module PrintFrm
                 Else
                     XMargin = 432
                 End If
-                ' Only the exact text "0.00" gives a top offset of 0. Any other value gives 300
-                ' minus the margin, so "0.10" gives 156 and "0" gives 300.
+                ' The top offset is the margin taken off 0, so "0" gives 0 as "0.00" does and
+                ' "0.10" gives -144.
                 If FormPrintW2.txtMarginTop.Text <> "0.00" Then
-                    YMargin = 300 - ConvertInchToTwip(FormPrintW2.txtMarginTop.Text)
+                    YMargin = -ConvertInchToTwip(FormPrintW2.txtMarginTop.Text)
                 Else
                     YMargin = 0
                 End If
@@ -408,7 +408,7 @@ Partial Module PrintFrm
                     XMargin = 432
                 End If
                 If FormPrintForm.txtMarginTop.Text <> "0.00" Then
-                    YMargin = 300 - ConvertInchToTwip(FormPrintForm.txtMarginTop.Text)
+                    YMargin = -ConvertInchToTwip(FormPrintForm.txtMarginTop.Text)
                 Else
                     YMargin = 0
                 End If

@@ -174,6 +174,27 @@ Public Class PrintingTests
         Assert.Equal(4, (s.Length - s.Replace("(555-12-3456)", "").Length) \ "(555-12-3456)".Length)
     End Sub
 
+    ' Pre-formatted paper: a top margin of "0" prints where "0.00" does, and 0.01 inch moves the text 14.4 twips.
+    <Fact>
+    Public Sub TheTopMarginMovesPreformattedTextByItsOwnSize()
+        Dim box As New TextBox With {.Top = 100}
+        For Each margin As TextBox In {Forms.FormPrintForm.txtMarginTop, Forms.FormPrinterSetup.txtMarginTop}
+            Dim y = Function(text As String) As Single
+                        margin.Text = text
+                        If margin Is Forms.FormPrintForm.txtMarginTop Then    ' the print dialog's margin
+                            PrintFrm.PrintText_AllPre(0, New Form, box, "x", False)
+                        Else                                                  ' the printer setup's
+                            PrintFrm.PrintText(0, New Form, box, "x", False)
+                        End If
+                        Return PrintFrm.ptr.CurrentY
+                    End Function
+            Dim unset As Single = y("0.00")
+            Assert.Equal(unset, y("0"))
+            Assert.Equal(unset - 14.4, y("0.01"), 1)
+            margin.Text = "0.00"
+        Next
+    End Sub
+
     <Fact>
     Public Sub BlankFormGivesItsPageWithoutTheRecord()
         AddForm("1099MISC", "Rents", "1500.00")
