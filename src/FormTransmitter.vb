@@ -472,10 +472,12 @@ Public Class FormTransmitter
         Try
             With list.Current
                 .Item("PaymentYear") = PaymentYear.Text.Trim
-                ' The "P" flag, "T" and "1" are only ever set here. Clearing a box or restoring
-                ' 2010 leaves an existing row's stored value unchanged.
+                ' The "P" flag, "T" and "1" are set here, and cleared when the box is cleared or
+                ' 2010 is restored.
                 If PaymentYear.Text <> "2010" Then
                     .Item("PriorYearDataIndicator") = "P"
+                Else
+                    .Item("PriorYearDataIndicator") = ""
                 End If
                 If TranmitterOfTIN.TextLength = 11 Then
                     .Item("TransmitterOfTIN") = ObjFrm.changeSSN_in(TranmitterOfTIN.Text)
@@ -484,9 +486,13 @@ Public Class FormTransmitter
                 End If
                 If TestFile.Checked = True Then
                     .Item("TestFileIndicator") = "T"
+                Else
+                    .Item("TestFileIndicator") = ""
                 End If
                 If ForeignEntity.Checked = True Then
                     .Item("ForeignEntity") = "1"
+                Else
+                    .Item("ForeignEntity") = ""
                 End If
                 .Item("TransmitterControlCode") = TCC.Text.Trim
                 .Item("TransmitterName") = Me.TranmitterName.Text.Trim

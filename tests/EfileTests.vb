@@ -155,6 +155,21 @@ Public Class EfileTests
         Assert.Equal("00000001", lines(4).Substring(49, 8))
     End Sub
 
+    ' The create button saves the transmitter first: a test flag unchecked since is cleared in its row.
+    <Fact>
+    Public Sub AnUncheckedTestFileIsSavedAsAProductionTransmitter()
+        TestDb.Fresh()
+        Dim frm As FormTransmitter = SolleRex.My.MyProject.Forms.FormTransmitter
+        frm.TranmitterOfTIN.Text = "41-0001234"
+        For Each test As Boolean In {True, False}
+            frm.TestFile.Checked = test
+            frm.save_transmittal()
+        Next
+        Dim dt As New DataTable
+        ObjFrm.FillDataDT(dt, "select TestFileIndicator from TransmitterT")
+        Assert.Equal("", dt.Rows.Cast(Of DataRow).Single()(0).ToString())
+    End Sub
+
     <Fact>
     Public Sub AnEmptyDescriptionDateOrIndicatorIsPaddedAndTheFieldsAfterItStayInPlace()
         Dim dat As String = TestDb.Fresh()
