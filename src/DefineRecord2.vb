@@ -57,11 +57,6 @@ Module DefineRecord2
                     .DCCS408 = nr
                 Case "G"
                     .DCCS457 = nr
-                    ' Code G fills three fields. DCCS457 and NON_QUALIFIED_PLAN_SECTION_4571 both
-                    ' get the box 12 amount, and NON_QUALIFIED_PLAN_SECTION_457 comes from the
-                    ' NonqualifiedPlans column.
-                    .NON_QUALIFIED_PLAN_SECTION_457 = TEST_ZERO(dt.Rows(j)("NonqualifiedPlans").ToString, 11)
-                    .NON_QUALIFIED_PLAN_SECTION_4571 = nr
                 Case "H"
                     .DCCS501 = nr
                 Case "W"
@@ -691,6 +686,9 @@ Module DefineRecord2
                     check_12(dt.Rows(j)("C12b").ToString, I, "C12b", dt, j)
                     check_12(dt.Rows(j)("C12c").ToString, I, "C12c", dt, j)
                     check_12(dt.Rows(j)("C12d").ToString, I, "C12d", dt, j)
+                    ' Box 11 is read for every employee, code G or not. The form keeps one box 11
+                    ' amount, so it goes in the section 457 field and the non-457 field stays zero.
+                    .NON_QUALIFIED_PLAN_SECTION_457 = TEST_ZERO(dt.Rows(j)("NonqualifiedPlans").ToString, 11)
                     .Blank1 = StrDup(11, " ")
                     .Blank2 = StrDup(23, " ")
                     If dt.Rows(j)("StatutoryEmployee").ToString.Trim = "X" Then

@@ -303,6 +303,30 @@ Public Class EfileTests
         Assert.Equal({"00000100000", "00000200000"}, {lines(2).Substring(275, 11), lines(5).Substring(275, 11)})
     End Sub
 
+    ' Box 11 is written with or without code G; a code G amount goes only to the 457(b) field.
+    <Fact>
+    Public Sub Box11IsWrittenWithoutCodeGAndCodeGIsCountedOnce()
+        Dim dat As String = TestDb.Fresh()
+        Dim idfil As Integer = SaveFiler()
+        AddForm("W2", idfil, SaveRecipient("123-45-6789", "Ann", "Lee"), "NonqualifiedPlans", "300")
+        AddForm("W2", idfil, SaveRecipient("234-56-7890", "Bob", "Ray"), "C12a", "G", "C12a1", "200", "NonqualifiedPlans", "")
+        Dim dt As New DataTable
+        ObjFrm.FillDataDT(dt, "select * from W2 where idfiler = " & idfil & " order by C12a")
+        Dim file As String = Path.Combine(Path.GetDirectoryName(dat), "efw2box11.txt")
+        IO.File.Delete(file)
+
+        DefineRecord2.WRITE_RW(0, 2, dt, file)
+        DefineRecord2.WRITE_RT(0, 2, file)
+
+        Dim lines() As String = IO.File.ReadAllLines(file)
+        Assert.Equal("RW RW RT", String.Join(" ", lines.Select(Function(l) l.Substring(0, 2))))
+        ' RW 320-330 457(b) (code G), 353-363 nonqualified 457, 375-385 nonqualified not 457
+        Assert.Equal({"00000000000", "00000030000", "00000000000"}, {lines(0).Substring(319, 11), lines(0).Substring(352, 11), lines(0).Substring(374, 11)})
+        Assert.Equal({"00000020000", "00000000000", "00000000000"}, {lines(1).Substring(319, 11), lines(1).Substring(352, 11), lines(1).Substring(374, 11)})
+        ' RT 190-204, 235-249 and 265-279: the same three totals
+        Assert.Equal({"000000000020000", "000000000030000", "000000000000000"}, {lines(2).Substring(189, 15), lines(2).Substring(234, 15), lines(2).Substring(264, 15)})
+    End Sub
+
     <Fact>
     Public Sub ClearingABatchUnmarksItsFormsForTheNextFile()
         Dim dat As String = TestDb.Fresh()
