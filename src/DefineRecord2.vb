@@ -341,7 +341,8 @@ Module DefineRecord2
                 .Nontaxable_Combat_Pay = TEST_ZERO(Trim(d), 15)
                 .Blank = StrDup(15, " ")
                 .EMPLOYER_COST_PREMIUMS_GROUP_TERM_LIFE_INSURANCE = TEST_ZERO(Trim(pg), 15)
-                .INCOME_TAX_WITHHELD = TEST_ZERO(Trim(d), 15)
+                ' Income tax withheld by a third-party payer has no RW field to total.
+                .INCOME_TAX_WITHHELD = StrDup(15, "0")
                 .INCOME_EXERCISE_NONSTATUTORY_STOCK_OPTION = TEST_ZERO(Trim(ife), 15)
                 .Deferrals_Under_a_Section_409A = TEST_ZERO(Trim(c), 15)
                 .Designated_Roth_401k = TEST_ZERO(Trim(a), 15)

@@ -327,6 +327,24 @@ Public Class EfileTests
         Assert.Equal({"000000000020000", "000000000030000", "000000000000000"}, {lines(2).Substring(189, 15), lines(2).Substring(234, 15), lines(2).Substring(264, 15)})
     End Sub
 
+    ' The RT totals box 12 code Q as combat pay only, not also as third-party income tax withheld.
+    <Fact>
+    Public Sub CombatPayIsTotalledOnlyAsCombatPay()
+        Dim dat As String = TestDb.Fresh()
+        AddForm("W2", SaveFiler(), SaveRecipient("123-45-6789", "Ann", "Lee"), "C12a", "Q", "C12a1", "500")
+        Dim dt As New DataTable
+        ObjFrm.FillDataDT(dt, "select * from W2")
+        Dim file As String = Path.Combine(Path.GetDirectoryName(dat), "efw2combat.txt")
+        IO.File.Delete(file)
+
+        DefineRecord2.WRITE_RW(0, 1, dt, file)
+        DefineRecord2.WRITE_RT(0, 1, file)
+
+        ' RT 280-294 nontaxable combat pay, 325-339 income tax withheld by third-party payer
+        Dim rt As String = IO.File.ReadAllLines(file).Single(Function(l) l.StartsWith("RT"))
+        Assert.Equal({"000000000050000", "000000000000000"}, {rt.Substring(279, 15), rt.Substring(324, 15)})
+    End Sub
+
     <Fact>
     Public Sub ClearingABatchUnmarksItsFormsForTheNextFile()
         Dim dat As String = TestDb.Fresh()
