@@ -74,6 +74,7 @@ Public Class FormRestoredBackup
                             Listview = New ListViewItem
                             Listview = Listfiler.Items.Add((Split(idfiler, ";")(4)))
                             Listview.SubItems.Add((Split(idfiler, "|")(0)))
+                            Listview.SubItems.Add(gettfile)
                         End If
                     End If
                     End Using
@@ -418,7 +419,7 @@ Public Class FormRestoredBackup
                             Dim path As String = Me.DirDrive.Path & "\" & tenfile
                             Dim file As FileInfo = My.Computer.FileSystem.GetFileInfo(path)
                             file.IsReadOnly = False
-                            If StrComp(tenfile, Listfiler.CheckedItems.Item(i).Text & ".eas", CompareMethod.Text) = 0 Then
+                            If StrComp(tenfile, Listfiler.CheckedItems.Item(i).SubItems(2).Text, CompareMethod.Text) = 0 Then
                                 Using reader As StreamReader = New StreamReader(path)
                                 Dim line As String
                                 Dim tenbang

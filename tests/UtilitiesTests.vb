@@ -125,6 +125,38 @@ Public Class UtilitiesTests
     End Sub
 
     <Fact>
+    Public Sub RestoreTakesTheFileTheClientWasListedFrom()
+        TestDb.Fresh()
+        Dim acme As Integer = NewFiler("Acme")
+        NewRecipient(acme, "123456789", "Ann Lee")
+        Dim before = Rows("Recipient", acme)
+        Dim dir As String = Folder("backup")
+        Dim backup As New FormRestoredBackup
+        backup.Show()
+        backup.DirDrive.Path = dir
+        backup.ShowListBackup()
+        backup.Listfiler.Items(0).Checked = True
+        Using New MessageBoxAnswer(DialogResult.OK)
+            backup.bt_Backup.PerformClick()
+        End Using
+        backup.Close()
+        ' The user keeps the backup under a name of his own.
+        File.Move(Path.Combine(dir, "Acme.eas"), Path.Combine(dir, "Acme 2023.eas"))
+        ObjFrm.DeleteFiler(acme)
+
+        Dim restore As New FormRestoredBackup
+        restore.Show()
+        restore.DirDrive.Path = dir
+        restore.output_ListRestore()
+        restore.Listfiler.Items(0).Checked = True
+        Using New MessageBoxAnswer(DialogResult.OK)
+            restore.bt_restore.PerformClick()
+        End Using
+        restore.Close()
+        Assert.Equal(before, Rows("Recipient", acme))
+    End Sub
+
+    <Fact>
     Public Sub CompactLeavesTheSameRows()
         Dim fresh As String = TestDb.Fresh()
         ' CompactRepair works on the data file beside the program.
