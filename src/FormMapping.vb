@@ -517,6 +517,7 @@ Public Class FormMapping
                 cmd.CommandText = ObjFrm.s
                 ObjFrm.da.SelectCommand = cmd
                 ObjFrm.da.Fill(ObjFrm.dt)
+                con.Close()
                 Dim obd As OleDbCommandBuilder = New OleDbCommandBuilder(ObjFrm.da)
                 ObjFrm.List = Me.BindingContext(ObjFrm.dt)
                 If ObjFrm.dt.Rows.Count <= 0 Then

@@ -23,6 +23,14 @@ Public Class ExcelTests
         Return dt.Rows.Cast(Of DataRow)().Select(Function(r) String.Join("|", r.ItemArray.Skip(2).Select(Function(v) If(IsDBNull(v), "", v.ToString())))).OrderBy(Function(x) x).ToList()
     End Function
 
+    Private Declare Function readlink Lib "libc" (ByVal path As String, ByVal buf As Byte(), ByVal size As IntPtr) As IntPtr
+
+    ''' <summary>The handles this process holds open on the file: one for each open connection to it.</summary>
+    Private Function OpenHandles(ByVal file As String) As Integer
+        Dim buf(4095) As Byte
+        Return Directory.GetFiles("/proc/self/fd").Count(Function(fd) System.Text.Encoding.UTF8.GetString(buf, 0, Math.Max(0, CInt(readlink(fd, buf, CType(buf.Length, IntPtr))))) = file)
+    End Function
+
     ''' <summary>
     ''' FormMapping for the open filer with the file clicked in its list, the sheet or file chosen as
     ''' source, "Recipient" as destination and all fields mapped.
@@ -58,7 +66,10 @@ Public Class ExcelTests
             Dim f As FormMapping = Mapping(xls, "Recipient")
             ' Sheet3, left unnamed, is not offered.
             Assert.Equal({"Filer", "Recipient"}, f.ComboBox1.Items.Cast(Of String)().ToArray())
+            Dim open As Integer = OpenHandles(dat)
             Assert.True(f.RecipientXSL())
+            ' no connection left open by a row
+            Assert.Equal(open, OpenHandles(dat))
             f.Close()
             Assert.Empty(answer.Shown)
         End Using
