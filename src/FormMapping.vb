@@ -760,6 +760,7 @@ Public Class FormMapping
                     cmd.CommandText = ObjFrm.s
                     da.SelectCommand = cmd
                     da.Fill(dt)
+                    con.Close()
                     Dim obd As OleDbCommandBuilder = New OleDbCommandBuilder(da)
                     new_idrecip = ""
                     If dt.Rows.Count <= 0 Then

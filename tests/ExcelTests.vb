@@ -92,7 +92,9 @@ Public Class ExcelTests
         For Each overwrites As Integer In {0, 3}
             Using answer As New MessageBoxAnswer(DialogResult.Yes)
                 Dim f As FormMapping = Mapping(csv, "Recipient.csv")
+                Dim open As Integer = OpenHandles(dat)
                 Assert.True(f.RecipientCSV())
+                Assert.Equal(open, OpenHandles(dat))
                 f.Close()
                 ' one "Do you want to OVERWIRTE ?" (titled Message!!!) a recipient, nothing else
                 Assert.Equal(Enumerable.Repeat("Yes NoMessage!!!", overwrites), answer.Shown)
