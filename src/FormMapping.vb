@@ -370,6 +370,7 @@ Public Class FormMapping
             cmd.CommandText = ObjFrm.s
             ObjFrm.da.SelectCommand = cmd
             ObjFrm.da.Fill(ObjFrm.dt)
+            con.Close()
             Dim obd As OleDbCommandBuilder = New OleDbCommandBuilder(ObjFrm.da)
             ObjFrm.List = Me.BindingContext(ObjFrm.dt)
             If ObjFrm.dt.Rows.Count <= 0 Then
@@ -649,6 +650,7 @@ Public Class FormMapping
                 cmd.CommandText = ObjFrm.s
                 da.SelectCommand = cmd
                 da.Fill(dt)
+                con.Close()
                 Dim obd As OleDbCommandBuilder = New OleDbCommandBuilder(da)
                 If dt.Rows.Count <= 0 Then
                     idFiler = ObjFrm.new_idform()

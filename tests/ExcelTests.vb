@@ -33,9 +33,9 @@ Public Class ExcelTests
 
     ''' <summary>
     ''' FormMapping for the open filer with the file clicked in its list, the sheet or file chosen as
-    ''' source, "Recipient" as destination and all fields mapped.
+    ''' source, "Recipient" (or the given table) as destination and all fields mapped.
     ''' </summary>
-    Private Function Mapping(ByVal fileName As String, ByVal source As String) As FormMapping
+    Private Function Mapping(ByVal fileName As String, ByVal source As String, Optional ByVal destination As String = "Recipient") As FormMapping
         Dim f As New FormMapping
         f.Show()
         If fileName.EndsWith(".csv") Then
@@ -47,7 +47,7 @@ Public Class ExcelTests
         f.FileListBox.FileName = Path.GetFileName(fileName)
         GetType(FormMapping).GetMethod("FileListBox_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {f.FileListBox, EventArgs.Empty})
         f.ComboBox1.SelectedItem = source
-        f.ComboBox2.SelectedItem = "Recipient"
+        f.ComboBox2.SelectedItem = destination
         f.bt_selectallfield.PerformClick()
         Return f
     End Function
@@ -102,6 +102,31 @@ Public Class ExcelTests
             Assert.Equal(exported, Recipients(CInt(ObjFrm.IDFile)))
         Next
         Assert.Equal(exported, Recipients(acme))
+    End Sub
+
+    <Fact>
+    Public Sub ExportedFilerImportsIntoAnotherDataFile()
+        Dim dat As String = TestDb.Fresh()
+        Dim acme As Integer = NewFiler("Acme Payroll")
+        Dim xls As String = Path.Combine(Path.GetDirectoryName(dat), "acme.xls")
+        If File.Exists(xls) Then File.Delete(xls)
+        Assert.True(ObjFrm.Export_XLS(xls, "select * from Filer where IDFILER = " & acme, "select * from Recipient where IDFILER = " & acme))
+        Dim folder As String = Path.Combine(Path.GetDirectoryName(dat), "csv")
+        Directory.CreateDirectory(folder)
+        Dim csv As String = Path.Combine(folder, "Filer.csv")
+        SolleRex.My.MyProject.Forms.FormMain.ExportCSV(csv, "Filer", acme)
+
+        ' Into a new data file from the workbook; then from the CSV file over the filer it now holds.
+        TestDb.Fresh()
+        For Each file As String In {xls, csv}
+            Using answer As New MessageBoxAnswer(DialogResult.Yes)
+                Dim f As FormMapping = Mapping(file, If(file = csv, "Filer.csv", "Filer"), "Filer")
+                Dim open As Integer = OpenHandles(dat)
+                If file = csv Then f.FilerCSV() Else f.FilerXSL()
+                Assert.Equal(open, OpenHandles(dat))
+                f.Close()
+            End Using
+        Next
     End Sub
 
 End Class
