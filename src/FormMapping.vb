@@ -665,6 +665,7 @@ Public Class FormMapping
                     Dim tl As Object = MsgBox("EIN of Filer is existed. Do you want to OVERWIRTE ?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Message!!!")
                     If tl = MsgBoxResult.Yes Then
                         Call ObjFrm.DeleteFiler(dt.Rows(0).Item("IDFILER").ToString)
+                        dt.Clear()
                         idFiler = ObjFrm.new_idform()
                         If (ImportCSV_Filer(dt, da, obd, sort_col) = True) Then
                             MsgBox("Filer import is successful !!!")

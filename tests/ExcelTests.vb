@@ -127,6 +127,10 @@ Public Class ExcelTests
                 f.Close()
             End Using
         Next
+        ' the overwritten filer is replaced, not kept beside the new one
+        Dim dt As New DataTable
+        ObjFrm.FillDataDT(dt, "select * from Filer")
+        Assert.Equal("Acme Payroll", Assert.Single(dt.Rows.Cast(Of DataRow)())("FilerName"))
     End Sub
 
 End Class
