@@ -118,24 +118,24 @@ Module DefineRecord
                         ' gives blanks and the later columns stay in place.
                         .DateOfContribution = ObjFrm.TEST_BLANK(rs.Tables(0).Rows(0)("YYYY").ToString + rs.Tables(0).Rows(0)("MM").ToString + rs.Tables(0).Rows(0)("DD").ToString, 8)
                         'Donee Indicator
-                        If (rs.Tables(0).Rows(0)("Yes") = "X") Then
+                        If (rs.Tables(0).Rows(0)("Yes").ToString = "X") Then
                             .DoneeIndicator = "1"
                         Else
-                            If (rs.Tables(0).Rows(0)("No") = "X") Then
+                            If (rs.Tables(0).Rows(0)("No").ToString = "X") Then
                                 .DoneeIndicator = "2"
                             Else
                                 .DoneeIndicator = " "
                             End If
                         End If
                         'Checkbox
-                        If (rs.Tables(0).Rows(0)("IfCheck") = "X") Then
+                        If (rs.Tables(0).Rows(0)("IfCheck").ToString = "X") Then
                             .IntangibleReligiousBenefitIdicator = "1"
 
                         Else
                             .IntangibleReligiousBenefitIdicator = " "
                         End If
                         'Cap
-                        If (rs.Tables(0).Rows(0)("UnderTheLaw") = "X") Then
+                        If (rs.Tables(0).Rows(0)("UnderTheLaw").ToString = "X") Then
                             .Deduction = "1"
 
                         Else
@@ -186,7 +186,7 @@ Module DefineRecord
                     prb5(numsb) = New PayeeB5
                     With prb5(numsb)
                         'second TIN Notice
-                        If (rs.Tables(0).Rows(0)("TinNot") <> "") Then
+                        If (rs.Tables(0).Rows(0)("TinNot").ToString <> "") Then
                             .SecondTINNotice = "2"
                         Else
                             .SecondTINNotice = " "
@@ -383,7 +383,7 @@ Module DefineRecord
                         If (rs.Tables(0).Rows(0)("PerDiem").ToString <> "") Then
                             .TypeOfPaymentIndicator = "1"
                         Else
-                            If (rs.Tables(0).Rows(0)("ReimbursedAmount") <> "") Then
+                            If (rs.Tables(0).Rows(0)("ReimbursedAmount").ToString <> "") Then
                                 .TypeOfPaymentIndicator = "2"
                             Else
                                 .TypeOfPaymentIndicator = " "

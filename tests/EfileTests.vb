@@ -215,6 +215,29 @@ Public Class EfileTests
         Assert.Equal(2, b.Count(Function(l) l.Substring(562, 8) = "00001234"))
     End Sub
 
+    ' A box column holding NULL (the program itself stores " " or "") counts as an empty box.
+    <Fact>
+    Public Sub ABoxColumnHoldingNullIsReadAsAnEmptyBox()
+        Dim dat As String = TestDb.Fresh()
+        Dim idfil As Integer = SaveFiler()
+        Dim ann As Integer = SaveRecipient("123-45-6789", "Ann", "Lee")
+        AddForm("1098C", idfil, ann, "Yes", Nothing, "No", Nothing, "IfCheck", Nothing, "UnderTheLaw", Nothing)
+        AddForm("1099B", idfil, ann, "TinNot", Nothing)
+        AddForm("1099LTC", idfil, ann, "InsuredSocialSecurityNo", "123-45-6789", "PerDiem", "", "ReimbursedAmount", Nothing)
+        Dim file As String = Path.Combine(Path.GetDirectoryName(dat), "pub1220.txt")
+
+        Efile1099s(idfil, file)
+
+        Dim lines() As String = IO.File.ReadAllLines(file)
+        Assert.Equal("TABCABCABCF", String.Concat(lines.Select(Function(l) l.Substring(0, 1))))
+        Assert.All(lines, Sub(l) Assert.Equal(750, l.Length))
+        ' each B record's form part (from 544), by the type of return in its A record
+        Dim part = Enumerable.Range(1, lines.Length - 1).Where(Function(i) lines(i).StartsWith("B")).ToDictionary(Function(i) lines(i - 1).Substring(25, 1), Function(i) lines(i).Substring(543))
+        Assert.Equal("   ", part("X").Substring(116, 3)) ' 1098-C donee, intangible benefit and deduction cap boxes
+        Assert.Equal(" ", part("B").Substring(0, 1)) ' 1099-B second TIN notice
+        Assert.Equal(" ", part("T").Substring(3, 1)) ' 1099-LTC type of payment
+    End Sub
+
     ' The Excel import can store both an EIN and an SSN for a filer or a recipient.
     <Fact>
     Public Sub AFilerOrRecipientWithBothNumbersGetsOneTinAndTheRecordsStay750Wide()
