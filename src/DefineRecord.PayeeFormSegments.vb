@@ -3,7 +3,7 @@ Module DefineRecord
     ''' Fills the second segment of one payee B record for the form type in formName. The new object
     ''' goes into slot numsb of that form's prb array. Only the first row of the first table in rs
     ''' is read. An empty table or a numsb outside an array's bounds throws, and the Catch at the
-    ''' end logs it without rethrowing.
+    ''' end logs it and rethrows it to the caller.
     ''' </summary>
     Private Sub writeSBsecond(ByVal numsb As Integer, ByVal formName As String, ByVal rs As DataSet)
         Dim stemp1 As String
@@ -904,9 +904,10 @@ Module DefineRecord
 
             End Select
         Catch ex As Exception
-            ' Only a timestamp and the message text are logged. The exception is swallowed, so the
-            ' caller gets no sign that this record is missing or incomplete.
+            ' Only a timestamp and the message text are logged. The exception is then rethrown, so
+            ' the caller learns that this record is missing or incomplete.
             ObjFrm.Write_Error(Now & " " & "DefineRecord;WriteSBSecond() ; " & ex.Message)
+            Throw
         End Try
     End Sub
 

@@ -75,7 +75,7 @@ Partial Module DefineRecord
 
     ''' <summary>
     ''' Builds payee record numsb for one form row, then stores SNAME as the form's efile value. Any
-    ''' failure is logged, not raised.
+    ''' failure is logged and rethrown.
     ''' </summary>
     Public Sub writeSB(ByVal numsb As Integer, ByVal formName As String, ByVal CsbSecond As Integer, ByVal idf As Integer, ByVal idfiler As Integer)
         Dim cmdrecip As OleDb.OleDbCommand
@@ -193,6 +193,7 @@ Partial Module DefineRecord
             End With
         Catch ex As Exception
             Write_Error(Now() & " DefineRecord;WriteSB() ; " & ex.Message)
+            Throw
         Finally
             If con IsNot Nothing Then con.Close()
             If conrecip IsNot Nothing Then conrecip.Close()

@@ -122,6 +122,7 @@ Partial Module DefineRecord
 
         Catch ex As Exception
             Write_Error(Now & " DefineRecord;Write_Record() ; " & ex.Message)
+            Throw
         End Try
     End Sub
 

@@ -77,8 +77,8 @@ Public Class EfileTests
         ObjFrm.checkontree_1099(tree)
     End Sub
 
-    ' EFile > Transmittal 1099s: the filer's un-filed forms, all checked, into file.
-    Private Function Efile1099s(ByVal idfil As Integer, ByVal file As String) As FormTransmitter
+    ' EFile > Transmittal 1099s: the filer's un-filed forms, all checked, into file (or, not created, no file).
+    Private Function Efile1099s(ByVal idfil As Integer, ByVal file As String, Optional ByVal created As Boolean = True) As FormTransmitter
         ShowMain()
         main.Transmittal1099s.PerformClick()
         Dim frm As FormTransmitter = SolleRex.My.MyProject.Forms.FormTransmitter
@@ -93,7 +93,7 @@ Public Class EfileTests
         CheckAll(frm.TreeView)
         ' the create button keeps the name after the last "\", which on Linux is the whole path
         DefineRecord.SNAME = file
-        Assert.True(frm.EfileOne(file))
+        Assert.Equal(created, frm.EfileOne(file))
         Return frm
     End Function
 
@@ -236,6 +236,22 @@ Public Class EfileTests
         Assert.Equal("   ", part("X").Substring(116, 3)) ' 1098-C donee, intangible benefit and deduction cap boxes
         Assert.Equal(" ", part("B").Substring(0, 1)) ' 1099-B second TIN notice
         Assert.Equal(" ", part("T").Substring(3, 1)) ' 1099-LTC type of payment
+    End Sub
+
+    ' A B record that can't be built (9 digits for the 8-digit share count) fails the job, not
+    ' goes into the file short, and its form stays un-filed.
+    <Fact>
+    Public Sub ABRecordThatCannotBeBuiltFailsTheFileInsteadOfGoingInShort()
+        Dim dat As String = TestDb.Fresh()
+        Dim idfil As Integer = SaveFiler()
+        Dim ann As Integer = SaveRecipient("123-45-6789", "Ann", "Lee")
+        Dim idf As Integer = AddForm("1099B", idfil, ann, "NoOfSharesExchanged", "123456789")
+        Dim file As String = Path.Combine(Path.GetDirectoryName(dat), "unbuilt.txt")
+
+        Efile1099s(idfil, file, False)
+
+        Assert.False(IO.File.Exists(file))
+        Assert.Equal("", Efile(idf))
     End Sub
 
     ' The Excel import can store both an EIN and an SSN for a filer or a recipient.
