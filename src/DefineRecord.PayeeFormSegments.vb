@@ -49,27 +49,27 @@ Module DefineRecord
                     With prb3(numsb)
                         .Blank = StrDup(3, " ")
                         'Check the Half-time student
-                        If (rs.Tables(0).Rows(0)("CheckIfAtLeast").ToString <> " ") Then
+                        If (rs.Tables(0).Rows(0)("CheckIfAtLeast").ToString.Trim <> "") Then
                             .HalfTimeStudentIndicator = "1"
                         Else
                             .HalfTimeStudentIndicator = " "
                         End If
 
                         'Graduate Student
-                        If (rs.Tables(0).Rows(0)("GraduateStudent").ToString <> " ") Then
+                        If (rs.Tables(0).Rows(0)("GraduateStudent").ToString.Trim <> "") Then
                             .GraduateStudentIndicator = "1"
 
                         Else
                             .GraduateStudentIndicator = " "
                         End If
                         'Check the box
-                        If (rs.Tables(0).Rows(0)("CheckThisBox").ToString <> " ") Then
+                        If (rs.Tables(0).Rows(0)("CheckThisBox").ToString.Trim <> "") Then
                             .AcademicPeriodIndicator = "1"
                         Else
                             .AcademicPeriodIndicator = " "
                         End If
                         'checkif
-                        If (rs.Tables(0).Rows(0)("Checkif").ToString <> " ") Then
+                        If (rs.Tables(0).Rows(0)("Checkif").ToString.Trim <> "") Then
                             .MethodofamountIndicator = "1"
 
                         Else

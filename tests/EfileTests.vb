@@ -238,6 +238,21 @@ Public Class EfileTests
         Assert.Equal(" ", part("T").Substring(3, 1)) ' 1099-LTC type of payment
     End Sub
 
+    ' The 1098-T boxes as the entry screen saves them: "X" checked, "" unchecked.
+    <Fact>
+    Public Sub A1098TIndicatorIsSetOnlyForACheckedBox()
+        Dim dat As String = TestDb.Fresh()
+        Dim idfil As Integer = SaveFiler()
+        Dim ann As Integer = SaveRecipient("123-45-6789", "Ann", "Lee")
+        AddForm("1098T", idfil, ann, "CheckIfAtLeast", "X", "GraduateStudent", "", "CheckThisBox", "", "CheckIf", "X")
+        Dim file As String = Path.Combine(Path.GetDirectoryName(dat), "pub1220.txt")
+
+        Efile1099s(idfil, file)
+
+        ' half-time, graduate, academic period and method indicators at 547-550
+        Assert.Equal("1  1", IO.File.ReadAllLines(file).Single(Function(l) l.StartsWith("B")).Substring(546, 4))
+    End Sub
+
     ' A B record that can't be built (9 digits for the 8-digit share count) fails the job, not
     ' goes into the file short, and its form stays un-filed.
     <Fact>
