@@ -390,9 +390,10 @@ Module DefineRecord
                             End If
                         End If
 
-                        ' This layout has no SpecialDataEntries field. Its 207 total holds only
-                        ' when changeSSN_in returns 9 characters.
-                        .SocialSecurityNumberOfInsured = ObjFrm.changeSSN_in(rs.Tables(0).Rows(0)("InsuredSocialSecurityNo").ToString)
+                        ' This layout has no SpecialDataEntries field. The insured's SSN is kept as
+                        ' typed, with or without dashes, so the dashes are dropped and the digits
+                        ' fitted to 9 characters.
+                        .SocialSecurityNumberOfInsured = ObjFrm.TEST_BLANK(Replace(rs.Tables(0).Rows(0)("InsuredSocialSecurityNo").ToString, "-", ""), 9)
                         .NameOfInsured = ObjFrm.TEST_BLANK(rs.Tables(0).Rows(0)("InsuredOfName").ToString, 40)
                         .AddressOfInsured = ObjFrm.TEST_BLANK(rs.Tables(0).Rows(0)("InsuredOfStreetaddress").ToString, 40)
                         .CityOfInsured = ObjFrm.TEST_BLANK(rs.Tables(0).Rows(0)("InsuredCity").ToString, 40)

@@ -253,6 +253,25 @@ Public Class EfileTests
         Assert.Equal("1  1", IO.File.ReadAllLines(file).Single(Function(l) l.StartsWith("B")).Substring(546, 4))
     End Sub
 
+    ' The 1099-LTC insured's SSN box takes the number as typed, with or without dashes, or empty.
+    <Fact>
+    Public Sub TheInsuredsSsnIsWrittenAsItsNineDigitsOrBlank()
+        Dim dat As String = TestDb.Fresh()
+        Dim idfil As Integer = SaveFiler()
+        Dim ann As Integer = SaveRecipient("123-45-6789", "Ann", "Lee")
+        For Each ssn As String In {"987-65-4321", "987654321", ""}
+            AddForm("1099LTC", idfil, ann, "InsuredSocialSecurityNo", ssn)
+        Next
+        Dim file As String = Path.Combine(Path.GetDirectoryName(dat), "pub1220.txt")
+
+        Efile1099s(idfil, file)
+
+        Dim b() As String = IO.File.ReadAllLines(file).Where(Function(l) l.StartsWith("B")).ToArray()
+        Assert.All(b, Sub(l) Assert.Equal(750, l.Length))
+        ' the insured's SSN at 548-556
+        Assert.Equal({"         ", "987654321", "987654321"}, b.Select(Function(l) l.Substring(547, 9)).OrderBy(Function(x) x))
+    End Sub
+
     ' A B record that can't be built (9 digits for the 8-digit share count) fails the job, not
     ' goes into the file short, and its form stays un-filed.
     <Fact>
