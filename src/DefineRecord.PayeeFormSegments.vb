@@ -626,9 +626,9 @@ Module DefineRecord
                     prb19(numsb) = New PayeeB19
                     With prb19(numsb)
                         .Blank = " "
-                        ' The code is used as stored, with no padding. The 207 total holds only
-                        ' when it is one character, whereas 1099R pads its code to 2.
-                        .DistributionCode = rs.Tables(0).Rows(0)("DistributionCode").ToString
+                        ' The code is fitted to 1 character (an empty box gives a blank), whereas
+                        ' 1099R pads its code to 2.
+                        .DistributionCode = ObjFrm.TEST_BLANK(rs.Tables(0).Rows(0)("DistributionCode").ToString, 1)
                         .Blank1 = " "
                         If (rs.Tables(0).Rows(0)("MAMSA").ToString <> "") Then
                             .MSA = "1"
@@ -849,9 +849,9 @@ Module DefineRecord
                             End If
                         End If
 
-                        ' The parts are joined in the order DateWon2, DateWon1, DateWon. The same
-                        ' unpadded 8-character dependency applies.
-                        .DateWon = rs.Tables(0).Rows(0)("DateWon2").ToString + rs.Tables(0).Rows(0)("DateWon1").ToString + rs.Tables(0).Rows(0)("DateWon").ToString
+                        ' The parts are joined in the order DateWon2, DateWon1, DateWon and padded
+                        ' to 8 characters like the other dates.
+                        .DateWon = ObjFrm.TEST_BLANK(rs.Tables(0).Rows(0)("DateWon2").ToString + rs.Tables(0).Rows(0)("DateWon1").ToString + rs.Tables(0).Rows(0)("DateWon").ToString, 8)
                         .Transaction = ObjFrm.TEST_BLANK(rs.Tables(0).Rows(0)("Transaction").ToString, 15)
                         .Race = ObjFrm.TEST_BLANK(rs.Tables(0).Rows(0)("Race").ToString, 5)
                         .Cashier = ObjFrm.TEST_BLANK(rs.Tables(0).Rows(0)("Cashier").ToString, 5)

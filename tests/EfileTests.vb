@@ -272,6 +272,26 @@ Public Class EfileTests
         Assert.Equal({"         ", "987654321", "987654321"}, b.Select(Function(l) l.Substring(547, 9)).OrderBy(Function(x) x))
     End Sub
 
+    ' A W-2G saved without its date won and a 1099-SA without its distribution code keep their
+    ' B records 750 wide.
+    <Fact>
+    Public Sub AnEmptyDateWonOrDistributionCodeIsPaddedToItsWidth()
+        Dim dat As String = TestDb.Fresh()
+        Dim idfil As Integer = SaveFiler()
+        Dim ann As Integer = SaveRecipient("123-45-6789", "Ann", "Lee")
+        AddForm("W2G", idfil, ann, "DateWon2", "", "DateWon1", "", "DateWon", "", "Transaction", "T1")
+        AddForm("1099SA", idfil, ann, "DistributionCode", "")
+        Dim file As String = Path.Combine(Path.GetDirectoryName(dat), "pub1220.txt")
+
+        Efile1099s(idfil, file)
+
+        Dim lines() As String = IO.File.ReadAllLines(file)
+        Assert.Equal("TABCABCF", String.Concat(lines.Select(Function(l) l.Substring(0, 1))))
+        Assert.All(lines, Sub(l) Assert.Equal(750, l.Length))
+        ' W-2G: the blank date won at 548-555, then the transaction
+        Assert.Single(lines, Function(l) l.StartsWith("B") AndAlso l.Substring(547, 10) = New String(" "c, 8) & "T1")
+    End Sub
+
     ' A B record that can't be built (9 digits for the 8-digit share count) fails the job, not
     ' goes into the file short, and its form stays un-filed.
     <Fact>
