@@ -45,6 +45,37 @@ Public Class UtilitiesTests
         Return dir
     End Function
 
+    ' Utilities > Backup Database on dir: the named filers ticked, then the Backup button.
+    Private Sub BackUp(ByVal dir As String, ByVal ParamArray filers() As String)
+        Dim backup As New FormRestoredBackup
+        backup.Show()
+        backup.DirDrive.Path = dir
+        backup.ShowListBackup()
+        For Each item As ListViewItem In backup.Listfiler.Items
+            item.Checked = filers.Contains(item.Text)
+        Next
+        Using New MessageBoxAnswer(DialogResult.OK)
+            backup.bt_Backup.PerformClick()
+        End Using
+        backup.Close()
+    End Sub
+
+    ' Utilities > Restore Database in a new dialog, as after a new start (no backup ran in it): the
+    ' backups in dir listed, the named filers ticked, then the Restore button.
+    Private Sub Restore(ByVal dir As String, ByVal ParamArray filers() As String)
+        Dim restore As New FormRestoredBackup
+        restore.Show()
+        restore.DirDrive.Path = dir
+        restore.output_ListRestore()
+        For Each item As ListViewItem In restore.Listfiler.Items
+            item.Checked = filers.Contains(item.Text)
+        Next
+        Using New MessageBoxAnswer(DialogResult.OK)
+            restore.bt_restore.PerformClick()
+        End Using
+        restore.Close()
+    End Sub
+
     <Fact>
     Public Sub BackedUpFilerComesBackWholeAfterDelete()
         TestDb.Fresh()
@@ -56,30 +87,13 @@ Public Class UtilitiesTests
         Dim before = tables.Select(Function(t) Rows(t, idfil)).ToList()
         Dim dir As String = Folder("backup")
 
-        Dim backup As New FormRestoredBackup
-        backup.Show()
-        backup.DirDrive.Path = dir
-        backup.ShowListBackup()
-        backup.Listfiler.Items(0).Checked = True
-        Using New MessageBoxAnswer(DialogResult.OK)
-            backup.bt_Backup.PerformClick()
-        End Using
-        backup.Close()
+        BackUp(dir, "Acme Payroll")
         Assert.True(File.Exists(Path.Combine(dir, "Acme Payroll.eas")))
 
         ObjFrm.DeleteFiler(idfil)
         Assert.Empty(Rows("Recipient", idfil))
 
-        ' A new dialog, as after a new start: no backup ran in it.
-        Dim restore As New FormRestoredBackup
-        restore.Show()
-        restore.DirDrive.Path = dir
-        restore.output_ListRestore()
-        restore.Listfiler.Items(0).Checked = True
-        Using New MessageBoxAnswer(DialogResult.OK)
-            restore.bt_restore.PerformClick()
-        End Using
-        restore.Close()
+        Restore(dir, "Acme Payroll")
 
         For i As Integer = 0 To tables.Length - 1
             Assert.Equal(before(i), Rows(tables(i), idfil))
@@ -95,31 +109,11 @@ Public Class UtilitiesTests
         NewRecipient(payroll, "223456789", "Bob Lee")
         Dim before = Rows("Recipient", acme)
         Dim dir As String = Folder("backup")
-        Dim backup As New FormRestoredBackup
-        backup.Show()
-        backup.DirDrive.Path = dir
-        backup.ShowListBackup()
-        For Each item As ListViewItem In backup.Listfiler.Items
-            item.Checked = True
-        Next
-        Using New MessageBoxAnswer(DialogResult.OK)
-            backup.bt_Backup.PerformClick()
-        End Using
-        backup.Close()
+        BackUp(dir, "Acme", "Acme Payroll")
         ObjFrm.DeleteFiler(acme)
         ObjFrm.DeleteFiler(payroll)
 
-        Dim restore As New FormRestoredBackup
-        restore.Show()
-        restore.DirDrive.Path = dir
-        restore.output_ListRestore()
-        For Each item As ListViewItem In restore.Listfiler.Items
-            item.Checked = (item.Text = "Acme")
-        Next
-        Using New MessageBoxAnswer(DialogResult.OK)
-            restore.bt_restore.PerformClick()
-        End Using
-        restore.Close()
+        Restore(dir, "Acme")
         Assert.Equal(before, Rows("Recipient", acme))
         Assert.Empty(Rows("Recipient", payroll))
     End Sub
@@ -131,28 +125,12 @@ Public Class UtilitiesTests
         NewRecipient(acme, "123456789", "Ann Lee")
         Dim before = Rows("Recipient", acme)
         Dim dir As String = Folder("backup")
-        Dim backup As New FormRestoredBackup
-        backup.Show()
-        backup.DirDrive.Path = dir
-        backup.ShowListBackup()
-        backup.Listfiler.Items(0).Checked = True
-        Using New MessageBoxAnswer(DialogResult.OK)
-            backup.bt_Backup.PerformClick()
-        End Using
-        backup.Close()
+        BackUp(dir, "Acme")
         ' The user keeps the backup under a name of his own.
         File.Move(Path.Combine(dir, "Acme.eas"), Path.Combine(dir, "Acme 2023.eas"))
         ObjFrm.DeleteFiler(acme)
 
-        Dim restore As New FormRestoredBackup
-        restore.Show()
-        restore.DirDrive.Path = dir
-        restore.output_ListRestore()
-        restore.Listfiler.Items(0).Checked = True
-        Using New MessageBoxAnswer(DialogResult.OK)
-            restore.bt_restore.PerformClick()
-        End Using
-        restore.Close()
+        Restore(dir, "Acme")
         Assert.Equal(before, Rows("Recipient", acme))
     End Sub
 
